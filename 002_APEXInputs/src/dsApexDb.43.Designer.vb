@@ -1,0 +1,569 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class dsApexDb
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class tblSOIL_COMP_DefRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tabletblSOIL_COMP_Def As tblSOIL_COMP_DefDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Units() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSOIL_COMP_Def.UnitsColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Units' in table 'tblSOIL_COMP_Def' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSOIL_COMP_Def.UnitsColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DataType() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSOIL_COMP_Def.DataTypeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DataType' in table 'tblSOIL_COMP_Def' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSOIL_COMP_Def.DataTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Min() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSOIL_COMP_Def.MinColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Min' in table 'tblSOIL_COMP_Def' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSOIL_COMP_Def.MinColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Max() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSOIL_COMP_Def.MaxColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Max' in table 'tblSOIL_COMP_Def' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSOIL_COMP_Def.MaxColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property _Default() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSOIL_COMP_Def.DefaultColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Default' in table 'tblSOIL_COMP_Def' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSOIL_COMP_Def.DefaultColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Required() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSOIL_COMP_Def.RequiredColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Required' in table 'tblSOIL_COMP_Def' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSOIL_COMP_Def.RequiredColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Line() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSOIL_COMP_Def.LineColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Line' in table 'tblSOIL_COMP_Def' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSOIL_COMP_Def.LineColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ColMin() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSOIL_COMP_Def.ColMinColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ColMin' in table 'tblSOIL_COMP_Def' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSOIL_COMP_Def.ColMinColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ColMax() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSOIL_COMP_Def.ColMaxColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ColMax' in table 'tblSOIL_COMP_Def' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSOIL_COMP_Def.ColMaxColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Dec() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSOIL_COMP_Def.DecColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dec' in table 'tblSOIL_COMP_Def' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSOIL_COMP_Def.DecColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property [Def]() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSOIL_COMP_Def.DefColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Def' in table 'tblSOIL_COMP_Def' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSOIL_COMP_Def.DefColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsParameterNull() As Boolean
+            Return Me.IsNull(Me.tabletblSOIL_COMP_Def.ParameterColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetParameterNull()
+            Me(Me.tabletblSOIL_COMP_Def.ParameterColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDescriptionNull() As Boolean
+            Return Me.IsNull(Me.tabletblSOIL_COMP_Def.DescriptionColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDescriptionNull()
+            Me(Me.tabletblSOIL_COMP_Def.DescriptionColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsUnitsNull() As Boolean
+            Return Me.IsNull(Me.tabletblSOIL_COMP_Def.UnitsColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetUnitsNull()
+            Me(Me.tabletblSOIL_COMP_Def.UnitsColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDataTypeNull() As Boolean
+            Return Me.IsNull(Me.tabletblSOIL_COMP_Def.DataTypeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDataTypeNull()
+            Me(Me.tabletblSOIL_COMP_Def.DataTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsMinNull() As Boolean
+            Return Me.IsNull(Me.tabletblSOIL_COMP_Def.MinColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetMinNull()
+            Me(Me.tabletblSOIL_COMP_Def.MinColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsMaxNull() As Boolean
+            Return Me.IsNull(Me.tabletblSOIL_COMP_Def.MaxColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetMaxNull()
+            Me(Me.tabletblSOIL_COMP_Def.MaxColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Is_DefaultNull() As Boolean
+            Return Me.IsNull(Me.tabletblSOIL_COMP_Def.DefaultColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Set_DefaultNull()
+            Me(Me.tabletblSOIL_COMP_Def.DefaultColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsRequiredNull() As Boolean
+            Return Me.IsNull(Me.tabletblSOIL_COMP_Def.RequiredColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetRequiredNull()
+            Me(Me.tabletblSOIL_COMP_Def.RequiredColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsLineNull() As Boolean
+            Return Me.IsNull(Me.tabletblSOIL_COMP_Def.LineColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetLineNull()
+            Me(Me.tabletblSOIL_COMP_Def.LineColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsColMinNull() As Boolean
+            Return Me.IsNull(Me.tabletblSOIL_COMP_Def.ColMinColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetColMinNull()
+            Me(Me.tabletblSOIL_COMP_Def.ColMinColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsColMaxNull() As Boolean
+            Return Me.IsNull(Me.tabletblSOIL_COMP_Def.ColMaxColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetColMaxNull()
+            Me(Me.tabletblSOIL_COMP_Def.ColMaxColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDecNull() As Boolean
+            Return Me.IsNull(Me.tabletblSOIL_COMP_Def.DecColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDecNull()
+            Me(Me.tabletblSOIL_COMP_Def.DecColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDefNull() As Boolean
+            Return Me.IsNull(Me.tabletblSOIL_COMP_Def.DefColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDefNull()
+            Me(Me.tabletblSOIL_COMP_Def.DefColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class tblSOIL_LAYER_DefRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tabletblSOIL_LAYER_Def As tblSOIL_LAYER_DefDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabletblSOIL_LAYER_Def = CType(Me.Table,tblSOIL_LAYER_DefDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ID() As Integer
+            Get
+                Return CType(Me(Me.tabletblSOIL_LAYER_Def.IDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tabletblSOIL_LAYER_Def.IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Parameter() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSOIL_LAYER_Def.ParameterColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Parameter' in table 'tblSOIL_LAYER_Def' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSOIL_LAYER_Def.ParameterColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Description() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSOIL_LAYER_Def.DescriptionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Description' in table 'tblSOIL_LAYER_Def' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSOIL_LAYER_Def.DescriptionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Units() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSOIL_LAYER_Def.UnitsColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Units' in table 'tblSOIL_LAYER_Def' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSOIL_LAYER_Def.UnitsColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DataType() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSOIL_LAYER_Def.DataTypeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DataType' in table 'tblSOIL_LAYER_Def' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSOIL_LAYER_Def.DataTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Min() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSOIL_LAYER_Def.MinColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Min' in table 'tblSOIL_LAYER_Def' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSOIL_LAYER_Def.MinColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Max() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSOIL_LAYER_Def.MaxColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Max' in table 'tblSOIL_LAYER_Def' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSOIL_LAYER_Def.MaxColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property _Default() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSOIL_LAYER_Def.DefaultColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Default' in table 'tblSOIL_LAYER_Def' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSOIL_LAYER_Def.DefaultColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Required() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSOIL_LAYER_Def.RequiredColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Required' in table 'tblSOIL_LAYER_Def' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSOIL_LAYER_Def.RequiredColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Line() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSOIL_LAYER_Def.LineColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Line' in table 'tblSOIL_LAYER_Def' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSOIL_LAYER_Def.LineColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ColMin() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSOIL_LAYER_Def.ColMinColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ColMin' in table 'tblSOIL_LAYER_Def' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSOIL_LAYER_Def.ColMinColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ColMax() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSOIL_LAYER_Def.ColMaxColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ColMax' in table 'tblSOIL_LAYER_Def' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSOIL_LAYER_Def.ColMaxColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Dec() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSOIL_LAYER_Def.DecColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dec' in table 'tblSOIL_LAYER_Def' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSOIL_LAYER_Def.DecColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property [Def]() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblSOIL_LAYER_Def.DefColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Def' in table 'tblSOIL_LAYER_Def' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblSOIL_LAYER_Def.DefColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsParameterNull() As Boolean
+            Return Me.IsNull(Me.tabletblSOIL_LAYER_Def.ParameterColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetParameterNull()
+            Me(Me.tabletblSOIL_LAYER_Def.ParameterColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+    End Class
+    
+End Class

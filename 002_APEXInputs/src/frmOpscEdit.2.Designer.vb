@@ -1,0 +1,55 @@
+Partial Class frmOpscEdit
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lstOPS_ID As System.Windows.Forms.ListBox
+    Friend WithEvents dgOps As System.Windows.Forms.DataGridView
+    Friend WithEvents cmdEditOp As System.Windows.Forms.Button
+    Friend WithEvents cmdDelOp As System.Windows.Forms.Button
+    Friend WithEvents cmdDelYear As System.Windows.Forms.Button
+    Friend WithEvents cmdAddOp As System.Windows.Forms.Button
+    Friend WithEvents cmdAddYear As System.Windows.Forms.Button
+    Friend WithEvents cmdAdd As System.Windows.Forms.Button
+    Friend WithEvents cmdDelete As System.Windows.Forms.Button
+    Friend WithEvents grpOpParams As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdOkOp As System.Windows.Forms.Button
+    Friend WithEvents cmdCancelOp As System.Windows.Forms.Button
+    Friend WithEvents cmdLUN As System.Windows.Forms.Button
+    Friend WithEvents txtLUN As System.Windows.Forms.TextBox
+    Friend WithEvents cmdJX6 As System.Windows.Forms.Button
+    Friend WithEvents txtJX6 As System.Windows.Forms.TextBox
+    Friend WithEvents cmdJX5 As System.Windows.Forms.Button
+    Friend WithEvents txtJX5 As System.Windows.Forms.TextBox
+    Friend WithEvents cmdJX4 As System.Windows.Forms.Button
+    Friend WithEvents txtJX4 As System.Windows.Forms.TextBox
+    Friend WithEvents cmdIAUI As System.Windows.Forms.Button
+    Friend WithEvents txtIAUI As System.Windows.Forms.TextBox
+    Friend WithEvents cmdJX7 As System.Windows.Forms.Button
+    Friend WithEvents txtJX7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtOPV8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtJX1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtOPV7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtOPV6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtOPV5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtOPV4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtOPV3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtOPV2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtOPV1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtJX3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtJX2 As System.Windows.Forms.TextBox
+    Friend WithEvents Year As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Operation As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Month As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Day As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents OPID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents grpMgtOps As System.Windows.Forms.GroupBox
+    Friend WithEvents grpOps As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdCancelEdits As System.Windows.Forms.Button
+    Friend WithEvents cmdSave As System.Windows.Forms.Button
+    Friend WithEvents cmdEdit As System.Windows.Forms.Button
+    Friend WithEvents txtDef As System.Windows.Forms.TextBox
+    Friend WithEvents cmdCancel As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents cmdUpload As System.Windows.Forms.Button
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+End Class
