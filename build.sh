@@ -7,9 +7,11 @@ OUT="${BUILD_ROOT:-$PWD}/bin"
 dotnet build APEX.slnx -nologo -v q -clp:ErrorsOnly
 mkdir -p "$OUT/Databases" "$OUT/LayerFiles"
 for f in Databases/*; do
+  [ -e "$f" ] || continue
   case "$f" in
     *.sql) db="$OUT/Databases/$(basename "$f" .sql).mdb"; rm -f "$db"; sqlite3 "$db" < "$f" ;;
     *) cp -r "$f" "$OUT/Databases/" ;;
   esac
 done
-cp -r LayerFiles/. "$OUT/LayerFiles/"
+[ -d LayerFiles ] && cp -r LayerFiles/. "$OUT/LayerFiles/"
+exit 0

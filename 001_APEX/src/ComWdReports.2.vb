@@ -7,7 +7,7 @@ Imports System.Runtime.InteropServices
 ''' <summary>
 ''' mnuWD adds this command by its ProgId.
 ''' </summary>
-<ProgId("APEX.ComWdReports"), Guid("DBB2AC65-E4B9-4B32-A138-3D4F7C26590F"), ComClass("DBB2AC65-E4B9-4B32-A138-3D4F7C26590F", "777B9007-5182-4140-9439-7A2687DB64C9", "DB86F3CC-666D-41AD-88E0-D5CCEA8B56A6")> _
+<ProgId("APEX.ComWdReports"), ComClass("DBB2AC65-E4B9-4B32-A138-3D4F7C26590F", "777B9007-5182-4140-9439-7A2687DB64C9", "DB86F3CC-666D-41AD-88E0-D5CCEA8B56A6")> _
 Public Class ComWdReports
     Implements ESRI.ArcGIS.SystemUI.ICommand
 

@@ -11,7 +11,7 @@ Imports System.Runtime.InteropServices
 ''' The GUID and ProgId are what the COM registration records, and ArcMap finds the extension
 ''' through them. Changing either one orphans any existing registration.
 ''' </summary>
-<ProgId("APEX.Extension"), Guid("EDE6D810-D414-4AD3-8D54-DB45ADCF0975"), ComClass("EDE6D810-D414-4AD3-8D54-DB45ADCF0975", "8730B498-8B3F-49F9-BABB-190F06A618B8", "DE807C92-F02A-4D09-9AE5-F078BBAC49B0")> _
+<ProgId("APEX.Extension"), ComClass("EDE6D810-D414-4AD3-8D54-DB45ADCF0975", "8730B498-8B3F-49F9-BABB-190F06A618B8", "DE807C92-F02A-4D09-9AE5-F078BBAC49B0")> _
 Public Class Extension
     Implements IExtension
     Implements IExtensionConfig

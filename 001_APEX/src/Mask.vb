@@ -17,7 +17,6 @@ Imports System.Windows.Forms
 ''' itself.
 ''' </summary>
 <ComClass("d7bec81b-fc65-4fd7-921c-670050bcd409", "0a714814-af5b-415e-9264-450d1aeecf27", "c0fd59b6-bf22-412e-9a18-47a5a92fd0e1")> _
-<Guid("d7bec81b-fc65-4fd7-921c-670050bcd409")> _
 <ProgId("APEX.Mask")> _
 Public Class Mask
     Implements ESRI.ArcGIS.SystemUI.ITool

@@ -576,7 +576,7 @@ GetSpatialRef_ErrHandler:
             Dim lyr As ILayer
             lyr = enumLyr.Next
             While Not lyr Is Nothing
-                If Left(lyr.Name, 11) = "LongestPath" Then
+                If Strings.Left(lyr.Name, 11) = "LongestPath" Then
                     m_pMap.DeleteLayer(lyr)
                 End If
                 lyr = enumLyr.Next

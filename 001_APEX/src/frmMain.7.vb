@@ -255,8 +255,8 @@ Partial Friend Class frmMain
                     Try
                         ' Only operate givin feature class names:
                         '   Those are the intermediate data created for the purpose of calculating subbasin parameters by ArcSWAT
-                        If Left(LCase(pDataset.Name), 3) = "sha" Or Left(LCase(pDataset.Name), 3) = "ras" Or _
-                        Left(LCase(pDataset.Name), 1) = "g" Then pDataset.Delete()
+                        If Strings.Left(LCase(pDataset.Name), 3) = "sha" Or Strings.Left(LCase(pDataset.Name), 3) = "ras" Or _
+                        Strings.Left(LCase(pDataset.Name), 1) = "g" Then pDataset.Delete()
                         pDataset = pDatasets.Next
                     Catch ex2 As Exception
                         ' Advancing in the Catch means one dataset that cannot be deleted does not
@@ -275,8 +275,8 @@ Partial Friend Class frmMain
                     Try
                         ' Only operate givin feature class names:
                         '   Those are the intermediate data created for the purpose of calculating subbasin parameters by ArcSWAT
-                        If Left(LCase(pDataset.Name), 3) = "sha" Or Left(LCase(pDataset.Name), 3) = "ras" Or _
-                        Left(LCase(pDataset.Name), 1) = "g" Then pDataset.Delete()
+                        If Strings.Left(LCase(pDataset.Name), 3) = "sha" Or Strings.Left(LCase(pDataset.Name), 3) = "ras" Or _
+                        Strings.Left(LCase(pDataset.Name), 1) = "g" Then pDataset.Delete()
                         pDataset = pDatasets.Next
                     Catch ex2 As Exception
                         pDataset = pDatasets.Next

@@ -20,10 +20,10 @@ Partial Friend Class frmMainSwatApex
 
 #End Region
     ''' <summary>
-    ''' Write-only. Stores the instance of type frmMain that is kept in m_vb6FormDefInstance.
+    ''' Write-only. Stores the instance of type frmMainSwatApex that is kept in m_vb6FormDefInstance.
     ''' </summary>
-    Public Shared WriteOnly Property DefInstance() As frmMain
-        Set(ByVal Value As frmMain)
+    Public Shared WriteOnly Property DefInstance() As frmMainSwatApex
+        Set(ByVal Value As frmMainSwatApex)
             m_vb6FormDefInstance = Value
         End Set
     End Property

@@ -352,7 +352,7 @@ Err_Return:
 
         fSel.Clear()
         m_pCEditor = New SWEditor
-        m_pCEditor.set_init(m_pApp, m_pEditor)
+        m_pCEditor.init(m_pApp) = m_pEditor
         m_pCEditor.EditLayer = m_pMPFL
         m_pCEditor.App = m_pApp
         ' Removal uses EditType 2. Adding points and reservoirs uses 1.
@@ -394,7 +394,7 @@ Err_Remove:
         Editor_ExecuteTool(m_pApp, sketchuid)
 
         m_pCEditor = New SWEditor
-        m_pCEditor.set_init(m_pApp, m_pEditor)
+        m_pCEditor.init(m_pApp) = m_pEditor
         m_pCEditor.App = m_pApp
         m_pCEditor.EditLayer = pmplyr
         m_pCEditor.EditType = 1
@@ -515,7 +515,7 @@ Err_Undo:
         Editor_ExecuteTool(m_pApp, sketchuid)
 
         m_pCEditor = New SWEditor
-        m_pCEditor.set_init(m_pApp, m_pEditor)
+        m_pCEditor.init(m_pApp) = m_pEditor
         m_pCEditor.App = m_pApp
         m_pCEditor.EditLayer = pmplyr
         m_pCEditor.EditType = 1

@@ -73,7 +73,7 @@ Partial Class frmMainSwatApex
     ''' These two fields are Shared, so one value is held for the class as a whole, not one per open
     ''' form.
     ''' </summary>
-    Private Shared m_vb6FormDefInstance As frmMain
+    Private Shared m_vb6FormDefInstance As frmMainSwatApex
     Private Shared m_InitializingDefInstance As Boolean
     ''' <summary>
     ''' The debugger steps over this method rather than into it.

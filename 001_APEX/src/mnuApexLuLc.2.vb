@@ -5,7 +5,7 @@ Imports ESRI.ArcGIS.SystemUI
 ''' <summary>
 ''' As a root-level menu it can be placed directly on the ArcMap menu bar.
 ''' </summary>
-<Guid("1798d605-b535-437b-8604-1024f70f3250"), ComClass("1798d605-b535-437b-8604-1024f70f3250", "5e005ec4-f318-44e5-83bd-bc0ca90cb7c5", "f6064464-a8f6-46c0-bbf0-2305e9c733b2"), ProgId("APEX.mnuLuLc")> Public Class mnuApexLuLc
+<ComClass("1798d605-b535-437b-8604-1024f70f3250", "5e005ec4-f318-44e5-83bd-bc0ca90cb7c5", "f6064464-a8f6-46c0-bbf0-2305e9c733b2"), ProgId("APEX.mnuLuLc")> Public Class mnuApexLuLc
     Implements IRootLevelMenu
     Implements IMenuDef
 

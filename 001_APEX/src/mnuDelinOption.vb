@@ -7,7 +7,6 @@ Imports ESRI.ArcGIS.SystemUI
 ''' Root menu with the two automatic delineation commands. mnuWD nests it as a submenu through
 ''' ProgId APEX.mnuDelinOptions.
 ''' </summary>
-<Guid("57dd831b-8857-44ec-9acb-e79858b974e7")> _
 <ComClass("57dd831b-8857-44ec-9acb-e79858b974e7", "835bac23-d3cf-4732-b82b-d675ca83f800", "ba9ebc38-889d-4a0e-a4df-669d865d5ff1")> _
 <ProgId("APEX.mnuDelinOptions")> _
 Public Class mnuDelinOption

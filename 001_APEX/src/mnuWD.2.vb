@@ -5,7 +5,7 @@ Imports ESRI.ArcGIS.SystemUI
 ''' <summary>
 ''' Root-level menu holding two items.
 ''' </summary>
-<ComClass("1CEA1EA3-14DA-48DF-A06A-B62B868BF4F8", "10DB1675-F52B-48D1-A092-BF572AD52611", "EDC6DD9B-F675-4F7D-9523-BE9F0D4DAE55"), ProgId("APEX.mnuWD"), Guid("1CEA1EA3-14DA-48DF-A06A-B62B868BF4F8")> _
+<ComClass("1CEA1EA3-14DA-48DF-A06A-B62B868BF4F8", "10DB1675-F52B-48D1-A092-BF572AD52611", "EDC6DD9B-F675-4F7D-9523-BE9F0D4DAE55"), ProgId("APEX.mnuWD")> _
 Public Class mnuWD
     Implements IMenuDef
     Implements IRootLevelMenu

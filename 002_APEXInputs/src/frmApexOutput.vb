@@ -5,8 +5,6 @@
 ''' </summary>
 Public Class frmApexOutput
     Private cnApexProj As OleDb.OleDbConnection
-    Public Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal _
-dwMilliseconds As Long)
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         Dim strName As String

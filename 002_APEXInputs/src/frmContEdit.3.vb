@@ -62,7 +62,7 @@ Partial Public Class frmContEdit
         Dim FieldName As String = drV.Item(sender.Name.Substring(3))
         ApexInputFunctions.InputValidation_Database(sender, htMax, htMin, FieldName)
     End Sub
-    Private Sub txtDRV_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtDRV_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboDRV.Leave
         Dim drV As DataRowView
         drV = bsCont.Current
         Dim FieldName As String = drV.Item(sender.Name.Substring(3))

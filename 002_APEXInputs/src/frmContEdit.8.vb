@@ -140,7 +140,7 @@ Partial Public Class frmContEdit
         Dim txt As String = sender.Name.Substring(3)
         txtDef.Text = txt & ":" & htDef(txt)
     End Sub
-    Private Sub txtDRV_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub txtDRV_DoubleClick(sender As Object, e As EventArgs) Handles cboDRV.DoubleClick
         Dim txt As String = sender.Name.Substring(3)
         txtDef.Text = txt & ":" & htDef(txt)
     End Sub

@@ -81,7 +81,7 @@ Partial Public Class frmParmEdit
 
     End Sub
 
-    Private Sub txtP79_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtP79_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtP79.DoubleClick
         Dim name As String = sender.Name.Substring(3)
         txtDef.Text = name & ":" & htDef.Item(name)
 

@@ -97,7 +97,7 @@ Partial Public Class frmParmEdit
         Dim strVariable As String = drv.Item(sender.Name.Substring(3))
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, strVariable)
     End Sub
-    Private Sub txtP79_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtP79_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP79.Leave
         Dim drv As DataRowView = CType(bsParm.Current, DataRowView)
         Dim strVariable As String = drv.Item(sender.Name.Substring(3))
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, strVariable)

@@ -32,7 +32,7 @@ Partial Public Class frmParmEdit
         Dim txt As String = sender.Name.Substring(3)
         ToolTip1.SetToolTip(sender, htDescription(txt) & ": Min " & htMin(txt) & " Max " & htMax(txt) & ". Double-click for Parameter Detail.")
     End Sub
-    Private Sub txtP79_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtP79_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP79.MouseEnter
         'tooltip hint showing ranges for this parameter
         Dim txt As String = sender.Name.Substring(3)
         ' The lookup and text here match the other hint handlers, so the same naming rule applies

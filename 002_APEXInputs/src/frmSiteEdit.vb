@@ -504,7 +504,7 @@ Public Class frmSiteEdit
 
     End Sub
 
-    Private Sub txtSITE_ID_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSITE_ID_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstSITE_ID.MouseEnter
 
         Dim strFld As String = sender.Name.Substring(3)
         ToolTip1.SetToolTip(sender, _
@@ -643,7 +643,7 @@ Public Class frmSiteEdit
 
     End Sub
 
-    Private Sub txtSITE_ID_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSITE_ID_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstSITE_ID.DoubleClick
 
         Dim strFld As String = sender.Name.Substring(3)
         txtDef.Text = strFld & ":" & htDef(strFld)

@@ -39,10 +39,7 @@ Partial Public Class frmSoilsEdit
     End Sub
 
 
-    ''' <summary>
-    ''' No Handles clause here, so this runs only if it is attached to an event somewhere else.
-    ''' </summary>
-    Private Sub txtHSG_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtHSG_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboHSG.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Comp.Current, DataRowView)
         Dim item As String = drv.Item(sender.Name.Substring(3))
         InputValidation_Database(sender, htMax, htMin, item)

@@ -83,7 +83,7 @@ Partial Public Class frmSoilsEdit
         Me.ToolTip1.SetToolTip(sender, htDescription(textboxname) & ": Min " & htMin(textboxname) & " Max " & htMax(textboxname) & ". Double-click for Parameter Detail.")
     End Sub
 
-    Private Sub txtHSG_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub txtHSG_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles cboHSG.MouseEnter
         Dim textboxname As String = sender.Name.Substring(3)
         Me.ToolTip1.SetToolTip(sender, htDescription(textboxname) & ": Min " & htMin(textboxname) & " Max " & htMax(textboxname) & ". Double-click for Parameter Detail.")
     End Sub

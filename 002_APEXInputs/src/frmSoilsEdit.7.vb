@@ -179,7 +179,7 @@ Partial Public Class frmSoilsEdit
         txtDef.Text = strText & ":" & htDef(strText)
     End Sub
 
-    Private Sub txtHSG_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtHSG_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboHSG.DoubleClick
 
         Dim strText As String
         strText = sender.Name.Substring(3)

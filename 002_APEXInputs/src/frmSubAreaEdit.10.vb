@@ -33,7 +33,7 @@ Partial Public Class frmSubAreaEdit
         ToolTip1.SetToolTip(sender, htDescription(sParameter) & ": Min " & htMin(sParameter) & " Max " & htMax(sParameter) & ". Double-click for Parameter Detail.")
     End Sub
 
-    Private Sub txtSPLG_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSPLG_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSPLG.MouseEnter
         Dim sParameter As String = sender.Name.Substring(3)
         ToolTip1.SetToolTip(sender, htDescription(sParameter) & ": Min " & htMin(sParameter) & " Max " & htMax(sParameter) & ". Double-click for Parameter Detail.")
     End Sub
@@ -50,7 +50,7 @@ Partial Public Class frmSubAreaEdit
         ToolTip1.SetToolTip(sender, htDescription(sParameter) & ": Min " & htMin(sParameter) & " Max " & htMax(sParameter) & ". Double-click for Parameter Detail.")
     End Sub
 
-    Private Sub txtUPN_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtUPN_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtUPN.MouseEnter
         Dim sParameter As String = sender.Name.Substring(3)
         ToolTip1.SetToolTip(sender, htDescription(sParameter) & ": Min " & htMin(sParameter) & " Max " & htMax(sParameter) & ". Double-click for Parameter Detail.")
     End Sub
@@ -67,22 +67,22 @@ Partial Public Class frmSubAreaEdit
         ToolTip1.SetToolTip(sender, htDescription(sParameter) & ": Min " & htMin(sParameter) & " Max " & htMax(sParameter) & ". Double-click for Parameter Detail.")
     End Sub
 
-    Private Sub txtWSA_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtWSA_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtWSA.MouseEnter
         Dim sParameter As String = sender.Name.Substring(3)
         ToolTip1.SetToolTip(sender, htDescription(sParameter) & ": Min " & htMin(sParameter) & " Max " & htMax(sParameter) & ". Double-click for Parameter Detail.")
     End Sub
 
-    Private Sub txtXCT_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtXCT_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtXCT.MouseEnter
         Dim sParameter As String = sender.Name.Substring(3)
         ToolTip1.SetToolTip(sender, htDescription(sParameter) & ": Min " & htMin(sParameter) & " Max " & htMax(sParameter) & ". Double-click for Parameter Detail.")
     End Sub
 
-    Private Sub txtYCT_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtYCT_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtYCT.MouseEnter
         Dim sParameter As String = sender.Name.Substring(3)
         ToolTip1.SetToolTip(sender, htDescription(sParameter) & ": Min " & htMin(sParameter) & " Max " & htMax(sParameter) & ". Double-click for Parameter Detail.")
     End Sub
 
-    Private Sub txtINPS_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtINPS_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtINPS.MouseEnter
         Dim sParameter As String = sender.Name.Substring(3)
         ToolTip1.SetToolTip(sender, htDescription(sParameter) & ": Min " & htMin(sParameter) & " Max " & htMax(sParameter) & ". Double-click for Parameter Detail.")
     End Sub
@@ -122,7 +122,7 @@ Partial Public Class frmSubAreaEdit
         ToolTip1.SetToolTip(sender, htDescription(sParameter) & ": Min " & htMin(sParameter) & " Max " & htMax(sParameter) & ". Double-click for Parameter Detail.")
     End Sub
 
-    Private Sub txtSAT1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSAT1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSAT1.MouseEnter
         Dim sParameter As String = sender.Name.Substring(3)
         ToolTip1.SetToolTip(sender, htDescription(sParameter) & ": Min " & htMin(sParameter) & " Max " & htMax(sParameter) & ". Double-click for Parameter Detail.")
     End Sub
@@ -145,7 +145,7 @@ Partial Public Class frmSubAreaEdit
         ToolTip1.SetToolTip(sender, htDescription(sParameter) & ": Min " & htMin(sParameter) & " Max " & htMax(sParameter) & ". Double-click for Parameter Detail.")
     End Sub
 
-    Private Sub txtSAEL_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSAEL_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSAEL.MouseEnter
         Dim sParameter As String = sender.Name.Substring(3)
         ToolTip1.SetToolTip(sender, htDescription(sParameter) & ": Min " & htMin(sParameter) & " Max " & htMax(sParameter) & ". Double-click for Parameter Detail.")
     End Sub

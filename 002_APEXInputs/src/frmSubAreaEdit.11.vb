@@ -1,4 +1,3 @@
-Imports ArcGIS_Utilities.Classes.DataEdit
 Imports ESRI.ArcGIS.Geodatabase
 Imports ESRI.ArcGIS.esriSystem
 

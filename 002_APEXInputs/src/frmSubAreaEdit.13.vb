@@ -37,11 +37,7 @@ Partial Public Class frmSubAreaEdit
         txtDef.text = sHT & ":" & htDef.Item(sHT)
     End Sub
 
-    ''' <summary>
-    ''' This handler has no Handles clause, so it runs only if it is attached with AddHandler. The
-    ''' same holds for the other handlers without a Handles clause.
-    ''' </summary>
-    Private Sub txtSLP_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSLP_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSLP.DoubleClick
         Dim sHT As String = sender.Name.Substring(3)
         txtDef.text = sHT & ":" & htDef.Item(sHT)
     End Sub
@@ -61,7 +57,7 @@ Partial Public Class frmSubAreaEdit
         txtDef.text = sHT & ":" & htDef.Item(sHT)
     End Sub
 
-    Private Sub txtSPLG_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSPLG_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSPLG.DoubleClick
         Dim sHT As String = sender.Name.Substring(3)
         txtDef.text = sHT & ":" & htDef.Item(sHT)
     End Sub
@@ -75,7 +71,7 @@ Partial Public Class frmSubAreaEdit
         Dim sHT As String = sender.Name.Substring(3)
         txtDef.text = sHT & ":" & htDef.Item(sHT)
     End Sub
-    Private Sub txtUPN_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtUPN_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtUPN.DoubleClick
         Dim sHT As String = sender.Name.Substring(3)
         txtDef.text = sHT & ":" & htDef.Item(sHT)
     End Sub
@@ -88,22 +84,22 @@ Partial Public Class frmSubAreaEdit
         Dim sHT As String = sender.Name.Substring(3)
         txtDef.text = sHT & ":" & htDef.Item(sHT)
     End Sub
-    Private Sub txtWSA_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtWSA_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtWSA.DoubleClick
         Dim sHT As String = sender.Name.Substring(3)
         txtDef.text = sHT & ":" & htDef.Item(sHT)
     End Sub
 
-    Private Sub txtXCT_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtXCT_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtXCT.DoubleClick
         Dim sHT As String = sender.Name.Substring(3)
         txtDef.text = sHT & ":" & htDef.Item(sHT)
     End Sub
 
-    Private Sub txtYCT_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtYCT_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtYCT.DoubleClick
         Dim sHT As String = sender.Name.Substring(3)
         txtDef.text = sHT & ":" & htDef.Item(sHT)
     End Sub
 
-    Private Sub txtINPS_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtINPS_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtINPS.DoubleClick
         Dim sHT As String = sender.Name.Substring(3)
         txtDef.text = sHT & ":" & htDef.Item(sHT)
     End Sub
@@ -134,7 +130,7 @@ Partial Public Class frmSubAreaEdit
         txtDef.text = sHT & ":" & htDef.Item(sHT)
     End Sub
 
-    Private Sub txtSAT1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSAT1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSAT1.DoubleClick
         Dim sHT As String = sender.Name.Substring(3)
         txtDef.text = sHT & ":" & htDef.Item(sHT)
     End Sub
@@ -151,7 +147,7 @@ Partial Public Class frmSubAreaEdit
         Dim sHT As String = sender.Name.Substring(3)
         txtDef.text = sHT & ":" & htDef.Item(sHT)
     End Sub
-    Private Sub txtSAEL_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSAEL_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSAEL.DoubleClick
         Dim sHT As String = sender.Name.Substring(3)
         txtDef.text = sHT & ":" & htDef.Item(sHT)
     End Sub

@@ -117,7 +117,7 @@ Partial Public Class frmSubAreaEdit
         Dim value As String = drv.Item(sender.Name.Substring(3))
         ApexInputFunctions.InputValidation_Database(sender, htMax, htMin, value)
     End Sub
-    Private Sub txtSLP_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtSLP_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSLP.Leave
         Dim drv As DataRowView = bsSubArea.Current
         Dim value As String = drv.Item(sender.Name.Substring(3))
         ApexInputFunctions.InputValidation_Database(sender, htMax, htMin, value)
@@ -137,7 +137,7 @@ Partial Public Class frmSubAreaEdit
         Dim value As String = drv.Item(sender.Name.Substring(3))
         ApexInputFunctions.InputValidation_Database(sender, htMax, htMin, value)
     End Sub
-    Private Sub txtSPLG_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtSPLG_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSPLG.Leave
         Dim drv As DataRowView = bsSubArea.Current
         Dim value As String = drv.Item(sender.Name.Substring(3))
         ApexInputFunctions.InputValidation_Database(sender, htMax, htMin, value)
@@ -147,7 +147,7 @@ Partial Public Class frmSubAreaEdit
         Dim value As String = drv.Item(sender.Name.Substring(3))
         ApexInputFunctions.InputValidation_Database(sender, htMax, htMin, value)
     End Sub
-    Private Sub txtUPN_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtUPN_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtUPN.Leave
         Dim drv As DataRowView = bsSubArea.Current
         Dim value As String = drv.Item(sender.Name.Substring(3))
         ApexInputFunctions.InputValidation_Database(sender, htMax, htMin, value)

@@ -10,19 +10,19 @@ Partial Public Class frmSubAreaEdit
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, rvItem.Item(CType(sender, TextBox).Name.Substring(3)))
     End Sub
 
-    Private Sub txtWSA_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtWSA_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtWSA.Leave
         Dim rvItem As DataRowView = bsSubArea.Current
 
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, rvItem.Item(CType(sender, TextBox).Name.Substring(3)))
     End Sub
 
-    Private Sub txtXCT_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtXCT_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtXCT.Leave
         Dim rvItem As DataRowView = bsSubArea.Current
 
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, rvItem.Item(CType(sender, TextBox).Name.Substring(3)))
     End Sub
 
-    Private Sub txtYCT_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtYCT_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtYCT.Leave
         Dim rvItem As DataRowView = bsSubArea.Current
 
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, rvItem.Item(CType(sender, TextBox).Name.Substring(3)))
@@ -46,7 +46,7 @@ Partial Public Class frmSubAreaEdit
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, rvItem.Item(CType(sender, TextBox).Name.Substring(3)))
     End Sub
 
-    Private Sub txSAT1_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txSAT1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSAT1.Leave
         Dim rvItem As DataRowView = bsSubArea.Current
 
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, rvItem.Item(CType(sender, TextBox).Name.Substring(3)))
@@ -70,7 +70,7 @@ Partial Public Class frmSubAreaEdit
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, rvItem.Item(CType(sender, TextBox).Name.Substring(3)))
     End Sub
 
-    Private Sub txtSAEL_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSAEL_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSAEL.Leave
         Dim rvItem As DataRowView = bsSubArea.Current
 
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, rvItem.Item(CType(sender, TextBox).Name.Substring(3)))

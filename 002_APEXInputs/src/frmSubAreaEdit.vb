@@ -1,7 +1,5 @@
 Imports System.Data.OleDb
 
-Imports APEX_Inputs.modDataMgmt
-Imports APEX_Inputs.ApexEditor
 Imports APEX_Inputs.dsApexProjDbTableAdapters
 Imports APEX_Inputs.dsApexDbTableAdapters
 

@@ -9,8 +9,6 @@ Public Class frmWeather
     Dim cnApexProj As OleDbConnection
     Dim cnApexParam As OleDbConnection
 
-    Public Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Long)
-
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         Me.Close()
     End Sub
@@ -117,7 +115,7 @@ Public Class frmWeather
             End While
             rs.Close()
 
-            Sleep(2000) 'Wait to close the connection
+            Threading.Thread.Sleep(2000) 'Wait to close the connection
             'Calculate the closest days to be used
             ToolStripStatusLabel1.Text = "Status: Calculating closest daily stations ..."
             Application.DoEvents()

@@ -1,24 +1,20 @@
 ' Stand-in for the host's object library (ArcObjects), namespace Carto: only what the add-in calls.
+' It is not the host's library: a plain replacement written from the add-in's calls. The map, layers and the other
+' classes are in HostCarto.vb. Nothing is drawn.
 Namespace Global.ESRI.ArcGIS.Carto
-    Public Class BasicGeoprocessor
-    End Class
-    Public Class FeatureCache
-    End Class
-    Public Class FeatureLayer
-    End Class
     Public Interface IActiveView
-        Sub PartialRefresh(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing, Optional a2 As Object = Nothing)
+        Sub PartialRefresh(ByVal phase As esriViewDrawPhase, ByVal data As Object, ByVal envelope As Global.ESRI.ArcGIS.Geometry.IEnvelope)
         Sub Refresh()
         ReadOnly Property ScreenDisplay() As Global.ESRI.ArcGIS.Display.IScreenDisplay
     End Interface
     Public Interface IBasicGeoprocessor
-        Function Merge(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing, Optional a2 As Object = Nothing) As Global.ESRI.ArcGIS.Geodatabase.IFeatureClass
+        Function Merge(ByVal tables As Global.ESRI.ArcGIS.esriSystem.IArray, ByVal outputTable As Global.ESRI.ArcGIS.Geodatabase.ITable, ByVal outputName As Global.ESRI.ArcGIS.Geodatabase.IFeatureClassName) As Global.ESRI.ArcGIS.Geodatabase.IFeatureClass
     End Interface
     Public Interface IDataLayer2
         Sub Disconnect()
     End Interface
     Public Interface IDisplayRelationshipClass
-        Sub DisplayRelationshipClass(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing)
+        Sub DisplayRelationshipClass(ByVal relClass As Global.ESRI.ArcGIS.Geodatabase.IRelationshipClass, ByVal joinType As Global.ESRI.ArcGIS.Geodatabase.esriJoinType)
     End Interface
     Public Interface IDisplayTable
         ReadOnly Property DisplayTable() As Global.ESRI.ArcGIS.Geodatabase.ITable
@@ -26,53 +22,53 @@ Namespace Global.ESRI.ArcGIS.Carto
     Public Interface IEnumElement
     End Interface
     Public Interface IEnumLayer
-        ReadOnly Property [Next]() As Global.ESRI.ArcGIS.Carto.ILayer
+        Function [Next]() As Global.ESRI.ArcGIS.Carto.ILayer
         Sub Reset()
     End Interface
     Public Interface IFeatureCache
-        Sub AddFeatures(Optional a0 As Object = Nothing)
-        Function Contains(Optional a0 As Object = Nothing) As Object
+        Sub AddFeatures(ByVal featureClass As Global.ESRI.ArcGIS.Geodatabase.IFeatureClass)
+        Function Contains(ByVal point As Global.ESRI.ArcGIS.Geometry.IPoint) As Boolean
         ReadOnly Property Count() As Integer
-        Function Feature(Optional a0 As Object = Nothing) As Global.ESRI.ArcGIS.Geodatabase.IFeature
-        Sub Initialize(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing)
+        ReadOnly Property Feature(ByVal index As Integer) As Global.ESRI.ArcGIS.Geodatabase.IFeature
+        Sub Initialize(ByVal point As Global.ESRI.ArcGIS.Geometry.IPoint, ByVal searchRadius As Double)
     End Interface
     Public Interface IFeatureLayer
         Property FeatureClass() As Global.ESRI.ArcGIS.Geodatabase.IFeatureClass
         Property Name() As String
-        Function Search(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing) As Global.ESRI.ArcGIS.Geodatabase.IFeatureCursor
+        Function Search(ByVal queryFilter As Global.ESRI.ArcGIS.Geodatabase.IQueryFilter, ByVal recycling As Boolean) As Global.ESRI.ArcGIS.Geodatabase.IFeatureCursor
         Property Selectable() As Boolean
     End Interface
     Public Interface IFeatureSelection
         Sub Clear()
-        Sub SelectFeatures(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing, Optional a2 As Object = Nothing)
+        Sub SelectFeatures(ByVal filter As Global.ESRI.ArcGIS.Geodatabase.IQueryFilter, ByVal method As esriSelectionResultEnum, ByVal justOne As Boolean)
         ReadOnly Property SelectionSet() As Global.ESRI.ArcGIS.Geodatabase.ISelectionSet
     End Interface
     Public Interface IGeoFeatureLayer
     End Interface
     Public Interface ILayer
-        ReadOnly Property Name() As String
+        Property Name() As String
     End Interface
     Public Interface IMap
-        Sub AddLayer(Optional a0 As Object = Nothing)
+        Sub AddLayer(ByVal layer As ILayer)
         Sub ClearSelection()
-        Sub DeleteLayer(Optional a0 As Object = Nothing)
-        Function Layer(Optional a0 As Object = Nothing) As Global.ESRI.ArcGIS.Carto.ILayer
+        Sub DeleteLayer(ByVal layer As ILayer)
+        ReadOnly Property Layer(ByVal index As Integer) As ILayer
         ReadOnly Property LayerCount() As Integer
-        Function Layers(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing) As Global.ESRI.ArcGIS.Carto.IEnumLayer
-        Sub MoveLayer(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing)
-        Sub SelectByShape(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing, Optional a2 As Object = Nothing)
-        ReadOnly Property SpatialReference() As Global.ESRI.ArcGIS.Geometry.ISpatialReference
+        ReadOnly Property Layers(Optional ByVal uid As Global.ESRI.ArcGIS.esriSystem.UID = Nothing, Optional ByVal recursive As Boolean = False) As IEnumLayer
+        Sub MoveLayer(ByVal layer As ILayer, ByVal toIndex As Integer)
+        Sub SelectByShape(ByVal shape As Global.ESRI.ArcGIS.Geometry.IGeometry, ByVal env As ISelectionEnvironment, ByVal justOne As Boolean)
+        Property SpatialReference() As Global.ESRI.ArcGIS.Geometry.ISpatialReference
     End Interface
     Public Interface IRasterLayer
         ReadOnly Property AreaOfInterest() As Global.ESRI.ArcGIS.Geometry.IEnvelope
-        ReadOnly Property ColumnCount() As Double
-        Sub CreateFromDataset(Optional a0 As Object = Nothing)
-        Sub CreateFromFilePath(Optional a0 As Object = Nothing)
-        Sub CreateFromRaster(Optional a0 As Object = Nothing)
+        ReadOnly Property ColumnCount() As Integer
+        Sub CreateFromDataset(ByVal rasterDataset As Global.ESRI.ArcGIS.Geodatabase.IRasterDataset)
+        Sub CreateFromFilePath(ByVal path As String)
+        Sub CreateFromRaster(ByVal raster As Global.ESRI.ArcGIS.Geodatabase.IRaster)
         ReadOnly Property FilePath() As String
         Property Name() As String
         ReadOnly Property Raster() As Global.ESRI.ArcGIS.Geodatabase.IRaster
-        ReadOnly Property RowCount() As Double
+        ReadOnly Property RowCount() As Integer
     End Interface
     Public Interface ISelectionEnvironment
         Property CombinationMethod() As Global.ESRI.ArcGIS.Carto.esriSelectionResultEnum
@@ -82,15 +78,9 @@ Namespace Global.ESRI.ArcGIS.Carto
     End Interface
     Public Interface ITableWindow
     End Interface
-    Public Class RasterLayer
-    End Class
-    Public Class SelectionEnvironment
-    End Class
-    Public Class StandaloneTable
-    End Class
     Public Enum esriSelectionResultEnum
-        esriSelectionResultAdd
-        esriSelectionResultNew
+        esriSelectionResultNew = 0
+        esriSelectionResultAdd = 1
     End Enum
     Public Enum esriViewDrawPhase
         esriViewGeoSelection

@@ -1,24 +1,36 @@
 ' Stand-in for the host's object library (ArcObjects), namespace Editor: only what the add-in calls.
+' It is not the host's library: a plain replacement written from the add-in's calls. The editor (HostEditor.vb) is
+' an extension of the application named "ESRI Object Editor": an edit session on a workspace, a target (sketch)
+' layer, the host's edit tools (esriEditor.SketchTool / PointFeatureTool add a point feature where the map panel is
+' clicked; esriEditor.EditTool selects features there) and the edit events.
 Namespace Global.ESRI.ArcGIS.Editor
-    Public Class Editor
-    End Class
     Public Interface IEditEvents_Event
-        Event OnCreateFeature()
-        Event OnSelectionChanged()
-        Event OnStopEditing()
+        Event OnCreateFeature As IEditEvents_OnCreateFeatureEventHandler
+        Event OnSelectionChanged As IEditEvents_OnSelectionChangedEventHandler
+        Event OnStopEditing As IEditEvents_OnStopEditingEventHandler
     End Interface
-    Public Delegate Sub IEditEvents_OnCreateFeatureEventHandler()
+    Public Delegate Sub IEditEvents_OnCreateFeatureEventHandler(ByVal obj As Global.ESRI.ArcGIS.Geodatabase.IObject)
     Public Delegate Sub IEditEvents_OnSelectionChangedEventHandler()
-    Public Delegate Sub IEditEvents_OnStopEditingEventHandler()
+    Public Delegate Sub IEditEvents_OnStopEditingEventHandler(ByVal save As Boolean)
     Public Interface IEditLayers
+        ReadOnly Property CurrentLayer() As Global.ESRI.ArcGIS.Carto.IFeatureLayer
+        Sub SetCurrentLayer(ByVal layer As Global.ESRI.ArcGIS.Carto.IFeatureLayer, ByVal subtype As Integer)
     End Interface
     Public Interface IEditSketch
         Property GeometryType() As Global.ESRI.ArcGIS.Geometry.esriGeometryType
     End Interface
     Public Interface IEditor
+        ReadOnly Property EditState() As esriEditState
+        ReadOnly Property EditWorkspace() As Global.ESRI.ArcGIS.Geodatabase.IWorkspace
         ReadOnly Property HasEdits() As Boolean
-        Sub StopEditing(Optional a0 As Object = Nothing)
+        ReadOnly Property Map() As Global.ESRI.ArcGIS.Carto.IMap
+        Sub StartEditing(ByVal workspace As Global.ESRI.ArcGIS.Geodatabase.IWorkspace)
+        Sub StopEditing(ByVal saveChanges As Boolean)
     End Interface
+    Public Enum esriEditState
+        esriStateNotEditing = 0
+        esriStateEditing = 1
+    End Enum
     Public Enum esriSnapToleranceUnits
         esriSnapToleranceMapUnits
     End Enum

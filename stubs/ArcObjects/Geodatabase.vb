@@ -1,238 +1,240 @@
 ' Stand-in for the host's object library (ArcObjects), namespace Geodatabase: only what the add-in calls.
+' It is not the host's library: a plain replacement written from the add-in's calls; the classes are in Data*.vb.
 Namespace Global.ESRI.ArcGIS.Geodatabase
-    Public Class DataStatistics
-    End Class
-    Public Class FeatureClassName
-    End Class
-    Public Class Field
-    End Class
-    Public Class FieldClass
-    End Class
-    Public Class Fields
-    End Class
-    Public Class FieldsClass
-    End Class
     Public Interface ICursor
-        ReadOnly Property NextRow() As Global.ESRI.ArcGIS.Geodatabase.IRow
+        Function NextRow() As IRow
     End Interface
     Public Interface IDataStatistics
-        Property Cursor() As Global.ESRI.ArcGIS.Geodatabase.ICursor
+        Property Cursor() As ICursor
         Property Field() As String
-        ReadOnly Property UniqueValues() As Object
+        ReadOnly Property UniqueValues() As System.Collections.IEnumerator
     End Interface
     Public Interface IDataset
-        ReadOnly Property CanDelete() As Boolean
+        Function CanDelete() As Boolean
         Sub Delete()
         ReadOnly Property FullName() As Global.ESRI.ArcGIS.esriSystem.IName
         ReadOnly Property Name() As String
-        Sub Rename(Optional a0 As Object = Nothing)
-        ReadOnly Property Workspace() As Global.ESRI.ArcGIS.Geodatabase.IWorkspace
+        Sub Rename(ByVal Name As String)
+        ReadOnly Property Workspace() As IWorkspace
     End Interface
     Public Interface IDatasetName
         ReadOnly Property Category() As String
         Property Name() As String
-        Property WorkspaceName() As Global.ESRI.ArcGIS.Geodatabase.IWorkspaceName
+        Property WorkspaceName() As IWorkspaceName
     End Interface
     Public Interface IEnumDataset
-        ReadOnly Property [Next]() As Global.ESRI.ArcGIS.Geodatabase.IDataset
+        Function [Next]() As IDataset
+        Sub Reset()
     End Interface
     Public Interface IEnumDatasetName
-        ReadOnly Property [Next]() As Global.ESRI.ArcGIS.Geodatabase.IDatasetName
+        Function [Next]() As IDatasetName
+        Sub Reset()
     End Interface
     Public Interface IFeature
-        Sub Delete()
-        ReadOnly Property Fields() As Global.ESRI.ArcGIS.Geodatabase.IFields
+        Inherits IObject
         Property Shape() As Global.ESRI.ArcGIS.Geometry.IGeometry
         ReadOnly Property ShapeCopy() As Global.ESRI.ArcGIS.Geometry.IGeometry
-        Sub Store()
-        Property Value(Optional a0 As Object = Nothing) As String
     End Interface
     Public Interface IFeatureClass
         ReadOnly Property AliasName() As String
-        ReadOnly Property CreateFeature() As Global.ESRI.ArcGIS.Geodatabase.IFeature
-        ReadOnly Property Fields() As Global.ESRI.ArcGIS.Geodatabase.IFields
-        Function FindField(Optional a0 As Object = Nothing) As Integer
-        Function Search(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing) As Global.ESRI.ArcGIS.Geodatabase.IFeatureCursor
+        Function CreateFeature() As IFeature
+        ReadOnly Property Fields() As IFields
+        Function FindField(ByVal Name As String) As Integer
+        Function Search(ByVal filter As IQueryFilter, ByVal Recycling As Boolean) As IFeatureCursor
         ReadOnly Property ShapeType() As Global.ESRI.ArcGIS.Geometry.esriGeometryType
+        ReadOnly Property ShapeFieldName() As String
+        Function FeatureCount(ByVal filter As IQueryFilter) As Integer
+        Function GetFeature(ByVal ID As Integer) As IFeature
+        Sub AddField(ByVal Field As IField)
     End Interface
     Public Interface IFeatureClassName
-        Property FeatureType() As Global.ESRI.ArcGIS.Geodatabase.esriFeatureType
+        Property FeatureType() As esriFeatureType
         Property ShapeFieldName() As String
         Property ShapeType() As Global.ESRI.ArcGIS.Geometry.esriGeometryType
     End Interface
     Public Interface IFeatureCursor
-        ReadOnly Property NextFeature() As Global.ESRI.ArcGIS.Geodatabase.IFeature
+        Function NextFeature() As IFeature
     End Interface
     Public Interface IFeatureDataset
     End Interface
     Public Interface IFeatureEdit
     End Interface
     Public Interface IFeatureWorkspace
-        Function CreateTable(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing) As Global.ESRI.ArcGIS.Geodatabase.ITable
-        Function OpenFeatureClass(Optional a0 As Object = Nothing) As Global.ESRI.ArcGIS.Geodatabase.IFeatureClass
-        Function OpenTable(Optional a0 As Object = Nothing) As Global.ESRI.ArcGIS.Geodatabase.ITable
+        Function CreateTable(ByVal Name As String, ByVal Fields As IFields, ByVal CLSID As Global.ESRI.ArcGIS.esriSystem.UID, ByVal EXTCLSID As Global.ESRI.ArcGIS.esriSystem.UID, ByVal ConfigKeyword As String) As ITable
+        Function CreateFeatureClass(ByVal Name As String, ByVal Fields As IFields, ByVal CLSID As Global.ESRI.ArcGIS.esriSystem.UID, ByVal EXTCLSID As Global.ESRI.ArcGIS.esriSystem.UID, ByVal FeatureType As esriFeatureType, ByVal ShapeFieldName As String, ByVal ConfigKeyword As String) As IFeatureClass
+        Function OpenFeatureClass(ByVal Name As String) As IFeatureClass
+        Function OpenTable(ByVal Name As String) As ITable
     End Interface
     Public Interface IField
         ReadOnly Property AliasName() As String
         ReadOnly Property Name() As String
-        ReadOnly Property Type() As Global.ESRI.ArcGIS.Geodatabase.esriFieldType
+        ReadOnly Property Type() As esriFieldType
+        ReadOnly Property Length() As Integer
     End Interface
     Public Interface IFieldEdit
         Property AliasName() As String
-        Property AliasName_2() As String
+        WriteOnly Property AliasName_2() As String
         Property Length() As Integer
-        Property Length_2() As Integer
+        WriteOnly Property Length_2() As Integer
         Property Name() As String
-        Property Name_2() As String
+        WriteOnly Property Name_2() As String
         Property Precision() As Integer
-        Property Precision_2() As Integer
+        WriteOnly Property Precision_2() As Integer
         Property Scale() As Integer
-        Property Scale_2() As Integer
-        Property Type() As Global.ESRI.ArcGIS.Geodatabase.esriFieldType
-        Property Type_2() As Global.ESRI.ArcGIS.Geodatabase.esriFieldType
+        WriteOnly Property Scale_2() As Integer
+        Property Type() As esriFieldType
+        WriteOnly Property Type_2() As esriFieldType
     End Interface
     Public Interface IFields
-        Function Field(Optional a0 As Object = Nothing) As Global.ESRI.ArcGIS.Geodatabase.IField
+        ReadOnly Property Field(ByVal Index As Integer) As IField
         ReadOnly Property FieldCount() As Integer
-        Function FindField(Optional a0 As Object = Nothing) As Integer
+        Function FindField(ByVal Name As String) As Integer
     End Interface
     Public Interface IFieldsEdit
-        Sub AddField(Optional a0 As Object = Nothing)
-        Property Field(Optional a0 As Object = Nothing) As Global.ESRI.ArcGIS.Geodatabase.IField
+        Sub AddField(ByVal Field As IField)
+        Property Field(ByVal Index As Integer) As IField
         Property FieldCount() As Integer
-        Property FieldCount_2() As Integer
-        Property Field_2(Optional a0 As Object = Nothing) As Global.ESRI.ArcGIS.Geodatabase.IField
+        WriteOnly Property FieldCount_2() As Integer
+        WriteOnly Property Field_2(ByVal Index As Integer) As IField
     End Interface
     Public Interface IGeoDataset
         ReadOnly Property Extent() As Global.ESRI.ArcGIS.Geometry.IEnvelope
         ReadOnly Property SpatialReference() As Global.ESRI.ArcGIS.Geometry.ISpatialReference
     End Interface
     Public Interface IMemoryRelationshipClassFactory
-        Function Open(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing) As Global.ESRI.ArcGIS.Geodatabase.IRelationshipClass
+        Function Open(ByVal Name As String, ByVal OriginForeignClass As Object, ByVal OriginPrimaryKey As String, ByVal DestinationForeignClass As Object, ByVal OriginForeignKey As String, ByVal ForwardLabel As String, ByVal BackwardLabel As String, ByVal Cardinality As esriRelCardinality) As IRelationshipClass
     End Interface
     Public Interface IObject
-        Sub Delete()
-        ReadOnly Property Fields() As Global.ESRI.ArcGIS.Geodatabase.IFields
-        Sub Store()
-        Property Value(Optional a0 As Object = Nothing) As String
+        Inherits IRow
     End Interface
     Public Interface IPnt
-        ReadOnly Property X() As Short
-        ReadOnly Property Y() As Short
+        Property X() As Double
+        Property Y() As Double
     End Interface
     Public Interface IQueryFilter
         Property SubFields() As String
         Property WhereClause() As String
     End Interface
     Public Interface IRaster
-        Property ResampleMethod() As Global.ESRI.ArcGIS.Geodatabase.rstResamplingTypes
+        Property ResampleMethod() As rstResamplingTypes
     End Interface
     Public Interface IRasterDataset
-        ReadOnly Property CreateDefaultRaster() As Global.ESRI.ArcGIS.Geodatabase.IRaster
+        Function CreateDefaultRaster() As IRaster
     End Interface
     Public Interface IRasterWorkspaceEx
-        Function OpenRasterDataset(Optional a0 As Object = Nothing) As Global.ESRI.ArcGIS.Geodatabase.IRasterDataset
+        Function OpenRasterDataset(ByVal Name As String) As IRasterDataset
     End Interface
     Public Interface IRelationshipClass
+        ReadOnly Property OriginClass() As ITable
+        ReadOnly Property DestinationClass() As ITable
+        ReadOnly Property OriginPrimaryKey() As String
+        ReadOnly Property OriginForeignKey() As String
     End Interface
     Public Interface IRow
         Sub Delete()
-        ReadOnly Property Fields() As Global.ESRI.ArcGIS.Geodatabase.IFields
+        ReadOnly Property Fields() As IFields
         Sub Store()
-        Property Value(Optional a0 As Object = Nothing) As Integer
+        Property Value(ByVal Index As Integer) As Object
+        ReadOnly Property OID() As Integer
+        ReadOnly Property Table() As ITable
     End Interface
     Public Interface IRowBuffer
     End Interface
     Public Interface ISaveAs
-        Function SaveAs(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing, Optional a2 As Object = Nothing) As Global.ESRI.ArcGIS.Geodatabase.IRasterDataset
+        Function SaveAs(ByVal Name As String, ByVal Workspace As IWorkspace, ByVal Format As String) As IDataset
     End Interface
     Public Interface ISelectionSet
         ReadOnly Property Count() As Integer
         Sub Refresh()
-        Sub Search(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing, Optional a2 As Object = Nothing)
-        Function [Select](Optional a0 As Object = Nothing, Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing) As Global.ESRI.ArcGIS.Geodatabase.ISelectionSet
+        Sub Search(ByVal QueryFilter As IQueryFilter, ByVal Recycling As Boolean, ByRef Cursor As ICursor)
+        Function [Select](ByVal QueryFilter As IQueryFilter, ByVal selType As esriSelectionType, ByVal selOption As esriSelectionOption, ByVal selectionContainer As IWorkspace) As ISelectionSet
     End Interface
     Public Interface ISpatialFilter
+        Inherits IQueryFilter
         Property Geometry() As Global.ESRI.ArcGIS.Geometry.IGeometry
         Property GeometryField() As String
-        Property SpatialRel() As Global.ESRI.ArcGIS.Geodatabase.esriSpatialRelEnum
-        Property WhereClause() As String
+        Property SpatialRel() As esriSpatialRelEnum
     End Interface
     Public Interface ITable
-        ReadOnly Property CreateRow() As Global.ESRI.ArcGIS.Geodatabase.IRow
-        ReadOnly Property Fields() As Global.ESRI.ArcGIS.Geodatabase.IFields
-        Function FindField(Optional a0 As Object = Nothing) As Integer
-        Function GetRow(Optional a0 As Object = Nothing) As Global.ESRI.ArcGIS.Geodatabase.IRow
-        Function RowCount(Optional a0 As Object = Nothing) As Integer
-        Function Search(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing) As Global.ESRI.ArcGIS.Geodatabase.ICursor
+        Function CreateRow() As IRow
+        ReadOnly Property Fields() As IFields
+        Function FindField(ByVal Name As String) As Integer
+        Function GetRow(ByVal OID As Integer) As IRow
+        Function RowCount(ByVal QueryFilter As IQueryFilter) As Integer
+        Function Search(ByVal QueryFilter As IQueryFilter, ByVal Recycling As Boolean) As ICursor
+        Function [Select](ByVal QueryFilter As IQueryFilter, ByVal selType As esriSelectionType, ByVal selOption As esriSelectionOption, ByVal selectionContainer As IWorkspace) As ISelectionSet
+        Sub AddField(ByVal Field As IField)
     End Interface
     Public Interface ITableSort
-        ReadOnly Property Rows() As Global.ESRI.ArcGIS.Geodatabase.ICursor
+        Property Table() As ITable
+        Property Fields() As String
+        Property QueryFilter() As IQueryFilter
+        Property Ascending(ByVal Field As String) As Boolean
+        Sub Sort(ByVal TrackCancel As Global.ESRI.ArcGIS.esriSystem.ITrackCancel)
+        ReadOnly Property Rows() As ICursor
     End Interface
     Public Interface IWorkspace
-        Function DatasetNames(Optional a0 As Object = Nothing) As Global.ESRI.ArcGIS.Geodatabase.IEnumDatasetName
-        Function Datasets(Optional a0 As Object = Nothing) As Global.ESRI.ArcGIS.Geodatabase.IEnumDataset
+        Function DatasetNames(ByVal DatasetType As esriDatasetType) As IEnumDatasetName
+        Function Datasets(ByVal DatasetType As esriDatasetType) As IEnumDataset
         ReadOnly Property PathName() As String
     End Interface
     Public Interface IWorkspaceEdit
         Sub StartEditOperation()
-        Sub StartEditing(Optional a0 As Object = Nothing)
+        Sub StartEditing(ByVal withUndoRedo As Boolean)
         Sub StopEditOperation()
-        Sub StopEditing(Optional a0 As Object = Nothing)
+        Sub StopEditing(ByVal saveEdits As Boolean)
     End Interface
     Public Interface IWorkspaceFactory
-        Function Open(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing) As Global.ESRI.ArcGIS.Geodatabase.IWorkspace
-        Function OpenFromFile(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing) As Global.ESRI.ArcGIS.Geodatabase.IWorkspace
-        Function ReadConnectionPropertiesFromFile(Optional a0 As Object = Nothing) As Global.ESRI.ArcGIS.esriSystem.IPropertySet
+        Function Open(ByVal ConnectionProperties As Global.ESRI.ArcGIS.esriSystem.IPropertySet, ByVal hWnd As Integer) As IWorkspace
+        Function OpenFromFile(ByVal fileName As String, ByVal hWnd As Integer) As IWorkspace
+        Function ReadConnectionPropertiesFromFile(ByVal fileName As String) As Global.ESRI.ArcGIS.esriSystem.IPropertySet
+        Function Create(ByVal parentDirectory As String, ByVal Name As String, ByVal ConnectionProperties As Global.ESRI.ArcGIS.esriSystem.IPropertySet, ByVal hWnd As Integer) As IWorkspaceName
     End Interface
     Public Interface IWorkspaceName
         Property PathName() As String
         Property WorkspaceFactoryProgID() As String
     End Interface
-    Public Class MemoryRelationshipClassFactory
-    End Class
-    Public Class MemoryRelationshipClassFactoryClass
-    End Class
-    Public Class QueryFilter
-    End Class
-    Public Class QueryFilterClass
-    End Class
-    Public Class SpatialFilter
-    End Class
-    Public Class WorkspaceName
-    End Class
     Public Enum esriDatasetType
-        esriDTAny
-        esriDTFeatureClass
-        esriDTFeatureDataset
-        esriDTTable
+        esriDTAny = 1
+        esriDTFeatureDataset = 4
+        esriDTFeatureClass = 5
+        esriDTTable = 10
+        esriDTRasterDataset = 12
     End Enum
     Public Enum esriFeatureType
-        esriFTSimple
+        esriFTSimple = 1
     End Enum
     Public Enum esriFieldType
-        esriFieldTypeDouble
-        esriFieldTypeInteger
-        esriFieldTypeOID
-        esriFieldTypeSingle
-        esriFieldTypeString
+        esriFieldTypeSmallInteger = 0
+        esriFieldTypeInteger = 1
+        esriFieldTypeSingle = 2
+        esriFieldTypeDouble = 3
+        esriFieldTypeString = 4
+        esriFieldTypeDate = 5
+        esriFieldTypeOID = 6
+        esriFieldTypeGeometry = 7
+        esriFieldTypeBlob = 8
     End Enum
     Public Enum esriJoinType
-        esriLeftInnerJoin
-        esriLeftOuterJoin
+        esriLeftOuterJoin = 0
+        esriLeftInnerJoin = 1
     End Enum
     Public Enum esriRelCardinality
-        esriRelCardinalityOneToMany
+        esriRelCardinalityOneToOne = 1
+        esriRelCardinalityOneToMany = 2
     End Enum
     Public Enum esriSelectionOption
-        esriSelectionOptionNormal
+        esriSelectionOptionNormal = 1
     End Enum
     Public Enum esriSelectionType
-        esriSelectionTypeHybrid
+        esriSelectionTypeIDSet = 1
+        esriSelectionTypeSnapshot = 2
+        esriSelectionTypeHybrid = 3
     End Enum
     Public Enum esriSpatialRelEnum
-        esriSpatialRelIntersects
-        esriSpatialRelWithin
+        esriSpatialRelIntersects = 1
+        esriSpatialRelContains = 6
+        esriSpatialRelWithin = 7
     End Enum
     Public Enum rstResamplingTypes
         rstResamplingNearestNeighbor

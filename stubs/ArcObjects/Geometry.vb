@@ -1,135 +1,156 @@
 ' Stand-in for the host's object library (ArcObjects), namespace Geometry: only what the add-in calls.
+' It is not the host's library: a plain replacement written from the add-in's calls; the classes are in DataGeometry.vb.
 Namespace Global.ESRI.ArcGIS.Geometry
-    Public Class Envelope
-    End Class
-    Public Class GeometryBag
-    End Class
     Public Interface IAngularUnit
         ReadOnly Property Name() As String
     End Interface
     Public Interface IArea
-        Sub QueryLabelPoint(Optional a0 As Object = Nothing)
+        ReadOnly Property Area() As Double
+        ReadOnly Property Centroid() As IPoint
+        Sub QueryLabelPoint(ByVal LabelPoint As IPoint)
     End Interface
     Public Interface IDatum
         ReadOnly Property Name() As String
         ReadOnly Property Spheroid() As Global.ESRI.ArcGIS.Geometry.ISpheroid
     End Interface
     Public Interface IEnvelope
-        ReadOnly Property Envelope() As Object
-        Sub Expand(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing, Optional a2 As Object = Nothing)
-        Sub Project(Optional a0 As Object = Nothing)
-        Property XMax() As Integer
-        Property XMin() As Integer
-        Property YMax() As Integer
-        Property YMin() As Integer
+        Inherits IGeometry
+        Sub Expand(ByVal dx As Double, ByVal dy As Double, ByVal asRatio As Boolean)
+        Sub PutCoords(ByVal XMin As Double, ByVal YMin As Double, ByVal XMax As Double, ByVal YMax As Double)
+        Property XMax() As Double
+        Property XMin() As Double
+        Property YMax() As Double
+        Property YMin() As Double
+        ReadOnly Property Width() As Double
+        ReadOnly Property Height() As Double
     End Interface
     Public Interface IGeographicCoordinateSystem
-        ReadOnly Property CoordinateUnit() As Global.ESRI.ArcGIS.Geometry.IAngularUnit
-        ReadOnly Property Datum() As Global.ESRI.ArcGIS.Geometry.IDatum
-        ReadOnly Property Name() As String
-        ReadOnly Property PrimeMeridian() As Global.ESRI.ArcGIS.Geometry.IPrimeMeridian
+        Inherits ISpatialReference
+        ReadOnly Property CoordinateUnit() As IAngularUnit
+        ReadOnly Property Datum() As IDatum
+        ReadOnly Property PrimeMeridian() As IPrimeMeridian
     End Interface
     Public Interface IGeometry
+        ReadOnly Property GeometryType() As esriGeometryType
+        ReadOnly Property Envelope() As IEnvelope
+        ReadOnly Property IsEmpty() As Boolean
+        Property SpatialReference() As ISpatialReference
+        Sub Project(ByVal newReferenceSystem As ISpatialReference)
     End Interface
     Public Interface IGeometryBag
-        ReadOnly Property Envelope() As Global.ESRI.ArcGIS.Geometry.IEnvelope
+        Inherits IGeometry
     End Interface
     Public Interface IGeometryCollection
-        Sub AddGeometry(Optional a0 As Object = Nothing)
+        Sub AddGeometry(ByVal inGeometry As IGeometry, Optional ByRef before As Object = Nothing, Optional ByRef after As Object = Nothing)
+        ReadOnly Property GeometryCount() As Integer
+        ReadOnly Property Geometry(ByVal Index As Integer) As IGeometry
     End Interface
     Public Interface ILinearUnit
-        ReadOnly Property ConversionFactor() As Object
+        ReadOnly Property ConversionFactor() As Double
         ReadOnly Property Name() As String
     End Interface
     Public Interface IParameter
         ReadOnly Property Name() As String
-        ReadOnly Property Value() As Object
+        Property Value() As Double
     End Interface
     Public Interface IPoint
-        Sub Project(Optional a0 As Object = Nothing)
-        Sub PutCoords(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing)
+        Inherits IGeometry
+        Sub PutCoords(ByVal X As Double, ByVal Y As Double)
         Property X() As Double
         Property Y() As Double
     End Interface
     Public Interface IPointCollection
+        Sub AddPoint(ByVal inPoint As IPoint, Optional ByRef before As Object = Nothing, Optional ByRef after As Object = Nothing)
+        ReadOnly Property PointCount() As Integer
+        ReadOnly Property Point(ByVal i As Integer) As IPoint
     End Interface
     Public Interface IPolygon
+        Inherits IGeometry
     End Interface
     Public Interface IPolyline
+        Inherits IGeometry
         ReadOnly Property Length() As Double
-        Sub QueryPoint(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing)
+        Sub QueryPoint(ByVal extension As esriSegmentExtension, ByVal DistanceAlongCurve As Double, ByVal asRatio As Boolean, ByVal outPoint As IPoint)
+        Property FromPoint() As IPoint
+        Property ToPoint() As IPoint
     End Interface
     Public Interface IPrimeMeridian
-        ReadOnly Property FactoryCode() As Object
-        ReadOnly Property Longitude() As Object
+        ReadOnly Property FactoryCode() As Integer
+        ReadOnly Property Longitude() As Double
         ReadOnly Property Name() As String
     End Interface
     Public Interface IProjectedCoordinateSystem
-        ReadOnly Property GeographicCoordinateSystem() As Global.ESRI.ArcGIS.Geometry.IGeographicCoordinateSystem
+        Inherits ISpatialReference
+        ReadOnly Property GeographicCoordinateSystem() As IGeographicCoordinateSystem
     End Interface
     Public Interface IProjectedCoordinateSystem4GEN
-        ReadOnly Property CoordinateUnit() As Global.ESRI.ArcGIS.Geometry.ILinearUnit
-        ReadOnly Property FactoryCode() As Object
-        ReadOnly Property FalseEasting() As Object
-        ReadOnly Property FalseNorthing() As Object
-        ReadOnly Property GeographicCoordinateSystem() As Global.ESRI.ArcGIS.Geometry.IGeographicCoordinateSystem
-        Sub GetParameters(Optional a0 As Object = Nothing)
-        ReadOnly Property Projection() As Global.ESRI.ArcGIS.Geometry.IProjection
+        Inherits IProjectedCoordinateSystem
+        ReadOnly Property CoordinateUnit() As ILinearUnit
+        ReadOnly Property FactoryCode() As Integer
+        ReadOnly Property FalseEasting() As Double
+        ReadOnly Property FalseNorthing() As Double
+        Sub GetParameters(ByRef parameters() As IParameter)
+        ReadOnly Property Projection() As IProjection
     End Interface
     Public Interface IProjection
-        ReadOnly Property Classification() As Object
-        ReadOnly Property FactoryCode() As Object
+        ReadOnly Property Classification() As String
+        ReadOnly Property FactoryCode() As Integer
         ReadOnly Property Name() As String
     End Interface
     Public Interface IProximityOperator
-        Function ReturnDistance(Optional a0 As Object = Nothing) As Double
-        Function ReturnNearestPoint(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing) As Global.ESRI.ArcGIS.Geometry.IPoint
+        Function ReturnDistance(ByVal other As IGeometry) As Double
+        Function ReturnNearestPoint(ByVal p As IPoint, ByVal extension As esriSegmentExtension) As IPoint
     End Interface
     Public Interface ISpatialReference
-        Sub GetDomain(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing)
-        Sub GetFalseOriginAndUnits(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing, Optional a2 As Object = Nothing)
-        Sub GetMDomain(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing)
-        Sub GetMFalseOriginAndUnits(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing)
-        Sub GetZDomain(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing)
-        Sub GetZFalseOriginAndUnits(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing)
-        ReadOnly Property HasMPrecision() As Boolean
-        ReadOnly Property HasXYPrecision() As Boolean
-        ReadOnly Property HasZPrecision() As Boolean
+        Sub GetDomain(ByRef XMin As Double, ByRef XMax As Double, ByRef YMin As Double, ByRef YMax As Double)
+        Sub GetFalseOriginAndUnits(ByRef falseX As Double, ByRef falseY As Double, ByRef xyUnits As Double)
+        Sub GetMDomain(ByRef outMMin As Double, ByRef outMMax As Double)
+        Sub GetMFalseOriginAndUnits(ByRef falseM As Double, ByRef mUnits As Double)
+        Sub GetZDomain(ByRef outZMin As Double, ByRef outZMax As Double)
+        Sub GetZFalseOriginAndUnits(ByRef falseZ As Double, ByRef zUnits As Double)
+        Function HasMPrecision() As Boolean
+        Function HasXYPrecision() As Boolean
+        Function HasZPrecision() As Boolean
         ReadOnly Property Name() As String
-        Sub SetDomain(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing)
+        Sub SetDomain(ByVal XMin As Double, ByVal XMax As Double, ByVal YMin As Double, ByVal YMax As Double)
     End Interface
     Public Interface ISpheroid
-        ReadOnly Property Flattening() As Object
+        ReadOnly Property Flattening() As Double
         ReadOnly Property Name() As String
-        ReadOnly Property SemiMajorAxis() As Object
-        ReadOnly Property SemiMinorAxis() As Object
+        ReadOnly Property SemiMajorAxis() As Double
+        ReadOnly Property SemiMinorAxis() As Double
     End Interface
     Public Interface ITopologicalOperator
-        Function Buffer(Optional a0 As Object = Nothing) As Global.ESRI.ArcGIS.Geometry.IGeometry
+        Function Buffer(ByVal distance As Double) As IGeometry
     End Interface
     Public Interface ITransform2D
-        Sub Move(Optional a0 As Object = Nothing, Optional a1 As Object = Nothing)
+        Sub Move(ByVal dx As Double, ByVal dy As Double)
     End Interface
     Public Interface IUnknownCoordinateSystem
+        Inherits ISpatialReference
     End Interface
     Public Interface IZAware
         Sub DropZs()
         Property ZAware() As Boolean
     End Interface
-    Public Class Point
-    End Class
-    Public Class PointClass
-    End Class
     Public Enum esriGeometryHitPartType
-        esriGeometryPartBoundary
+        esriGeometryPartBoundary = 4
     End Enum
     Public Enum esriGeometryType
-        esriGeometryPoint
-        esriGeometryPolygon
+        esriGeometryNull = 0
+        esriGeometryPoint = 1
+        esriGeometryMultipoint = 2
+        esriGeometryPolyline = 3
+        esriGeometryPolygon = 4
+        esriGeometryEnvelope = 5
+        esriGeometryBag = 17
     End Enum
     Public Enum esriSegmentExtension
-        esriExtendAtFrom
-        esriExtendTangents
-        esriNoExtension
+        esriNoExtension = 0
+        esriExtendTangentAtFrom = 1
+        esriExtendAtFrom = 2
+        esriExtendTangentAtTo = 4
+        esriExtendAtTo = 8
+        esriExtendTangents = 5
     End Enum
 End Namespace

@@ -1,4 +1,6 @@
 ' Stand-in for the host's object library (ArcObjects), namespace SystemUI: only what the add-in calls.
+' It is not the host's library: the interfaces the add-in's commands, tools, menus and toolbar implement, which the
+' host stand-in (stubs/ArcMap) calls.
 Namespace Global.ESRI.ArcGIS.SystemUI
     Public Interface ICommand
         ReadOnly Property Bitmap() As Integer

@@ -1,13 +1,31 @@
 ' Stand-in for the host's object library (ArcObjects), namespace esriSystem: only what the add-in calls.
+' It is not the host's library: a plain replacement written from the add-in's calls.
 Namespace Global.ESRI.ArcGIS.esriSystem
+    ''' <summary>A growable list of objects.</summary>
     Public Class Array
+        Implements IArray
+        Private ReadOnly m_items As New List(Of Object)
+        Public Sub Add(ByVal unk As Object) Implements IArray.Add
+            m_items.Add(unk)
+        End Sub
+        Public ReadOnly Property Count() As Integer Implements IArray.Count
+            Get
+                Return m_items.Count
+            End Get
+        End Property
+        Public ReadOnly Property Element(ByVal index As Integer) As Object Implements IArray.Element
+            Get
+                Return m_items(index)
+            End Get
+        End Property
     End Class
     Public Class ArrayClass
+        Inherits Array
     End Class
     Public Interface IArray
-        Sub Add(Optional a0 As Object = Nothing)
+        Sub Add(ByVal unk As Object)
         ReadOnly Property Count() As Integer
-        Function Element(Optional a0 As Object = Nothing) As Global.ESRI.ArcGIS.Geodatabase.ITable
+        ReadOnly Property Element(ByVal index As Integer) As Object
     End Interface
     Public Interface IClone
     End Interface
@@ -22,7 +40,7 @@ Namespace Global.ESRI.ArcGIS.esriSystem
         Property State() As Global.ESRI.ArcGIS.esriSystem.esriExtensionState
     End Interface
     Public Interface IName
-        ReadOnly Property Open() As Object
+        Function Open() As Object
     End Interface
     Public Interface INameFactory
     End Interface
@@ -32,13 +50,26 @@ Namespace Global.ESRI.ArcGIS.esriSystem
         Sub Save(ByVal Stream As Global.ESRI.ArcGIS.esriSystem.IVariantStream)
     End Interface
     Public Interface IPropertySet
+        Sub SetProperty(ByVal name As String, ByVal value As Object)
+        Function GetProperty(ByVal name As String) As Object
     End Interface
+    ''' <summary>Named values (connection properties and the like), names compared without case.</summary>
+    Public Class PropertySet
+        Implements IPropertySet
+        Private ReadOnly m_values As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
+        Public Sub SetProperty(ByVal name As String, ByVal value As Object) Implements IPropertySet.SetProperty
+            m_values(name) = value
+        End Sub
+        Public Function GetProperty(ByVal name As String) As Object Implements IPropertySet.GetProperty
+            Dim v As Object = Nothing
+            m_values.TryGetValue(name, v)
+            Return v
+        End Function
+    End Class
     Public Interface ISet
     End Interface
-    Public Interface ISetGrowable
-    End Interface
     Public Interface IStatusBar
-        Property Message(Optional a0 As Object = Nothing) As String
+        Property Message(ByVal index As Integer) As String
         ReadOnly Property ProgressBar() As Global.ESRI.ArcGIS.esriSystem.IStepProgressor
     End Interface
     Public Interface IStepProgressor
@@ -56,28 +87,43 @@ Namespace Global.ESRI.ArcGIS.esriSystem
         Property CheckTime() As Integer
     End Interface
     Public Interface IUID
-        Property Value() As String
-    End Interface
-    Public Interface IVariantArray
+        Property Value() As Object
     End Interface
     Public Interface IVariantStream
     End Interface
     Public Class NameFactory
+        Implements INameFactory
     End Class
     Public Class [Set]
+        Implements ISet
     End Class
+    ''' <summary>Names a command, tool, extension or interface: a ProgId ("APEX.Mask") or a {GUID} string.</summary>
     Public Class UID
-        Public Property Value() As String
+        Implements IUID
+        Private m_value As Object
+        Public Property Value() As Object Implements IUID.Value
             Get
-                Return Nothing
+                Return m_value
             End Get
-            Set(value As String)
+            Set(ByVal value As Object)
+                m_value = value
             End Set
         End Property
     End Class
     Public Class UIDClass
+        Inherits UID
     End Class
     Public Enum esriExtensionState
         esriESEnabled
     End Enum
+End Namespace
+' Two files import these names (Imports ESRI.ArcGIS.esriSystem.ISetGrowable / .IVariantArray) and use nothing in
+' them; an Imports must name a namespace or class, so they are namespaces here.
+Namespace Global.ESRI.ArcGIS.esriSystem.ISetGrowable
+    Friend Class NsPlaceholder__
+    End Class
+End Namespace
+Namespace Global.ESRI.ArcGIS.esriSystem.IVariantArray
+    Friend Class NsPlaceholder__
+    End Class
 End Namespace

@@ -24,10 +24,21 @@ Namespace Global.Microsoft.VisualBasic.Compatibility.VB6
 
     ' A control array of radio buttons: the index of each button is set by the designer code.
     Public Class RadioButtonArray
+        Inherits System.ComponentModel.Component
+        Implements System.ComponentModel.ISupportInitialize
+
         Private ReadOnly indexes As New Dictionary(Of RadioButton, Short)
         Public Event CheckedChanged As EventHandler
 
         Public Sub New(ByVal Container As System.ComponentModel.IContainer)
+            Container.Add(Me)
+        End Sub
+
+        ' The designer brackets its SetIndex calls with these.
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
         End Sub
 
         Public Sub SetIndex(ByVal o As RadioButton, ByVal Index As Short)

@@ -1,0 +1,13 @@
+' Stand-in for the host program (the map application): its start. Argument: a map document (.mxd) to open.
+Module Program
+    Sub Main(ByVal args() As String)
+        System.Windows.Forms.Application.EnableVisualStyles()
+        Dim host As New Host()
+        Dim form As New MainForm(host)
+        host.Application.WindowHandle = form.Handle.ToInt32()
+        host.Start()
+        form.BuildMenus()
+        If args.Length > 0 Then host.Application.OpenDocument(args(0))
+        System.Windows.Forms.Application.Run(form)
+    End Sub
+End Module
