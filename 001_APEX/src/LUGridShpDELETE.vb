@@ -235,7 +235,7 @@ Err_ClipRaster:
 
 		Exit Sub
 Err_SetEnvironmentToDEM:
-		LuErrorHandling.HandleError(True, "setenvironment LUGridShp.vb " & LuErrorHandling.GetErrorLineNumberString(Erl), Err.Number, Err.Source, Err.Description, 4, m_ParentHWND, 0, 0, 0)
+		LuErrorHandling.HandleError(True, "setenvironment LUGridShp.vb " & GetErrorLineNumberString(Erl), Err.Number, Err.Source, Err.Description, 4, m_ParentHWND, 0, 0, 0)
 		Exit Sub
 	End Sub
 End Module

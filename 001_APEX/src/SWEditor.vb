@@ -404,7 +404,7 @@ Partial Public Class SWEditor
         ' non-add edit types.
         System.GC.Collect()
         obj = Nothing
-        persistvar(gxdic, mxePST.ePST_eventPointAdded, True)
+        saveVariantToDictionary(gxdic, mxePST.ePST_eventPointAdded, True)
 
         ' In the reservoir branch m_pEditLayer was reassigned to MonitoringPoint. Otherwise it is
         ' whatever EditLayer last set.
@@ -573,7 +573,7 @@ JmpOutIdx:
             If Not frmMainForm Is Nothing Then
                 frmMainForm.lblOutlets.Text = "Number of Outlets: " & pPnts.RowCount(Nothing)
                 frmMainForm.lblSubs.Text = "Number of Subareas: "
-                persistvar(gxdic, mxePST.ePST_ntmNumOutlets, pPnts.RowCount(Nothing))
+                saveVariantToDictionary(gxdic, mxePST.ePST_ntmNumOutlets, pPnts.RowCount(Nothing))
                 frmMainForm.Show()
                 frmMainForm.Editor = Nothing
                 frmMainForm.cmdSelect.Enabled = True
@@ -581,7 +581,7 @@ JmpOutIdx:
             Else
                 frmMainSwatApexForm.lblOutlets.Text = "Number of Outlets: " & pPnts.RowCount(Nothing)
                 frmMainSwatApexForm.lblSubs.Text = "Number of Subareas: "
-                persistvar(gxdic, mxePST.ePST_ntmNumOutlets, pPnts.RowCount(Nothing))
+                saveVariantToDictionary(gxdic, mxePST.ePST_ntmNumOutlets, pPnts.RowCount(Nothing))
                 frmMainSwatApexForm.Show()
                 frmMainSwatApexForm.Editor = Nothing
                 frmMainSwatApexForm.cmdSelect.Enabled = True
@@ -652,13 +652,13 @@ JmpOutIdx:
             If Not frmMainForm Is Nothing Then
                 frmMainForm.lblOutlets.Text = "Number of Outlets: " & pPnts.RowCount(Nothing)
                 frmMainForm.lblSubs.Text = "Number of Subareas: "
-                persistvar(gxdic, mxePST.ePST_ntmNumOutlets, pPnts.RowCount(Nothing))
+                saveVariantToDictionary(gxdic, mxePST.ePST_ntmNumOutlets, pPnts.RowCount(Nothing))
                 frmMainForm.Editor = Nothing
                 frmMainForm.Show()
             Else
                 frmMainSwatApexForm.lblOutlets.Text = "Number of Outlets: " & pPnts.RowCount(Nothing)
                 frmMainSwatApexForm.lblSubs.Text = "Number of Subareas: "
-                persistvar(gxdic, mxePST.ePST_ntmNumOutlets, pPnts.RowCount(Nothing))
+                saveVariantToDictionary(gxdic, mxePST.ePST_ntmNumOutlets, pPnts.RowCount(Nothing))
                 frmMainSwatApexForm.Editor = Nothing
                 frmMainSwatApexForm.Show()
             End If

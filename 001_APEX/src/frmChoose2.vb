@@ -562,7 +562,7 @@ Public Class frmChoose2
 
         Exit Sub
 CancelErrHandler:
-        LuErrorHandling.HandleError(True, "frmChoose2" & "LUSoilsfunctions.vb " & LuErrorHandling.GetErrorLineNumberString(Erl), Err.Number, Err.Source, Err.Description, 4, m_ParentHWND, 0, 0, 0)
+        LuErrorHandling.HandleError(True, "frmChoose2" & "LUSoilsfunctions.vb " & GetErrorLineNumberString(Erl), Err.Number, Err.Source, Err.Description, 4, m_ParentHWND, 0, 0, 0)
     End Sub
     ''' <summary>
     ''' Cancel closes the dialog without touching the grid or the map.

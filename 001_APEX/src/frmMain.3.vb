@@ -303,7 +303,7 @@ Partial Friend Class frmMain
                 System.GC.Collect()
             End While
         End While
-        persistvar(gxdic, mxePST.ePST_eventPointAdded, True)
+        saveVariantToDictionary(gxdic, mxePST.ePST_eventPointAdded, True)
         Rend_CreateAndApplyUVRenderer(m_pApp, pFL, "Type")
         ' The layer file is applied after the unique-value renderer and so takes precedence.
         Rend_ApplyLyrFile(m_pApp, m_pMPFL, "Type", strAppPath & "LayerFiles\MonitoringPoint.lyr")
@@ -319,7 +319,7 @@ Partial Friend Class frmMain
         ' Counts are read after duplicate removal, so they reflect the final layer.
         lblOutlets.Text = "Number of Outlets: " & pTbl_MPFC.RowCount(Nothing)
         lblSubs.Text = "Number of Sub-areas: "
-        persistvar(gxdic, mxePST.ePST_ntmNumOutlets, pTbl_MPFC.RowCount(Nothing))
+        saveVariantToDictionary(gxdic, mxePST.ePST_ntmNumOutlets, pTbl_MPFC.RowCount(Nothing))
         gxerl = "10"
         pPnt = Nothing
 

@@ -254,8 +254,8 @@ Err_Renamed:
 				
                 ' Switching to DEM-based streams also drops the saved user watershed and stream
                 ' paths, so they are not restored later.
-                persistvar(gxdic, mxePST.ePST_txtUserWshds, "")
-                persistvar(gxdic, mxePST.ePST_txtUsersStreams, "")
+                saveVariantToDictionary(gxdic, mxePST.ePST_txtUserWshds, "")
+                saveVariantToDictionary(gxdic, mxePST.ePST_txtUsersStreams, "")
 
 				' Stream definition is re-enabled only if flow direction and accumulation was the
 				' last step run.
@@ -301,7 +301,7 @@ Err_Renamed:
 
             ' Only a non-empty path is saved, so clearing the box leaves the saved mask path as it
             ' was.
-            persistvar(gxdic, mxePST.ePST_txtMaskPath, (Me.txtMask.Text))
+            saveVariantToDictionary(gxdic, mxePST.ePST_txtMaskPath, (Me.txtMask.Text))
         End If
 		
 	End Sub
@@ -598,7 +598,7 @@ GetSpatialRef_ErrHandler:
         Else
             frmMainForm.chkBurnIn.CheckState = CheckState.Checked
             ' As with the mask, clearing the text does not overwrite the saved burn-in path.
-            persistvar(gxdic, mxePST.ePST_txtBurnInPath, Me.txtBurnIn.Text)
+            saveVariantToDictionary(gxdic, mxePST.ePST_txtBurnInPath, Me.txtBurnIn.Text)
         End If
     End Sub
 

@@ -50,8 +50,8 @@ Partial Friend Class frmMain
         Call EnableProcedure(True, True, True, False, False, False, False, False, False, False, False)
         ' Outlet and sub-area counts are stored as 0 and the labels are blanked because a new
         ' stream network invalidates them.
-        persistvar(gxdic, mxePST.ePST_ntmNumOutlets, 0)
-        persistvar(gxdic, mxePST.ePST_ntmNumSubs, 0)
+        saveVariantToDictionary(gxdic, mxePST.ePST_ntmNumOutlets, 0)
+        saveVariantToDictionary(gxdic, mxePST.ePST_ntmNumSubs, 0)
         lblOutlets.Text = "Number of Outlets: "
         lblSubs.Text = "Number of Sub-areas: "
         'NOT GOOD DELETE THIS LAYER
@@ -307,7 +307,7 @@ Partial Friend Class frmMain
         m_pMxDoc.UpdateContents()
         ' The stored value is the source path shown in the box, so it survives a reload of the
         ' project.
-        persistvar(gxdic, mxePST.ePST_txtUsersStreams, txtUserSt.Text)
+        saveVariantToDictionary(gxdic, mxePST.ePST_txtUsersStreams, txtUserSt.Text)
         ' cmdStream is enabled only when the handler runs to this point; every early exit leaves
         ' it as it was.
         cmdStream.Enabled = True

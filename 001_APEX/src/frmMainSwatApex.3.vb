@@ -280,7 +280,7 @@ Partial Friend Class frmMainSwatApex
                 GC.Collect()
             End While
         End While
-        persistvar(gxdic, mxePST.ePST_eventPointAdded, True)
+        saveVariantToDictionary(gxdic, mxePST.ePST_eventPointAdded, True)
         Rend_CreateAndApplyUVRenderer(m_pApp, pFeatLayer, "Type")
         Rend_ApplyLyrFile(m_pApp, m_pMPFL, "Type", strAppPath & "LayerFiles\MonitoringPoint.lyr")
 
@@ -306,7 +306,7 @@ Partial Friend Class frmMainSwatApex
         ' The subarea count is left blank because any earlier subareas no longer match the changed
         ' point set.
         lblSubs.Text = "Number of Subareas: "
-        persistvar(gxdic, mxePST.ePST_ntmNumOutlets, pPTab.RowCount(Nothing))
+        saveVariantToDictionary(gxdic, mxePST.ePST_ntmNumOutlets, pPTab.RowCount(Nothing))
 
         gxerl = "10"
         pPtin = Nothing

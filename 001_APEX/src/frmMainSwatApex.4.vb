@@ -184,8 +184,8 @@ Errorhandler:
 
                 ' The user watershed and stream paths are cleared in the saved settings as
                 ' well as in the text boxes, so a later reload does not bring them back.
-                persistvar(gxdic, mxePST.ePST_txtUserWshds, "")
-                persistvar(gxdic, mxePST.ePST_txtUsersStreams, "")
+                saveVariantToDictionary(gxdic, mxePST.ePST_txtUserWshds, "")
+                saveVariantToDictionary(gxdic, mxePST.ePST_txtUsersStreams, "")
 
                 ' Stream definition is enabled only if the last action recorded was flow
                 ' direction and accumulation.

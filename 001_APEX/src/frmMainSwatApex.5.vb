@@ -64,8 +64,8 @@ Partial Friend Class frmMainSwatApex
 
         ' The saved outlet and subbasin counts are zeroed, and the labels below are cleared to
         ' match.
-        persistvar(gxdic, mxePST.ePST_ntmNumOutlets, 0)
-        persistvar(gxdic, mxePST.ePST_ntmNumSubs, 0)
+        saveVariantToDictionary(gxdic, mxePST.ePST_ntmNumOutlets, 0)
+        saveVariantToDictionary(gxdic, mxePST.ePST_ntmNumSubs, 0)
 
         lblOutlets.Text = "Number of Outlets: "
         lblSubs.Text = "Number of Subbasins: "
@@ -305,7 +305,7 @@ Partial Friend Class frmMainSwatApex
         m_pMxDoc.UpdateContents()
 
         ' The path is saved so it survives closing and reopening the project.
-        persistvar(gxdic, mxePST.ePST_txtUsersStreams, txtUserSt.Text)
+        saveVariantToDictionary(gxdic, mxePST.ePST_txtUsersStreams, txtUserSt.Text)
         cmdStream.Enabled = True
 
         Exit Sub

@@ -173,7 +173,7 @@ Partial Friend Class frmMainSwatApex
                 optNew.Checked = False
                 GoTo a
             End If
-            persistvar(gxdic, mxePST.ePST_propDEMSource, "APEX")
+            saveVariantToDictionary(gxdic, mxePST.ePST_propDEMSource, "APEX")
             m_pMap.ClearSelection()
             m_pActView.Refresh()
             MsgBox("Done importing rasters to APEX.", MsgBoxStyle.Information, "ArcAPEX")

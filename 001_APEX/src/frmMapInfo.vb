@@ -250,12 +250,12 @@ L0:
 
         ' The Z factor is persisted on every change, before OK is pressed. Cancel does not undo
         ' it.
-        persistvar(gxdic, mxePST.ePST_propZfactor, m_dblZUnit)
+        saveVariantToDictionary(gxdic, mxePST.ePST_propZfactor, m_dblZUnit)
 
     End Sub
 
     Private Sub frmMapInfo_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
-        mSWGlobal.TopMost(Me)
+        mCommon.TopMost(Me)
     End Sub
 
 

@@ -35,6 +35,9 @@ Module mCommon
     Public gm_startBrowseLoc As String
 
     Public Declare Function SetWindowPos Lib "user32" (ByVal hwnd As Int32, ByVal hWndInsertAfter As Int32, ByVal X As Int32, ByVal Y As Int32, ByVal cx As Int32, ByVal cy As Int32, ByVal wFlags As Int32) As Int32
+    Public Sub Sleep(ByVal dwMilliseconds As Integer)
+        System.Threading.Thread.Sleep(dwMilliseconds)
+    End Sub
 
     ''' <summary>
     ''' Win32 SetWindowPos values: -1 and -2 are the special insert-after handles for topmost and

@@ -146,10 +146,47 @@ Public Class frmWindEdit
 
     Private Sub cmdCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         bsData.EndEdit()
-        ' Adds, deletes and saved edits reach the database only here.
+        ' Adds, deletes and saved edits reach the database only here. The adapter's update command
+        ' holds the columns up to DIR9_12; UpdateSecond writes DIR10_01 to DIR16_12 and FNAME of
+        ' each changed row.
+        Dim drChanged() As DataRow = dsApexDb.tblWINDMO.Select("", "", DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
         daData.Update(dsApexDb.tblWINDMO)
+        For Each dr As DataRow In drChanged
+                daData.UpdateSecond(dr("WID"), NDec(dr("DIR10_01")), NDec(dr("DIR10_02")), NDec(dr("DIR10_03")), _
+                    NDec(dr("DIR10_04")), NDec(dr("DIR10_05")), NDec(dr("DIR10_06")), NDec(dr("DIR10_07")), _
+                    NDec(dr("DIR10_08")), NDec(dr("DIR10_09")), NDec(dr("DIR10_10")), NDec(dr("DIR10_11")), _
+                    NDec(dr("DIR10_12")), NDec(dr("DIR11_01")), NDec(dr("DIR11_02")), NDec(dr("DIR11_03")), _
+                    NDec(dr("DIR11_04")), NDec(dr("DIR11_05")), NDec(dr("DIR11_06")), NDec(dr("DIR11_07")), _
+                    NDec(dr("DIR11_08")), NDec(dr("DIR11_09")), NDec(dr("DIR11_10")), NDec(dr("DIR11_11")), _
+                    NDec(dr("DIR11_12")), NDec(dr("DIR12_01")), NDec(dr("DIR12_02")), NDec(dr("DIR12_03")), _
+                    NDec(dr("DIR12_04")), NDec(dr("DIR12_05")), NDec(dr("DIR12_06")), NDec(dr("DIR12_07")), _
+                    NDec(dr("DIR12_08")), NDec(dr("DIR12_09")), NDec(dr("DIR12_10")), NDec(dr("DIR12_11")), _
+                    NDec(dr("DIR12_12")), NDec(dr("DIR13_01")), NDec(dr("DIR13_02")), NDec(dr("DIR13_03")), _
+                    NDec(dr("DIR13_04")), NDec(dr("DIR13_05")), NDec(dr("DIR13_06")), NDec(dr("DIR13_07")), _
+                    NDec(dr("DIR13_08")), NDec(dr("DIR13_09")), NDec(dr("DIR13_10")), NDec(dr("DIR13_11")), _
+                    NDec(dr("DIR13_12")), NDec(dr("DIR14_01")), NDec(dr("DIR14_02")), NDec(dr("DIR14_03")), _
+                    NDec(dr("DIR14_04")), NDec(dr("DIR14_05")), NDec(dr("DIR14_06")), NDec(dr("DIR14_07")), _
+                    NDec(dr("DIR14_08")), NDec(dr("DIR14_09")), NDec(dr("DIR14_10")), NDec(dr("DIR14_11")), _
+                    NDec(dr("DIR14_12")), NDec(dr("DIR15_01")), NDec(dr("DIR15_02")), NDec(dr("DIR15_03")), _
+                    NDec(dr("DIR15_04")), NDec(dr("DIR15_05")), NDec(dr("DIR15_06")), NDec(dr("DIR15_07")), _
+                    NDec(dr("DIR15_08")), NDec(dr("DIR15_09")), NDec(dr("DIR15_10")), NDec(dr("DIR15_11")), _
+                    NDec(dr("DIR15_12")), NDec(dr("DIR16_01")), NDec(dr("DIR16_02")), NDec(dr("DIR16_03")), _
+                    NDec(dr("DIR16_04")), NDec(dr("DIR16_05")), NDec(dr("DIR16_06")), NDec(dr("DIR16_07")), _
+                    NDec(dr("DIR16_08")), NDec(dr("DIR16_09")), NDec(dr("DIR16_10")), NDec(dr("DIR16_11")), _
+                    NDec(dr("DIR16_12")), NStr(dr("FNAME")), dr("WID"))
+        Next
         mGlobals_Input.frmWindEditForm.Close()
     End Sub
+
+    Private Function NDec(ByVal value As Object) As Decimal?
+        If IsDBNull(value) Then Return Nothing
+        Return CDec(value)
+    End Function
+
+    Private Function NStr(ByVal value As Object) As String
+        If IsDBNull(value) Then Return Nothing
+        Return CStr(value)
+    End Function
 
     Private Sub cmdCancelEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancelEdit.Click
         bsData.CancelEdit()

@@ -146,9 +146,33 @@ Public Class frmWeatherEdit
 
     Private Sub cmdCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         bsData.EndEdit()
-        ' Adds, deletes and saved edits reach the database only here.
+        ' Adds, deletes and saved edits reach the database only here. The adapter's update command
+        ' holds the columns up to DAYP_12; WriteSecondPart writes the WI, OBSL, RH and UAV months of
+        ' each changed row.
+        Dim drChanged() As DataRow = dsApexDb.tblWPM1MO.Select("", "", DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
         daData.Update(dsApexDb.tblWPM1MO)
+        WriteSecondPart(drChanged)
         mGlobals_Input.frmWeatherEditForm.Close()
+    End Sub
+
+    Private Sub WriteSecondPart(ByVal drChanged() As DataRow)
+        Dim strCols As New List(Of String)
+        For Each strParm As String In New String() {"WI", "OBSL", "RH", "UAV"}
+            For m As Integer = 1 To 12
+                strCols.Add(strParm & "_" & Format(m, "00"))
+            Next
+        Next
+        Dim cmd As New OleDbCommand("UPDATE tblWPM1MO SET " & String.Join(" = ?, ", strCols.ToArray) & " = ? WHERE WID = ?;", cnApexParam)
+        cnApexParam.Open()
+        For Each dr As DataRow In drChanged
+            cmd.Parameters.Clear()
+            For Each strCol As String In strCols
+                cmd.Parameters.AddWithValue("@" & strCol, dr(strCol))
+            Next
+            cmd.Parameters.AddWithValue("@WID", dr("WID"))
+            cmd.ExecuteNonQuery()
+        Next
+        cnApexParam.Close()
     End Sub
 
     Private Sub cmdCancelEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancelEdit.Click

@@ -4,7 +4,7 @@ Module Program
         System.Windows.Forms.Application.EnableVisualStyles()
         Dim host As New Host()
         Dim form As New MainForm(host)
-        host.Application.WindowHandle = form.Handle.ToInt32()
+        host.Application.WindowHandle = CInt(form.Handle.ToInt64() And Integer.MaxValue)
         host.Start()
         form.BuildMenus()
         If args.Length > 0 Then host.Application.OpenDocument(args(0))

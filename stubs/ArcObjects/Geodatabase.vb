@@ -35,17 +35,22 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
         Property Shape() As Global.ESRI.ArcGIS.Geometry.IGeometry
         ReadOnly Property ShapeCopy() As Global.ESRI.ArcGIS.Geometry.IGeometry
     End Interface
-    Public Interface IFeatureClass
-        ReadOnly Property AliasName() As String
-        Function CreateFeature() As IFeature
+    Public Interface IClass
         ReadOnly Property Fields() As IFields
         Function FindField(ByVal Name As String) As Integer
+        Sub AddField(ByVal Field As IField)
+    End Interface
+    Public Interface IFeatureClass
+        Inherits IClass
+        ReadOnly Property AliasName() As String
+        Function CreateFeature() As IFeature
         Function Search(ByVal filter As IQueryFilter, ByVal Recycling As Boolean) As IFeatureCursor
+        Function Update(ByVal filter As IQueryFilter, ByVal Recycling As Boolean) As IFeatureCursor
+        Function [Select](ByVal QueryFilter As IQueryFilter, ByVal selType As esriSelectionType, ByVal selOption As esriSelectionOption, ByVal selectionContainer As IWorkspace) As ISelectionSet
         ReadOnly Property ShapeType() As Global.ESRI.ArcGIS.Geometry.esriGeometryType
         ReadOnly Property ShapeFieldName() As String
         Function FeatureCount(ByVal filter As IQueryFilter) As Integer
         Function GetFeature(ByVal ID As Integer) As IFeature
-        Sub AddField(ByVal Field As IField)
     End Interface
     Public Interface IFeatureClassName
         Property FeatureType() As esriFeatureType
@@ -54,6 +59,8 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
     End Interface
     Public Interface IFeatureCursor
         Function NextFeature() As IFeature
+        Sub UpdateFeature(ByVal Object As IFeature)
+        Sub DeleteFeature()
     End Interface
     Public Interface IFeatureDataset
     End Interface
@@ -70,6 +77,15 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
         ReadOnly Property Name() As String
         ReadOnly Property Type() As esriFieldType
         ReadOnly Property Length() As Integer
+        ReadOnly Property GeometryDef() As IGeometryDef
+    End Interface
+    Public Interface IGeometryDef
+        ReadOnly Property GeometryType() As Global.ESRI.ArcGIS.Geometry.esriGeometryType
+        ReadOnly Property SpatialReference() As Global.ESRI.ArcGIS.Geometry.ISpatialReference
+    End Interface
+    Public Interface IGeometryDefEdit
+        WriteOnly Property GeometryType_2() As Global.ESRI.ArcGIS.Geometry.esriGeometryType
+        WriteOnly Property SpatialReference_2() As Global.ESRI.ArcGIS.Geometry.ISpatialReference
     End Interface
     Public Interface IFieldEdit
         Property AliasName() As String
@@ -84,6 +100,8 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
         WriteOnly Property Scale_2() As Integer
         Property Type() As esriFieldType
         WriteOnly Property Type_2() As esriFieldType
+        WriteOnly Property IsNullable_2() As Boolean
+        WriteOnly Property GeometryDef_2() As IGeometryDef
     End Interface
     Public Interface IFields
         ReadOnly Property Field(ByVal Index As Integer) As IField
@@ -156,14 +174,12 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
         Property SpatialRel() As esriSpatialRelEnum
     End Interface
     Public Interface ITable
+        Inherits IClass
         Function CreateRow() As IRow
-        ReadOnly Property Fields() As IFields
-        Function FindField(ByVal Name As String) As Integer
         Function GetRow(ByVal OID As Integer) As IRow
         Function RowCount(ByVal QueryFilter As IQueryFilter) As Integer
         Function Search(ByVal QueryFilter As IQueryFilter, ByVal Recycling As Boolean) As ICursor
         Function [Select](ByVal QueryFilter As IQueryFilter, ByVal selType As esriSelectionType, ByVal selOption As esriSelectionOption, ByVal selectionContainer As IWorkspace) As ISelectionSet
-        Sub AddField(ByVal Field As IField)
     End Interface
     Public Interface ITableSort
         Property Table() As ITable
@@ -225,6 +241,7 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
     End Enum
     Public Enum esriSelectionOption
         esriSelectionOptionNormal = 1
+        esriSelectionOptionOnlyOne = 2
     End Enum
     Public Enum esriSelectionType
         esriSelectionTypeIDSet = 1

@@ -159,7 +159,7 @@ Namespace Global.ESRI.ArcGIS.Carto
 
     ''' <summary>A layer of a feature class, with a selection (object ids) and an optional joined table.</summary>
     Public Class FeatureLayer
-        Implements ILayer, IFeatureLayer, IFeatureSelection, IGeoDataset, IDataLayer2, IDisplayTable, IDisplayRelationshipClass, IGeoFeatureLayer
+        Implements ILayer, IFeatureLayer, IFeatureSelection, IGeoDataset, IDataLayer2, IDisplayTable, IDisplayRelationshipClass, IGeoFeatureLayer, ITable
         Private m_name As String = ""
         Private m_fc As IFeatureClass
         Private m_selectable As Boolean = True
@@ -224,7 +224,7 @@ Namespace Global.ESRI.ArcGIS.Carto
 
         Public ReadOnly Property SelectionSet() As ISelectionSet Implements IFeatureSelection.SelectionSet
             Get
-                Return CType(CObj(New LayerSelectionSet(m_fc, m_selected)), ISelectionSet)
+                Return New LayerSelectionSet(m_fc, m_selected)
             End Get
         End Property
 
@@ -256,11 +256,47 @@ Namespace Global.ESRI.ArcGIS.Carto
         Public Sub DisplayRelationshipClass(ByVal relClass As IRelationshipClass, ByVal joinType As esriJoinType) Implements IDisplayRelationshipClass.DisplayRelationshipClass
             m_join = relClass
         End Sub
+
+        ''' <summary>The feature class as a table.</summary>
+        Private ReadOnly Property DataTable() As ITable
+            Get
+                Return CType(m_fc, ITable)
+            End Get
+        End Property
+
+#Region "ITable: the layer's feature class"
+        Private Function ITable_CreateRow() As IRow Implements ITable.CreateRow
+            Return DataTable.CreateRow()
+        End Function
+        Private ReadOnly Property ITable_Fields() As IFields Implements ITable.Fields
+            Get
+                Return DataTable.Fields
+            End Get
+        End Property
+        Private Function ITable_FindField(ByVal name As String) As Integer Implements ITable.FindField
+            Return DataTable.FindField(name)
+        End Function
+        Private Function ITable_GetRow(ByVal OID As Integer) As IRow Implements ITable.GetRow
+            Return DataTable.GetRow(OID)
+        End Function
+        Private Function ITable_RowCount(ByVal queryFilter As IQueryFilter) As Integer Implements ITable.RowCount
+            Return DataTable.RowCount(queryFilter)
+        End Function
+        Private Function ITable_Search(ByVal queryFilter As IQueryFilter, ByVal recycling As Boolean) As ICursor Implements ITable.Search
+            Return DataTable.Search(queryFilter, recycling)
+        End Function
+        Private Function ITable_Select(ByVal queryFilter As IQueryFilter, ByVal selType As esriSelectionType, ByVal selOption As esriSelectionOption, ByVal selectionContainer As IWorkspace) As ISelectionSet Implements ITable.Select
+            Return DataTable.Select(queryFilter, selType, selOption, selectionContainer)
+        End Function
+        Private Sub ITable_AddField(ByVal field As IField) Implements ITable.AddField
+            DataTable.AddField(field)
+        End Sub
+#End Region
     End Class
 
     ''' <summary>A layer of a raster; as a table it is the raster's value attribute table.</summary>
     Public Class RasterLayer
-        Implements ILayer, IRasterLayer, IGeoDataset, IDataLayer2, IDisplayTable, IDisplayRelationshipClass
+        Implements ILayer, IRasterLayer, IGeoDataset, IDataLayer2, IDisplayTable, IDisplayRelationshipClass, ITable
         Private m_name As String = ""
         Private m_raster As IRaster
         Private m_path As String = ""
@@ -351,6 +387,42 @@ Namespace Global.ESRI.ArcGIS.Carto
         Public Sub DisplayRelationshipClass(ByVal relClass As IRelationshipClass, ByVal joinType As esriJoinType) Implements IDisplayRelationshipClass.DisplayRelationshipClass
             m_join = relClass
         End Sub
+
+        ''' <summary>The raster's value attribute table.</summary>
+        Private ReadOnly Property DataTable() As ITable
+            Get
+                Return HostData.AttributeTable(m_raster)
+            End Get
+        End Property
+
+#Region "ITable: the layer's raster's value attribute table"
+        Private Function ITable_CreateRow() As IRow Implements ITable.CreateRow
+            Return DataTable.CreateRow()
+        End Function
+        Private ReadOnly Property ITable_Fields() As IFields Implements ITable.Fields
+            Get
+                Return DataTable.Fields
+            End Get
+        End Property
+        Private Function ITable_FindField(ByVal name As String) As Integer Implements ITable.FindField
+            Return DataTable.FindField(name)
+        End Function
+        Private Function ITable_GetRow(ByVal OID As Integer) As IRow Implements ITable.GetRow
+            Return DataTable.GetRow(OID)
+        End Function
+        Private Function ITable_RowCount(ByVal queryFilter As IQueryFilter) As Integer Implements ITable.RowCount
+            Return DataTable.RowCount(queryFilter)
+        End Function
+        Private Function ITable_Search(ByVal queryFilter As IQueryFilter, ByVal recycling As Boolean) As ICursor Implements ITable.Search
+            Return DataTable.Search(queryFilter, recycling)
+        End Function
+        Private Function ITable_Select(ByVal queryFilter As IQueryFilter, ByVal selType As esriSelectionType, ByVal selOption As esriSelectionOption, ByVal selectionContainer As IWorkspace) As ISelectionSet Implements ITable.Select
+            Return DataTable.Select(queryFilter, selType, selOption, selectionContainer)
+        End Function
+        Private Sub ITable_AddField(ByVal field As IField) Implements ITable.AddField
+            DataTable.AddField(field)
+        End Sub
+#End Region
     End Class
 
     Public Class StandaloneTable

@@ -46,10 +46,13 @@ Namespace Global.ESRI.ArcGIS.Display
             Return HostGeometry.MakePoint(xy(0), xy(1))
         End Function
 
-        ''' <summary>Waits for clicks on the map panel; each adds a point, a double click or right click ends.</summary>
+        ''' <summary>Takes points from the map panel: where the mouse is now, then each click; a double click or right click ends.</summary>
         Public Function TrackPoints() As List(Of Double())
             Dim pts As New List(Of Double())
             If m_control Is Nothing Then Return pts
+            ' The press that started the rubber band is its first corner.
+            Dim start As Point = m_control.PointToClient(Cursor.Position)
+            pts.Add(ToMapXY(start.X, start.Y))
             Dim done As Boolean = False
             Dim down As MouseEventHandler = Sub(s, e)
                                                 If e.Button = MouseButtons.Right Then

@@ -41,6 +41,8 @@ Namespace Global.ESRI.ArcGIS.Framework
                 m_types(pid.Value) = t
                 Dim cc As ComClassAttribute = CType(Attribute.GetCustomAttribute(t, GetType(ComClassAttribute)), ComClassAttribute)
                 If cc IsNot Nothing AndAlso Not String.IsNullOrEmpty(cc.ClassID) Then m_types("{" & cc.ClassID.Trim("{"c, "}"c) & "}") = t
+                Dim g As GuidAttribute = CType(Attribute.GetCustomAttribute(t, GetType(GuidAttribute)), GuidAttribute)
+                If g IsNot Nothing Then m_types("{" & g.Value.Trim("{"c, "}"c) & "}") = t
             Next
             Return asm
         End Function

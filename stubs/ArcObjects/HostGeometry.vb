@@ -13,27 +13,18 @@ Friend Module HostGeometry
     End Function
 
     Friend Function MakeEnvelope(ByVal xmin As Double, ByVal ymin As Double, ByVal xmax As Double, ByVal ymax As Double) As Global.ESRI.ArcGIS.Geometry.IEnvelope
-        Dim env As Object = New Global.ESRI.ArcGIS.Geometry.Envelope
-        Try
-            CallInterface(env, "IEnvelope", "PutCoords", xmin, ymin, xmax, ymax)
-        Catch ex As MissingMemberException
-            CallInterface(env, "IEnvelope", "set_XMin", xmin)
-            CallInterface(env, "IEnvelope", "set_YMin", ymin)
-            CallInterface(env, "IEnvelope", "set_XMax", xmax)
-            CallInterface(env, "IEnvelope", "set_YMax", ymax)
-        End Try
-        Return CType(env, Global.ESRI.ArcGIS.Geometry.IEnvelope)
+        Dim env As Global.ESRI.ArcGIS.Geometry.IEnvelope = New Global.ESRI.ArcGIS.Geometry.Envelope
+        env.PutCoords(xmin, ymin, xmax, ymax)
+        Return env
     End Function
 
     ''' <summary>A closed polygon through the points (x, y pairs).</summary>
     Friend Function MakePolygon(ByVal pts As List(Of Double())) As Global.ESRI.ArcGIS.Geometry.IGeometry
-        Dim t As Type = GetType(Global.ESRI.ArcGIS.Geometry.IPoint).Assembly.GetType("ESRI.ArcGIS.Geometry.Polygon")
-        If t Is Nothing Then Return Nothing
-        Dim poly As Object = Activator.CreateInstance(t)
+        Dim pc As Global.ESRI.ArcGIS.Geometry.IPointCollection = New Global.ESRI.ArcGIS.Geometry.Polygon
         For Each xy As Double() In pts
-            CallInterface(poly, "IPointCollection", "AddPoint", MakePoint(xy(0), xy(1)), Missing.Value, Missing.Value)
+            pc.AddPoint(MakePoint(xy(0), xy(1)))
         Next
-        Return CType(poly, Global.ESRI.ArcGIS.Geometry.IGeometry)
+        Return CType(pc, Global.ESRI.ArcGIS.Geometry.IGeometry)
     End Function
 
     ''' <summary>The extent (xmin, ymin, xmax, ymax) of a dataset or layer that is an IGeoDataset; Nothing when it has none.</summary>

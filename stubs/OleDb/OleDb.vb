@@ -10,30 +10,12 @@ Namespace Global.System.Data.OleDb
         Public Shared ReadOnly Tables As Guid = New Guid("c8b52229-5cf3-11ce-ade5-00aa0044773d")
     End Class
 
-    ' The values are those of the OLE DB type codes.
+    ' The values are those of the OLE DB type codes. Jet binds the values as given, so the type is only kept.
     Public Enum OleDbType
-        Empty = 0
-        SmallInt = 2
         [Integer] = 3
         [Single] = 4
         [Double] = 5
-        Currency = 6
-        [Date] = 7
-        BSTR = 8
-        [Boolean] = 11
-        [Variant] = 12
-        [Decimal] = 14
-        UnsignedTinyInt = 17
-        BigInt = 20
-        [Char] = 129
         WChar = 130
-        Numeric = 131
-        VarChar = 200
-        LongVarChar = 201
-        VarWChar = 202
-        LongVarWChar = 203
-        VarBinary = 204
-        LongVarBinary = 205
     End Enum
 
     Public Class OleDbConnection
@@ -62,17 +44,9 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
-        Public ReadOnly Property DataSource As String
-            Get
-                Dim v As String = Nothing
-                ParseConnectionString(ConnectionString).TryGetValue("data source", v)
-                Return v
-            End Get
-        End Property
-
         Public Sub Open()
             If m_state = ConnectionState.Open Then Throw New InvalidOperationException("The connection is already open.")
-            Dim keys As Dictionary(Of String, String) = ParseConnectionString(ConnectionString)
+            Dim keys As Global.System.Collections.Generic.Dictionary(Of String, String) = ParseConnectionString(ConnectionString)
             Dim src As String = Nothing
             Dim ext As String = Nothing
             keys.TryGetValue("data source", src)
@@ -151,8 +125,8 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         ' key=value pairs separated by ';'; a value may be quoted with ' or ".
-        Private Shared Function ParseConnectionString(ByVal s As String) As Dictionary(Of String, String)
-            Dim d As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+        Private Shared Function ParseConnectionString(ByVal s As String) As Global.System.Collections.Generic.Dictionary(Of String, String)
+            Dim d As New Global.System.Collections.Generic.Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
             Dim i As Integer = 0
             If s Is Nothing Then Return d
             While i < s.Length
@@ -187,42 +161,21 @@ Namespace Global.System.Data.OleDb
         Public Property ParameterName As String
         Public Property Value As Object
         Public Property OleDbType As OleDbType
-        Public Property Size As Integer
         Public Property Direction As ParameterDirection = ParameterDirection.Input
-        Public Property Precision As Byte
-        Public Property Scale As Byte
         Public Property SourceColumn As String = ""
         Public Property SourceVersion As DataRowVersion = DataRowVersion.Current
         Public Property SourceColumnNullMapping As Boolean
-
-        Public Sub New()
-        End Sub
 
         Public Sub New(ByVal name As String, ByVal value As Object)
             ParameterName = name
             Me.Value = value
         End Sub
 
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType)
-            ParameterName = name
-            OleDbType = dataType
-        End Sub
-
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer, ByVal sourceColumn As String)
-            ParameterName = name
-            OleDbType = dataType
-            Me.Size = size
-            Me.SourceColumn = sourceColumn
-        End Sub
-
-        ' The form the typed-dataset designer writes.
+        ' The form the typed-dataset designer writes; size, precision and scale do not matter to the binding.
         Public Sub New(ByVal parameterName As String, ByVal dbType As OleDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal precision As Byte, ByVal scale As Byte, ByVal sourceColumn As String, ByVal sourceVersion As DataRowVersion, ByVal sourceColumnNullMapping As Boolean, ByVal value As Object)
             Me.ParameterName = parameterName
             OleDbType = dbType
-            Me.Size = size
             Me.Direction = direction
-            Me.Precision = precision
-            Me.Scale = scale
             Me.SourceColumn = sourceColumn
             Me.SourceVersion = sourceVersion
             Me.SourceColumnNullMapping = sourceColumnNullMapping
@@ -258,14 +211,6 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
-        Default Public ReadOnly Property Item(ByVal name As String) As OleDbParameter
-            Get
-                Dim p As OleDbParameter = list.Find(Function(x) String.Equals(x.ParameterName, name, StringComparison.OrdinalIgnoreCase))
-                If p Is Nothing Then Throw New IndexOutOfRangeException("No parameter named '" & name & "'.")
-                Return p
-            End Get
-        End Property
-
         Public Function Add(ByVal value As OleDbParameter) As OleDbParameter
             list.Add(value)
             Return value
@@ -294,10 +239,6 @@ Namespace Global.System.Data.OleDb
         Public ReadOnly Property Parameters As New OleDbParameterCollection
 
         Public Sub New()
-        End Sub
-
-        Public Sub New(ByVal cmdText As String)
-            CommandText = cmdText
         End Sub
 
         Public Sub New(ByVal cmdText As String, ByVal connection As OleDbConnection)
@@ -343,7 +284,7 @@ Namespace Global.System.Data.OleDb
             Dim m As Global.System.Text.RegularExpressions.Match = Global.System.Text.RegularExpressions.Regex.Match(c.CommandText,
                 "^\s*INSERT\s+INTO\s+(\[[^\]]+\]|[^\s(]+)\s*\(([^)]*)\)\s*VALUES\s*\(([^)]*)\)", Global.System.Text.RegularExpressions.RegexOptions.IgnoreCase)
             If Not m.Success OrElse c.Parameters.Count = 0 Then Return
-            Dim dateCols As New List(Of String)
+            Dim dateCols As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
             Using t As New SqliteCommand("PRAGMA table_info(" & m.Groups(1).Value & ")", Connection.Sqlite)
                 Using r As SqliteDataReader = t.ExecuteReader()
                     While r.Read()
@@ -356,8 +297,7 @@ Namespace Global.System.Data.OleDb
             Dim n As Integer = 0
             For i As Integer = 0 To Math.Min(cols.Length, values.Length) - 1
                 If values(i).Trim() <> "?" Then Continue For
-                If n < c.Parameters.Count AndAlso TypeOf c.Parameters(n).Value Is String AndAlso
-                   dateCols.Exists(Function(d) String.Equals(d, cols(i).Trim().Trim("["c, "]"c), StringComparison.OrdinalIgnoreCase)) Then
+                If n < c.Parameters.Count AndAlso TypeOf c.Parameters(n).Value Is String AndAlso dateCols.Contains(cols(i).Trim().Trim("["c, "]"c)) Then
                     Dim d As DateTime
                     If DateTime.TryParse(CStr(c.Parameters(n).Value), d) Then
                         c.Parameters(n).DbType = DbType.DateTime
@@ -375,6 +315,8 @@ Namespace Global.System.Data.OleDb
             Connection.RequireOpen()
             Dim st As JetStatement = JetSql.Translate(CommandText, Connection)
             If st.AttachFile IsNot Nothing Then
+                ' SQLite would make a missing file; Jet reports it.
+                If Not Global.System.IO.File.Exists(st.AttachFile) Then Throw New InvalidOperationException("Could not find file '" & st.AttachFile & "'.")
                 Using a As New SqliteCommand("ATTACH DATABASE ? AS " & JetSql.AttachName, Connection.Sqlite)
                     a.Parameters.Add(New SqliteParameter With {.Value = st.AttachFile})
                     a.ExecuteNonQuery()
@@ -412,7 +354,6 @@ Namespace Global.System.Data.OleDb
     ' Jet readers do not hold the database: the rows are read at once, so the file stays free for writes
     ' from other connections while the reader is open.
     Public Class OleDbDataReader
-        Implements IDisposable
 
         Private ReadOnly names As New List(Of String)
         Private ReadOnly rows As New List(Of Object())
@@ -442,18 +383,6 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
-        Public ReadOnly Property HasRows As Boolean
-            Get
-                Return rows.Count > 0
-            End Get
-        End Property
-
-        Public ReadOnly Property IsClosed As Boolean
-            Get
-                Return m_closed
-            End Get
-        End Property
-
         Default Public ReadOnly Property Item(ByVal ordinal As Integer) As Object
             Get
                 Return GetValue(ordinal)
@@ -466,36 +395,23 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
-        Public Function GetName(ByVal ordinal As Integer) As String
-            Return names(ordinal)
-        End Function
-
-        Public Function GetOrdinal(ByVal name As String) As Integer
+        Private Function GetOrdinal(ByVal name As String) As Integer
             Dim i As Integer = names.FindIndex(Function(n) String.Equals(n, name, StringComparison.OrdinalIgnoreCase))
             If i < 0 Then Throw New IndexOutOfRangeException(name)
             Return i
         End Function
 
-        Public Function GetValue(ByVal ordinal As Integer) As Object
+        Private Function GetValue(ByVal ordinal As Integer) As Object
             If m_closed OrElse pos < 0 OrElse pos >= rows.Count Then Throw New InvalidOperationException("No data exists for the row/column.")
             Return rows(pos)(ordinal)
-        End Function
-
-        Public Function IsDBNull(ByVal ordinal As Integer) As Boolean
-            Return TypeOf GetValue(ordinal) Is DBNull
         End Function
 
         Public Sub Close()
             m_closed = True
         End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Close()
-        End Sub
     End Class
 
     Public Class OleDbDataAdapter
-        Implements IDisposable
 
         Private ReadOnly inner As New SqliteDataAdapter()
         Friend Builder As OleDbCommandBuilder
@@ -529,10 +445,6 @@ Namespace Global.System.Data.OleDb
                                                                                    End Function))
         End Function
 
-        Public Function Fill(ByVal dataSet As DataSet) As Integer
-            Return Fill(dataSet, "Table")
-        End Function
-
         Public Function Fill(ByVal dataSet As DataSet, ByVal srcTable As String) As Integer
             Return WithOpen(SelectCommand.Connection, Function() SelectCommand.Run(Function(c)
                                                                                        inner.SelectCommand = c
@@ -544,10 +456,6 @@ Namespace Global.System.Data.OleDb
             Return RunUpdate(Function() inner.Update(dataTable))
         End Function
 
-        Public Function Update(ByVal dataSet As DataSet) As Integer
-            Return RunUpdate(Function() inner.Update(dataSet))
-        End Function
-
         Public Function Update(ByVal dataSet As DataSet, ByVal srcTable As String) As Integer
             Return RunUpdate(Function() inner.Update(dataSet, srcTable))
         End Function
@@ -555,10 +463,6 @@ Namespace Global.System.Data.OleDb
         Public Function Update(ByVal dataRows As DataRow()) As Integer
             Return RunUpdate(Function() inner.Update(dataRows))
         End Function
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            inner.Dispose()
-        End Sub
 
         ' Like the real adapter, a closed connection is opened for the work and closed again.
         Private Shared Function WithOpen(ByVal cn As OleDbConnection, ByVal work As Func(Of Integer)) As Integer
@@ -609,16 +513,12 @@ Namespace Global.System.Data.OleDb
 
     ' Makes the INSERT, UPDATE and DELETE statements of an adapter from its SELECT (the table needs a key).
     Public Class OleDbCommandBuilder
-        Implements IDisposable
 
         Public Property QuotePrefix As String = ""
         Public Property QuoteSuffix As String = ""
 
         Public Sub New(ByVal adapter As OleDbDataAdapter)
             adapter.Builder = Me
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
     End Class
 End Namespace

@@ -215,16 +215,13 @@ Namespace Global.Scripting
             End Using
         End Function
 
-        Public Sub RegWrite(ByVal Name As String, ByVal Value As Object, Optional ByVal Type As String = "REG_SZ")
+        ' Writes a string value (REG_SZ).
+        Public Sub RegWrite(ByVal Name As String, ByVal Value As Object)
             Dim keyPath As String = Nothing
             Dim valueName As String = Nothing
             Dim root As RegistryKey = SplitName(Name, keyPath, valueName)
             Using k As RegistryKey = root.CreateSubKey(keyPath)
-                Select Case UCase(Type)
-                    Case "REG_DWORD" : k.SetValue(valueName, CInt(Value), RegistryValueKind.DWord)
-                    Case "REG_EXPAND_SZ" : k.SetValue(valueName, CStr(Value), RegistryValueKind.ExpandString)
-                    Case Else : k.SetValue(valueName, CStr(Value), RegistryValueKind.String)
-                End Select
+                k.SetValue(valueName, CStr(Value), RegistryValueKind.String)
             End Using
         End Sub
 

@@ -3,7 +3,6 @@
 Namespace Global.Microsoft.VisualBasic.Compatibility.VB6
 
     Public Enum FormShowConstants
-        Modeless = 0
         Modal = 1
     End Enum
 

@@ -19,7 +19,7 @@ Module Model
 
     ' Where the fields this stand-in reads sit in the files the input writers make from the *_Def tables
     ' (Line is counted from the first line of the file or subarea block, columns from 1).
-    Private Const CONT_LINE As Integer = 1          ' APEXCONT.DAT line 1: NBYR IYR IMO IDA IPD (first five fields)
+    Private Const CONT_LINE As Integer = 1          ' APEXCONT.DAT line 1: NBYR IYR IMO IDA IPD side by side
     Private Const SUB_BLOCK_LINES As Integer = 12   ' lines per subarea in a subarea file
     Private Const SNUM_LINE As Integer = 1, SNUM_COLMIN As Integer = 1, SNUM_COLMAX As Integer = 8
     Private Const WSA_LINE As Integer = 4, WSA_COLMIN As Integer = 1, WSA_COLMAX As Integer = 8
@@ -40,7 +40,7 @@ Module Model
 
     Private Class Period
         Public Year, Time, Seconds As Integer
-        Public V(18) As Double   ' PRCP SNOF SNOM IRGA PET ET SW PRK DPRK QSUR SSF RSSF WYLD CN TMX TMN TMP SRAD (0..17), months (18)
+        Public V(17) As Double   ' PRCP SNOF SNOM IRGA PET ET SW PRK DPRK QSUR SSF RSSF WYLD CN TMX TMN TMP SRAD
     End Class
 
     Private Class InputError
@@ -70,11 +70,14 @@ Module Model
 
         Dim strCont() As String = ReadLines("APEXCONT.DAT")
         Dim c() As String = Fields(If(strCont.Length >= CONT_LINE, strCont(CONT_LINE - 1), ""))
-        Dim NBYR, IYR, IPD As Integer
-        If c.Length < 5 OrElse Not Integer.TryParse(c(0), NBYR) OrElse Not Integer.TryParse(c(1), IYR) _
-            OrElse Not Integer.TryParse(c(4), IPD) OrElse NBYR < 1 Then
-            Throw New InputError(2, "APEXCONT.DAT line " & CONT_LINE & " does not start with NBYR IYR IMO IDA IPD")
-        End If
+        Dim NBYR As Integer = 0, IYR As Integer = 0, IPD As Integer = 0
+        ' NBYR IYR IMO IDA IPD: the first whole number followed by a four-digit year.
+        For k As Integer = 0 To c.Length - 5
+            If Integer.TryParse(c(k), NBYR) AndAlso Integer.TryParse(c(k + 1), IYR) AndAlso IYR >= 1000 AndAlso IYR <= 9999 _
+                AndAlso Integer.TryParse(c(k + 4), IPD) AndAlso NBYR >= 1 Then Exit For
+            NBYR = 0
+        Next
+        If NBYR < 1 Then Throw New InputError(2, "APEXCONT.DAT line " & CONT_LINE & " holds no NBYR IYR IMO IDA IPD")
 
         Dim lstSites As List(Of String()) = ReadList(FileOf(htFiles, "FSITE"))
         Dim lstSubs As List(Of String()) = ReadList(FileOf(htFiles, "FSUBA"))
@@ -154,8 +157,8 @@ Module Model
                 Continue Do
             End If
             Dim dblSnum, dblWsa As Double
-            If Not Double.TryParse(Mid(strLines(i + SNUM_LINE - 1), SNUM_COLMIN, SNUM_COLMAX - SNUM_COLMIN + 1), NumberStyles.Float, inv, dblSnum) _
-                OrElse Not Double.TryParse(Mid(strLines(i + WSA_LINE - 1), WSA_COLMIN, WSA_COLMAX - WSA_COLMIN + 1), NumberStyles.Float, inv, dblWsa) Then
+            If Not FieldAt(strLines(i + SNUM_LINE - 1), SNUM_COLMIN, SNUM_COLMAX, dblSnum) _
+                OrElse Not FieldAt(strLines(i + WSA_LINE - 1), WSA_COLMIN, WSA_COLMAX, dblWsa) Then
                 Throw New InputError(2, strFile & ": no SNUM (line " & SNUM_LINE & ") or WSA (line " & WSA_LINE & ") in the subarea starting at line " & (i + 1))
             End If
             lst.Add(New Double() {dblSnum, dblWsa})
@@ -163,6 +166,13 @@ Module Model
         Loop
         If lst.Count = 0 Then Throw New InputError(2, strFile & " holds no subarea")
         Return lst
+    End Function
+
+    ' The number in the columns given, else the first number on the line.
+    Private Function FieldAt(ByVal strLine As String, ByVal iColMin As Integer, ByVal iColMax As Integer, ByRef dblValue As Double) As Boolean
+        If Double.TryParse(Mid(strLine, iColMin, iColMax - iColMin + 1), NumberStyles.Float, inv, dblValue) Then Return True
+        Dim f() As String = Fields(strLine)
+        Return f.Length > 0 AndAlso Double.TryParse(f(0), NumberStyles.Float, inv, dblValue)
     End Function
 
     ' Monthly weather file: stations, each with its rows of 12 monthly values.
