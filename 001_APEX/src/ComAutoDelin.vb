@@ -86,4 +86,13 @@ Imports System.Runtime.InteropServices
     End Property
 
 
+
+    Private Const COMMAND_CAPTION As String = "Watershed Delineation"
+
+    ''' <summary>Always enabled, like the other commands of the toolbar.</summary>
+    Public ReadOnly Property ICommand_Enabled() As Boolean Implements ESRI.ArcGIS.SystemUI.ICommand.Enabled
+        Get
+            Return True
+        End Get
+    End Property
 End Class

@@ -82,4 +82,11 @@ Public Class ComWdReports
 #End Region
 
 
+
+    ''' <summary>Always enabled, like the other commands of the toolbar.</summary>
+    Public ReadOnly Property ICommand_Enabled() As Boolean Implements ESRI.ArcGIS.SystemUI.ICommand.Enabled
+        Get
+            Return True
+        End Get
+    End Property
 End Class

@@ -275,4 +275,6 @@ ErrHand:
 
 #End Region
 
+
+    Private Const COMMAND_CAPTION As String = "Draw Polygon"
 End Class

@@ -355,4 +355,6 @@ Label1:
 
     End Sub
 #End Region
+
+    Private Const COMMAND_CAPTION As String = "Select Features"
 End Class

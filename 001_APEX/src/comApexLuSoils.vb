@@ -76,4 +76,13 @@ Imports System.Runtime.InteropServices
         End Get
     End Property
 
+
+    Private Const COMMAND_CAPTION As String = "Land Use and Soil Definition"
+
+    ''' <summary>Always enabled, like the other commands of the toolbar.</summary>
+    Public ReadOnly Property ICommand_Enabled() As Boolean Implements ESRI.ArcGIS.SystemUI.ICommand.Enabled
+        Get
+            Return True
+        End Get
+    End Property
 End Class

@@ -85,4 +85,11 @@ Imports System.Runtime.InteropServices
         ' InvalidCastException if the hook is not an IApplication.
         m_pApp = CType(hook, IApplication)
     End Sub
+
+    ''' <summary>Always enabled, like the other commands of the toolbar.</summary>
+    Public ReadOnly Property ICommand_Enabled() As Boolean Implements ESRI.ArcGIS.SystemUI.ICommand.Enabled
+        Get
+            Return True
+        End Get
+    End Property
 End Class

@@ -238,15 +238,22 @@ Module mAGUtil
         Next
     End Sub
 
-    ''' <summary>Features of a feature class that a geometry (or a where clause) selects.</summary>
-    Public Function sel_fselset(ByVal pGeo As IGeometry, ByVal pFC As IFeatureClass, ByVal eResult As esriSelectionResultEnum, ByVal bJustOne As Boolean, ByVal strWhere As String, ByVal pWS As IWorkspace) As ISelectionSet
-        Dim pSF As ISpatialFilter = New SpatialFilter
-        pSF.Geometry = pGeo
-        pSF.SpatialRel = esriSpatialRelEnum.esriSpatialRelIntersects
-        pSF.WhereClause = strWhere
+    ''' <summary>
+    ''' Selection set of a feature class (or feature layer): the features the filter and where
+    ''' clause give (all when both are empty).
+    ''' </summary>
+    Public Function sel_fselset(ByVal pSource As Object, ByVal pFilter As IQueryFilter, ByVal eResult As esriSelectionResultEnum, ByVal bJustOne As Boolean, ByVal strWhere As String, ByVal pWS As IWorkspace) As ISelectionSet
+        Dim pFC As IFeatureClass
+        If TypeOf pSource Is IFeatureLayer Then
+            pFC = CType(pSource, IFeatureLayer).FeatureClass
+        Else
+            pFC = pSource
+        End If
+        If pFilter Is Nothing Then pFilter = New QueryFilter
+        If strWhere <> "" Then pFilter.WhereClause = strWhere
         Dim eOption As esriSelectionOption = esriSelectionOption.esriSelectionOptionNormal
         If bJustOne Then eOption = esriSelectionOption.esriSelectionOptionOnlyOne
-        Return pFC.Select(pSF, esriSelectionType.esriSelectionTypeIDSet, eOption, pWS)
+        Return pFC.Select(pFilter, esriSelectionType.esriSelectionTypeIDSet, eOption, pWS)
     End Function
 
     ''' <summary>The geographic coordinate system under a layer's spatial reference.</summary>

@@ -45,4 +45,6 @@ Public Class mnuWD
 
         End Select
     End Sub
+
+    Private Const COMMAND_CAPTION As String = "APEX Subarea Delineation"
 End Class

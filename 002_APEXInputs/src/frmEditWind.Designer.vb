@@ -376,7 +376,7 @@ Partial Class frmWindEdit
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(697, 720)
+        Me.ClientSize = New System.Drawing.Size(780, 720)
         Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.lstSTATION)
         Me.Controls.Add(Me.lblWID)
