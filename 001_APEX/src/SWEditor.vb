@@ -701,4 +701,16 @@ JmpOutIdx:
         pGeo = Nothing
         System.GC.Collect()
     End Sub
+
+    ''' <summary>
+    ''' Hooks the editor events to this sink (the inverse of Class_Terminate_Renamed).
+    ''' </summary>
+    Private Sub SetupEvents()
+        dOnCreateFeatureE = New IEditEvents_OnCreateFeatureEventHandler(AddressOf EditTool_OnCreateFeature)
+        AddHandler m_editEvents.OnCreateFeature, dOnCreateFeatureE
+        dOnSelectionChangedE = New IEditEvents_OnSelectionChangedEventHandler(AddressOf EditTool_OnSelectionChanged)
+        AddHandler m_editEvents.OnSelectionChanged, dOnSelectionChangedE
+        dOnStopEditingE = New IEditEvents_OnStopEditingEventHandler(AddressOf EditTool_OnStopEditing)
+        AddHandler m_editEvents.OnStopEditing, dOnStopEditingE
+    End Sub
 End Class

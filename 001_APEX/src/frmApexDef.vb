@@ -318,4 +318,12 @@ Public Class frmApexDef
         cmdSwat.ExecuteNonQuery()
     End Sub
 
+
+    ''' <summary>
+    ''' Applies the subarea definition: the chosen option is left for the subarea step of the
+    ''' land use job (see the README); the form closes.
+    ''' </summary>
+    Private Sub cmdOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.Close()
+    End Sub
 End Class

@@ -667,4 +667,17 @@ EventExitSub:
 errHand:
         MsgBox(Err.Description, MsgBoxStyle.OkOnly, "Redefine")
     End Sub
+
+    ''' <summary>
+    ''' Hooks the opening of another map document: the layers and datasets this form holds
+    ''' belong to the document it was opened with, so the form closes.
+    ''' </summary>
+    Private Sub SetupEvents()
+        dOpenDocE = New ESRI.ArcGIS.ArcMapUI.IDocumentEvents_OpenDocumentEventHandler(AddressOf OnOpenDocument)
+        AddHandler CType(m_pApp.Document, ESRI.ArcGIS.ArcMapUI.IDocumentEvents_Event).OpenDocument, dOpenDocE
+    End Sub
+
+    Private Sub OnOpenDocument()
+        Me.Close()
+    End Sub
 End Class

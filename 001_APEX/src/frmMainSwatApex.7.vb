@@ -559,4 +559,111 @@ a:
         End If
     End Sub
 
+
+	''' <summary>
+	''' Deletes the base grid and every numbered copy of it in the grid workspace. ws_uniqueFilename
+	''' gives the next free name, so the highest existing copy is one below its suffix. For base
+	''' "dem" and next free "dem3", intGridNo is 2 and "dem", "dem1" and "dem2" are removed.
+	''' </summary>
+	Private Sub DelGrids(ByVal strRasterName As String)
+        'Delete all grids with same header
+		
+        Dim intGridNo As Integer, i As Integer
+        Dim strNewDem As String, strOldRaster As String
+        Dim pGP As ESRI.ArcGIS.Geoprocessor.Geoprocessor
+        Dim pDel As ESRI.ArcGIS.DataManagementTools.Delete
+        pGP = New ESRI.ArcGIS.Geoprocessor.Geoprocessor
+        pDel = New ESRI.ArcGIS.DataManagementTools.Delete
+        Try
+            strNewDem = ws_uniqueFilename(m_pGridWS.PathName, strRasterName, "")
+            ' The bare name is already free, so no grid with this base exists and nothing is
+            ' deleted.
+            If strNewDem = strRasterName Then
+                Exit Sub
+            Else
+                intGridNo = Val(Mid(strNewDem, Len(strRasterName) + 1)) - 1
+            End If
+            ' Index 0 is the bare name; higher indexes append the number with no separator.
+            For i = 0 To intGridNo
+                If i = 0 Then
+                    strOldRaster = strRasterName
+                Else
+                    strOldRaster = strRasterName & Trim(Str(i))
+                End If
+                ' A gap in the numbering or a locked grid only skips that one grid; the loop goes
+                ' on with the rest.
+                Try 'there may be no other files!
+                    ' PathName is joined to the grid name with no separator added, so it must
+                    ' already end in one.
+                    If ws_RasterDatasetExist(m_pGridWS.PathName & strOldRaster) Then
+                        pDel.in_data = m_pGridWS.PathName & strOldRaster
+                        pGP.AddOutputsToMap = False
+                        pGP.Execute(pDel, Nothing)
+                    End If
+                Catch ex As Exception
+                    'continue
+                End Try
+            Next
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, "ArcAPEX")
+        End Try
+		' The geoprocessor is dropped and a collection forced so its COM objects are finalized now
+		' rather than later.
+		pGP = Nothing
+		GC.Collect()
+		GC.WaitForPendingFinalizers()
+	End Sub
+	
+	''' <summary>
+	''' Copies the newest numbered version of a grid into the personal geodatabase under the bare
+	''' name. For base "fdr" and next free "fdr2", intNewRaster is 1 and "fdr1" is copied as "fdr".
+	''' If the next free name is "fdr1", "fdr" itself is copied.
+	''' </summary>
+	Private Sub CleanRaster(ByVal strRasterName As String)
+		
+        Dim intNewRaster As Integer
+        Dim ParamsDel As ESRI.ArcGIS.DataManagementTools.Delete
+        Dim ParamsCopy As ESRI.ArcGIS.DataManagementTools.CopyRaster
+        Dim strNewDem As String, strOldRaster As String
+        Dim pGP As ESRI.ArcGIS.Geoprocessor.Geoprocessor
+
+        pGP = New ESRI.ArcGIS.Geoprocessor.Geoprocessor
+        ParamsDel = New ESRI.ArcGIS.DataManagementTools.Delete
+        ParamsCopy = New ESRI.ArcGIS.DataManagementTools.CopyRaster
+
+        strNewDem = ws_uniqueFilename(m_pGridWS.PathName, strRasterName, "")
+        ' No grid with this base exists, so there is nothing to copy.
+        If strNewDem = strRasterName Then
+            Exit Sub
+        Else
+            intNewRaster = Val(Mid(strNewDem, Len(strRasterName) + 1)) - 1
+        End If
+        If intNewRaster = 0 Then
+            strOldRaster = strRasterName
+        Else
+            strOldRaster = strRasterName & Trim(Str(intNewRaster))
+        End If
+        Try
+            ' The geodatabase copy is removed first because the copy below writes to the same
+            ' name. Delete and copy have separate Try blocks, so a failed delete still lets the
+            ' copy run.
+            If bRasterInGDB(strRasterName) = 1 Then
+                ' m_wsnRasGDB holds the geodatabase path without its extension.
+                ParamsDel.in_data = m_wsnRasGDB & ".mdb\" & strRasterName
+                pGP.AddOutputsToMap = False
+                pGP.Execute(ParamsDel, Nothing)
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message & ": In DeleteRaster", MsgBoxStyle.Information, "ArcAPEX")
+        End Try
+        Try
+            ParamsCopy.in_raster = m_pGridWS.PathName & strOldRaster
+            ParamsCopy.out_rasterdataset = m_wsnRasGDB & ".mdb\" & strRasterName
+            pGP.AddOutputsToMap = False
+            pGP.Execute(ParamsCopy, Nothing)
+        Catch ex As Exception
+            MsgBox(ex.Message & ": In CopyRaster", MsgBoxStyle.Information, "ArcAPEX")
+        End Try
+	End Sub
+	
 End Class

@@ -469,4 +469,20 @@ L0:
 
     End Sub
 
+
+    ''' <summary>Shows the spatial reference and the units of the calling form's DEM.</summary>
+    Private Sub frmMapInfo_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        Dim pRL As IRasterLayer
+        If strCallingForm = "frmMain" Then
+            pRL = frmMainForm.SourceDemRasterLayer
+        Else
+            pRL = frmMainSwatApexForm.SourceDemRasterLayer
+        End If
+        If pRL Is Nothing Then Exit Sub
+        m_dblCellsize = ras_cellSize(pRL.Raster)
+        m_dblXYUnit = unit_XYFactor(pRL)
+        setSpatialReference()
+        setXYunitCombo()
+        setZunitCombo()
+    End Sub
 End Class

@@ -356,4 +356,11 @@ EventExitSub:
         ContextMenu1.MenuItems.Add(m_HelpItem)
     End Sub
 
+
+    Private Sub frmProjectDelete_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        FSO = New Scripting.FileSystemObject
+        m_HelpItem.Text = "Help"
+        ContextMenu1.MenuItems.Add(m_HelpItem)
+        AddHandler m_HelpItem.Click, AddressOf Me.m_HelpItem_Click
+    End Sub
 End Class

@@ -278,4 +278,11 @@ Error_Handler:
         m_HelpItemLoc = "SECTION_04_02_01"
         ContextMenu1.MenuItems.Add(m_HelpItem)
     End Sub
+
+    Private Sub frmProjectSetUp_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        FSO = New Scripting.FileSystemObject
+        m_HelpItem.Text = "Help"
+        ContextMenu1.MenuItems.Add(m_HelpItem)
+        AddHandler m_HelpItem.Click, AddressOf Me.m_HelpItem_Click
+    End Sub
 End Class

@@ -425,7 +425,6 @@ Module mAGUtil
         Dim pItem As ICommandItem = CType(pApp.Document, IMxDocument).CommandBars.Find(pUID, False, False)
         If pItem Is Nothing Then Exit Sub
         pApp.CurrentTool = pItem
-        pItem.Execute()
     End Sub
 
     '------------------------------------------------------------------------------ symbology

@@ -122,11 +122,7 @@ Public Class MainForm
 
     Private Sub RunItem(ByVal item As CommandItem)
         If item Is Nothing Then Return
-        Guard(Sub()
-                  ' A tool is clicked then becomes the current tool; a command is clicked.
-                  If TypeOf item.Command Is ITool AndAlso TypeOf item.Command Is ICommand Then CType(item.Command, ICommand).OnClick()
-                  item.Execute()
-              End Sub)
+        Guard(Sub() item.Execute())
     End Sub
 
     Private Sub Guard(ByVal action As Action)

@@ -7,6 +7,7 @@ Namespace Global.ESRI.ArcGIS.DataSourcesRaster
         ReadOnly Property AttributeTable() As Global.ESRI.ArcGIS.Geodatabase.ITable
         Sub HasTable(ByRef HasTable As Boolean)
         ReadOnly Property Statistics() As IRasterStatistics
+        ReadOnly Property RasterDataset() As Global.ESRI.ArcGIS.Geodatabase.IRasterDataset
     End Interface
     Public Interface IRasterBandCollection
         Sub AppendBands(ByVal Bands As IRasterBandCollection)

@@ -166,6 +166,8 @@ Namespace Global.ESRI.ArcGIS.Framework
         End Property
         Public Sub Execute() Implements ICommandItem.Execute
             If TypeOf m_obj Is ITool Then
+                ' A tool is clicked, then it is the current tool.
+                If TypeOf m_obj Is ICommand Then CType(m_obj, ICommand).OnClick()
                 m_app.CurrentTool = Me
             ElseIf TypeOf m_obj Is ICommand Then
                 CType(m_obj, ICommand).OnClick()
@@ -444,7 +446,8 @@ Namespace Global.ESRI.ArcGIS.Framework
             End Set
         End Property
         Public Sub HideDialog() Implements IProgressDialog2.HideDialog
-            If Not IsDisposed Then MyBase.Hide()
+            ' The window is done with once hidden: closing it releases it.
+            If Not IsDisposed AndAlso Visible Then Close()
         End Sub
         Public Overloads Sub ShowDialog() Implements IProgressDialog2.ShowDialog
             ShowNow()

@@ -184,7 +184,9 @@ Namespace Global.System.Data.OleDb
 
         Friend Function ToSqlite() As SqliteParameter
             Dim p As New SqliteParameter()
-            p.Value = Value
+            ' Jet keeps a Single as a 4-byte float and SQLite keeps doubles: a Single is bound by its decimal
+            ' form (33.1, not 33.0999984), so a value read back and compared again still matches.
+            p.Value = If(TypeOf Value Is Single, CDbl(CDec(Value)), Value)
             p.Direction = Direction
             p.SourceColumn = SourceColumn
             p.SourceVersion = SourceVersion

@@ -7,10 +7,10 @@
 ' - per run writes <name>.SAO (subareas) and <name>.RCH (reaches) in the layout frmApexOutput reads (9 header
 '   lines, then fixed columns; see WriteSao/WriteRch), one line per subarea and year (IPD <= 2) or month (IPD > 2);
 ' - exit code 0 when done, 1 with a message when an input file is missing, 2 when an input can't be read.
-' Runoff is the curve-number runoff of the month's rain and snow melt shared over its wet days, on a soil-water
-' bucket; flows are the water yield over the subarea's area, routed down the subareas in the order of the
-' subarea file (a subarea with negative area takes in what the subareas before it let out and have not yet
-' handed on).
+' Runoff is the curve-number runoff of the month's rain and snow melt falling on its wet days in storms of
+' exponentially distributed depth, on a soil-water bucket; flows are the water yield over the subarea's area,
+' routed down the subareas in the order of the subarea file (a subarea with negative area takes in what the
+' subareas before it let out and have not yet handed on).
 Imports System.Globalization
 
 Module Model
@@ -23,9 +23,10 @@ Module Model
     Private Const SUB_BLOCK_LINES As Integer = 12   ' lines per subarea in a subarea file
     Private Const SNUM_LINE As Integer = 1, SNUM_COLMIN As Integer = 1, SNUM_COLMAX As Integer = 8
     Private Const WSA_LINE As Integer = 4, WSA_COLMIN As Integer = 1, WSA_COLMAX As Integer = 8
-    ' Monthly weather file: per station, header lines (the first whole number on them is the station id) and then
-    ' one line of 12 monthly values per variable, in the order of tblWPM1MO: OBMX, OBMN, SDTMX, SDTMN, RMO, RST2,
-    ' RST3, PRW1, PRW2, DAYP, WI, OBSL, RH, UAV.
+    ' Monthly weather file: per station, header lines (the station id WID in columns 1-8 of the first, else the first
+    ' whole number on them) and then one line of 12 monthly values per variable, in the order of tblWPM1MO: OBMX,
+    ' OBMN, SDTMX, SDTMN, RMO, RST2, RST3, PRW1, PRW2, DAYP, WI, OBSL, RH, UAV.
+    Private Const WID_COLMIN As Integer = 1, WID_COLMAX As Integer = 8
     Private Const W_OBMX As Integer = 0, W_OBMN As Integer = 1, W_SDTMX As Integer = 2, W_SDTMN As Integer = 3
     Private Const W_RMO As Integer = 4, W_PRW1 As Integer = 7, W_PRW2 As Integer = 8, W_DAYP As Integer = 9, W_OBSL As Integer = 11
 
@@ -203,7 +204,7 @@ Module Model
                     st = New Station
                     lst.Add(st)
                 End If
-                If st.WID = 0 Then
+                If st.WID = 0 AndAlso Not Integer.TryParse(Mid(strLine, WID_COLMIN, WID_COLMAX - WID_COLMIN + 1), st.WID) Then
                     For Each s As String In f
                         If Integer.TryParse(s, st.WID) Then Exit For
                     Next
@@ -264,8 +265,13 @@ Module Model
                 Dim wet As Double = w(W_DAYP)(m - 1)
                 If wet <= 0 AndAlso w(W_PRW1)(m - 1) > 0 Then wet = days * w(W_PRW1)(m - 1) / (1 + w(W_PRW1)(m - 1) - w(W_PRW2)(m - 1))
                 wet = Math.Min(Math.Max(wet, 1), days)
-                Dim storm As Double = WATER / wet
-                Dim QSUR As Double = If(storm > 0.2 * S, wet * (storm - 0.2 * S) ^ 2 / (storm + 0.8 * S), 0)
+                ' Storms of exponentially distributed depth around the mean, taken at ten quantiles.
+                Dim QSUR As Double = 0
+                For q As Integer = 0 To 9
+                    Dim storm As Double = -WATER / wet * Math.Log(1 - (q + 0.5) / 10)
+                    If storm > 0.2 * S Then QSUR += wet / 10 * (storm - 0.2 * S) ^ 2 / (storm + 0.8 * S)
+                Next
+                QSUR = Math.Min(QSUR, WATER)
                 SW += WATER - QSUR
                 Dim ET As Double = Math.Min(PET, SW)
                 SW -= ET
