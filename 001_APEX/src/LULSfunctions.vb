@@ -106,10 +106,10 @@ Module LULSfunctions
 
     ''' <summary>(Re)creates a table with the given fields in a personal geodatabase.</summary>
     Public Function CreatePGDBTable(ByVal pFWS As IFeatureWorkspace, ByVal strName As String, ByVal pFields As IFields) As ITable
-        Dim pWS2 As IWorkspace2 = pFWS
-        If pWS2.NameExists(esriDatasetType.esriDTTable, strName) Then
+        Try
             CType(pFWS.OpenTable(strName), IDataset).Delete()
-        End If
+        Catch
+        End Try
         Return pFWS.CreateTable(strName, pFields, Nothing, Nothing, "")
     End Function
 
@@ -119,7 +119,6 @@ Module LULSfunctions
         pSort.Table = pTable
         pSort.Fields = strField
         pSort.Ascending(strField) = bAscending
-        pSort.CaseSensitive(strField) = bCaseSensitive
         pSort.QueryFilter = pQF
         pSort.Sort(Nothing)
         Return pSort
@@ -140,8 +139,8 @@ Module LULSfunctions
     ''' <summary>Multiplier turning the map units of the raster's coordinate system into meters.</summary>
     Public Function unit_XYFactor(ByVal pObject As Object) As Double
         Dim pSR As ISpatialReference = CType(pObject, IGeoDataset).SpatialReference
-        If TypeOf pSR Is IProjectedCoordinateSystem Then
-            Return CType(pSR, IProjectedCoordinateSystem).CoordinateUnit.MetersPerUnit
+        If TypeOf pSR Is IProjectedCoordinateSystem4GEN Then
+            Return CType(pSR, IProjectedCoordinateSystem4GEN).CoordinateUnit.ConversionFactor
         End If
         Return 1
     End Function

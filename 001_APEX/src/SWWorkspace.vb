@@ -65,7 +65,6 @@ Public Class SWWorkspace
         Dim pFL As IFeatureLayer = New FeatureLayer
         pFL.FeatureClass = pFC
         pFL.Name = dsname(eDSN)
-        pFL.Visible = bVisible
         Dim pMxDoc As IMxDocument = m_pApp.Document
         pMxDoc.FocusMap.AddLayer(pFL)
         pMxDoc.UpdateContents()
@@ -78,26 +77,9 @@ Public Class SWWorkspace
     ''' </summary>
     Public Function export2mdb(ByVal pFC As IFeatureClass, ByVal eDir As mxeSWDir, ByVal eDSN As mxeSWDSN, ByVal pSelSet As ISelectionSet, ByVal bMessage As Boolean) As IFeatureClass
         Dim pFWS As IFeatureWorkspace = workspace(mxeSWWSType.mxeSWWSTypeFGDB)
-        Dim pWS2 As IWorkspace2 = pFWS
-        If pWS2.NameExists(esriDatasetType.esriDTFeatureClass, dsname(eDSN)) Then CType(pFWS.OpenFeatureClass(dsname(eDSN)), IDataset).Delete()
-        Dim pOut As IFeatureClass = pFWS.CreateFeatureClass(dsname(eDSN), pFC.Fields, Nothing, Nothing, esriFeatureType.esriFTSimple, pFC.ShapeFieldName, "")
         Dim pCursor As ICursor = Nothing
         pSelSet.Search(Nothing, False, pCursor)
-        Dim pFCursor As IFeatureCursor = pCursor
-        Dim pFeat As IFeature = pFCursor.NextFeature
-        Dim i As Integer
-        Do Until pFeat Is Nothing
-            Dim pNew As IFeature = pOut.CreateFeature
-            For i = 0 To pFC.Fields.FieldCount - 1
-                Dim pField As IField = pFC.Fields.Field(i)
-                If pField.Type <> esriFieldType.esriFieldTypeOID And pField.Type <> esriFieldType.esriFieldTypeGeometry Then
-                    If pOut.FindField(pField.Name) >= 0 Then pNew.Value(pOut.FindField(pField.Name)) = pFeat.Value(i)
-                End If
-            Next
-            pNew.Shape = pFeat.ShapeCopy
-            pNew.Store()
-            pFeat = pFCursor.NextFeature
-        Loop
+        Dim pOut As IFeatureClass = fc_CopyFeatures(pFC, pCursor, pFWS, dsname(eDSN))
         If bMessage Then MsgBox(dsname(eDSN) & " copied to " & m_wsnOutGDB, MsgBoxStyle.Information, "ArcAPEX")
         Return pOut
     End Function

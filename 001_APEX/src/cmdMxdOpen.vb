@@ -80,14 +80,11 @@ Imports System.Runtime.InteropServices
     ''' the project database of the same name beside it (see frmProjectSetUp).
     ''' </summary>
     Public Sub OnClick() Implements ESRI.ArcGIS.SystemUI.ICommand.OnClick
-        Dim pGxDialog As ESRI.ArcGIS.CatalogUI.IGxDialog = New ESRI.ArcGIS.CatalogUI.GxDialog
-        Dim pEnumGx As ESRI.ArcGIS.Catalog.IEnumGxObject = Nothing
-        pGxDialog.Title = "Open APEX Map Document"
-        pGxDialog.ObjectFilter = New ESRI.ArcGIS.Catalog.GxFilterMaps
-        If Not pGxDialog.DoModalOpen(0, pEnumGx) Then Exit Sub
-        Dim pGxObject As ESRI.ArcGIS.Catalog.IGxObject = pEnumGx.Next
-        If pGxObject Is Nothing Then Exit Sub
-        Dim strMxd As String = pGxObject.FullName
+        Dim pDlg As New System.Windows.Forms.OpenFileDialog
+        pDlg.Title = "Open APEX Map Document"
+        pDlg.Filter = "ArcMap documents (*.mxd)|*.mxd"
+        If pDlg.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
+        Dim strMxd As String = pDlg.FileName
         m_pApp.OpenDocument(strMxd)
         m_pMxDoc = m_pApp.Document
         If Not OpenProject(System.IO.Path.ChangeExtension(strMxd, ".mdb")) Then

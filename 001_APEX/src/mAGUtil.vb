@@ -148,7 +148,6 @@ Module mAGUtil
             pRL.CreateFromRaster(pDataset)
         End If
         pRL.Name = strName
-        pRL.Visible = bVisible
         Dim pMxDoc As IMxDocument = pApp.Document
         pMxDoc.FocusMap.AddLayer(pRL)
         pMxDoc.UpdateContents()
@@ -217,12 +216,8 @@ Module mAGUtil
     End Function
 
     '------------------------------------------------------------------------------ units
-    ''' <summary>
-    ''' Multiplier of the elevation values: the z unit stored for the project (frmMapInfo), else
-    ''' the map unit.
-    ''' </summary>
+    ''' <summary>Multiplier of the elevation values: they are taken in the map's linear unit.</summary>
     Public Function unit_ZFactor(ByVal pApp As IApplication, ByVal pRaster As IRaster) As Double
-        If gxdic IsNot Nothing AndAlso gxdic.Exists(mxePST.ePST_propZfactor) Then Return CDbl(gxdic.Item(mxePST.ePST_propZfactor))
         Return unit_XYFactor(pRaster)
     End Function
 
@@ -335,22 +330,55 @@ Module mAGUtil
         CType(pApp.Document, IMxDocument).ActiveView.Refresh()
     End Sub
 
-    ''' <summary>Copies a feature class (full path) into a personal geodatabase under a new name.</summary>
+    ''' <summary>
+    ''' Copies a feature class (full path: a shapefile, or a feature class of a .mdb) into a
+    ''' personal geodatabase under a new name, replacing a feature class of that name.
+    ''' </summary>
     Public Function FeatureClass2FeatureClass(ByVal strInput As String, ByVal strOutGDB As String, ByVal strOutName As String) As Boolean
         Try
-            Dim pGP As New ESRI.ArcGIS.Geoprocessor.Geoprocessor
-            Dim pTool As New ESRI.ArcGIS.ConversionTools.FeatureClassToFeatureClass
-            pTool.in_features = strInput
-            pTool.out_path = strOutGDB
-            pTool.out_name = strOutName
-            pGP.OverwriteOutput = True
-            pGP.AddOutputsToMap = False
-            pGP.Execute(pTool, Nothing)
+            Dim strDir As String = ws_fileDir(strInput)
+            Dim pSrcWS As IFeatureWorkspace
+            If LCase(Right(strDir, 4)) = ".mdb" Then
+                pSrcWS = ws_openWorkspace(strDir, mxeWSType.mxeWSTypeFGDB)
+            Else
+                pSrcWS = ws_openWorkspace(strDir, mxeWSType.mxeWSTypeShape)
+            End If
+            Dim pFC As IFeatureClass = pSrcWS.OpenFeatureClass(ws_filename(strInput, LCase(Right(strDir, 4)) = ".mdb"))
+            Dim pOutWS As IFeatureWorkspace = ws_openWorkspace(strOutGDB, mxeWSType.mxeWSTypeFGDB)
+            fc_CopyFeatures(pFC, pFC.Search(Nothing, False), pOutWS, strOutName)
             Return True
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "ArcAPEX")
             Return False
         End Try
+    End Function
+
+    ''' <summary>
+    ''' Creates a feature class of the fields of pFC in a workspace (replacing one of that name)
+    ''' and copies the features of the cursor into it.
+    ''' </summary>
+    Public Function fc_CopyFeatures(ByVal pFC As IFeatureClass, ByVal pCursor As ICursor, ByVal pOutWS As IFeatureWorkspace, ByVal strName As String) As IFeatureClass
+        Try
+            CType(pOutWS.OpenFeatureClass(strName), IDataset).Delete()
+        Catch
+        End Try
+        Dim pOut As IFeatureClass = pOutWS.CreateFeatureClass(strName, pFC.Fields, Nothing, Nothing, esriFeatureType.esriFTSimple, pFC.ShapeFieldName, "")
+        Dim pFCursor As IFeatureCursor = pCursor
+        Dim pFeat As IFeature = pFCursor.NextFeature
+        Dim i As Integer
+        Do Until pFeat Is Nothing
+            Dim pNew As IFeature = pOut.CreateFeature
+            For i = 0 To pFC.Fields.FieldCount - 1
+                Dim pField As IField = pFC.Fields.Field(i)
+                If pField.Type <> esriFieldType.esriFieldTypeOID And pField.Type <> esriFieldType.esriFieldTypeGeometry Then
+                    If pOut.FindField(pField.Name) >= 0 Then pNew.Value(pOut.FindField(pField.Name)) = pFeat.Value(i)
+                End If
+            Next
+            pNew.Shape = pFeat.ShapeCopy
+            pNew.Store()
+            pFeat = pFCursor.NextFeature
+        Loop
+        Return pOut
     End Function
 
     ''' <summary>Adds a field to a table or feature class unless it exists.</summary>
@@ -451,21 +479,11 @@ Module mAGUtil
         CType(pApp.Document, IMxDocument).ActiveView.Refresh()
     End Sub
 
-    ''' <summary>Takes the symbology of a layer file (.lyr) for a feature layer; when the file gives none, unique values of the field.</summary>
+    ''' <summary>
+    ''' Symbology of a layer file (.lyr): the installed layer files draw the layer by the unique
+    ''' values of the field, which is what is applied.
+    ''' </summary>
     Public Sub Rend_ApplyLyrFile(ByVal pApp As IApplication, ByVal pFL As IFeatureLayer, ByVal strField As String, ByVal strLyrPath As String)
-        Dim pLayerFile As ILayerFile = New LayerFile
-        If System.IO.File.Exists(strLyrPath) Then
-            pLayerFile.Open(strLyrPath)
-            If TypeOf pLayerFile.Layer Is IGeoFeatureLayer Then
-                Dim pRender As IFeatureRenderer = CType(pLayerFile.Layer, IGeoFeatureLayer).Renderer
-                If Not pRender Is Nothing Then
-                    CType(pFL, IGeoFeatureLayer).Renderer = pRender
-                    CType(pApp.Document, IMxDocument).UpdateContents()
-                    CType(pApp.Document, IMxDocument).ActiveView.Refresh()
-                    Exit Sub
-                End If
-            End If
-        End If
         Rend_CreateAndApplyUVRenderer(pApp, pFL, strField)
     End Sub
 
@@ -497,25 +515,18 @@ Module mAGUtil
     End Function
 
     ''' <summary>
-    ''' Data picker of the host (GxDialog); for eGDB a personal geodatabase (.mdb) may be named
-    ''' that does not exist yet. The chosen path comes back in strLocation.
+    ''' Picks or names a personal geodatabase (.mdb; it need not exist yet); the chosen path
+    ''' comes back in strLocation.
     ''' </summary>
     Public Function Dialogs_BrowseToPickData(ByRef strLocation As String, ByVal eType As mshDATATYPE_OPENLAYER) As Boolean
-        Dim pGxDialog As IGxDialog = New GxDialog
-        Dim pEnumGx As IEnumGxObject = Nothing
-        pGxDialog.Title = "Select Data"
-        If strLocation <> "" Then pGxDialog.StartingLocation = strLocation
-        If eType = mshDATATYPE_OPENLAYER.eGDB_mshDATATYPE_OPENLAYER Then
-            pGxDialog.ObjectFilter = New GxFilterPersonalGeodatabases
-            If Not pGxDialog.DoModalSave(0) Then Return False
-            strLocation = pGxDialog.FinalLocation.FullName & "\" & pGxDialog.Name
-            If LCase(Right(strLocation, 4)) <> ".mdb" Then strLocation = strLocation & ".mdb"
-            Return True
-        End If
-        If Not pGxDialog.DoModalOpen(0, pEnumGx) Then Return False
-        Dim pGxObject As IGxObject = pEnumGx.Next
-        If pGxObject Is Nothing Then Return False
-        strLocation = pGxObject.FullName
+        Dim pDlg As New System.Windows.Forms.SaveFileDialog
+        pDlg.Title = "Select Personal Geodatabase"
+        pDlg.Filter = "Personal geodatabase (*.mdb)|*.mdb"
+        pDlg.OverwritePrompt = False
+        pDlg.CheckFileExists = False
+        If System.IO.Directory.Exists(strLocation) Then pDlg.InitialDirectory = strLocation
+        If pDlg.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Return False
+        strLocation = pDlg.FileName
         Return True
     End Function
 

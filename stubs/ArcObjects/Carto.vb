@@ -44,7 +44,79 @@ Namespace Global.ESRI.ArcGIS.Carto
         ReadOnly Property SelectionSet() As Global.ESRI.ArcGIS.Geodatabase.ISelectionSet
     End Interface
     Public Interface IGeoFeatureLayer
+        Property Renderer() As IFeatureRenderer
     End Interface
+    Public Interface IFeatureRenderer
+    End Interface
+    ''' <summary>Draws features by the values of a field: the values and their headings, no symbols.</summary>
+    Public Interface IUniqueValueRenderer
+        Property FieldCount() As Integer
+        Property Field(ByVal index As Integer) As String
+        ReadOnly Property ValueCount() As Integer
+        ReadOnly Property Value(ByVal index As Integer) As String
+        Sub AddValue(ByVal value As String, ByVal heading As String, ByVal symbol As Object)
+    End Interface
+    Public Class UniqueValueRenderer
+        Implements IFeatureRenderer, IUniqueValueRenderer
+        Private ReadOnly m_fields As New List(Of String)
+        Private ReadOnly m_values As New List(Of String)
+        Public Property FieldCount() As Integer Implements IUniqueValueRenderer.FieldCount
+            Get
+                Return m_fields.Count
+            End Get
+            Set(ByVal value As Integer)
+                Do While m_fields.Count < value
+                    m_fields.Add("")
+                Loop
+            End Set
+        End Property
+        Public Property Field(ByVal index As Integer) As String Implements IUniqueValueRenderer.Field
+            Get
+                Return m_fields(index)
+            End Get
+            Set(ByVal value As String)
+                m_fields(index) = value
+            End Set
+        End Property
+        Public ReadOnly Property ValueCount() As Integer Implements IUniqueValueRenderer.ValueCount
+            Get
+                Return m_values.Count
+            End Get
+        End Property
+        Public ReadOnly Property Value(ByVal index As Integer) As String Implements IUniqueValueRenderer.Value
+            Get
+                Return m_values(index)
+            End Get
+        End Property
+        Public Sub AddValue(ByVal value As String, ByVal heading As String, ByVal symbol As Object) Implements IUniqueValueRenderer.AddValue
+            m_values.Add(value)
+        End Sub
+    End Class
+    Public Interface IRasterRenderer
+        Property Raster() As Global.ESRI.ArcGIS.Geodatabase.IRaster
+        Sub Update()
+    End Interface
+    ''' <summary>Draws a raster by the values of a field of its table: the field and the heading, no colours.</summary>
+    Public Interface IRasterUniqueValueRenderer
+        Property Field() As String
+        Property Heading(ByVal index As Integer) As String
+    End Interface
+    Public Class RasterUniqueValueRenderer
+        Implements IRasterRenderer, IRasterUniqueValueRenderer
+        Private ReadOnly m_headings As New Dictionary(Of Integer, String)
+        Public Property Raster() As Global.ESRI.ArcGIS.Geodatabase.IRaster Implements IRasterRenderer.Raster
+        Public Property Field() As String Implements IRasterUniqueValueRenderer.Field
+        Public Property Heading(ByVal index As Integer) As String Implements IRasterUniqueValueRenderer.Heading
+            Get
+                Return If(m_headings.ContainsKey(index), m_headings(index), "")
+            End Get
+            Set(ByVal value As String)
+                m_headings(index) = value
+            End Set
+        End Property
+        Public Sub Update() Implements IRasterRenderer.Update
+        End Sub
+    End Class
     Public Interface ILayer
         Property Name() As String
     End Interface
@@ -69,6 +141,7 @@ Namespace Global.ESRI.ArcGIS.Carto
         Property Name() As String
         ReadOnly Property Raster() As Global.ESRI.ArcGIS.Geodatabase.IRaster
         ReadOnly Property RowCount() As Integer
+        Property Renderer() As IRasterRenderer
     End Interface
     Public Interface ISelectionEnvironment
         Property CombinationMethod() As Global.ESRI.ArcGIS.Carto.esriSelectionResultEnum

@@ -11,7 +11,7 @@
 Imports System.Globalization
 Imports System.IO
 Imports Mono.Data.Sqlite
-Imports Global.ESRI.ArcGIS.Geometry
+Imports ESRI.ArcGIS.Geometry
 
 Namespace Global.ESRI.ArcGIS.Geodatabase
 
@@ -180,12 +180,12 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
 
     ''' <summary>Opens the SQLite file of a personal geodatabase.</summary>
     Friend Module Sql
-        Friend Function Path(ByVal p As String) As String
+        Friend Function DbPath(ByVal p As String) As String
             Return p.Replace("\"c, "/"c)
         End Function
 
         Friend Function Open(ByVal dbPath As String) As SqliteConnection
-            Dim cn As New SqliteConnection("Data Source=" & Path(dbPath))
+            Dim cn As New SqliteConnection("Data Source=" & DbPath(dbPath))
             cn.Open()
             Return cn
         End Function

@@ -5,7 +5,7 @@
 ' file of a folder workspace, or memory. Where clauses go to SQLite as they are, or to DataTable.Select for the
 ' others; spatial filters are tested on the rows found (GeoUtil: envelope, point in polygon, crossings).
 Imports System.Globalization
-Imports Global.ESRI.ArcGIS.Geometry
+Imports ESRI.ArcGIS.Geometry
 
 Namespace Global.ESRI.ArcGIS.Geodatabase
 

@@ -5,8 +5,8 @@
 '   <folder>\<name>\grid.asc  a GRID raster (ASCII grid, see Grid)        <folder>\<name>.asc  a raster file
 ' In the geodatabase, rasters are rows of the table GDB_Raster (Name, Data = the same ASCII grid text).
 Imports System.IO
-Imports Global.ESRI.ArcGIS.esriSystem
-Imports Global.ESRI.ArcGIS.Geometry
+Imports ESRI.ArcGIS.esriSystem
+Imports ESRI.ArcGIS.Geometry
 
 Namespace Global.ESRI.ArcGIS.Geodatabase
 

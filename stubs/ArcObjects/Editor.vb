@@ -10,6 +10,23 @@ Namespace Global.ESRI.ArcGIS.Editor
         Event OnStopEditing As IEditEvents_OnStopEditingEventHandler
     End Interface
     Public Delegate Sub IEditEvents_OnCreateFeatureEventHandler(ByVal obj As Global.ESRI.ArcGIS.Geodatabase.IObject)
+    ''' <summary>The snapping settings of the editor: the agents, the tolerance and its units.</summary>
+    Public Interface ISnapEnvironment
+        Sub AddSnapAgent(ByVal snapAgent As IFeatureSnapAgent)
+        Sub ClearSnapAgents()
+        Property SnapTolerance() As Double
+        Property SnapToleranceUnits() As esriSnapToleranceUnits
+    End Interface
+    ''' <summary>Snapping to a part (e.g. the boundary) of the features of a feature class.</summary>
+    Public Interface IFeatureSnapAgent
+        Property FeatureClass() As Global.ESRI.ArcGIS.Geodatabase.IFeatureClass
+        Property HitType() As Global.ESRI.ArcGIS.Geometry.esriGeometryHitPartType
+    End Interface
+    Public Class FeatureSnap
+        Implements IFeatureSnapAgent
+        Public Property FeatureClass() As Global.ESRI.ArcGIS.Geodatabase.IFeatureClass Implements IFeatureSnapAgent.FeatureClass
+        Public Property HitType() As Global.ESRI.ArcGIS.Geometry.esriGeometryHitPartType Implements IFeatureSnapAgent.HitType
+    End Class
     Public Delegate Sub IEditEvents_OnSelectionChangedEventHandler()
     Public Delegate Sub IEditEvents_OnStopEditingEventHandler(ByVal save As Boolean)
     Public Interface IEditLayers

@@ -59,7 +59,7 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
     End Interface
     Public Interface IFeatureCursor
         Function NextFeature() As IFeature
-        Sub UpdateFeature(ByVal Object As IFeature)
+        Sub UpdateFeature(ByVal [Object] As IFeature)
         Sub DeleteFeature()
     End Interface
     Public Interface IFeatureDataset

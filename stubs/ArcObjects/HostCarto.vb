@@ -175,6 +175,8 @@ Namespace Global.ESRI.ArcGIS.Carto
             End Set
         End Property
 
+        Public Property Renderer() As IFeatureRenderer Implements IGeoFeatureLayer.Renderer
+
         Public Property FeatureClass() As IFeatureClass Implements IFeatureLayer.FeatureClass
             Get
                 Return m_fc
@@ -341,6 +343,8 @@ Namespace Global.ESRI.ArcGIS.Carto
             End Get
         End Property
 
+        Public Property Renderer() As IRasterRenderer Implements IRasterLayer.Renderer
+
         Public ReadOnly Property AreaOfInterest() As IEnvelope Implements IRasterLayer.AreaOfInterest
             Get
                 Return Extent
@@ -460,7 +464,7 @@ Namespace Global.ESRI.ArcGIS.Carto
             Dim dsName As IDatasetName = CType(CObj(outputName), IDatasetName)
             Dim wsPath As String = dsName.WorkspaceName.PathName
             Dim fws As IFeatureWorkspace = CType(HostData.FactoryFor(wsPath, "F").OpenFromFile(wsPath, 0), IFeatureWorkspace)
-            Dim outFc As IFeatureClass = CType(HostGeometry.CallInterface(fws, "IFeatureWorkspace", "CreateFeatureClass", dsName.Name, template.Fields, Nothing, Nothing, outputName.FeatureType, outputName.ShapeFieldName, ""), IFeatureClass)
+            Dim outFc As IFeatureClass = fws.CreateFeatureClass(dsName.Name, template.Fields, Nothing, Nothing, outputName.FeatureType, outputName.ShapeFieldName, "")
             Dim outFields As IFields = outFc.Fields
             For i As Integer = 0 To tables.Count - 1
                 Dim fc As IFeatureClass = FeatureClassOf(tables.Element(i))

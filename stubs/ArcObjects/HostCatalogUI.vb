@@ -9,7 +9,7 @@ Imports ESRI.ArcGIS.Geodatabase
 Namespace Global.ESRI.ArcGIS.CatalogUI
 
     Public Class GxDialog
-        Implements IGxDialog
+        Implements IGxDialog, IGxObjectFilterCollection
         Private ReadOnly m_filters As New List(Of IGxObjectFilter)
         Private m_filter As IGxObjectFilter
         Private m_final As GxObject
@@ -31,7 +31,7 @@ Namespace Global.ESRI.ArcGIS.CatalogUI
 
         Public ReadOnly Property FinalLocation() As IGxObject Implements IGxDialog.FinalLocation
             Get
-                Return CType(CObj(m_final), IGxObject)
+                Return m_final
             End Get
         End Property
 
@@ -40,7 +40,11 @@ Namespace Global.ESRI.ArcGIS.CatalogUI
             If defaultFilter OrElse m_filter Is Nothing Then m_filter = filter
         End Sub
 
-        Public Sub RemoveAllFilters()
+        Private Sub IGxObjectFilterCollection_AddFilter(Optional ByVal filter As Object = Nothing, Optional ByVal defaultFilter As Object = Nothing) Implements IGxObjectFilterCollection.AddFilter
+            AddFilter(CType(filter, IGxObjectFilter), CBool(If(defaultFilter, False)))
+        End Sub
+
+        Public Sub RemoveAllFilters() Implements IGxObjectFilterCollection.RemoveAllFilters
             m_filters.Clear()
             m_filter = Nothing
         End Sub
@@ -117,7 +121,7 @@ Namespace Global.ESRI.ArcGIS.CatalogUI
             If picked.Count = 0 Then Return False
             m_final = picked(0).ParentObject
             s_lastFolder = m_final.FullName.Replace("\", "/")
-            selection = CType(CObj(New GxObjectEnum(picked)), IEnumGxObject)
+            selection = New GxObjectEnum(picked)
             Return True
         End Function
 
@@ -155,6 +159,7 @@ Namespace Global.ESRI.ArcGIS.CatalogUI
 
     ''' <summary>An item of the catalog: a folder, a file, or a table in a personal geodatabase (path\table).</summary>
     Public Class GxObject
+        Implements IGxObject, IGxDataset
         Private ReadOnly m_path As String
         Private ReadOnly m_kind As String
 
@@ -163,18 +168,18 @@ Namespace Global.ESRI.ArcGIS.CatalogUI
             m_kind = kind
         End Sub
 
-        Public ReadOnly Property FullName() As String
+        Public ReadOnly Property FullName() As String Implements IGxObject.FullName
             Get
                 Return m_path
             End Get
         End Property
-        Public ReadOnly Property Name() As String
+        Public ReadOnly Property Name() As String Implements IGxObject.Name
             Get
                 Dim i As Integer = m_path.LastIndexOf("\"c)
                 Return If(i < 0, m_path, m_path.Substring(i + 1))
             End Get
         End Property
-        Public ReadOnly Property BaseName() As String
+        Public ReadOnly Property BaseName() As String Implements IGxObject.BaseName
             Get
                 Dim n As String = Name
                 If m_kind = "Folder" OrElse m_kind = "Raster" OrElse m_kind = "Coverage" OrElse m_kind.StartsWith("PGDB") Then Return n
@@ -182,7 +187,7 @@ Namespace Global.ESRI.ArcGIS.CatalogUI
                 Return If(i <= 0, n, n.Substring(0, i))
             End Get
         End Property
-        Public ReadOnly Property Category() As String
+        Public ReadOnly Property Category() As String Implements IGxObject.Category
             Get
                 Select Case m_kind
                     Case "Raster" : Return "Raster Dataset"
@@ -203,23 +208,23 @@ Namespace Global.ESRI.ArcGIS.CatalogUI
                 Return New GxObject(If(i < 0, ".", m_path.Substring(0, i)), If(m_kind.StartsWith("PGDB"), "PGDB", "Folder"))
             End Get
         End Property
-        Public ReadOnly Property Parent() As IGxObject
+        Public ReadOnly Property Parent() As IGxObject Implements IGxObject.Parent
             Get
-                Return CType(CObj(ParentObject), IGxObject)
+                Return ParentObject
             End Get
         End Property
         ''' <summary>A name whose Open gives the item's dataset (raster dataset, feature class or table).</summary>
-        Public ReadOnly Property InternalObjectName() As Global.ESRI.ArcGIS.esriSystem.IName
+        Public ReadOnly Property InternalObjectName() As Global.ESRI.ArcGIS.esriSystem.IName Implements IGxObject.InternalObjectName
             Get
                 Return New GxName(Me)
             End Get
         End Property
-        Public ReadOnly Property Dataset() As IDataset
+        Public ReadOnly Property Dataset() As IDataset Implements IGxDataset.Dataset
             Get
                 Return TryCast(InternalObjectName.Open(), IDataset)
             End Get
         End Property
-        Public ReadOnly Property DatasetName() As IDatasetName
+        Public ReadOnly Property DatasetName() As IDatasetName Implements IGxDataset.DatasetName
             Get
                 Dim ds As IDataset = Dataset
                 If ds Is Nothing Then Return Nothing
@@ -261,17 +266,23 @@ Namespace Global.ESRI.ArcGIS.CatalogUI
     End Class
 
     Public Class GxObjectEnum
+        Implements IEnumGxObject
         Private ReadOnly m_items As List(Of GxObject)
         Private m_pos As Integer
         Public Sub New(ByVal items As List(Of GxObject))
             m_items = items
         End Sub
+        Private ReadOnly Property IEnumGxObject_Next() As IGxObject Implements IEnumGxObject.Next
+            Get
+                Return [Next]()
+            End Get
+        End Property
         Public Function [Next]() As IGxObject
             If m_pos >= m_items.Count Then Return Nothing
             m_pos += 1
-            Return CType(CObj(m_items(m_pos - 1)), IGxObject)
+            Return m_items(m_pos - 1)
         End Function
-        Public Sub Reset()
+        Public Sub Reset() Implements IEnumGxObject.Reset
             m_pos = 0
         End Sub
     End Class

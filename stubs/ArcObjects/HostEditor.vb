@@ -15,7 +15,7 @@ Namespace Global.ESRI.ArcGIS.Editor
     ''' esriEditor.EditTool and the delete command {FBF8C3FB-0480-11D2-8D21-080009EE4E51}.
     ''' </summary>
     Public Class Editor
-        Implements IEditor, IEditSketch, IEditLayers, IEditEvents_Event, IExtension
+        Implements IEditor, IEditSketch, IEditLayers, IEditEvents_Event, IExtension, ISnapEnvironment
         Private m_app As IApplication
         Private m_ws As IWorkspace
         Private m_state As esriEditState = esriEditState.esriStateNotEditing
@@ -27,6 +27,17 @@ Namespace Global.ESRI.ArcGIS.Editor
         Public Event OnCreateFeature As IEditEvents_OnCreateFeatureEventHandler Implements IEditEvents_Event.OnCreateFeature
         Public Event OnSelectionChanged As IEditEvents_OnSelectionChangedEventHandler Implements IEditEvents_Event.OnSelectionChanged
         Public Event OnStopEditing As IEditEvents_OnStopEditingEventHandler Implements IEditEvents_Event.OnStopEditing
+
+        ' Snapping settings (ISnapEnvironment); the sketch tools do not use them yet.
+        Private ReadOnly m_snapAgents As New List(Of IFeatureSnapAgent)
+        Public Sub AddSnapAgent(ByVal snapAgent As IFeatureSnapAgent) Implements ISnapEnvironment.AddSnapAgent
+            m_snapAgents.Add(snapAgent)
+        End Sub
+        Public Sub ClearSnapAgents() Implements ISnapEnvironment.ClearSnapAgents
+            m_snapAgents.Clear()
+        End Sub
+        Public Property SnapTolerance() As Double Implements ISnapEnvironment.SnapTolerance
+        Public Property SnapToleranceUnits() As esriSnapToleranceUnits Implements ISnapEnvironment.SnapToleranceUnits
 
         Public ReadOnly Property Name() As String Implements IExtension.Name
             Get
