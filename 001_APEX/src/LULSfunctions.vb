@@ -79,7 +79,7 @@ Module LULSfunctions
         Dim pDisplayTable As IDisplayTable = pLayer
         Dim pLayerTable As ITable = pDisplayTable.DisplayTable
         pMemRelFact = New MemoryRelationshipClassFactory
-        pRelClass = pMemRelFact.Open("TabletoLayer", pTable, strField, pLayerTable, strField, "forward", "backward", esriRelCardinality.esriRelCardinalityOneToOne)
+        pRelClass = pMemRelFact.Open("TabletoLayer", pTable, strField, pLayerTable, strField, "forward", "backward", esriRelCardinality.esriRelCardinalityOneToMany)
         pDispRC = pLayer
         pDispRC.DisplayRelationshipClass(pRelClass, esriJoinType.esriLeftOuterJoin)
     End Sub

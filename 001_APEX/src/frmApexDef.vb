@@ -320,10 +320,93 @@ Public Class frmApexDef
 
 
     ''' <summary>
-    ''' Applies the subarea definition: the chosen option is left for the subarea step of the
-    ''' land use job (see the README); the form closes.
+    ''' Applies the subarea definition option: each subarea gets one land use, soil and slope
+    ''' class - the dominant combination of uncomb (optDom2), the dominant land use, soil and slope
+    ''' taken one by one (optDominant) or the user-defined hru_temp rows (optUser). They are
+    ''' written to hru_temp and to the hrus table the input step reads, and listed in the final
+    ''' subarea report (Watershed\text\SubareaLandUseSoilsReport.txt).
     ''' </summary>
     Private Sub cmdOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim tbDef As New DataTable
+        Dim row As DataRow
+        Dim cmd As OleDb.OleDbCommand
+        Dim k As Integer
+        tbDef.Columns.Add("SUBBASIN", GetType(Integer))
+        tbDef.Columns.Add("LANDUSE", GetType(String))
+        tbDef.Columns.Add("SOIL", GetType(String))
+        tbDef.Columns.Add("SLP", GetType(String))
+
+        If optUser.Checked Then
+            For Each row In tbHruTemp.Rows
+                tbDef.Rows.Add(row.Item("SUBBASIN"), row.Item("LANDUSE") & "", row.Item("SOIL") & "", row.Item("SLP") & "")
+            Next
+        Else
+            'Areas of the land use/soil/slope combinations ("LU_SOIL_SLP") of each subarea.
+            cmdSwat = New OleDb.OleDbCommand("SELECT SUBBASIN, uncomb, AREA FROM uncomb;", cnSwatInput)
+            adpSwat = New OleDb.OleDbDataAdapter
+            adpSwat.SelectCommand = cmdSwat
+            tbUncomb = New DataTable
+            adpSwat.Fill(tbUncomb)
+            Dim subs As New SortedDictionary(Of Integer, Dictionary(Of String, Double)())
+            For Each row In tbUncomb.Rows
+                Dim parts() As String = Split(row.Item("uncomb") & "", "_", 3)
+                If UBound(parts) < 2 Then Continue For
+                Dim iSub As Integer = CInt(row.Item("SUBBASIN"))
+                If Not subs.ContainsKey(iSub) Then subs(iSub) = New Dictionary(Of String, Double)() {New Dictionary(Of String, Double), New Dictionary(Of String, Double), New Dictionary(Of String, Double), New Dictionary(Of String, Double)}
+                Dim dArea As Double = CDbl(row.Item("AREA"))
+                Dim keys() As String = {parts(0), parts(1), parts(2), row.Item("uncomb") & ""}
+                For k = 0 To 3
+                    If subs(iSub)(k).ContainsKey(keys(k)) Then subs(iSub)(k)(keys(k)) += dArea Else subs(iSub)(k)(keys(k)) = dArea
+                Next
+            Next
+            For Each iSub As Integer In subs.Keys
+                Dim dom(3) As String
+                For k = 0 To 3
+                    Dim dMax As Double = -1
+                    For Each kv As KeyValuePair(Of String, Double) In subs(iSub)(k)
+                        If kv.Value > dMax Then dMax = kv.Value : dom(k) = kv.Key
+                    Next
+                Next
+                If optDom2.Checked Then
+                    Dim parts() As String = Split(dom(3), "_", 3)
+                    tbDef.Rows.Add(iSub, parts(0), parts(1), parts(2))
+                Else
+                    tbDef.Rows.Add(iSub, dom(0), dom(1), dom(2))
+                End If
+            Next
+        End If
+
+        Try
+            cmd = New OleDb.OleDbCommand("DROP TABLE hrus;", cnSwatInput)
+            cmd.ExecuteNonQuery()
+        Catch ex As Exception
+        End Try
+        cmd = New OleDb.OleDbCommand("CREATE TABLE hrus (SUBBASIN INTEGER, LANDUSE TEXT(50), SOIL TEXT(50), SLP TEXT(50));", cnSwatInput)
+        cmd.ExecuteNonQuery()
+        Dim sw As New System.IO.StreamWriter(m_wsnText & "\SubareaLandUseSoilsReport.txt")
+        sw.WriteLine("Final Subarea Distribution")
+        sw.WriteLine()
+        sw.WriteLine(String.Format("{0,-10}{1,-20}{2,-30}{3,-12}", "Subarea", "Land Use", "Soil", "Slope"))
+        For Each row In tbDef.Rows
+            cmd = New OleDb.OleDbCommand("INSERT INTO hrus (SUBBASIN, LANDUSE, SOIL, SLP) VALUES (?, ?, ?, ?);", cnSwatInput)
+            cmd.Parameters.AddWithValue("@SUBBASIN", row.Item("SUBBASIN"))
+            cmd.Parameters.AddWithValue("@LANDUSE", row.Item("LANDUSE"))
+            cmd.Parameters.AddWithValue("@SOIL", row.Item("SOIL"))
+            cmd.Parameters.AddWithValue("@SLP", row.Item("SLP"))
+            cmd.ExecuteNonQuery()
+            If Not optUser.Checked Then
+                cmd = New OleDb.OleDbCommand("UPDATE hru_temp SET LANDUSE = ?, SOIL = ?, SLP = ? WHERE SUBBASIN = ?;", cnSwatInput)
+                cmd.Parameters.AddWithValue("@LANDUSE", row.Item("LANDUSE"))
+                cmd.Parameters.AddWithValue("@SOIL", row.Item("SOIL"))
+                cmd.Parameters.AddWithValue("@SLP", row.Item("SLP"))
+                cmd.Parameters.AddWithValue("@SUBBASIN", row.Item("SUBBASIN"))
+                cmd.ExecuteNonQuery()
+            End If
+            sw.WriteLine(String.Format("{0,-10}{1,-20}{2,-30}{3,-12}", row.Item("SUBBASIN"), row.Item("LANDUSE"), row.Item("SOIL"), row.Item("SLP")))
+        Next
+        sw.Close()
+
+        MsgBox("Subareas defined.", MsgBoxStyle.Information, "ArcAPEX")
         Me.Close()
     End Sub
 End Class

@@ -80,6 +80,7 @@ Public Class cmdApexOutput
     ''' modal dialog closes.
     ''' </summary>
     Public Sub OnClick() Implements ESRI.ArcGIS.SystemUI.ICommand.OnClick
+        ReadProject()
         mGlobals_Input.frmApexOutputForm = New frmApexOutput
         frmApexOutputForm.ShowDialog()
 

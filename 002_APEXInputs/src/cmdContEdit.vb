@@ -70,6 +70,7 @@ Public Class cmdContEdit
     ''' ShowDialog returns only when the user closes the form.
     ''' </summary>
     Public Sub OnClick() Implements ESRI.ArcGIS.SystemUI.ICommand.OnClick
+        ReadProject()
         mGlobals_Input.frmContEditForm = New frmContEdit
         frmContEditForm.ShowDialog()
         

@@ -70,6 +70,7 @@ Public Class cmdCropEdit
     ''' this call returns only after the user closes the dialog.
     ''' </summary>
     Public Sub OnClick() Implements ESRI.ArcGIS.SystemUI.ICommand.OnClick
+        ReadProject()
         mGlobals_Input.frmCropEditForm = New frmCropEdit
         frmCropEditForm.ShowDialog()
         

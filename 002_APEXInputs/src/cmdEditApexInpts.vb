@@ -39,6 +39,7 @@ Public Class cmdEditApexInpts
     ''' </summary>
     Public ReadOnly Property Enabled() As Boolean Implements ESRI.ArcGIS.SystemUI.ICommand.Enabled
         Get
+            ReadProject()
             If bDoneModelSetup = True Then
                 Return True
             Else
@@ -76,6 +77,7 @@ Public Class cmdEditApexInpts
     ''' A new selection dialog is built each time and replaces the shared reference.
     ''' </summary>
     Public Sub OnClick() Implements ESRI.ArcGIS.SystemUI.ICommand.OnClick
+        ReadProject()
         mGlobals_Input.frmSelectDatabaseForm = New frmSelectDatabase
         ' Init must run before ShowDialog, because the modal call blocks and no code here can
         ' reach the form until it closes.

@@ -65,6 +65,7 @@ Public Class cmdEditDatabases
     End Property
 
     Public Sub OnClick() Implements ESRI.ArcGIS.SystemUI.ICommand.OnClick
+        ReadProject()
         mGlobals_Input.frmSelectDatabaseForm = New frmSelectDatabase
         frmSelectDatabaseForm.Init("Databases")
         frmSelectDatabaseForm.ShowDialog()

@@ -71,6 +71,7 @@ Public Class cmdFertEdit
     ''' The call blocks until the modal dialog is dismissed.
     ''' </summary>
     Public Sub OnClick() Implements ESRI.ArcGIS.SystemUI.ICommand.OnClick
+        ReadProject()
         mGlobals_Input.frmFertEditForm = New frmFertEdit
         frmFertEditForm.ShowDialog()
 

@@ -71,6 +71,7 @@ Public Class cmdHerdEdit
     ''' ShowDialog blocks until the dialog is closed.
     ''' </summary>
     Public Sub OnClick() Implements ESRI.ArcGIS.SystemUI.ICommand.OnClick
+        ReadProject()
         mGlobals_Input.frmHerdEditForm = New frmHerdEdit
         frmHerdEditForm.ShowDialog()
 

@@ -64,6 +64,7 @@ Public Class cmdPointSourceApex
     End Property
 
     Public Sub OnClick() Implements ESRI.ArcGIS.SystemUI.ICommand.OnClick
+        ReadProject()
         mGlobals_Input.frmSelPtSrcForm = New frmSelPtSrc
         frmSelPtSrcForm.mType = "pp"
         frmSelPtSrcForm.mLabelText = "Select Point Source"

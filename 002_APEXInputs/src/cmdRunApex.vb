@@ -64,6 +64,7 @@ Public Class cmdRunApex
     End Property
 
     Public Sub OnClick() Implements ESRI.ArcGIS.SystemUI.ICommand.OnClick
+        ReadProject()
         mGlobals_Input.frmRunApexForm = New frmRunApex
         frmRunApexForm.ShowDialog()
 

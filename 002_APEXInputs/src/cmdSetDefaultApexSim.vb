@@ -64,6 +64,7 @@ Public Class cmdSetDefaultApexSim
     End Property
 
     Public Sub OnClick() Implements ESRI.ArcGIS.SystemUI.ICommand.OnClick
+        ReadProject()
         mGlobals_Input.frmSetDefaultSimForm = New frmSetDefaultSim
         frmSetDefaultSimForm.ShowDialog()
 

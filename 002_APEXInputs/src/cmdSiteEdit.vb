@@ -64,6 +64,7 @@ Imports ESRI.ArcGIS.SystemUI
     End Property
 	
     Public Sub OnClick() Implements ESRI.ArcGIS.SystemUI.ICommand.OnClick
+        ReadProject()
         ' The shared field gets a new form on each click, and ShowDialog blocks until it closes.
         frmSiteEditForm = New frmSiteEdit
         frmSiteEditForm.ShowDialog()

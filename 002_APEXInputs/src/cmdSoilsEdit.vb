@@ -65,6 +65,7 @@ Imports ESRI.ArcGIS.SystemUI
     End Property
 	
     Public Sub OnClick() Implements ESRI.ArcGIS.SystemUI.ICommand.OnClick
+        ReadProject()
         ' A new instance is stored in the shared field on every click. ShowDialog is modal, so the
         ' call does not return until the form closes.
         frmSoilsEditForm = New frmSoilsEdit

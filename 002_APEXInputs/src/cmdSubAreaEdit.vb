@@ -67,6 +67,7 @@ Imports ESRI.ArcGIS.SystemUI
     End Property
 	
     Public Sub OnClick() Implements ESRI.ArcGIS.SystemUI.ICommand.OnClick
+        ReadProject()
         ' A fresh form replaces the shared field on every click, and ShowDialog blocks until the
         ' user closes it.
         frmSubAreaEditForm = New frmSubAreaEdit

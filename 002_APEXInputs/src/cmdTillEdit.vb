@@ -67,6 +67,7 @@ Imports ESRI.ArcGIS.SystemUI
     End Property
 	
     Public Sub OnClick() Implements ESRI.ArcGIS.SystemUI.ICommand.OnClick
+        ReadProject()
         ' Each click builds a new form in the shared field. ShowDialog is modal, so OnClick
         ' returns only after the editor closes.
         frmTillEditForm = New frmTillEdit

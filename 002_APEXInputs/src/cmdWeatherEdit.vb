@@ -66,6 +66,7 @@ Imports ESRI.ArcGIS.SystemUI
     End Property
 	
     Public Sub OnClick() Implements ESRI.ArcGIS.SystemUI.ICommand.OnClick
+        ReadProject()
         ' Each click creates a new editor in the shared field. ShowDialog is modal, so nothing
         ' after it runs until the form closes.
         frmWeatherEditForm = New frmWeatherEdit

@@ -64,6 +64,7 @@ Public Class cmdWeatherInputs
     End Property
 
     Public Sub OnClick() Implements ESRI.ArcGIS.SystemUI.ICommand.OnClick
+        ReadProject()
         mGlobals_Input.frmWeatherForm = New frmWeather
         frmWeatherForm.ShowDialog()
 

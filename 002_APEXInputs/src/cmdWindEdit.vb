@@ -75,6 +75,7 @@ Public Class cmdWindEdit
     End Property
 
     Public Sub OnClick() Implements ESRI.ArcGIS.SystemUI.ICommand.OnClick
+        ReadProject()
         ' A new form is built on each click, and ShowDialog blocks until it closes, so only one
         ' wind editor is open at a time.
         frmWindEditForm = New frmWindEdit

@@ -49,6 +49,7 @@ Public Class cmdWriteDefaults
     End Property
     Public ReadOnly Property Enabled() As Boolean Implements ESRI.ArcGIS.SystemUI.ICommand.Enabled
         Get
+            ReadProject()
             ' The item is greyed out until the weather step has set bDoneWeather. Enabled is read
             ' again by the application, so the item becomes usable once the flag turns True.
             If bDoneWeather = True Then
@@ -79,6 +80,7 @@ Public Class cmdWriteDefaults
         End Get
     End Property
     Public Sub OnClick() Implements ESRI.ArcGIS.SystemUI.ICommand.OnClick
+        ReadProject()
         ' The dialog is modal and holds the application until it closes. A fresh form replaces the
         ' shared reference each time.
         frmWriteDefaultsForm = New frmWriteDefaults

@@ -63,6 +63,7 @@ Public Class cmdWriteFiles
         'out, and its action does not work. If set to True, the Item is enabled, its icon appears
         'in color and can be selected.
         Get
+            ReadProject()
             'Execute only if the application has been set up.
             If bDoneModelSetup = True Then
                 Return True
@@ -97,6 +98,7 @@ Public Class cmdWriteFiles
         End Get
     End Property
     Public Sub OnClick() Implements ESRI.ArcGIS.SystemUI.ICommand.OnClick
+        ReadProject()
 
         'This form writes the input files for APEX using the data from ADB. 
         frmWriteApexFilesForm = New frmWriteApexFiles

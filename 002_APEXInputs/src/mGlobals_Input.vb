@@ -69,4 +69,37 @@ Friend Module mGlobals_Input
     Public htOutlets As SortedDictionary(Of Integer, Hashtable)
 
 #End Region
+
+    ''' <summary>
+    ''' Takes over the project that the project set-up made current: the program folder and the
+    ''' project database from the user registry (ApexAppPath, ApexProjDB) while the project key names
+    ''' an open project, then the paths and done-flags of its MasterProgress row and part 1's soil option.
+    ''' </summary>
+    Public Sub ReadProject()
+        Dim strKey As String = ""
+        strAppPath = System.Windows.Forms.Application.UserAppDataRegistry.GetValue("ApexAppPath", "")
+        m_wsnOutGDB = System.Windows.Forms.Application.UserAppDataRegistry.GetValue("ApexProjDB", "")
+        Try
+            strKey = CreateObject("WScript.Shell").RegRead("HKEY_CURRENT_USER\Software\ArcGISAPEX\CurrentProject")
+        Catch
+        End Try
+        bDoneWeather = False
+        bDoneModelSetup = False
+        If strKey = "" Or Not IO.File.Exists(m_wsnOutGDB) Then Exit Sub
+        Dim tb As New DataTable
+        Dim da As New OleDb.OleDbDataAdapter("SELECT * FROM MasterProgress;", New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & m_wsnOutGDB))
+        da.Fill(tb)
+        m_wsnProject = FileDir(m_wsnOutGDB)
+        m_wsnRasGDB = m_wsnProject & "\" & tb.Rows(0)("RasterGDB")
+        m_wsnApexGDB = tb.Rows(0)("ApexGDB") & ""
+        m_wsnSoilsGDB = strAppPath & "Databases\SWAT_US_Soils.mdb"
+        m_ProjectTemp = m_wsnProject & "\Temp"
+        m_ApexTxtInOut = m_wsnProject & "\Scenarios\Default\TxtInOut"
+        bDoneWeather = Val(tb.Rows(0)("DoneWeather") & "") = 1
+        bDoneModelSetup = Val(tb.Rows(0)("DoneModelSetup") & "") = 1
+        ' The soil option of the land use and soil step is kept by part 1 in memory only.
+        For Each asm As Assembly In AppDomain.CurrentDomain.GetAssemblies()
+            If asm.GetName().Name = "APEX" Then sSoilOption = asm.GetType("APEX.mGlobals").GetField("sSoilOption").GetValue(Nothing)
+        Next
+    End Sub
 End Module

@@ -40,7 +40,7 @@ Namespace Global.ESRI.ArcGIS.Geometry
             End Get
         End Property
 
-        Public Overridable ReadOnly Property IsEmpty() As Boolean Implements IGeometry.IsEmpty
+        Public Overridable ReadOnly Property IsEmpty() As Boolean
             Get
                 For Each p As List(Of Double()) In Parts
                     If p.Count > 0 Then Return False
@@ -92,6 +92,11 @@ Namespace Global.ESRI.ArcGIS.Geometry
                     xy(1) += dy
                 Next
             Next
+            PartsChanged()
+        End Sub
+
+        ''' <summary>Called after the points were changed in place.</summary>
+        Friend Overridable Sub PartsChanged()
         End Sub
 
         Public Property ZAware() As Boolean Implements IZAware.ZAware
@@ -109,6 +114,7 @@ Namespace Global.ESRI.ArcGIS.Geometry
         ''' <summary>A deep copy (same class, same points, same reference).</summary>
         Friend Function Copy() As GeometryBase
             Dim g As GeometryBase = CType(Activator.CreateInstance(Me.GetType()), GeometryBase)
+            g.Parts.Clear()
             For Each p As List(Of Double()) In Parts
                 Dim np As New List(Of Double())
                 For Each xy As Double() In p
@@ -118,6 +124,7 @@ Namespace Global.ESRI.ArcGIS.Geometry
             Next
             g.m_sr = m_sr
             g.m_zAware = m_zAware
+            g.PartsChanged()
             Return g
         End Function
     End Class
@@ -178,52 +185,12 @@ Namespace Global.ESRI.ArcGIS.Geometry
             Parts(Parts.Count - 1).Add(New Double() {inPoint.X, inPoint.Y})
         End Sub
 
-        Public ReadOnly Property PointCount() As Integer Implements IPointCollection.PointCount
-            Get
-                Dim n As Integer = 0
-                For Each p As List(Of Double()) In Parts
-                    n += p.Count
-                Next
-                Return n
-            End Get
-        End Property
-
-        Public ReadOnly Property Point(ByVal i As Integer) As IPoint Implements IPointCollection.Point
-            Get
-                For Each p As List(Of Double()) In Parts
-                    If i < p.Count Then
-                        Dim r As New Point()
-                        r.PutCoords(p(i)(0), p(i)(1))
-                        r.SpatialReference = SpatialReference
-                        Return r
-                    End If
-                    i -= p.Count
-                Next
-                Return Nothing
-            End Get
-        End Property
-
         ''' <summary>Adds the parts of another geometry (a path, ring, polyline or polygon) as parts of this one.</summary>
         Public Sub AddGeometry(ByVal inGeometry As IGeometry, Optional ByRef before As Object = Nothing, Optional ByRef after As Object = Nothing) Implements IGeometryCollection.AddGeometry
             For Each p As List(Of Double()) In CType(inGeometry, GeometryBase).Copy().Parts
                 Parts.Add(p)
             Next
         End Sub
-
-        Public ReadOnly Property GeometryCount() As Integer Implements IGeometryCollection.GeometryCount
-            Get
-                Return Parts.Count
-            End Get
-        End Property
-
-        Public ReadOnly Property Geometry(ByVal Index As Integer) As IGeometry Implements IGeometryCollection.Geometry
-            Get
-                Dim g As GeometryBase = CType(Activator.CreateInstance(Me.GetType()), GeometryBase)
-                g.Parts.Add(New List(Of Double())(Parts(Index)))
-                g.SpatialReference = SpatialReference
-                Return g
-            End Get
-        End Property
     End Class
 
     Public Class Multipoint
@@ -273,24 +240,6 @@ Namespace Global.ESRI.ArcGIS.Geometry
             outPoint.PutCoords(a(0) + t * (b(0) - a(0)), a(1) + t * (b(1) - a(1)))
         End Sub
 
-        Public Property FromPoint() As IPoint Implements IPolyline.FromPoint
-            Get
-                Return Point(0)
-            End Get
-            Set(ByVal value As IPoint)
-                Parts(0)(0) = New Double() {value.X, value.Y}
-            End Set
-        End Property
-
-        Public Property ToPoint() As IPoint Implements IPolyline.ToPoint
-            Get
-                Return Point(PointCount - 1)
-            End Get
-            Set(ByVal value As IPoint)
-                Dim p As List(Of Double()) = Parts(Parts.Count - 1)
-                p(p.Count - 1) = New Double() {value.X, value.Y}
-            End Set
-        End Property
     End Class
 
     Public Class Polygon
@@ -312,16 +261,6 @@ Namespace Global.ESRI.ArcGIS.Geometry
             End Get
         End Property
 
-        Public ReadOnly Property Centroid() As IPoint Implements IArea.Centroid
-            Get
-                Dim c() As Double = GeoUtil.Centroid(Parts)
-                Dim p As New Point()
-                p.PutCoords(c(0), c(1))
-                p.SpatialReference = SpatialReference
-                Return p
-            End Get
-        End Property
-
         ''' <summary>A point inside the polygon: the centroid when inside, else the middle of the widest inside run across it.</summary>
         Public Sub QueryLabelPoint(ByVal LabelPoint As IPoint) Implements IArea.QueryLabelPoint
             Dim c() As Double = GeoUtil.Centroid(Parts)
@@ -338,6 +277,11 @@ Namespace Global.ESRI.ArcGIS.Geometry
         Friend Overrides Function Kind() As esriGeometryType
             Return esriGeometryType.esriGeometryEnvelope
         End Function
+
+        Friend Overrides Sub PartsChanged()
+            Dim e() As Double = GeoUtil.Bounds(Me)
+            If e IsNot Nothing Then m_xmin = e(0) : m_ymin = e(1) : m_xmax = e(2) : m_ymax = e(3)
+        End Sub
 
         Private Sub Sync()
             Parts.Clear()
@@ -396,13 +340,13 @@ Namespace Global.ESRI.ArcGIS.Geometry
             End Set
         End Property
 
-        Public ReadOnly Property Width() As Double Implements IEnvelope.Width
+        Public ReadOnly Property Width() As Double
             Get
                 Return m_xmax - m_xmin
             End Get
         End Property
 
-        Public ReadOnly Property Height() As Double Implements IEnvelope.Height
+        Public ReadOnly Property Height() As Double
             Get
                 Return m_ymax - m_ymin
             End Get
@@ -411,14 +355,6 @@ Namespace Global.ESRI.ArcGIS.Geometry
         Public ReadOnly Property Area() As Double Implements IArea.Area
             Get
                 Return Width * Height
-            End Get
-        End Property
-
-        Public ReadOnly Property Centroid() As IPoint Implements IArea.Centroid
-            Get
-                Dim p As New Point()
-                p.PutCoords((m_xmin + m_xmax) / 2, (m_ymin + m_ymax) / 2)
-                Return p
             End Get
         End Property
 
@@ -443,17 +379,6 @@ Namespace Global.ESRI.ArcGIS.Geometry
             Parts.AddRange(g.Parts)
         End Sub
 
-        Public ReadOnly Property GeometryCount() As Integer Implements IGeometryCollection.GeometryCount
-            Get
-                Return Items.Count
-            End Get
-        End Property
-
-        Public ReadOnly Property Geometry(ByVal Index As Integer) As IGeometry Implements IGeometryCollection.Geometry
-            Get
-                Return Items(Index)
-            End Get
-        End Property
     End Class
 
     ''' <summary>Plain planar geometry: bounds, areas, point in polygon, crossings, distances, and the text form.</summary>

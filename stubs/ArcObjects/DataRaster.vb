@@ -12,6 +12,7 @@ Imports System.Globalization
 Imports System.IO
 Imports ESRI.ArcGIS.Geometry
 Imports ESRI.ArcGIS.DataSourcesRaster
+Imports ESRI.ArcGIS.Geodatabase
 
 Namespace Global.ESRI.ArcGIS.Geodatabase
 
@@ -406,6 +407,9 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
         End Sub
     End Class
 
+End Namespace
+
+Namespace Global.ESRI.ArcGIS.DataSourcesRaster
     ''' <summary>A raster: one or more bands of cells (New Raster starts empty for AppendBands).</summary>
     Public Class Raster
         Implements IRaster, IGeoDataset, IRasterProps, IRasterBandCollection
@@ -475,12 +479,6 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
             Return New Pnt(Grid().Cell, Grid().Cell)
         End Function
 
-        Public ReadOnly Property NoDataValue() As Object Implements IRasterProps.NoDataValue
-            Get
-                Return Grid().NoData
-            End Get
-        End Property
-
         Public ReadOnly Property Count() As Integer Implements IRasterBandCollection.Count
             Get
                 Return Bands.Count
@@ -505,6 +503,9 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
         End Function
     End Class
 
+End Namespace
+
+Namespace Global.ESRI.ArcGIS.Geodatabase
     Public Class Pnt
         Implements IPnt
         Private m_x As Double, m_y As Double
@@ -603,11 +604,6 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
             End Get
         End Property
 
-        Public ReadOnly Property NoDataValue() As Object Implements IRasterProps.NoDataValue
-            Get
-                Return m_grid.NoData
-            End Get
-        End Property
     End Class
 
     Public Class RasterStatistics
@@ -644,13 +640,6 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
             End Get
         End Property
 
-        Public ReadOnly Property StandardDeviation() As Double Implements IRasterStatistics.StandardDeviation
-            Get
-                If m_v.Count = 0 Then Return 0
-                Dim m As Double = Mean
-                Return Math.Sqrt(m_v.Sum(Function(d) (d - m) * (d - m)) / m_v.Count)
-            End Get
-        End Property
     End Class
 End Namespace
 
@@ -660,10 +649,10 @@ Namespace Global.ESRI.ArcGIS.DataSourcesRaster
         Implements IRasterGeometryProc
 
         Public Function Merge(ByVal outName As String, ByVal outWorkspace As Global.ESRI.ArcGIS.Geodatabase.IWorkspace, ByVal Format As String, ByVal cellSize As Double, ByVal SpatialReference As Global.ESRI.ArcGIS.Geometry.ISpatialReference, ByVal Raster As Object) As Global.ESRI.ArcGIS.Geodatabase.IRasterDataset Implements IRasterGeometryProc.Merge
-            Dim src As Global.ESRI.ArcGIS.Geodatabase.Raster = CType(Raster, Global.ESRI.ArcGIS.Geodatabase.Raster)
+            Dim src As Raster = CType(Raster, Raster)
             Dim g As Global.ESRI.ArcGIS.Geodatabase.Grid = Global.ESRI.ArcGIS.Geodatabase.RasterOps.Mosaic(src.Bands, cellSize)
             If SpatialReference IsNot Nothing Then g.Sr = Global.ESRI.ArcGIS.Geometry.SpatialReferenceBase.ToText(SpatialReference)
-            Return CType(Global.ESRI.ArcGIS.Geodatabase.Raster.SaveGrid(g, outName, outWorkspace), Global.ESRI.ArcGIS.Geodatabase.IRasterDataset)
+            Return CType(Global.ESRI.ArcGIS.DataSourcesRaster.Raster.SaveGrid(g, outName, outWorkspace), Global.ESRI.ArcGIS.Geodatabase.IRasterDataset)
         End Function
     End Class
 End Namespace

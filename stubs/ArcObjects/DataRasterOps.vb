@@ -20,7 +20,7 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
         Friend Function GridOf(ByVal o As Object) As Grid
             If o Is Nothing Then Return Nothing
             If TypeOf o Is Grid Then Return CType(o, Grid)
-            If TypeOf o Is Raster Then Return CType(o, Raster).Grid()
+            If TypeOf o Is Global.ESRI.ArcGIS.DataSourcesRaster.Raster Then Return CType(o, Global.ESRI.ArcGIS.DataSourcesRaster.Raster).Grid()
             If TypeOf o Is RasterDataset Then Return CType(o, RasterDataset).Grid()
             If TypeOf o Is Global.ESRI.ArcGIS.GeoAnalyst.RasterDescriptor Then Return CType(o, Global.ESRI.ArcGIS.GeoAnalyst.RasterDescriptor).Cells()
             If TypeOf o Is Global.ESRI.ArcGIS.Carto.IRasterLayer Then Return GridOf(CType(o, Global.ESRI.ArcGIS.Carto.IRasterLayer).Raster)
@@ -622,7 +622,7 @@ Namespace Global.ESRI.ArcGIS.GeoAnalyst
         End Function
 
         ''' <summary>A result raster (in memory) after the environment's mask.</summary>
-        Friend Function Result(ByVal g As Global.ESRI.ArcGIS.Geodatabase.Grid) As Global.ESRI.ArcGIS.Geodatabase.Raster
+        Friend Function Result(ByVal g As Global.ESRI.ArcGIS.Geodatabase.Grid) As Global.ESRI.ArcGIS.DataSourcesRaster.Raster
             If Env.Mask IsNot Nothing AndAlso Not g.IsConst Then
                 Dim m As Global.ESRI.ArcGIS.Geodatabase.Grid
                 If TypeOf Env.Mask Is Global.ESRI.ArcGIS.Geodatabase.FeatureClass Then
@@ -635,7 +635,7 @@ Namespace Global.ESRI.ArcGIS.GeoAnalyst
                 Next
             End If
             If Env.OutSr IsNot Nothing AndAlso g.Sr = "" Then g.Sr = SpatialReferenceBase.ToText(Env.OutSr)
-            Return New Global.ESRI.ArcGIS.Geodatabase.Raster(g, New Global.ESRI.ArcGIS.Geodatabase.RasterDataset(g))
+            Return New Global.ESRI.ArcGIS.DataSourcesRaster.Raster(g, New Global.ESRI.ArcGIS.Geodatabase.RasterDataset(g))
         End Function
 
         ''' <summary>1 in the cells whose centre lies in a polygon of the feature class, else NoData.</summary>
@@ -723,7 +723,7 @@ Namespace Global.ESRI.ArcGIS.GeoAnalyst
 
         Public Function MakeConstant(ByVal constantValue As Double, ByVal isInteger As Boolean) As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset Implements IRasterMakerOp.MakeConstant
             Dim g As Global.ESRI.ArcGIS.Geodatabase.Grid = Global.ESRI.ArcGIS.Geodatabase.Grid.Constant(constantValue, isInteger)
-            Return New Global.ESRI.ArcGIS.Geodatabase.Raster(g, New Global.ESRI.ArcGIS.Geodatabase.RasterDataset(g))
+            Return New Global.ESRI.ArcGIS.DataSourcesRaster.Raster(g, New Global.ESRI.ArcGIS.Geodatabase.RasterDataset(g))
         End Function
     End Class
 
@@ -836,7 +836,7 @@ Namespace Global.ESRI.ArcGIS.GeoAnalyst
             Else
                 g = Global.ESRI.ArcGIS.Geodatabase.RasterOps.FromFeatures(CType(inGeoData, Global.ESRI.ArcGIS.Geodatabase.FeatureClass), Nothing, "", e.CellSize, e.Extent)
             End If
-            Return New Global.ESRI.ArcGIS.Geodatabase.Raster(g, New Global.ESRI.ArcGIS.Geodatabase.RasterDataset(g))
+            Return New Global.ESRI.ArcGIS.DataSourcesRaster.Raster(g, New Global.ESRI.ArcGIS.Geodatabase.RasterDataset(g))
         End Function
     End Class
 

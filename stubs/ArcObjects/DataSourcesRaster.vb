@@ -25,14 +25,12 @@ Namespace Global.ESRI.ArcGIS.DataSourcesRaster
         Function MeanCellSize() As Global.ESRI.ArcGIS.Geodatabase.IPnt
         ReadOnly Property SpatialReference() As Global.ESRI.ArcGIS.Geometry.ISpatialReference
         ReadOnly Property Width() As Integer
-        ReadOnly Property NoDataValue() As Object
     End Interface
     Public Interface IRasterStatistics
         ReadOnly Property Maximum() As Double
         ReadOnly Property Mean() As Double
         ReadOnly Property Median() As Double
         ReadOnly Property Minimum() As Double
-        ReadOnly Property StandardDeviation() As Double
     End Interface
     Public Interface IRasterWorkspace
         Function OpenRasterDataset(ByVal Name As String) As Global.ESRI.ArcGIS.Geodatabase.IRasterDataset

@@ -84,11 +84,13 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
             Return CStr(v)
         End Function
 
-        ''' <summary>Field type from an SQLite declared column type (by SQLite's affinity rules).</summary>
+        ''' <summary>Field type from a declared column type (SQLite's or Jet's type names).</summary>
         Friend Function TypeOfDecl(ByVal decl As String) As esriFieldType
             Dim d As String = If(decl, "").ToUpperInvariant()
-            If d.Contains("INT") OrElse d = "BIT" OrElse d.Contains("BOOL") OrElse d = "COUNTER" OrElse d = "AUTOINCREMENT" Then Return esriFieldType.esriFieldTypeInteger
-            If d.Contains("CHAR") OrElse d.Contains("CLOB") OrElse d.Contains("TEXT") OrElse d.Contains("MEMO") Then Return esriFieldType.esriFieldTypeString
+            For Each k As String In New String() {"INT", "LONG", "SHORT", "BYTE", "BIT", "BOOL", "YESNO", "COUNTER", "AUTOINCREMENT"}
+                If d.Contains(k) Then Return esriFieldType.esriFieldTypeInteger
+            Next
+            If d.Contains("CHAR") OrElse d.Contains("CLOB") OrElse d.Contains("TEXT") OrElse d.Contains("MEMO") OrElse d.Contains("STRING") Then Return esriFieldType.esriFieldTypeString
             If d.Contains("DATE") OrElse d.Contains("TIME") Then Return esriFieldType.esriFieldTypeDate
             If d.Contains("BLOB") Then Return esriFieldType.esriFieldTypeBlob
             If d = "" Then Return esriFieldType.esriFieldTypeString
@@ -180,13 +182,16 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
 
     ''' <summary>Opens the SQLite file of a personal geodatabase.</summary>
     Friend Module Sql
-        Friend Function DbPath(ByVal p As String) As String
+        Friend Function SqlitePath(ByVal p As String) As String
             Return p.Replace("\"c, "/"c)
         End Function
 
         Friend Function Open(ByVal dbPath As String) As SqliteConnection
-            Dim cn As New SqliteConnection("Data Source=" & DbPath(dbPath))
+            Dim cn As New SqliteConnection("Data Source=" & SqlitePath(dbPath))
             cn.Open()
+            Using cmd As New SqliteCommand("PRAGMA synchronous = OFF", cn)
+                cmd.ExecuteNonQuery()
+            End Using
             Return cn
         End Function
 
@@ -402,7 +407,13 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
                     cols.Add(Q(f.Name) & " " & StoreUtil.DeclOfType(f.Type))
                 End If
             Next
-            If Not hasOid Then cols.Insert(0, "[OBJECTID] INTEGER PRIMARY KEY")
+            If Not hasOid Then
+                Dim oid As String = "OBJECTID"
+                Do While flds.FindField(oid) >= 0
+                    oid &= "_1"
+                Loop
+                cols.Insert(0, Q(oid) & " INTEGER PRIMARY KEY")
+            End If
             Using cn As SqliteConnection = Sql.Open(dbPath)
                 EnsureMeta(cn)
                 Exec(cn, "CREATE TABLE " & Q(name) & " (" & String.Join(", ", cols) & ")")

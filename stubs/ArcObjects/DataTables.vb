@@ -347,7 +347,6 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
                     Dim ok As Boolean
                     Select Case sf.SpatialRel
                         Case esriSpatialRelEnum.esriSpatialRelWithin : ok = GeoUtil.Within(s, g)
-                        Case esriSpatialRelEnum.esriSpatialRelContains : ok = GeoUtil.Within(g, s)
                         Case Else : ok = GeoUtil.Intersects(s, g)
                     End Select
                     If ok Then keep.Add(r)
@@ -363,11 +362,12 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
         End Function
 
         Public Function CreateRow() As IRow Implements ITable.CreateRow
-            Dim values(Store.Fields.FieldCount - 1) As Object
+            Dim values(Store.Fields.FieldCount) As Object
             For i As Integer = 0 To values.Length - 1
                 values(i) = DBNull.Value
             Next
             Dim oid As Integer = Store.Insert(values)
+            values(values.Length - 1) = oid
             If Store.OidIndex >= 0 Then values(Store.OidIndex) = oid
             Return New Row(Me, values)
         End Function
@@ -383,7 +383,7 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
         End Function
 
         Public Function Search(ByVal QueryFilter As IQueryFilter, ByVal Recycling As Boolean) As ICursor Implements ITable.Search
-            Return New Cursor(Me, QueryRows(QueryFilter))
+            Return New RowCursor(Me, QueryRows(QueryFilter))
         End Function
 
         Public Function [Select](ByVal QueryFilter As IQueryFilter, ByVal selType As esriSelectionType, ByVal selOption As esriSelectionOption, ByVal selectionContainer As IWorkspace) As ISelectionSet Implements ITable.Select
@@ -449,11 +449,11 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
         End Function
 
         Public Function SearchFeatures(ByVal filter As IQueryFilter, ByVal Recycling As Boolean) As IFeatureCursor Implements IFeatureClass.Search
-            Return New Cursor(Me, QueryRows(filter))
+            Return New RowCursor(Me, QueryRows(filter))
         End Function
 
         Public Function Update(ByVal filter As IQueryFilter, ByVal Recycling As Boolean) As IFeatureCursor Implements IFeatureClass.Update
-            Return New Cursor(Me, QueryRows(filter))
+            Return New RowCursor(Me, QueryRows(filter))
         End Function
 
         Public ReadOnly Property ShapeType() As esriGeometryType Implements IFeatureClass.ShapeType
@@ -475,10 +475,6 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
 
         Public Function FeatureCount(ByVal filter As IQueryFilter) As Integer Implements IFeatureClass.FeatureCount
             Return RowCount(filter)
-        End Function
-
-        Public Function GetFeature(ByVal ID As Integer) As IFeature Implements IFeatureClass.GetFeature
-            Return CType(GetRow(ID), IFeature)
         End Function
 
         ''' <summary>The union of the shapes' envelopes.</summary>
@@ -535,13 +531,13 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
             End Set
         End Property
 
-        Public ReadOnly Property OID() As Integer Implements IRow.OID
+        Public ReadOnly Property OID() As Integer
             Get
                 Return T.OidOf(Values)
             End Get
         End Property
 
-        Public ReadOnly Property Table() As ITable Implements IRow.Table
+        Public ReadOnly Property Table() As ITable
             Get
                 Return T
             End Get
@@ -575,7 +571,7 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
     End Class
 
     ''' <summary>A cursor over rows found; as an update cursor it stores or deletes the row it is on.</summary>
-    Public Class Cursor
+    Public Class RowCursor
         Implements ICursor, IFeatureCursor
         Private ReadOnly m_t As Table
         Private ReadOnly m_rows As List(Of Object())
@@ -636,7 +632,7 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
         End Function
 
         Public Sub Search(ByVal QueryFilter As IQueryFilter, ByVal Recycling As Boolean, ByRef Cursor As ICursor) Implements ISelectionSet.Search
-            Cursor = New Cursor(m_t, Matching(QueryFilter))
+            Cursor = New RowCursor(m_t, Matching(QueryFilter))
         End Sub
 
         Public Function [Select](ByVal QueryFilter As IQueryFilter, ByVal selType As esriSelectionType, ByVal selOption As esriSelectionOption, ByVal selectionContainer As IWorkspace) As ISelectionSet Implements ISelectionSet.Select
@@ -758,7 +754,7 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
         Public ReadOnly Property Rows() As ICursor Implements ITableSort.Rows
             Get
                 If m_rows Is Nothing Then Sort(Nothing)
-                Return New Cursor(CType(m_table, Table), New List(Of Object())(m_rows))
+                Return New RowCursor(CType(m_table, Table), New List(Of Object())(m_rows))
             End Get
         End Property
     End Class
@@ -813,29 +809,6 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
             Next
         End Sub
 
-        Public ReadOnly Property OriginClass() As ITable Implements IRelationshipClass.OriginClass
-            Get
-                Return m_origin
-            End Get
-        End Property
-
-        Public ReadOnly Property DestinationClass() As ITable Implements IRelationshipClass.DestinationClass
-            Get
-                Return m_dest
-            End Get
-        End Property
-
-        Public ReadOnly Property OriginPrimaryKey() As String Implements IRelationshipClass.OriginPrimaryKey
-            Get
-                Return m_pk
-            End Get
-        End Property
-
-        Public ReadOnly Property OriginForeignKey() As String Implements IRelationshipClass.OriginForeignKey
-            Get
-                Return m_fk
-            End Get
-        End Property
     End Class
 
     Public Class MemoryRelationshipClassFactory

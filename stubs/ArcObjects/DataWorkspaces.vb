@@ -22,7 +22,7 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
         Friend ReadOnly Kind As WorkspaceKind
 
         Friend Sub New(ByVal path As String, ByVal kind As WorkspaceKind)
-            PathStr = path.TrimEnd("\"c, "/"c)
+            PathStr = path
             Me.Kind = kind
         End Sub
 
@@ -39,7 +39,7 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
         End Function
 
         Friend Function FilePath(ByVal fileName As String) As String
-            Return Fs(PathStr & "\" & fileName)
+            Return Fs(PathStr.TrimEnd("\"c, "/"c) & "\" & fileName)
         End Function
 
         Friend Shared Function NotFound(ByVal what As String) As Exception
@@ -76,7 +76,9 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
             End If
             If featureClassOnly Then Throw NotFound("Shapefile " & name)
             If File.Exists(FilePath(b & ".dbf")) Then Return New Table(Me, b, New FileStore(FilePath(b & ".dbf")))
-            If File.Exists(FilePath(name)) Then Return New Table(Me, name, TextStore(FilePath(name)))
+            For Each n As String In New String() {name, b & ".txt", b & ".csv"}
+                If File.Exists(FilePath(n)) Then Return New Table(Me, n, TextStore(FilePath(n)))
+            Next
             Throw NotFound("Table " & name)
         End Function
 
@@ -157,7 +159,14 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
                 End If
                 f.AddField(fl)
             Next
-            f.List.Insert(0, If(oid, Field.Make(If(hasShape, "FID", "OID"), esriFieldType.esriFieldTypeOID)))
+            If oid Is Nothing Then
+                Dim n As String = If(hasShape, "FID", "OID")
+                Do While f.FindField(n) >= 0
+                    n &= "_1"
+                Loop
+                oid = Field.Make(n, esriFieldType.esriFieldTypeOID)
+            End If
+            f.List.Insert(0, oid)
             Dim path As String = FilePath(b & If(hasShape, ".shp", ".dbf"))
             FileStore.Write(path, f, shapeType, sr, New List(Of Object()))
             Return OpenDataset(b, False)
@@ -260,8 +269,8 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
         ' ---- the workspace as a dataset
         Public ReadOnly Property Name() As String Implements IDataset.Name
             Get
-                Dim i As Integer = PathStr.LastIndexOfAny(New Char() {"\"c, "/"c})
-                Return PathStr.Substring(i + 1)
+                Dim p As String = PathStr.TrimEnd("\"c, "/"c)
+                Return p.Substring(p.LastIndexOfAny(New Char() {"\"c, "/"c}) + 1)
             End Get
         End Property
 
@@ -491,6 +500,7 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
 
         Friend Shared Function OpenPath(ByVal path As String, ByVal k As WorkspaceKind) As Workspace
             If path Is Nothing OrElse path.Trim() = "" Then Throw Workspace.NotFound("Workspace """"")
+            If path.TrimEnd("\"c, "/"c).EndsWith(".mdb", StringComparison.OrdinalIgnoreCase) Then k = WorkspaceKind.Gdb : path = path.TrimEnd("\"c, "/"c)
             If k = WorkspaceKind.Gdb Then
                 If Not File.Exists(Workspace.Fs(path)) Then Throw Workspace.NotFound("Personal geodatabase " & path)
             ElseIf Not Directory.Exists(Workspace.Fs(path)) Then

@@ -33,6 +33,9 @@ Namespace Global.ESRI.ArcGIS.Display
             m_cancelled = True
         End Sub
     End Class
+    Public Class CancelTrackerClass
+        Inherits CancelTracker
+    End Class
     Public Interface IDisplayTransformation
         Function ToMapPoint(ByVal X As Integer, ByVal Y As Integer) As Global.ESRI.ArcGIS.Geometry.IPoint
     End Interface

@@ -39,8 +39,6 @@ Namespace Global.ESRI.ArcGIS.GeoAnalyst
         Function ReclassByRemap(ByVal geoDataset As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset, ByVal remap As INumberRemap, ByVal missingToNoData As Boolean) As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset
     End Interface
     Public Enum esriRasterEnvSettingEnum
-        esriRasterEnvMinOf = 1
-        esriRasterEnvMaxOf = 2
         esriRasterEnvValue = 3
     End Enum
     Public Interface ISurfaceOp

@@ -50,7 +50,6 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
         ReadOnly Property ShapeType() As Global.ESRI.ArcGIS.Geometry.esriGeometryType
         ReadOnly Property ShapeFieldName() As String
         Function FeatureCount(ByVal filter As IQueryFilter) As Integer
-        Function GetFeature(ByVal ID As Integer) As IFeature
     End Interface
     Public Interface IFeatureClassName
         Property FeatureType() As esriFeatureType
@@ -143,18 +142,12 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
         Function OpenRasterDataset(ByVal Name As String) As IRasterDataset
     End Interface
     Public Interface IRelationshipClass
-        ReadOnly Property OriginClass() As ITable
-        ReadOnly Property DestinationClass() As ITable
-        ReadOnly Property OriginPrimaryKey() As String
-        ReadOnly Property OriginForeignKey() As String
     End Interface
     Public Interface IRow
         Sub Delete()
         ReadOnly Property Fields() As IFields
         Sub Store()
         Property Value(ByVal Index As Integer) As Object
-        ReadOnly Property OID() As Integer
-        ReadOnly Property Table() As ITable
     End Interface
     Public Interface IRowBuffer
     End Interface
@@ -245,12 +238,10 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
     End Enum
     Public Enum esriSelectionType
         esriSelectionTypeIDSet = 1
-        esriSelectionTypeSnapshot = 2
         esriSelectionTypeHybrid = 3
     End Enum
     Public Enum esriSpatialRelEnum
         esriSpatialRelIntersects = 1
-        esriSpatialRelContains = 6
         esriSpatialRelWithin = 7
     End Enum
     Public Enum rstResamplingTypes

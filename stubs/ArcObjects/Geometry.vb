@@ -6,7 +6,6 @@ Namespace Global.ESRI.ArcGIS.Geometry
     End Interface
     Public Interface IArea
         ReadOnly Property Area() As Double
-        ReadOnly Property Centroid() As IPoint
         Sub QueryLabelPoint(ByVal LabelPoint As IPoint)
     End Interface
     Public Interface IDatum
@@ -21,8 +20,6 @@ Namespace Global.ESRI.ArcGIS.Geometry
         Property XMin() As Double
         Property YMax() As Double
         Property YMin() As Double
-        ReadOnly Property Width() As Double
-        ReadOnly Property Height() As Double
     End Interface
     Public Interface IGeographicCoordinateSystem
         Inherits ISpatialReference
@@ -33,7 +30,6 @@ Namespace Global.ESRI.ArcGIS.Geometry
     Public Interface IGeometry
         ReadOnly Property GeometryType() As esriGeometryType
         ReadOnly Property Envelope() As IEnvelope
-        ReadOnly Property IsEmpty() As Boolean
         Property SpatialReference() As ISpatialReference
         Sub Project(ByVal newReferenceSystem As ISpatialReference)
     End Interface
@@ -42,8 +38,6 @@ Namespace Global.ESRI.ArcGIS.Geometry
     End Interface
     Public Interface IGeometryCollection
         Sub AddGeometry(ByVal inGeometry As IGeometry, Optional ByRef before As Object = Nothing, Optional ByRef after As Object = Nothing)
-        ReadOnly Property GeometryCount() As Integer
-        ReadOnly Property Geometry(ByVal Index As Integer) As IGeometry
     End Interface
     Public Interface ILinearUnit
         ReadOnly Property ConversionFactor() As Double
@@ -61,8 +55,6 @@ Namespace Global.ESRI.ArcGIS.Geometry
     End Interface
     Public Interface IPointCollection
         Sub AddPoint(ByVal inPoint As IPoint, Optional ByRef before As Object = Nothing, Optional ByRef after As Object = Nothing)
-        ReadOnly Property PointCount() As Integer
-        ReadOnly Property Point(ByVal i As Integer) As IPoint
     End Interface
     Public Interface IPolygon
         Inherits IGeometry
@@ -71,8 +63,6 @@ Namespace Global.ESRI.ArcGIS.Geometry
         Inherits IGeometry
         ReadOnly Property Length() As Double
         Sub QueryPoint(ByVal extension As esriSegmentExtension, ByVal DistanceAlongCurve As Double, ByVal asRatio As Boolean, ByVal outPoint As IPoint)
-        Property FromPoint() As IPoint
-        Property ToPoint() As IPoint
     End Interface
     Public Interface IPrimeMeridian
         ReadOnly Property FactoryCode() As Integer
@@ -134,7 +124,7 @@ Namespace Global.ESRI.ArcGIS.Geometry
         Property ZAware() As Boolean
     End Interface
     Public Enum esriGeometryHitPartType
-        esriGeometryPartBoundary = 4
+        esriGeometryPartBoundary
     End Enum
     Public Enum esriGeometryType
         esriGeometryNull = 0
@@ -147,10 +137,7 @@ Namespace Global.ESRI.ArcGIS.Geometry
     End Enum
     Public Enum esriSegmentExtension
         esriNoExtension = 0
-        esriExtendTangentAtFrom = 1
         esriExtendAtFrom = 2
-        esriExtendTangentAtTo = 4
-        esriExtendAtTo = 8
         esriExtendTangents = 5
     End Enum
 End Namespace

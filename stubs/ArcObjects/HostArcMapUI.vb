@@ -290,7 +290,11 @@ Namespace Global.ESRI.ArcGIS.ArcMapUI
                 Dim ws As String = src(2)
                 If m_relative AndAlso ws <> "" Then
                     Dim full As String = IO.Path.GetFullPath(ws.Replace("\", "/"))
-                    If full.StartsWith(folder & "/") Then ws = full.Substring(folder.Length + 1)
+                    If full = folder Then
+                        ws = "."
+                    ElseIf full.StartsWith(folder & "/") Then
+                        ws = full.Substring(folder.Length + 1)
+                    End If
                 End If
                 lines.Add(src(0) & ControlChars.Tab & src(1) & ControlChars.Tab & ws & ControlChars.Tab & src(3))
             Next

@@ -28,7 +28,8 @@ Namespace Global.ESRI.ArcGIS.Editor
         Public Event OnSelectionChanged As IEditEvents_OnSelectionChangedEventHandler Implements IEditEvents_Event.OnSelectionChanged
         Public Event OnStopEditing As IEditEvents_OnStopEditingEventHandler Implements IEditEvents_Event.OnStopEditing
 
-        ' Snapping settings (ISnapEnvironment); the sketch tools do not use them yet.
+        ' Snapping settings (ISnapEnvironment): a new point moves to the nearest feature of an agent's feature class
+        ' within the tolerance (map units).
         Private ReadOnly m_snapAgents As New List(Of IFeatureSnapAgent)
         Public Sub AddSnapAgent(ByVal snapAgent As IFeatureSnapAgent) Implements ISnapEnvironment.AddSnapAgent
             m_snapAgents.Add(snapAgent)
@@ -38,6 +39,30 @@ Namespace Global.ESRI.ArcGIS.Editor
         End Sub
         Public Property SnapTolerance() As Double Implements ISnapEnvironment.SnapTolerance
         Public Property SnapToleranceUnits() As esriSnapToleranceUnits Implements ISnapEnvironment.SnapToleranceUnits
+
+        ''' <summary>The point snapped to the nearest feature of the snap agents within the tolerance, else the point.</summary>
+        Friend Function SnapPoint(ByVal point As IPoint) As IPoint
+            Dim best As IPoint = point
+            Dim bestD As Double = SnapTolerance
+            For Each agent As IFeatureSnapAgent In m_snapAgents
+                If agent.FeatureClass Is Nothing Then Continue For
+                Dim cur As IFeatureCursor = agent.FeatureClass.Search(Nothing, False)
+                Dim f As IFeature = cur.NextFeature
+                Do Until f Is Nothing
+                    Dim prox As IProximityOperator = TryCast(f.Shape, IProximityOperator)
+                    If prox IsNot Nothing Then
+                        Dim np As IPoint = prox.ReturnNearestPoint(point, esriSegmentExtension.esriNoExtension)
+                        Dim d As Double = Math.Sqrt((np.X - point.X) ^ 2 + (np.Y - point.Y) ^ 2)
+                        If d <= bestD Then
+                            best = np
+                            bestD = d
+                        End If
+                    End If
+                    f = cur.NextFeature
+                Loop
+            Next
+            Return best
+        End Function
 
         Public ReadOnly Property Name() As String Implements IExtension.Name
             Get
@@ -139,7 +164,7 @@ Namespace Global.ESRI.ArcGIS.Editor
         Friend Sub CreatePointFeature(ByVal point As IPoint)
             If m_state <> esriEditState.esriStateEditing OrElse m_layer Is Nothing OrElse m_layer.FeatureClass Is Nothing Then Return
             Dim f As IFeature = m_layer.FeatureClass.CreateFeature
-            f.Shape = CType(point, IGeometry)
+            f.Shape = CType(SnapPoint(point), IGeometry)
             f.Store()
             m_hasEdits = True
             RaiseEvent OnCreateFeature(CType(f, IObject))

@@ -1,4 +1,5 @@
 ' Stand-in for the host's object library (ArcObjects): namespaces the add-in imports that hold nothing it calls.
+' It is not the host's library: a plain replacement written from the add-in's calls.
 Namespace Global.ESRI.ArcGIS.ADF
     Friend Class NsPlaceholder__
     End Class
@@ -16,7 +17,11 @@ Namespace Global.ESRI.ArcGIS.Controls
     End Class
 End Namespace
 Namespace Global.ESRI.ArcGIS.ConversionTools
-    Friend Class NsPlaceholder__
+    ''' <summary>Copies a feature class (full path) into a workspace (out_path) under a new name; run by the Geoprocessor (DataTools.vb).</summary>
+    Public Class FeatureClassToFeatureClass
+        Public Property in_features() As Object
+        Public Property out_path() As Object
+        Public Property out_name() As Object
     End Class
 End Namespace
 Namespace Global.ESRI.ArcGIS.Geoprocessing

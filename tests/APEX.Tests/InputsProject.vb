@@ -1,0 +1,136 @@
+Imports System.Reflection
+Imports ArcMap
+Imports Microsoft.Win32
+Imports Mono.Data.Sqlite
+
+''' <summary>
+''' Test helper for the jobs of the input part: the host started, and a project in a temporary folder as part 1 leaves
+''' it after delineation, the land use/soil overlay and the subarea definition (its folder tree, the project database
+''' with MasterProgress, Watershed, Reach, MonitoringPoint and hrus, a copy of the parameter database APEX.mdb) and opens
+''' it (ApexProjDB in the user registry and the project key, as part 1's OpenProject writes them).
+''' Two outlets: subbasin 1 drains into 2 (outlet), subbasin 3 is an outlet of its own.
+''' </summary>
+Public NotInheritable Class InputsProject
+    Implements IDisposable
+
+    Public ReadOnly Host As Host
+    ''' <summary>The project folder and the project database (named as part 1 names them: folder\name.mdb).</summary>
+    Public ReadOnly Folder As String
+    Public ReadOnly Db As String
+    Public ReadOnly ParamDb As String
+
+    Public Sub New(Optional ByVal doneWeather As Integer = 0, Optional ByVal doneModelSetup As Integer = 0)
+        Host = New Host(AppDomain.CurrentDomain.BaseDirectory)
+        Host.Start()
+        Folder = Path.Combine(Path.GetTempPath(), "apexinputs" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        For Each d As String In New String() {"Watershed/Grid", "Watershed/Shapes", "Watershed/Tables", "Watershed/text", "Watershed/Temp", "Temp",
+                                              "Scenarios/Default/Scen", "Scenarios/Default/TablesIn", "Scenarios/Default/TablesOut", "Scenarios/Default/TxtInOut"}
+            Directory.CreateDirectory(Path.Combine(Folder, d))
+        Next
+        ParamDb = Folder & "\APEX.mdb"
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Databases", "APEX.mdb"), Path.Combine(Folder, "APEX.mdb"))
+        Db = Folder & "\Demo.mdb"
+        Exec("CREATE TABLE MasterProgress (OBJECTID INTEGER PRIMARY KEY, WorkDir TEXT, RasterGDB TEXT, ApexGDB TEXT, WPMOption TEXT, WNDOption TEXT, NumLuClasses INTEGER, DoneWSDDel INTEGER, SwatIntegrate INTEGER, DoneWeather INTEGER, DoneModelSetup INTEGER)",
+             "INSERT INTO MasterProgress VALUES (1, '" & Folder & "', 'DemoRaster', '" & ParamDb & "', 'tblWPM1MO_US', 'tblWINDMO_US', 3, 1, 0, " & doneWeather & ", " & doneModelSetup & ")",
+             "CREATE TABLE Watershed (OBJECTID INTEGER PRIMARY KEY, Shape TEXT, GRIDCODE INTEGER, Subbasin INTEGER, Area REAL, Slo1 REAL, Len1 REAL, Sll REAL, Csl REAL, Wid1 REAL, Dep1 REAL, Lat REAL, Long_ REAL, Elev REAL, ElevMin REAL, ElevMax REAL)",
+             "INSERT INTO Watershed VALUES (1, NULL, 1, 1, 30.0, 2.0, 1200.0, 60.0, 1.5, 3.0, 0.4, 42.1, -93.5, 310.0, 290.0, 330.0)",
+             "INSERT INTO Watershed VALUES (2, NULL, 2, 2, 10.0, 3.0, 800.0, 40.0, 1.0, 4.0, 0.5, 41.9, -93.7, 300.0, 280.0, 320.0)",
+             "INSERT INTO Watershed VALUES (3, NULL, 3, 3, 20.0, 4.0, 900.0, 50.0, 2.0, 2.0, 0.3, 31.2, -97.2, 210.0, 190.0, 230.0)",
+             "CREATE TABLE Reach (OBJECTID INTEGER PRIMARY KEY, Shape TEXT, ARCID INTEGER, GRID_CODE INTEGER, FROM_NODE INTEGER, TO_NODE INTEGER, Subbasin INTEGER, SubbasinR INTEGER, AreaC REAL, Len2 REAL, Slo2 REAL, Wid2 REAL, Dep2 REAL, MinEl REAL, MaxEl REAL)",
+             "INSERT INTO Reach VALUES (1, NULL, 1, 1, 1, 2, 1, 2, 3000.0, 1500.0, 0.8, 5.0, 0.6, 300.0, 320.0)",
+             "INSERT INTO Reach VALUES (2, NULL, 2, 2, 2, 0, 2, 0, 4000.0, 900.0, 0.5, 6.0, 0.7, 290.0, 300.0)",
+             "INSERT INTO Reach VALUES (3, NULL, 3, 3, 3, 0, 3, 0, 2000.0, 1100.0, 1.2, 4.0, 0.5, 200.0, 220.0)",
+             "CREATE TABLE MonitoringPoint (OBJECTID INTEGER PRIMARY KEY, Shape TEXT, Xpr REAL, Ypr REAL, Lat REAL, Long_ REAL, Elev REAL, Name TEXT, Type TEXT, Subbasin INTEGER)",
+             "INSERT INTO MonitoringPoint VALUES (1, NULL, 0, 0, 41.9, -93.7, 300.0, 'Outlet 2', 'L', 2)",
+             "INSERT INTO MonitoringPoint VALUES (2, NULL, 0, 0, 42.1, -93.5, 310.0, 'Plant 1', 'P', 1)",
+             "CREATE TABLE hrus (OBJECTID INTEGER PRIMARY KEY, SUBBASIN INTEGER, HRU INTEGER, LANDUSE TEXT, SOIL TEXT, SLOPE_CD TEXT, AREA REAL)",
+             "INSERT INTO hrus VALUES (1, 1, 1, 'CORN', 'USERLOAM', '0-2', 30.0)",
+             "INSERT INTO hrus VALUES (2, 2, 1, 'PAST', 'USERCLAY', '0-2', 10.0)",
+             "INSERT INTO hrus VALUES (3, 3, 1, 'URBN', 'USERLOAM', '2-5', 20.0)")
+        ' Part 1 keeps the soil option of its land use and soil step in memory (frmLULS sets it).
+        SetPart1Global("sSoilOption", "name")
+        ' What part 1 writes when the project is opened (mSWMain.OpenProject).
+        System.Windows.Forms.Application.UserAppDataRegistry.SetValue("ApexProjDB", Db)
+        Using k As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\ArcGISAPEX")
+            k.SetValue("CurrentProject", Db)
+        End Using
+    End Sub
+
+    Public ReadOnly Property TxtInOut() As String
+        Get
+            Return Path.Combine(Folder, "Scenarios", "Default", "TxtInOut")
+        End Get
+    End Property
+
+    Public Shared Sub SetPart1Global(ByVal name As String, ByVal value As Object)
+        Dim apex As Assembly = AppDomain.CurrentDomain.GetAssemblies().First(Function(a) a.GetName().Name = "APEX")
+        apex.GetType("APEX.mGlobals").GetField(name).SetValue(Nothing, value)
+    End Sub
+
+    ''' <summary>Runs SQL on the project database (a SQLite file named .mdb).</summary>
+    Public Sub Exec(ByVal ParamArray sql() As String)
+        Using cn As New SqliteConnection("Data Source=" & Db.Replace("\", "/"))
+            cn.Open()
+            For Each s As String In sql
+                Using cmd As New SqliteCommand(s, cn)
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>The rows of a query on a database of the project (the project database when none is named).</summary>
+    Public Function Rows(ByVal sql As String, Optional ByVal dbPath As String = Nothing) As DataRow()
+        Dim tb As New DataTable
+        Using cn As New SqliteConnection("Data Source=" & If(dbPath, Db).Replace("\", "/"))
+            cn.Open()
+            Using da As New SqliteDataAdapter(sql, cn)
+                da.Fill(tb)
+            End Using
+        End Using
+        Return tb.Select()
+    End Function
+
+    ''' <summary>The menu item of a command as the host shows it (menus of the toolbar, then the customize list).</summary>
+    Public Function Command(ByVal progId As String) As ESRI.ArcGIS.SystemUI.ICommand
+        Return CType(Host.FindCommand(progId), ESRI.ArcGIS.SystemUI.ICommand)
+    End Function
+
+    ''' <summary>Clicks a command as a user does: it must be enabled; its modal forms go to <paramref name="dialog"/>.</summary>
+    Public Function Click(ByVal progId As String, ByVal dialog As Action(Of Form)) As List(Of String)
+        Dim cmd As ESRI.ArcGIS.SystemUI.ICommand = Command(progId)
+        Assert.True(cmd.Enabled, progId & " is not enabled")
+        Using answer As New ModalAnswerer(dialog)
+            cmd.OnClick()
+            Return answer.Messages
+        End Using
+    End Function
+
+    ''' <summary>A control of a form by name (designer field).</summary>
+    Public Shared Function Ctl(Of T As Control)(ByVal f As Form, ByVal name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    ''' <summary>Weather inputs with the US monthly stations and no daily stations (the job before Write Default Inputs).</summary>
+    Public Function Weather() As List(Of String)
+        Return Click("APEX_Inputs.cmdWeatherInputs", Sub(f) Ctl(Of Button)(f, "cmdOK").PerformClick())
+    End Function
+
+    ''' <summary>Write Default Inputs with every step selected, as the job before the file, run and output jobs.</summary>
+    Public Function WriteDefaults() As List(Of String)
+        Return Click("APEX_Inputs.cmdWriteDefaults", Sub(f)
+                                                         Ctl(Of Button)(f, "cmdSelAll").PerformClick()
+                                                         Ctl(Of Button)(f, "cmdOK").PerformClick()
+                                                         f.Close()
+                                                     End Sub)
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Host.Shutdown()
+        SqliteConnection.ClearAllPools()
+        Try
+            Directory.Delete(Folder, True)
+        Catch
+        End Try
+    End Sub
+End Class

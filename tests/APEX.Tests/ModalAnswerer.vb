@@ -1,0 +1,43 @@
+Imports System.Reflection
+
+''' <summary>
+''' Test helper: answers the modal windows a job opens (message boxes and the program's own dialogs), as a person
+''' would. A WinForms timer ticks inside the modal loop; each tick hands the top modal form to the test's handler, and
+''' closes a message box with <see cref="MessageAnswer"/> after noting its text in <see cref="Messages"/>.
+''' </summary>
+Public NotInheritable Class ModalAnswerer
+    Implements IDisposable
+
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>The answer given to message boxes (OK, Yes, No...).</summary>
+    Public Property MessageAnswer As DialogResult = DialogResult.OK
+    Private ReadOnly m_timer As New Timer With {.Interval = 50}
+    Private ReadOnly m_dialog As Action(Of Form)
+    Private ReadOnly m_seen As New HashSet(Of Form)
+
+    ''' <param name="dialog">Called once for each of the program's modal forms, to fill it in and press its button.</param>
+    Public Sub New(Optional ByVal dialog As Action(Of Form) = Nothing)
+        m_dialog = dialog
+        AddHandler m_timer.Tick, AddressOf Tick
+        m_timer.Start()
+    End Sub
+
+    Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Modal OrElse Not f.Visible Then Continue For
+            Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            If text IsNot Nothing Then
+                Messages.Add(CStr(text.GetValue(f)))
+                f.DialogResult = MessageAnswer
+            ElseIf m_seen.Add(f) AndAlso m_dialog IsNot Nothing Then
+                m_dialog(f)
+            End If
+            Return
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        m_timer.Stop()
+        m_timer.Dispose()
+    End Sub
+End Class
