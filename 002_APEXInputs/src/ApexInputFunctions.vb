@@ -65,17 +65,18 @@ Public Module ApexInputFunctions
 
 #Region "Paths, tables and text"
     ''' <summary>
-    ''' Folder part of a path, without the closing "\".
+    ''' Folder part of a path, without the closing "\" (or "/", as Mono gives paths from file
+    ''' dialogs and file lists).
     ''' </summary>
     Public Function FileDir(ByVal strPath As String) As String
-        Return Strings.Left(strPath, InStrRev(strPath, "\") - 1)
+        Return Strings.Left(strPath, Math.Max(InStrRev(strPath, "\"), InStrRev(strPath, "/")) - 1)
     End Function
 
     ''' <summary>
-    ''' Name part of a path after its last "\"; bRemoveExt True drops the extension.
+    ''' Name part of a path after its last "\" (or "/"); bRemoveExt True drops the extension.
     ''' </summary>
     Public Function FileName(ByVal strPath As String, Optional ByVal bRemoveExt As Boolean = False) As String
-        Dim strName As String = Mid(strPath, InStrRev(strPath, "\") + 1)
+        Dim strName As String = Mid(strPath, Math.Max(InStrRev(strPath, "\"), InStrRev(strPath, "/")) + 1)
         If bRemoveExt And InStrRev(strName, ".") > 0 Then strName = Strings.Left(strName, InStrRev(strName, ".") - 1)
         Return strName
     End Function

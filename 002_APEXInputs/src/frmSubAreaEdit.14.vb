@@ -158,9 +158,10 @@ Partial Public Class frmSubAreaEdit
             ' aRows(0) throws.
             aRows = dsApexProjDb.APEXSITE.Select("Cmt3 = '" & cboSite.SelectedItem & "'")
             SITE_ID = aRows(0)("SITE_ID")
-            ' The file name is built from the site number, so SITE_ID 3 gives "SUBS3.SUB". Only
-            ' subareas stored under that file remain visible in bsSubArea.
-            strSubFile = "SUBS" & SITE_ID & ".SUB"
+            ' The file name is built from the site number as Write Default Inputs names it, so
+            ' SITE_ID 3 gives "SUB0003.SUB". Only subareas stored under that file remain visible in
+            ' bsSubArea.
+            strSubFile = "SUB" & Format(SITE_ID, "0000") & ".SUB"
             bsSubArea.Filter = "SUBFILE = '" & strSubFile & "'"
 
         End If

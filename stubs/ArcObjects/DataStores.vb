@@ -42,6 +42,15 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
             Next
         End Sub
 
+        ''' <summary>Gives the shape field the shape type and spatial reference (so that copying the fields keeps them).</summary>
+        Friend Sub DescribeShape()
+            If ShapeIndex < 0 OrElse Not TypeOf Fields.Field(ShapeIndex) Is Field Then Return
+            Dim gd As New GeometryDef()
+            gd.GeometryType_2 = ShapeType
+            gd.SpatialReference_2 = SpatialReferenceBase.FromText(SrText)
+            CType(Fields.Field(ShapeIndex), Field).GeometryDef_2 = gd
+        End Sub
+
         Friend Sub Delete(ByVal oid As Integer)
             Dim v() As Object = GetByOid(oid)
             If v IsNot Nothing Then DeleteKey(CInt(v(v.Length - 1)))
@@ -298,6 +307,7 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
                 SrText = CStr(geo(2))
             End If
             FindSpecial()
+            DescribeShape()
         End Sub
 
         Friend Overrides Sub Renamed(ByVal newName As String)
@@ -384,18 +394,16 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
             Fields.AddField(Field.Make(f.Name, f.Type, f.Length))
         End Sub
 
-        ''' <summary>Creates the SQL table for the fields (an OBJECTID is added when the fields have no object id).</summary>
+        ''' <summary>Creates the SQL table for the fields, with OBJECTID INTEGER PRIMARY KEY first as the object id.</summary>
         Friend Shared Sub Create(ByVal dbPath As String, ByVal name As String, ByVal flds As IFields, ByVal shapeField As String)
             Dim cols As New List(Of String)
-            Dim hasOid As Boolean = False
             Dim shapeType As esriGeometryType = esriGeometryType.esriGeometryNull
             Dim sr As String = ""
             For i As Integer = 0 To flds.FieldCount - 1
                 Dim f As IField = flds.Field(i)
                 If f Is Nothing Then Continue For
-                If f.Type = esriFieldType.esriFieldTypeOID AndAlso Not hasOid Then
-                    cols.Insert(0, Q(f.Name) & " INTEGER PRIMARY KEY")
-                    hasOid = True
+                If f.Type = esriFieldType.esriFieldTypeOID Then
+                    Continue For
                 ElseIf f.Type = esriFieldType.esriFieldTypeGeometry Then
                     shapeField = f.Name
                     cols.Add(Q(f.Name) & " TEXT")
@@ -407,13 +415,12 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
                     cols.Add(Q(f.Name) & " " & StoreUtil.DeclOfType(f.Type))
                 End If
             Next
-            If Not hasOid Then
-                Dim oid As String = "OBJECTID"
-                Do While flds.FindField(oid) >= 0
-                    oid &= "_1"
-                Loop
-                cols.Insert(0, Q(oid) & " INTEGER PRIMARY KEY")
-            End If
+            ' the object id of a geodatabase table is OBJECTID, whatever the given fields call theirs
+            Dim oid As String = "OBJECTID"
+            Do While flds.FindField(oid) >= 0 AndAlso flds.Field(flds.FindField(oid)).Type <> esriFieldType.esriFieldTypeOID
+                oid &= "_1"
+            Loop
+            cols.Insert(0, Q(oid) & " INTEGER PRIMARY KEY")
             Using cn As SqliteConnection = Sql.Open(dbPath)
                 EnsureMeta(cn)
                 Exec(cn, "CREATE TABLE " & Q(name) & " (" & String.Join(", ", cols) & ")")
@@ -437,6 +444,7 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
             Me.SrText = If(srText, "")
             NextKey = firstOid
             FindSpecial()
+            DescribeShape()
         End Sub
 
         ''' <summary>Appends a row of field values (its object id is given one when it has none).</summary>

@@ -138,18 +138,13 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
                 SqliteStore.Create(PathStr, b, flds, If(hasShape, shapeField, ""))
                 Return OpenDataset(b, False)
             End If
-            ' folder: object id first (FID for shapefiles, OID for tables), then the fields
+            ' folder: object id first, then the fields
             Dim f As New Fields()
             Dim shapeType As esriGeometryType = esriGeometryType.esriGeometryNull
             Dim sr As String = ""
-            Dim oid As IField = Nothing
             For i As Integer = 0 To flds.FieldCount - 1
                 Dim fl As IField = flds.Field(i)
-                If fl Is Nothing Then Continue For
-                If fl.Type = esriFieldType.esriFieldTypeOID Then
-                    If oid Is Nothing Then oid = fl
-                    Continue For
-                End If
+                If fl Is Nothing OrElse fl.Type = esriFieldType.esriFieldTypeOID Then Continue For
                 If fl.Type = esriFieldType.esriFieldTypeGeometry Then
                     shapeType = esriGeometryType.esriGeometryPolygon
                     If fl.GeometryDef IsNot Nothing Then
@@ -159,14 +154,12 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
                 End If
                 f.AddField(fl)
             Next
-            If oid Is Nothing Then
-                Dim n As String = If(hasShape, "FID", "OID")
-                Do While f.FindField(n) >= 0
-                    n &= "_1"
-                Loop
-                oid = Field.Make(n, esriFieldType.esriFieldTypeOID)
-            End If
-            f.List.Insert(0, oid)
+            ' the object id of a shapefile is FID, of a dBASE table OID
+            Dim n As String = If(hasShape, "FID", "OID")
+            Do While f.FindField(n) >= 0
+                n &= "_1"
+            Loop
+            f.List.Insert(0, Field.Make(n, esriFieldType.esriFieldTypeOID))
             Dim path As String = FilePath(b & If(hasShape, ".shp", ".dbf"))
             FileStore.Write(path, f, shapeType, sr, New List(Of Object()))
             Return OpenDataset(b, False)
@@ -241,17 +234,21 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
             Return l
         End Function
 
-        Public Function Datasets(ByVal DatasetType As esriDatasetType) As IEnumDataset Implements IWorkspace.Datasets
-            Return New EnumDataset(DatasetList(DatasetType))
-        End Function
+        Public ReadOnly Property Datasets(ByVal DatasetType As esriDatasetType) As IEnumDataset Implements IWorkspace.Datasets
+            Get
+                Return New EnumDataset(DatasetList(DatasetType))
+            End Get
+        End Property
 
-        Public Function DatasetNames(ByVal DatasetType As esriDatasetType) As IEnumDatasetName Implements IWorkspace.DatasetNames
-            Dim l As New List(Of IDatasetName)
-            For Each d As IDataset In DatasetList(DatasetType)
-                l.Add(CType(d.FullName, IDatasetName))
-            Next
-            Return New EnumDatasetName(l)
-        End Function
+        Public ReadOnly Property DatasetNames(ByVal DatasetType As esriDatasetType) As IEnumDatasetName Implements IWorkspace.DatasetNames
+            Get
+                Dim l As New List(Of IDatasetName)
+                For Each d As IDataset In DatasetList(DatasetType)
+                    l.Add(CType(d.FullName, IDatasetName))
+                Next
+                Return New EnumDatasetName(l)
+            End Get
+        End Property
 
         ' ---- editing: every Store writes at once, so an edit session has nothing to do
         Public Sub StartEditing(ByVal withUndoRedo As Boolean) Implements IWorkspaceEdit.StartEditing

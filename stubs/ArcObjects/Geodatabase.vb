@@ -183,8 +183,8 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
         ReadOnly Property Rows() As ICursor
     End Interface
     Public Interface IWorkspace
-        Function DatasetNames(ByVal DatasetType As esriDatasetType) As IEnumDatasetName
-        Function Datasets(ByVal DatasetType As esriDatasetType) As IEnumDataset
+        ReadOnly Property DatasetNames(ByVal DatasetType As esriDatasetType) As IEnumDatasetName
+        ReadOnly Property Datasets(ByVal DatasetType As esriDatasetType) As IEnumDataset
         ReadOnly Property PathName() As String
     End Interface
     Public Interface IWorkspaceEdit

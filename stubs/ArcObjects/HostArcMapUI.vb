@@ -105,7 +105,7 @@ Namespace Global.ESRI.ArcGIS.ArcMapUI
             m_doc.Clear()
             If Not String.IsNullOrEmpty(templatePath) AndAlso IO.File.Exists(templatePath) Then m_doc.ReadLayers(templatePath)
             Caption = "Untitled - ArcMap"
-            m_doc.OnOpened()
+            m_doc.UpdateContents()
         End Sub
 
         Public Sub OpenDocument(Optional ByVal path As String = "") Implements IApplication.OpenDocument

@@ -79,6 +79,9 @@ Namespace Global.ESRI.ArcGIS.CatalogUI
             Dim filters As New List(Of IGxObjectFilter)(m_filters)
             If filters.Count = 0 AndAlso m_filter IsNot Nothing Then filters.Add(m_filter)
             Dim picked As New List(Of GxObject)
+            ' On cancel the selection is empty and the final location is where the dialog started.
+            selection = New GxObjectEnum(picked)
+            m_final = New GxObject(If(s_lastFolder <> "", s_lastFolder, Environment.CurrentDirectory), "Folder")
             Dim kind As String = KindOf(m_filter)
             If kind = "Raster" OrElse kind = "Coverage" Then
                 Using dlg As New FolderBrowserDialog()

@@ -355,6 +355,7 @@ Namespace Global.System.Data.OleDb
 
     ' Jet readers do not hold the database: the rows are read at once, so the file stays free for writes
     ' from other connections while the reader is open.
+    ' Whole numbers come as Int32, as Jet gives them.
     Public Class OleDbDataReader
 
         Private ReadOnly names As New List(Of String)
@@ -369,6 +370,9 @@ Namespace Global.System.Data.OleDb
             While r.Read()
                 Dim v(r.FieldCount - 1) As Object
                 r.GetValues(v)
+                For j As Integer = 0 To v.Length - 1
+                    If TypeOf v(j) Is Long Then v(j) = CInt(v(j))
+                Next
                 rows.Add(v)
             End While
         End Sub
@@ -443,15 +447,32 @@ Namespace Global.System.Data.OleDb
         Public Function Fill(ByVal dataTable As DataTable) As Integer
             Return WithOpen(SelectCommand.Connection, Function() SelectCommand.Run(Function(c)
                                                                                        inner.SelectCommand = c
-                                                                                       Return inner.Fill(dataTable)
+                                                                                       Return FillJet(dataTable)
                                                                                    End Function))
         End Function
 
         Public Function Fill(ByVal dataSet As DataSet, ByVal srcTable As String) As Integer
             Return WithOpen(SelectCommand.Connection, Function() SelectCommand.Run(Function(c)
                                                                                        inner.SelectCommand = c
-                                                                                       Return inner.Fill(dataSet, srcTable)
+                                                                                       If dataSet.Tables.Contains(srcTable) Then Return inner.Fill(dataSet, srcTable)
+                                                                                       Return FillJet(dataSet.Tables.Add(srcTable))
                                                                                    End Function))
+        End Function
+
+        ' Jet's whole numbers are 32-bit (Long, Integer, Counter): SQLite's 64-bit integers come into a new table as
+        ' Int32 columns, as Jet gives them (a table that has its columns converts the values itself).
+        Private Function FillJet(ByVal dataTable As DataTable) As Integer
+            If dataTable.Columns.Count > 0 Then Return inner.Fill(dataTable)
+            Dim tmp As New DataTable
+            Dim n As Integer = inner.Fill(tmp)
+            For Each c As DataColumn In tmp.Columns
+                dataTable.Columns.Add(c.ColumnName, If(c.DataType Is GetType(Long), GetType(Integer), c.DataType))
+            Next
+            For Each r As DataRow In tmp.Rows
+                dataTable.Rows.Add(r.ItemArray)
+            Next
+            dataTable.AcceptChanges()
+            Return n
         End Function
 
         Public Function Update(ByVal dataTable As DataTable) As Integer

@@ -96,14 +96,49 @@ Public NotInheritable Class InputsProject
         Return CType(Host.FindCommand(progId), ESRI.ArcGIS.SystemUI.ICommand)
     End Function
 
-    ''' <summary>Clicks a command as a user does: it must be enabled; its modal forms go to <paramref name="dialog"/>.</summary>
-    Public Function Click(ByVal progId As String, ByVal dialog As Action(Of Form)) As List(Of String)
+    ''' <summary>
+    ''' Clicks a command as a user does: it must be enabled; its modal forms go to <paramref name="dialog"/>, its message
+    ''' boxes get <paramref name="answer"/>. Returns the texts of the message boxes.
+    ''' The topmost modal window is answered (ModalAnswerer hands on the first modal form it lists, which is the one
+    ''' beneath a message box or a nested dialog), and a form is filled in from its own message loop after the tick, so
+    ''' that the windows its buttons open are answered in turn.
+    ''' </summary>
+    Public Function Click(ByVal progId As String, ByVal dialog As Action(Of Form), Optional ByVal answer As DialogResult = DialogResult.OK) As List(Of String)
         Dim cmd As ESRI.ArcGIS.SystemUI.ICommand = Command(progId)
         Assert.True(cmd.Enabled, progId & " is not enabled")
-        Using answer As New ModalAnswerer(dialog)
+        Dim failure As Exception = Nothing
+        Dim messages As New List(Of String)
+        Dim seen As New HashSet(Of Form)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().Reverse()
+                                       If Not f.Modal OrElse Not f.Visible Then Continue For
+                                       Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                       If text IsNot Nothing Then
+                                           messages.Add(CStr(text.GetValue(f)))
+                                           f.DialogResult = answer
+                                       ElseIf seen.Add(f) Then
+                                           f.BeginInvoke(New MethodInvoker(Sub()
+                                                                               Try
+                                                                                   dialog(f)
+                                                                               Catch ex As Exception
+                                                                                   If failure Is Nothing Then failure = ex
+                                                                                   f.Close()
+                                                                               End Try
+                                                                           End Sub))
+                                       End If
+                                       Return
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
             cmd.OnClick()
-            Return answer.Messages
-        End Using
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+        If failure IsNot Nothing Then Throw New Exception(progId & ": " & failure.ToString() & vbLf & String.Join(vbLf, messages))
+        Return messages
     End Function
 
     ''' <summary>A control of a form by name (designer field).</summary>
@@ -123,6 +158,54 @@ Public NotInheritable Class InputsProject
                                                          Ctl(Of Button)(f, "cmdOK").PerformClick()
                                                          f.Close()
                                                      End Sub)
+    End Function
+
+    ''' <summary>Write APEX Input Files with every file selected.</summary>
+    Public Function WriteFiles() As List(Of String)
+        Return Click("APEX_Inputs.cmdWriteFiles", Sub(f)
+                                                      Ctl(Of Button)(f, "cmdSelAll").PerformClick()
+                                                      Ctl(Of Button)(f, "cmdOK").PerformClick()
+                                                      f.Close()
+                                                  End Sub)
+    End Function
+
+    ''' <summary>Run APEX with the runs the dialog lists (one per site).</summary>
+    Public Function RunApex() As List(Of String)
+        Return Click("APEX_Inputs.cmdRunApex", Sub(f)
+                                                   Ctl(Of Button)(f, "cmdOK").PerformClick()
+                                                   f.Close()
+                                               End Sub)
+    End Function
+
+    ''' <summary>The lines of a file in TxtInOut.</summary>
+    Public Function Lines(ByVal fileName As String) As String()
+        Return File.ReadAllLines(Path.Combine(TxtInOut, fileName))
+    End Function
+
+    ''' <summary>
+    ''' The field of a parameter in a record of a written file, where its *_Def row puts it (Line counted from the
+    ''' record's first line, ColMin..ColMax).
+    ''' </summary>
+    Public Function DefField(ByVal fileLines() As String, ByVal defTable As String, ByVal parameter As String, Optional ByVal firstLine As Integer = 0) As String
+        Dim d As DataRow = Rows("SELECT Line, ColMin, ColMax FROM " & defTable & " WHERE Parameter = '" & parameter & "'", ParamDb)(0)
+        Dim line As String = fileLines(firstLine + CInt(d("Line")) - 1).PadRight(CInt(d("ColMax")))
+        Return line.Substring(CInt(d("ColMin")) - 1, CInt(d("ColMax")) - CInt(d("ColMin")) + 1)
+    End Function
+
+    ''' <summary>
+    ''' Opens an editor as a user does: the command's selection window, the item picked, OK; <paramref name="editor"/>
+    ''' fills in the editor and closes it (its other modal windows, such as pick lists, come to it as well).
+    ''' </summary>
+    Public Function Edit(ByVal progId As String, ByVal item As String, ByVal editor As Action(Of Form), Optional ByVal answer As DialogResult = DialogResult.OK) As List(Of String)
+        Return Click(progId, Sub(f)
+                                 If f.Name = "frmSelectDatabase" Then
+                                     Ctl(Of ListBox)(f, "lstDatabases").SelectedItem = item
+                                     Ctl(Of Button)(f, "cmdOK").PerformClick()
+                                     f.Close()
+                                 Else
+                                     editor(f)
+                                 End If
+                             End Sub, answer)
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
