@@ -73,7 +73,6 @@ Public Class MainForm
         m_menu.Items.Add(file)
         Dim tools As New ToolStripMenuItem("Tools")
         tools.DropDownItems.Add("Customize...", Nothing, Sub() ShowCustomize())
-        tools.DropDownItems.Add("Remove selected layer", Nothing, Sub() RemoveSelectedLayer())
         m_menu.Items.Add(tools)
 
         m_toolbar.Items.Clear()
@@ -156,13 +155,6 @@ Public Class MainForm
         m_toc.EndUpdate()
     End Sub
 
-    Private Sub RemoveSelectedLayer()
-        Dim i As Integer = m_toc.SelectedIndex
-        Dim map As IMap = m_host.Application.Document.FocusMap
-        If i < 0 OrElse i >= map.LayerCount Then Return
-        map.DeleteLayer(map.Layer(i))
-    End Sub
-
     Private Sub ShowStatus()
         Dim sb = m_host.Application.HostStatusBar
         m_msg.Text = sb.Message(0)
@@ -203,15 +195,7 @@ Public Class MainForm
     Private Sub MapMouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
         Dim shift As Integer = ShiftOf(Control.ModifierKeys)
         If e.Button = MouseButtons.Right Then
-            Dim item As ICommandItem = m_host.Application.CurrentTool
-            Dim handled As Boolean = False
-            If item IsNot Nothing AndAlso TypeOf item.Command Is ITool Then
-                Try
-                    handled = CType(item.Command, ITool).OnContextMenu(e.X, e.Y)
-                Catch
-                End Try
-            End If
-            If Not handled Then Guard(Sub() m_host.Application.MxDocument.RaiseContextMenu(e.X, e.Y))
+            WithTool(Sub(t) t.OnContextMenu(e.X, e.Y))
             Return
         End If
         WithTool(Sub(t) t.OnMouseDown(ButtonOf(e.Button), shift, e.X, e.Y))

@@ -5,7 +5,6 @@ Namespace Global.ESRI.ArcGIS.ArcMapUI
     Public Delegate Sub IDocumentEvents_OnContextMenuEventHandler(ByVal X As Integer, ByVal Y As Integer)
     Public Delegate Sub IDocumentEvents_OpenDocumentEventHandler()
     Public Interface IDocumentEvents_Event
-        Event OnContextMenu As IDocumentEvents_OnContextMenuEventHandler
         Event OpenDocument As IDocumentEvents_OpenDocumentEventHandler
     End Interface
     Public Interface IMxDocument

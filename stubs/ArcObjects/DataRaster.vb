@@ -7,7 +7,8 @@
 '   then nrows lines of ncols values, top row first.
 ' A GRID of a folder workspace is the folder <workspace>\<name> holding grid.asc; a file <workspace>\<name>.asc (or any
 ' file given by name) is read too. In a personal geodatabase a raster is the row (Name, Data) of table GDB_Raster.
-' The value attribute table of an integer raster (Rowid, VALUE, COUNT) is made from the cells.
+' The value attribute table of an integer raster (Rowid, VALUE, COUNT) is made from the cells; a table with more fields
+' (e.g. of a combination of rasters) is kept after the cells in the table text form of FileStore.
 Imports System.Globalization
 Imports System.IO
 Imports ESRI.ArcGIS.Geometry
@@ -125,6 +126,11 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
             For i As Integer = n To g.V.Length - 1
                 g.V(i) = Double.NaN
             Next
+            ' an attribute table with more than VALUE and COUNT follows the cells (see ToText)
+            Do While k < lines.Length
+                If lines(k).StartsWith("#STANDIN-TABLE") Then g.Vat = New Table(Nothing, "VAT", FileStore.FromLines(lines, k)) : Exit Do
+                k += 1
+            Loop
             If Not text.ToLowerInvariant().Contains("inttype") Then g.IsInt = allInt
             Return g
         End Function
@@ -158,6 +164,9 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
                 Next
                 sb.Append(vbLf)
             Next
+            If Vat IsNot Nothing AndAlso Vat.Store.Fields.FieldCount > 3 AndAlso TypeOf Vat.Store Is MemoryStore Then
+                sb.Append(FileStore.ToText(Vat.Store.Fields, esriGeometryType.esriGeometryNull, "", CType(Vat.Store, MemoryStore).Rows))
+            End If
             Return sb.ToString()
         End Function
 

@@ -1013,4 +1013,65 @@ Namespace Global.ESRI.ArcGIS.SpatialAnalyst
             Return New Global.ESRI.ArcGIS.Geodatabase.Table(Nothing, "ZonalStatistics", st)
         End Function
     End Class
+
+    Public Class RasterLocalOp
+        Inherits Global.ESRI.ArcGIS.GeoAnalyst.RasterAnalysisBase
+        Implements ILocalOp
+
+        ''' <summary>
+        ''' One value per distinct combination of the input bands' values (on the first band's cells; NoData where any
+        ''' input has none), numbered in the order met; its attribute table holds VALUE, COUNT and one field per input
+        ''' (BAND1, BAND2... in band order) with that input's value.
+        ''' </summary>
+        Public Function Combine(ByVal rasters As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset) As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset Implements ILocalOp.Combine
+            Dim inputs As New List(Of Global.ESRI.ArcGIS.Geodatabase.Grid)
+            If TypeOf rasters Is Global.ESRI.ArcGIS.DataSourcesRaster.Raster Then inputs.AddRange(CType(rasters, Global.ESRI.ArcGIS.DataSourcesRaster.Raster).Bands) Else inputs.Add(Cells(rasters))
+            Dim shape As Global.ESRI.ArcGIS.Geodatabase.Grid = inputs(0)
+            For i As Integer = 1 To inputs.Count - 1
+                inputs(i) = Global.ESRI.ArcGIS.Geodatabase.RasterOps.OnGrid(inputs(i), shape)
+            Next
+            Dim g As Global.ESRI.ArcGIS.Geodatabase.Grid = shape.Blank(True)
+            Dim codes As New Dictionary(Of String, Integer)
+            Dim combos As New List(Of Integer())
+            Dim counts As New List(Of Integer)
+            For i As Integer = 0 To g.V.Length - 1
+                Dim vals(inputs.Count - 1) As Integer
+                Dim ok As Boolean = True
+                For k As Integer = 0 To inputs.Count - 1
+                    Dim v As Double = If(inputs(k).IsConst, inputs(k).V(0), inputs(k).V(i))
+                    If Double.IsNaN(v) Then ok = False : Exit For
+                    vals(k) = CInt(Math.Round(v))
+                Next
+                If Not ok Then Continue For
+                Dim key As String = String.Join(",", vals)
+                Dim code As Integer
+                If Not codes.TryGetValue(key, code) Then
+                    combos.Add(vals)
+                    counts.Add(0)
+                    code = combos.Count
+                    codes(key) = code
+                End If
+                counts(code - 1) += 1
+                g.V(i) = code
+            Next
+            Dim st As New Global.ESRI.ArcGIS.Geodatabase.MemoryStore()
+            st.Fields.AddField(Global.ESRI.ArcGIS.Geodatabase.Field.Make("Rowid", Global.ESRI.ArcGIS.Geodatabase.esriFieldType.esriFieldTypeOID))
+            st.Fields.AddField(Global.ESRI.ArcGIS.Geodatabase.Field.Make("VALUE", Global.ESRI.ArcGIS.Geodatabase.esriFieldType.esriFieldTypeInteger))
+            st.Fields.AddField(Global.ESRI.ArcGIS.Geodatabase.Field.Make("COUNT", Global.ESRI.ArcGIS.Geodatabase.esriFieldType.esriFieldTypeInteger))
+            For k As Integer = 1 To inputs.Count
+                st.Fields.AddField(Global.ESRI.ArcGIS.Geodatabase.Field.Make("BAND" & k, Global.ESRI.ArcGIS.Geodatabase.esriFieldType.esriFieldTypeInteger))
+            Next
+            st.Setup(esriGeometryType.esriGeometryNull, "", 0)
+            For c As Integer = 0 To combos.Count - 1
+                Dim row As New List(Of Object) From {DBNull.Value, c + 1, counts(c)}
+                For Each v As Integer In combos(c)
+                    row.Add(v)
+                Next
+                st.Load(row.ToArray())
+            Next
+            Dim res As Global.ESRI.ArcGIS.DataSourcesRaster.Raster = Result(g)
+            g.Vat = New Global.ESRI.ArcGIS.Geodatabase.Table(Nothing, "Combine", st)
+            Return res
+        End Function
+    End Class
 End Namespace

@@ -191,8 +191,9 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
 
     ''' <summary>Opens the SQLite file of a personal geodatabase.</summary>
     Friend Module Sql
+        ''' <summary>The file path for SQLite (see Workspace.Fs).</summary>
         Friend Function SqlitePath(ByVal p As String) As String
-            Return p.Replace("\"c, "/"c)
+            Return Workspace.Fs(p)
         End Function
 
         Friend Function Open(ByVal dbPath As String) As SqliteConnection
@@ -435,7 +436,7 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
     ''' <summary>Rows kept in memory; where clauses are evaluated by DataTable.Select.</summary>
     Friend Class MemoryStore
         Inherits TableStore
-        Protected Rows As New List(Of Object())
+        Friend Rows As New List(Of Object())
         Protected NextKey As Integer
 
         ''' <summary>Sets the shape type, spatial reference and first object id after the fields are set.</summary>
@@ -582,10 +583,23 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
                 ReadDbf(path)
                 Return
             End If
-            Dim lines() As String = File.ReadAllLines(path)
+            ParseLines(File.ReadAllLines(path), 0)
+        End Sub
+
+        Private Sub New()
+        End Sub
+
+        ''' <summary>A table in this form held in memory (the attribute table kept with a raster's cells).</summary>
+        Friend Shared Function FromLines(ByVal lines() As String, ByVal start As Integer) As MemoryStore
+            Dim st As New FileStore()
+            st.ParseLines(lines, start)
+            Return st
+        End Function
+
+        Private Sub ParseLines(ByVal lines() As String, ByVal start As Integer)
             Dim shape As Integer = 0
             Dim sr As String = ""
-            Dim k As Integer = 0
+            Dim k As Integer = start
             Do While k < lines.Length AndAlso lines(k).StartsWith("#")
                 Dim l As String = lines(k)
                 If l.StartsWith("#SHAPE ") Then shape = CInt(l.Substring(7).Trim())
@@ -650,6 +664,10 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
         End Sub
 
         Friend Shared Sub Write(ByVal path As String, ByVal flds As Fields, ByVal shapeType As esriGeometryType, ByVal sr As String, ByVal rows As List(Of Object()))
+            File.WriteAllText(path, ToText(flds, shapeType, sr, rows))
+        End Sub
+
+        Friend Shared Function ToText(ByVal flds As Fields, ByVal shapeType As esriGeometryType, ByVal sr As String, ByVal rows As List(Of Object())) As String
             Dim sb As New System.Text.StringBuilder()
             sb.Append("#STANDIN-TABLE").Append(vbLf)
             sb.Append("#SHAPE ").Append(CInt(shapeType)).Append(vbLf)
@@ -671,8 +689,8 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
                 Next
                 sb.Append(String.Join(vbTab, vals)).Append(vbLf)
             Next
-            File.WriteAllText(path, sb.ToString())
-        End Sub
+            Return sb.ToString()
+        End Function
 
         ''' <summary>A dBase III/IV file: header, 32-byte field descriptors up to 0x0D, fixed-length records.</summary>
         Private Sub ReadDbf(ByVal path As String)

@@ -23,11 +23,88 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
                 Dim outPath As String = CStr(t.out_path)
                 Dim ws As Workspace = WorkspaceFactoryBase.OpenPath(outPath, If(outPath.EndsWith(".mdb", StringComparison.OrdinalIgnoreCase), WorkspaceKind.Gdb, WorkspaceKind.Shape))
                 CopyFeatures(CType(CType(src(0), Workspace).OpenFeatureClass(CStr(src(1))), FeatureClass), Nothing, ws, CStr(t.out_name), overwrite)
+            ElseIf TypeOf tool Is Global.ESRI.ArcGIS.SpatialAnalystTools.StreamToFeature Then
+                Dim t As Global.ESRI.ArcGIS.SpatialAnalystTools.StreamToFeature = CType(tool, Global.ESRI.ArcGIS.SpatialAnalystTools.StreamToFeature)
+                Dim dst() As Object = Split(CStr(t.out_polyline_features))
+                StreamLines(GridIn(t.in_stream_raster), GridIn(t.in_flow_direction_raster), CType(dst(0), Workspace), CStr(dst(1)), overwrite)
             Else
                 Throw New NotSupportedException("Tool " & tool.GetType().Name & " is not part of this stand-in.")
             End If
             Return Nothing
         End Function
+
+        ''' <summary>The cells of a tool's raster input: a raster object, or a full path.</summary>
+        Private Function GridIn(ByVal o As Object) As Grid
+            If TypeOf o Is String Then
+                Dim p() As Object = Split(CStr(o))
+                Return RasterStore.Read(CType(p(0), Workspace), CStr(p(1)))
+            End If
+            Return RasterOps.GridOf(o)
+        End Function
+
+        ''' <summary>
+        ''' Stream lines: each stretch of stream cells of one value, from a cell with no upstream cell of that value down
+        ''' the flow directions while the value stays (and the cell is not taken yet), becomes a polyline through the cell
+        ''' centres (ARCID, GRID_CODE = the value, FROM_NODE = node of its first cell, TO_NODE = node of the cell below
+        ''' its last one, or a new node where the flow leaves the streams).
+        ''' </summary>
+        Private Sub StreamLines(ByVal s As Grid, ByVal dirIn As Grid, ByVal ws As Workspace, ByVal name As String, ByVal overwrite As Boolean)
+            Dim dir As Grid = RasterOps.OnGrid(dirIn, s)
+            If ws.Exists(name) Then
+                If Not overwrite Then Throw New IOException("The feature class " & name & " already exists.")
+                ws.DeleteDataset(name, True)
+            End If
+            Dim flds As New Fields()
+            Dim shape As Field = Field.Make("Shape", esriFieldType.esriFieldTypeGeometry)
+            Dim gd As New GeometryDef()
+            gd.GeometryType_2 = Global.ESRI.ArcGIS.Geometry.esriGeometryType.esriGeometryPolyline
+            gd.SpatialReference_2 = Global.ESRI.ArcGIS.Geometry.SpatialReferenceBase.FromText(s.Sr)
+            shape.GeometryDef_2 = gd
+            flds.AddField(shape)
+            For Each n As String In New String() {"ARCID", "GRID_CODE", "FROM_NODE", "TO_NODE"}
+                flds.AddField(Field.Make(n, esriFieldType.esriFieldTypeInteger))
+            Next
+            Dim fc As FeatureClass = CType(ws.CreateFeatureClass(name, flds, Nothing, Nothing, esriFeatureType.esriFTSimple, "Shape", ""), FeatureClass)
+            Dim isS = Function(i As Integer) i >= 0 AndAlso Not Double.IsNaN(s.V(i)) AndAlso s.V(i) <> 0
+            Dim down = Function(i As Integer) As Integer
+                           Dim j As Integer = RasterOps.Downstream(dir, i)
+                           Return If(isS(j), j, -1)
+                       End Function
+            Dim upSame(s.V.Length - 1) As Boolean
+            For i As Integer = 0 To s.V.Length - 1
+                Dim j As Integer = If(isS(i), down(i), -1)
+                If j >= 0 AndAlso s.V(j) = s.V(i) Then upSame(j) = True
+            Next
+            Dim nodes As New Dictionary(Of Integer, Integer)
+            Dim node = Function(i As Integer) As Integer
+                           If Not nodes.ContainsKey(i) Then nodes(i) = nodes.Count + 1
+                           Return nodes(i)
+                       End Function
+            Dim taken(s.V.Length - 1) As Boolean
+            Dim arc As Integer = 0
+            For i As Integer = 0 To s.V.Length - 1
+                If Not isS(i) OrElse upSame(i) OrElse taken(i) Then Continue For
+                arc += 1
+                Dim line As New Global.ESRI.ArcGIS.Geometry.Polyline()
+                Dim pts As New List(Of Double())
+                Dim j As Integer = i
+                Do
+                    taken(j) = True
+                    pts.Add(New Double() {s.CX(j Mod s.NCols), s.CY(j \ s.NCols)})
+                    j = down(j)
+                Loop While j >= 0 AndAlso s.V(j) = s.V(i) AndAlso Not taken(j)
+                If pts.Count = 1 Then pts.Add(New Double() {pts(0)(0), pts(0)(1)})
+                line.Parts.Add(pts)
+                line.PartsChanged()
+                Dim f As IFeature = fc.CreateFeature()
+                f.Shape = line
+                f.Value(fc.FindField("ARCID")) = arc
+                f.Value(fc.FindField("GRID_CODE")) = CInt(s.V(i))
+                f.Value(fc.FindField("FROM_NODE")) = node(i)
+                f.Value(fc.FindField("TO_NODE")) = If(j >= 0, node(j), node(-arc - 1))
+                f.Store()
+            Next
+        End Sub
 
         ''' <summary>Workspace and dataset name of a full path.</summary>
         Friend Function Split(ByVal path As String) As Object()

@@ -32,10 +32,26 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
             End Get
         End Property
 
-        ''' <summary>A path for System.IO ("\" to "/").</summary>
+        ''' <summary>
+        ''' A path for System.IO and SQLite: "\" becomes "/", and each part that is not there as written is matched
+        ''' without case (the add-in's paths and names take Windows' case-blind file system for granted).
+        ''' </summary>
         Friend Shared Function Fs(ByVal p As String) As String
-            If IO.Path.DirectorySeparatorChar = "/"c Then Return p.Replace("\"c, "/"c)
-            Return p
+            If IO.Path.DirectorySeparatorChar <> "/"c Then Return p
+            Dim path As String = p.Replace("\"c, "/"c)
+            If Not path.StartsWith("/") Then Return path
+            Dim cur As String = "/"
+            For Each part As String In path.Split(New Char() {"/"c}, StringSplitOptions.RemoveEmptyEntries)
+                Dim nxt As String = IO.Path.Combine(cur, part)
+                If Not File.Exists(nxt) AndAlso Not Directory.Exists(nxt) AndAlso Directory.Exists(cur) Then
+                    For Each e As String In Directory.GetFileSystemEntries(cur)
+                        If String.Equals(IO.Path.GetFileName(e), part, StringComparison.OrdinalIgnoreCase) Then nxt = e : Exit For
+                    Next
+                End If
+                cur = nxt
+            Next
+            If path.EndsWith("/") Then cur &= "/"
+            Return cur
         End Function
 
         Friend Function FilePath(ByVal fileName As String) As String

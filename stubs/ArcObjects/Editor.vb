@@ -30,7 +30,6 @@ Namespace Global.ESRI.ArcGIS.Editor
     Public Delegate Sub IEditEvents_OnSelectionChangedEventHandler()
     Public Delegate Sub IEditEvents_OnStopEditingEventHandler(ByVal save As Boolean)
     Public Interface IEditLayers
-        ReadOnly Property CurrentLayer() As Global.ESRI.ArcGIS.Carto.IFeatureLayer
         Sub SetCurrentLayer(ByVal layer As Global.ESRI.ArcGIS.Carto.IFeatureLayer, ByVal subtype As Integer)
     End Interface
     Public Interface IEditSketch
@@ -40,7 +39,6 @@ Namespace Global.ESRI.ArcGIS.Editor
         ReadOnly Property EditState() As esriEditState
         ReadOnly Property EditWorkspace() As Global.ESRI.ArcGIS.Geodatabase.IWorkspace
         ReadOnly Property HasEdits() As Boolean
-        ReadOnly Property Map() As Global.ESRI.ArcGIS.Carto.IMap
         Sub StartEditing(ByVal workspace As Global.ESRI.ArcGIS.Geodatabase.IWorkspace)
         Sub StopEditing(ByVal saveChanges As Boolean)
     End Interface

@@ -15,14 +15,11 @@ Namespace Global.ESRI.ArcGIS.Framework
         ReadOnly Property StatusBar() As Global.ESRI.ArcGIS.esriSystem.IStatusBar
         ReadOnly Property Templates() As Global.ESRI.ArcGIS.Framework.ITemplates
         ReadOnly Property hWnd() As Integer
-        ''' <summary>A loaded extension by its name (IExtension.Name), e.g. the editor "ESRI Object Editor".</summary>
-        Function FindExtensionByName(ByVal extensionName As String) As Global.ESRI.ArcGIS.esriSystem.IExtension
         ''' <summary>A loaded extension by its ProgId or class id.</summary>
         Function FindExtensionByCLSID(ByVal extensionCLSID As Global.ESRI.ArcGIS.esriSystem.UID) As Global.ESRI.ArcGIS.esriSystem.IExtension
     End Interface
     ''' <summary>The document templates the application knows (paths of .mxd/.mxt files; the first is the normal template).</summary>
     Public Interface ITemplates
-        ReadOnly Property Count() As Integer
         ReadOnly Property Item(ByVal index As Integer) As String
     End Interface
     Public Interface ICommandBar
@@ -36,8 +33,6 @@ Namespace Global.ESRI.ArcGIS.Framework
     End Interface
     Public Interface ICommandItem
         ReadOnly Property Caption() As String
-        ReadOnly Property Category() As String
-        ReadOnly Property Name() As String
         ''' <summary>The add-in's or the host's object behind the item (ICommand, ITool, IMenuDef...).</summary>
         ReadOnly Property Command() As Object
         ''' <summary>Runs the command, or makes the tool the current tool.</summary>

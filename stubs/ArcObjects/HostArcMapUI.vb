@@ -159,13 +159,6 @@ Namespace Global.ESRI.ArcGIS.ArcMapUI
             End Get
         End Property
 
-        Public Function FindExtensionByName(ByVal extensionName As String) As IExtension Implements IApplication.FindExtensionByName
-            For Each e As IExtension In m_extensions
-                If String.Equals(e.Name, extensionName, StringComparison.OrdinalIgnoreCase) Then Return e
-            Next
-            Return Nothing
-        End Function
-
         Public Function FindExtensionByCLSID(ByVal extensionCLSID As UID) As IExtension Implements IApplication.FindExtensionByCLSID
             If extensionCLSID Is Nothing Then Return Nothing
             Dim obj As Object = m_catalog.GetObject(CStr(extensionCLSID.Value))
@@ -188,7 +181,6 @@ Namespace Global.ESRI.ArcGIS.ArcMapUI
         Public Property FilePath() As String = ""
 
         Public Event ContentsChanged As EventHandler
-        Public Event OnContextMenu As IDocumentEvents_OnContextMenuEventHandler Implements IDocumentEvents_Event.OnContextMenu
         Public Event OpenDocument As IDocumentEvents_OpenDocumentEventHandler Implements IDocumentEvents_Event.OpenDocument
 
         Friend Sub New(ByVal app As MxApplication)
@@ -236,11 +228,6 @@ Namespace Global.ESRI.ArcGIS.ArcMapUI
         End Property
         Public Sub UpdateContents() Implements IMxDocument.UpdateContents
             RaiseEvent ContentsChanged(Me, EventArgs.Empty)
-        End Sub
-
-        ''' <summary>The host's map panel was right-clicked at X, Y.</summary>
-        Public Sub RaiseContextMenu(ByVal X As Integer, ByVal Y As Integer)
-            RaiseEvent OnContextMenu(X, Y)
         End Sub
 
         Friend Sub OnOpened()

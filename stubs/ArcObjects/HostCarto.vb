@@ -329,6 +329,15 @@ Namespace Global.ESRI.ArcGIS.Carto
 
         Public Sub CreateFromRaster(ByVal raster As IRaster) Implements IRasterLayer.CreateFromRaster
             m_raster = raster
+            ' A raster read from a saved dataset keeps that dataset as the layer's source (its file path).
+            Dim src As Object = Nothing
+            Dim fi As Reflection.FieldInfo = If(raster Is Nothing, Nothing, raster.GetType().GetField("Source", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic))
+            If fi IsNot Nothing Then src = fi.GetValue(raster)
+            Dim ds() As String = HostData.DatasetSource(src)
+            If ds(1) <> "" Then
+                m_name = ds(1)
+                m_path = If(ds(0) = "", ds(1), ds(0).TrimEnd("\"c, "/"c) & "\" & ds(1))
+            End If
         End Sub
 
         Public ReadOnly Property FilePath() As String Implements IRasterLayer.FilePath

@@ -109,7 +109,7 @@ Namespace Global.ESRI.ArcGIS.Editor
             End Get
         End Property
 
-        Public ReadOnly Property Map() As IMap Implements IEditor.Map
+        Public ReadOnly Property Map() As IMap
             Get
                 If m_app Is Nothing Then Return Nothing
                 Return m_app.Document.FocusMap
@@ -150,7 +150,7 @@ Namespace Global.ESRI.ArcGIS.Editor
             End Set
         End Property
 
-        Public ReadOnly Property CurrentLayer() As IFeatureLayer Implements IEditLayers.CurrentLayer
+        Public ReadOnly Property CurrentLayer() As IFeatureLayer
             Get
                 Return m_layer
             End Get

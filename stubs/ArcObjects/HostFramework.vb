@@ -146,13 +146,13 @@ Namespace Global.ESRI.ArcGIS.Framework
                 Return m_id
             End Get
         End Property
-        Public ReadOnly Property Category() As String Implements ICommandItem.Category
+        Public ReadOnly Property Category() As String
             Get
                 If TypeOf m_obj Is ICommand Then Return CType(m_obj, ICommand).Category
                 Return ""
             End Get
         End Property
-        Public ReadOnly Property Name() As String Implements ICommandItem.Name
+        Public ReadOnly Property Name() As String
             Get
                 If TypeOf m_obj Is ICommand Then Return CType(m_obj, ICommand).Name
                 If TypeOf m_obj Is IMenuDef Then Return CType(m_obj, IMenuDef).Name
@@ -243,11 +243,6 @@ Namespace Global.ESRI.ArcGIS.Framework
         Public Sub New(ByVal ParamArray paths() As String)
             m_paths.AddRange(paths)
         End Sub
-        Public ReadOnly Property Count() As Integer Implements ITemplates.Count
-            Get
-                Return m_paths.Count
-            End Get
-        End Property
         Public ReadOnly Property Item(ByVal index As Integer) As String Implements ITemplates.Item
             Get
                 Return m_paths(index)

@@ -16,6 +16,9 @@ Namespace Global.ESRI.ArcGIS.SpatialAnalyst
         Function StreamOrder(ByVal streamRaster As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset, ByVal directionRaster As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset, ByVal orderType As esriGeoAnalysisStreamOrderEnum) As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset
         Function Watershed(ByVal directionRaster As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset, ByVal sourceDataset As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset) As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset
     End Interface
+    Public Interface ILocalOp
+        Function Combine(ByVal rasters As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset) As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset
+    End Interface
     Public Interface ILogicalOp
         Function IsNull(ByVal geoDataset As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset) As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset
     End Interface

@@ -29,6 +29,11 @@ Namespace Global.ESRI.ArcGIS.Geoprocessing
     End Class
 End Namespace
 Namespace Global.ESRI.ArcGIS.SpatialAnalystTools
-    Friend Class NsPlaceholder__
+    ''' <summary>Stream raster to polylines (one per stretch of equal stream values, in flow order); run by the Geoprocessor (DataTools.vb).</summary>
+    Public Class StreamToFeature
+        Public Property in_stream_raster() As Object
+        Public Property in_flow_direction_raster() As Object
+        Public Property out_polyline_features() As Object
+        Public Property simplify() As Object
     End Class
 End Namespace

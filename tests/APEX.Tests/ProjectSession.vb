@@ -1,0 +1,148 @@
+Imports System.Reflection
+Imports ArcMap
+Imports Microsoft.Win32
+Imports Mono.Data.Sqlite
+
+''' <summary>
+''' Test helper for the project jobs of part 1: the host started as a new user starts it, a temporary folder for the
+''' projects, and the clicks on the commands with their windows answered as a person would.
+''' </summary>
+Public NotInheritable Class ProjectSession
+    Implements IDisposable
+
+    Public ReadOnly Host As Host
+    ''' <summary>An empty temporary folder; the projects are made in folders below it.</summary>
+    Public ReadOnly Root As String
+
+    Public Sub New()
+        Host = New Host(AppDomain.CurrentDomain.BaseDirectory)
+        Host.Start()
+        Root = Path.Combine(Path.GetTempPath(), "apexprj" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Directory.CreateDirectory(Root)
+    End Sub
+
+    ''' <summary>
+    ''' Clicks a command of the host; each modal window it opens (the topmost one first, also a window that a button of
+    ''' another opens) goes to <paramref name="dialog"/>; message boxes get <paramref name="answer"/>. Returns their texts.
+    ''' </summary>
+    Public Function Click(ByVal progId As String, Optional ByVal dialog As Action(Of Form) = Nothing, Optional ByVal answer As DialogResult = DialogResult.OK) As List(Of String)
+        Dim cmd As ESRI.ArcGIS.SystemUI.ICommand = CType(Host.FindCommand(progId), ESRI.ArcGIS.SystemUI.ICommand)
+        Dim failure As Exception = Nothing
+        Dim messages As New List(Of String)
+        Dim seen As New HashSet(Of Form)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().Reverse()
+                                       If Not f.Modal OrElse Not f.Visible Then Continue For
+                                       Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                       If text IsNot Nothing Then
+                                           messages.Add(CStr(text.GetValue(f)))
+                                           f.DialogResult = answer
+                                       ElseIf seen.Add(f) Then
+                                           f.BeginInvoke(New MethodInvoker(Sub()
+                                                                               Try
+                                                                                   If dialog IsNot Nothing Then dialog(f) Else f.Close()
+                                                                               Catch ex As Exception
+                                                                                   If failure Is Nothing Then failure = ex
+                                                                                   f.Close()
+                                                                               End Try
+                                                                           End Sub))
+                                       End If
+                                       Return
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            cmd.OnClick()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+        If failure IsNot Nothing Then Throw New Exception(progId & ": " & failure.ToString() & vbLf & String.Join(vbLf, messages))
+        Return messages
+    End Function
+
+    ''' <summary>
+    ''' A new project as a user makes it: New APEX Project, the raster database named in its browse window (which also
+    ''' gives the project folder and the project database name), the installed parameter database picked, OK.
+    ''' Returns the texts of the message boxes.
+    ''' </summary>
+    Public Function NewProject(ByVal folder As String, Optional ByVal rasterName As String = "RasterStore") As List(Of String)
+        Dim files As New Queue(Of String)({folder & "/" & rasterName & ".mdb", ParamDb})
+        Return Click("APEX.comProjectNew", Sub(f)
+                                               If f.Name = "frmProjectSetUp" Then
+                                                   Ctl(Of Button)(f, "cmdBrowseRasterGDB").PerformClick()
+                                                   Ctl(Of Button)(f, "cmdBrowseSwatGDB").PerformClick()
+                                                   Ctl(Of Button)(f, "cmdOk").PerformClick()
+                                               Else
+                                                   PickFile(f, files.Dequeue())
+                                               End If
+                                           End Sub)
+    End Function
+
+    ''' <summary>The installed parameter database.</summary>
+    Public ReadOnly Property ParamDb() As String
+        Get
+            Return Path.Combine(Host.Folder, "Databases", "APEX.mdb")
+        End Get
+    End Property
+
+    ''' <summary>Types a file path into a file window of the host and presses its Open/Save button.</summary>
+    Public Shared Sub PickFile(ByVal f As Form, ByVal file As String)
+        f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+        f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+    End Sub
+
+    ''' <summary>Selects a folder in the folder window and presses OK.</summary>
+    Public Shared Sub PickFolder(ByVal f As Form, ByVal folder As String)
+        Dim tree As TreeView = f.Controls.OfType(Of TreeView)().First()
+        tree.GetType().GetProperty("SelectedPath").SetValue(tree, folder)
+        f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+    End Sub
+
+    ''' <summary>A control of a form by name (designer field).</summary>
+    Public Shared Function Ctl(Of T As Control)(ByVal f As Form, ByVal name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    ''' <summary>The current-project key that part 1 writes ("(none)" when absent; Nothing deletes it).</summary>
+    Public Shared Property ProjectKey() As String
+        Get
+            Using k As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\ArcGISAPEX")
+                If k Is Nothing Then Return "(none)"
+                Return CStr(k.GetValue("CurrentProject", "(none)")).Replace("\", "/")
+            End Using
+        End Get
+        Set(ByVal value As String)
+            Using k As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\ArcGISAPEX")
+                If value Is Nothing Then k.DeleteValue("CurrentProject", False) Else k.SetValue("CurrentProject", value)
+            End Using
+        End Set
+    End Property
+
+    ''' <summary>A value that part 1 writes into the user's application registry (ApexAppPath, ApexProjDB).</summary>
+    Public Shared Function AppValue(ByVal name As String) As String
+        Return CStr(System.Windows.Forms.Application.UserAppDataRegistry.GetValue(name, "")).Replace("\", "/")
+    End Function
+
+    ''' <summary>The rows of a query on a database (a SQLite file named .mdb).</summary>
+    Public Shared Function Rows(ByVal db As String, ByVal sql As String) As DataRow()
+        Dim tb As New DataTable
+        Using cn As New SqliteConnection("Data Source=" & db)
+            cn.Open()
+            Using da As New SqliteDataAdapter(sql, cn)
+                da.Fill(tb)
+            End Using
+        End Using
+        Return tb.Select()
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Host.Shutdown()
+        SqliteConnection.ClearAllPools()
+        Try
+            Directory.Delete(Root, True)
+        Catch
+        End Try
+    End Sub
+End Class
