@@ -26,9 +26,9 @@ Module LULSfunctions
         Return ws_fileDir(strPath)
     End Function
 
-    ''' <summary>File part of a path, with or without its extension.</summary>
-    Public Function FileName(ByVal strPath As String, ByVal bWithExt As Boolean) As String
-        Return ws_filename(strPath, bWithExt)
+    ''' <summary>File part of a path; bNoExt drops its extension (a database keeps it: False).</summary>
+    Public Function FileName(ByVal strPath As String, ByVal bNoExt As Boolean) As String
+        Return ws_filename(strPath, Not bNoExt)
     End Function
 
     ''' <summary>Folder part of a path; the file part is left in StrFileName.</summary>
@@ -74,12 +74,12 @@ Module LULSfunctions
         End Try
     End Sub
 
-    ''' <summary>Joins a table to a raster layer's attribute table on a field of both.</summary>
+    ''' <summary>Joins a table to a raster layer's attribute table: the table's field to the Rowid of the attribute table.</summary>
     Public Sub JoinTables(ByVal pLayer As IRasterLayer, ByVal pTable As ITable, ByVal strField As String)
         Dim pDisplayTable As IDisplayTable = pLayer
         Dim pLayerTable As ITable = pDisplayTable.DisplayTable
         pMemRelFact = New MemoryRelationshipClassFactory
-        pRelClass = pMemRelFact.Open("TabletoLayer", pTable, strField, pLayerTable, strField, "forward", "backward", esriRelCardinality.esriRelCardinalityOneToMany)
+        pRelClass = pMemRelFact.Open("TabletoLayer", pTable, strField, pLayerTable, "Rowid", "forward", "backward", esriRelCardinality.esriRelCardinalityOneToMany)
         pDispRC = pLayer
         pDispRC.DisplayRelationshipClass(pRelClass, esriJoinType.esriLeftOuterJoin)
     End Sub
@@ -124,7 +124,10 @@ Module LULSfunctions
         Return pSort
     End Function
 
-    ''' <summary>Area of all features of a polygon feature class, in map units.</summary>
+    ''' <summary>
+    ''' Area of all features of a polygon feature class in hectares (map units to meters with dblAreaFactor): ClipRaster
+    ''' compares it, times 10000, with the overlap area in square meters.
+    ''' </summary>
     Public Function dFeatureClassArea(ByVal pFC As IFeatureClass) As Double
         Dim dArea As Double = 0
         Dim pCursor As IFeatureCursor = pFC.Search(Nothing, False)
@@ -133,7 +136,7 @@ Module LULSfunctions
             dArea = dArea + CType(pFeat.Shape, IArea).Area
             pFeat = pCursor.NextFeature
         Loop
-        Return dArea
+        Return dArea * dblAreaFactor / 10000
     End Function
 
     ''' <summary>Multiplier turning the map units of the raster's coordinate system into meters.</summary>

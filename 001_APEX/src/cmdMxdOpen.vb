@@ -84,7 +84,7 @@ Imports System.Runtime.InteropServices
         pDlg.Title = "Open APEX Map Document"
         pDlg.Filter = "ArcMap documents (*.mxd)|*.mxd"
         If pDlg.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
-        Dim strMxd As String = pDlg.FileName
+        Dim strMxd As String = pDlg.FileName.Replace("/", "\")
         m_pApp.OpenDocument(strMxd)
         m_pMxDoc = m_pApp.Document
         If Not OpenProject(System.IO.Path.ChangeExtension(strMxd, ".mdb")) Then

@@ -603,6 +603,8 @@ Errorhandler:
         GC.Collect()
         ' Runs even when releasing the editor or clearing the tool failed.
         bolWshdFormOpen = False
+        ' The tools and the editor sink serve frmMainForm when it is set, so a closed form stops being theirs.
+        If frmMainForm Is Me Then frmMainForm = Nothing
     End Sub
 
     ''' <summary>

@@ -60,7 +60,7 @@ ErrHandler:
         Dim pGxDlg As IGxDialog = New GxDialog
         Dim pGxEnum As IEnumGxObject = Nothing
         Dim pGxObj As IGxObject
-        pGxDlg.ObjectFilter = New GxFilterRasterDatasets
+        pGxDlg.ObjectFilter = New GxFilterRasterDatasetsClass
         pGxDlg.Title = "Open DEM Grid"
         pGxDlg.DoModalOpen(Me.Handle.ToInt32, pGxEnum)
         pGxObj = pGxEnum.Next
@@ -103,8 +103,8 @@ ErrHandler:
         Dim pFilters As IGxObjectFilterCollection = pGxDlg
         Dim pGxEnum As IEnumGxObject = Nothing
         Dim pGxObj As IGxObject
-        pFilters.AddFilter(New GxFilterRasterDatasets, True)
-        pFilters.AddFilter(New GxFilterPolygonFeatureClasses, False)
+        pFilters.AddFilter(New GxFilterRasterDatasetsClass, True)
+        pFilters.AddFilter(New GxFilterPolygonFeatureClassesClass, False)
         pGxDlg.Title = "Open Mask"
         pGxDlg.DoModalOpen(Me.Handle.ToInt32, pGxEnum)
         pGxObj = pGxEnum.Next
@@ -143,6 +143,8 @@ ErrHandler:
         gxe_btnIDClicked = mxeBTN.mxeBTN_flowdirAcc
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
         gxerl = "1"
+        '   the elevation unit chosen in the map units
+        If gxdic.Exists(mxePST.ePST_propZfactor) Then m_dblZUnit = gxdic.Item(mxePST.ePST_propZfactor)
         m_pRAEnv.Reset()
         m_pRAEnv.SetCellSize(esriRasterEnvSettingEnum.esriRasterEnvValue, m_sdemgds)
         m_pRAEnv.SetExtent(esriRasterEnvSettingEnum.esriRasterEnvValue, m_sdemgds)
@@ -297,19 +299,21 @@ ErrHandler:
         Dim pPnt As IPoint
         Dim pGPnt As IPoint
         Do Until pFeat Is Nothing
-            pPnt = CType(pFeat.Shape, IPolyline).ToPoint
+            pPnt = New Point
+            CType(pFeat.Shape, IPolyline).QueryPoint(esriSegmentExtension.esriNoExtension, 1, True, pPnt)
             pOut = pMPFC.CreateFeature
             pOut.Shape = pPnt
             pGPnt = pOut.ShapeCopy
             pGPnt.Project(m_pGCS)
-            pOut.Value(pMPFC.FindField("POINTID")) = pOut.OID
             pOut.Value(pMPFC.FindField("GRID_CODE")) = pFeat.Value(pStm.FindField("GRID_CODE"))
             pOut.Value(pMPFC.FindField("XPR")) = pPnt.X
             pOut.Value(pMPFC.FindField("YPR")) = pPnt.Y
             pOut.Value(pMPFC.FindField("LAT")) = pGPnt.Y
             pOut.Value(pMPFC.FindField("LONG_")) = pGPnt.X
             pOut.Value(pMPFC.FindField("TYPE")) = "L"
-            pOut.Value(pMPFC.FindField("HydroID")) = 400000 + pOut.OID
+            pOut.Store()
+            pOut.Value(pMPFC.FindField("POINTID")) = pOut.Value(0)
+            pOut.Value(pMPFC.FindField("HydroID")) = 400000 + pOut.Value(0)
             pOut.Store()
             pFeat = pCur.NextFeature
         Loop
@@ -344,7 +348,7 @@ ErrHandler:
         If gxe_loadDataSelected = mxeDataLoad.mxeDataLoad_disk Then
             Dim pGxDialog As IGxDialog = New GxDialog
             Dim pEnumGx As IEnumGxObject = Nothing
-            pGxDialog.ObjectFilter = New GxFilterPolygonFeatureClasses
+            pGxDialog.ObjectFilter = New GxFilterPolygonFeatureClassesClass
             pGxDialog.DoModalOpen(frmMainForm.Handle.ToInt32, pEnumGx)
             Dim pGxO As IGxObject = pEnumGx.Next
             If Not pGxO Is Nothing Then pFC = CType(pGxO, IGxDataset).Dataset
@@ -364,7 +368,7 @@ ErrHandler:
         End If
         pDS = pFC
         strFCItm = pDS.Workspace.PathName & "\" & pDS.Name
-        If pDS.Workspace.Type = esriWorkspaceType.esriFileSystemWorkspace Then strFCItm = strFCItm & ".shp"
+        If LCase(Strings.Right(pDS.Workspace.PathName, 4)) <> ".mdb" Then strFCItm = strFCItm & ".shp"
         If FeatureClass2FeatureClass(strFCItm, m_wsnOutGDB, "Watershed") = False Then
             frmMainForm.Show()
             Exit Sub
@@ -398,8 +402,7 @@ ErrorHandler:
         gxerl = "1"
         '   the selected outlets as pour points (OutletOnly)
         pFSel.SelectionSet.Search(Nothing, False, pCursor)
-        Dim strOutlets As String = ws_uniqueFilename(m_pShapeWS.PathName, "OutletOnly", ".shp")
-        Dim pOutletFC As IFeatureClass = fc_CopyFeatures(m_pMPFL.FeatureClass, pCursor, m_pShapeWS, strOutlets)
+        Dim pOutletFC As IFeatureClass = fc_CopyFeatures(m_pMPFL.FeatureClass, pCursor, m_pFGDBWS, "OutletOnly")
         m_pOutletOnlyGDS = pOutletFC
         gxerl = "2"
         m_pWSDGDS = SaveGrid(m_pHydroOp.Watershed(m_pFDgds, pOutletFC), "Watershed")
@@ -473,8 +476,11 @@ ErrHandler:
         Dim pCur As IFeatureCursor = pStm.Update(Nothing, False)
         Dim pFeat As IFeature = pCur.NextFeature
         Dim pSubFeat As IFeature
+        Dim pCentroid As IPoint
         Do Until pFeat Is Nothing
-            pSubFeat = ExtractFeatureFromOnePoint(m_pWSDFL, CType(pFeat.Shape, IPolyline).ToPoint)
+            pCentroid = New Point
+            CType(pFeat.Shape, IPolyline).QueryPoint(esriSegmentExtension.esriNoExtension, 1, True, pCentroid)
+            pSubFeat = ExtractFeatureFromOnePoint(m_pWSDFL, pCentroid)
             If pSubFeat Is Nothing Then
                 pFeat.Value(pStm.FindField("Subbasin")) = 0
             Else
@@ -533,7 +539,6 @@ ErrHandler:
         Dim iSub As Integer
         Dim dblSlope As Double
         Dim dReach() As Double
-        Dim pCentroid As IPoint
         pCur = pWsdFC.Update(Nothing, False)
         pFeat = pCur.NextFeature
         Do Until pFeat Is Nothing
@@ -544,7 +549,8 @@ ErrHandler:
             Else
                 dReach = New Double() {m_dblCellsize, 0, 0, 0}
             End If
-            pCentroid = CType(pFeat.ShapeCopy, IArea).Centroid
+            pCentroid = New Point
+            CType(pFeat.ShapeCopy, IArea).QueryLabelPoint(pCentroid)
             pCentroid.Project(m_pGCS)
             pFeat.Value(pWsdFC.FindField("Subbasin")) = iSub
             pFeat.Value(pWsdFC.FindField("Area")) = StatValue(htElev, iSub, "COUNT") * m_dblCellArea
@@ -581,7 +587,7 @@ ErrHandler:
         Call WriteTopoReport(pWsdFC)
         Dim cn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & m_wsnOutGDB)
         cn.Open()
-        Dim cmd As New System.Data.OleDb.OleDbCommand("UPDATE MasterProgress SET DoneWSDDel = 1", cn)
+        Dim cmd As New System.Data.OleDb.OleDbCommand("UPDATE MasterProgress SET DoneWSDDel = 1, SwatIntegrate = 0", cn)
         cmd.ExecuteNonQuery()
         cn.Close()
         m_pMxDoc.UpdateContents()

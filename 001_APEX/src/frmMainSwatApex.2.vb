@@ -440,6 +440,7 @@ errhandler:
         ' Marks the watershed form as no longer open once the editor and tool references are
         ' cleared.
         bolWshdFormOpen = False
+        If frmMainSwatApexForm Is Me Then frmMainSwatApexForm = Nothing
 
     End Sub
     Private Sub frmMain_Closing(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing

@@ -499,12 +499,12 @@ Module mAGUtil
         Return System.IO.Path.GetTempPath()
     End Function
 
-    ''' <summary>Folder picker; the chosen folder comes back in strLocation.</summary>
+    ''' <summary>Folder picker; the chosen folder comes back in strLocation (with \ as the program joins paths).</summary>
     Public Function Dialogs_BrowseForBasicFolder(ByRef strLocation As String, ByVal iType As Integer) As Boolean
         Dim pDlg As New System.Windows.Forms.FolderBrowserDialog
         pDlg.SelectedPath = strLocation
         If pDlg.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Return False
-        strLocation = pDlg.SelectedPath
+        strLocation = pDlg.SelectedPath.Replace("/", "\")
         Return True
     End Function
 
@@ -516,7 +516,7 @@ Module mAGUtil
 
     ''' <summary>
     ''' Picks or names a personal geodatabase (.mdb; it need not exist yet); the chosen path
-    ''' comes back in strLocation.
+    ''' comes back in strLocation (with \ as the program joins paths).
     ''' </summary>
     Public Function Dialogs_BrowseToPickData(ByRef strLocation As String, ByVal eType As mshDATATYPE_OPENLAYER) As Boolean
         Dim pDlg As New System.Windows.Forms.SaveFileDialog
@@ -526,7 +526,7 @@ Module mAGUtil
         pDlg.CheckFileExists = False
         If System.IO.Directory.Exists(strLocation) Then pDlg.InitialDirectory = strLocation
         If pDlg.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Return False
-        strLocation = pDlg.FileName
+        strLocation = pDlg.FileName.Replace("/", "\")
         Return True
     End Function
 

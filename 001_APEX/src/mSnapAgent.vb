@@ -129,7 +129,7 @@ Module mSnapAgent
 			If Not feat Is Nothing Then
 				' Field 0 is used as the FID. Str pads non-negative numbers with a space, so 12
 				' becomes "FID= 12".
-				pQFilter.WhereClause = "FID=" & Str(feat.Value(0))
+				pQFilter.WhereClause = feat.Fields.Field(0).Name & "=" & Str(feat.Value(0))
                 ' Redefine always replaces the selection. Select adds to it only when OnlyOne is
                 ' False. Any other button selects nothing but still returns True.
                 If gxe_btnIDClicked = mxeBTN.mxeBTN_redefine Then

@@ -61,12 +61,12 @@ Public Class frmHerdEdit
         lstID_HD.DataSource = bsHerd
         lstID_HD.DisplayMember = "Owner"
         ' Both lists use bsHerd, so selecting in either moves the same current row for every bound
-        ' control.
-        lstID_HD.DataBindings.Add("Text", bsHerd, "ID_HD")
+        ' control. Each list's text is bound to the column it shows.
+        lstID_HD.DataBindings.Add("Text", bsHerd, "Owner")
 
         lstID_HD2.DataSource = bsHerd
         lstID_HD2.DisplayMember = "ID_OWHD"
-        lstID_HD2.DataBindings.Add("Text", bsHerd, "ID_HD")
+        lstID_HD2.DataBindings.Add("Text", bsHerd, "ID_OWHD")
 
         'bind each textbox
         txtOWNER.DataBindings.Add("Text", bsHerd, "Owner")

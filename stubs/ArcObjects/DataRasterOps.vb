@@ -684,7 +684,8 @@ Namespace Global.ESRI.ArcGIS.GeoAnalyst
 
         Private Function Apply(ByVal src As Global.ESRI.ArcGIS.Geodatabase.Grid, ByVal ranges As List(Of Double()), ByVal missingToNoData As Boolean) As Global.ESRI.ArcGIS.Geodatabase.Grid
             Dim allInt As Boolean = ranges.All(Function(x) x(2) = Math.Floor(x(2)))
-            Dim g As Global.ESRI.ArcGIS.Geodatabase.Grid = src.Blank(allInt AndAlso (missingToNoData OrElse src.IsInt))
+            ' Reclassed rasters are integer rasters when the new values are whole numbers (values kept are read as whole numbers).
+            Dim g As Global.ESRI.ArcGIS.Geodatabase.Grid = src.Blank(allInt)
             For i As Integer = 0 To src.V.Length - 1
                 Dim v As Double = src.V(i)
                 If Double.IsNaN(v) Then Continue For

@@ -346,7 +346,7 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
                     If s Is Nothing Then Continue For
                     Dim ok As Boolean
                     Select Case sf.SpatialRel
-                        Case esriSpatialRelEnum.esriSpatialRelWithin : ok = GeoUtil.Within(s, g)
+                        Case esriSpatialRelEnum.esriSpatialRelWithin : ok = GeoUtil.Within(g, s)
                         Case Else : ok = GeoUtil.Intersects(s, g)
                     End Select
                     If ok Then keep.Add(r)
@@ -778,7 +778,10 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
                     Dim f As IField = part.Store.Fields.Field(i)
                     Dim t As esriFieldType = f.Type
                     If t = esriFieldType.esriFieldTypeOID AndAlso part IsNot dest Then t = esriFieldType.esriFieldTypeInteger
-                    st.Fields.AddField(Field.Make(part.TableName & "." & f.Name, t, f.Length))
+                    Dim jf As Field = Field.Make(part.TableName & "." & f.Name, t, f.Length)
+                    ' The fields of a raster's attribute table (Rowid, VALUE, COUNT) show as "<grid>.vat:<field>".
+                    If part Is dest AndAlso part.Store.Fields.FieldCount > 0 AndAlso part.Store.Fields.Field(0).Name = "Rowid" Then jf.AliasName = LCase(part.TableName) & ".vat:" & f.Name
+                    st.Fields.AddField(jf)
                 Next
             Next
             st.Setup(esriGeometryType.esriGeometryNull, "", 0)

@@ -17,6 +17,7 @@ Namespace Global.Scripting
         Function Exists(ByVal Key As Object) As Boolean
         Sub Remove(ByVal Key As Object)
         Sub RemoveAll()
+        Default ReadOnly Property Item(ByVal Key As Object) As Object
     End Interface
 
     ' Keys keep the order they were added in; numbers of any type with the same value are the same key.
@@ -44,6 +45,12 @@ Namespace Global.Scripting
         Public Function Exists(ByVal Key As Object) As Boolean Implements IDictionary.Exists
             Return items.ContainsKey(Key)
         End Function
+
+        Default Public ReadOnly Property Item(ByVal Key As Object) As Object Implements IDictionary.Item
+            Get
+                Return items(Key)
+            End Get
+        End Property
 
         Public Function Keys() As Object()
             Return keyList.ToArray()

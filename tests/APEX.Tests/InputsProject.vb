@@ -91,9 +91,22 @@ Public NotInheritable Class InputsProject
         Return tb.Select()
     End Function
 
-    ''' <summary>The menu item of a command as the host shows it (menus of the toolbar, then the customize list).</summary>
+    ''' <summary>
+    ''' The command as the host shows it: an item of the toolbar's menus, else an entry of the customize list (where
+    ''' the single edit commands are).
+    ''' </summary>
     Public Function Command(ByVal progId As String) As ESRI.ArcGIS.SystemUI.ICommand
-        Return CType(Host.FindCommand(progId), ESRI.ArcGIS.SystemUI.ICommand)
+        Dim menus As New Queue(Of HostMenu)(Host.RootMenus())
+        While menus.Count > 0
+            For Each it As HostMenuItem In menus.Dequeue().Items
+                If it.SubMenu IsNot Nothing Then menus.Enqueue(it.SubMenu)
+                If String.Equals(it.ProgId, progId, StringComparison.OrdinalIgnoreCase) AndAlso it.Item IsNot Nothing Then Return CType(it.Item.Command, ESRI.ArcGIS.SystemUI.ICommand)
+            Next
+        End While
+        For Each item As ESRI.ArcGIS.Framework.CommandItem In Host.CommandsByCategory().Values.SelectMany(Function(l) l)
+            If String.Equals(item.ID, progId, StringComparison.OrdinalIgnoreCase) Then Return CType(item.Command, ESRI.ArcGIS.SystemUI.ICommand)
+        Next
+        Throw New Exception(progId & " is not in the host's menus or customize list")
     End Function
 
     ''' <summary>
@@ -121,9 +134,10 @@ Public NotInheritable Class InputsProject
                                            f.BeginInvoke(New MethodInvoker(Sub()
                                                                                Try
                                                                                    dialog(f)
+                                                                                   If f.Visible Then Throw New Exception(f.Name & " stayed open")
                                                                                Catch ex As Exception
                                                                                    If failure Is Nothing Then failure = ex
-                                                                                   f.Close()
+                                                                                   f.Dispose()
                                                                                End Try
                                                                            End Sub))
                                        End If
@@ -136,6 +150,10 @@ Public NotInheritable Class InputsProject
         Finally
             timer.Stop()
             timer.Dispose()
+            ' A closed modal form is not disposed; left to the finalizer at the end of the run it fails there.
+            For Each f As Form In seen
+                f.Dispose()
+            Next
         End Try
         If failure IsNot Nothing Then Throw New Exception(progId & ": " & failure.ToString() & vbLf & String.Join(vbLf, messages))
         Return messages
@@ -207,6 +225,26 @@ Public NotInheritable Class InputsProject
                                  End If
                              End Sub, answer)
     End Function
+
+    ''' <summary>
+    ''' Types into a box and moves on, as a user does: the text is set, then the box's Leave handlers run (the
+    ''' editors' range checks) and its validation pushes the text into the bound row.
+    ''' </summary>
+    Public Shared Sub TypeInto(ByVal c As Control, ByVal text As String)
+        c.Text = text
+        Raise(c, "OnLeave", EventArgs.Empty)
+        Raise(c, "OnValidating", New System.ComponentModel.CancelEventArgs())
+        Raise(c, "OnValidated", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Clicks a check box or option as a user does (Mono raises CheckStateChanged only for a click).</summary>
+    Public Shared Sub UserClick(ByVal c As Control)
+        Raise(c, "OnClick", EventArgs.Empty)
+    End Sub
+
+    Private Shared Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
+        c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Type() {e.GetType()}, Nothing).Invoke(c, New Object() {e})
+    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Host.Shutdown()

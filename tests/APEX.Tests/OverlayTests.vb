@@ -7,10 +7,10 @@ Imports ESRI.ArcGIS.DataSourcesFile
 ''' <summary>
 ''' Test helper for jobs 12-14 (land use/soil/slope overlay, define subareas, subarea reports): the host started and a
 ''' delineated project in a temporary folder (project database with MasterProgress, raster database with the subarea
-''' raster Watershed, Slope and ClipDem), plus the land use and soil class grids with their join tables as the land use
+''' raster Watershed, Slope and ClipDem), plus the land use and soil grids with their join tables as the land use
 ''' and soil steps leave them in Watershed\Grid. 4 x 4 cells of 100 m (1 ha): subarea 1 = columns 0-1, 2 = columns 2-3;
-''' land use 11 (CORN) but row 3 = 21 (PAST); soil 2 (SOILB) in column 3 and in cells (0,1) (1,1) (0,2), else 1
-''' (SOILA); slope 2 % but row 3 = 8 %.
+''' land use 21 (USGS: CORN) but row 3 = 22 (PAST); soil 2 (USERCLAY) in column 3 and in cells (0,1) (1,1) (0,2),
+''' else 1 (USERLOAM); slope 2 % but row 3 = 8 %.
 ''' </summary>
 Public NotInheritable Class OverlayProject
     Implements IDisposable
@@ -34,10 +34,8 @@ Public NotInheritable Class OverlayProject
              "INSERT INTO GDB_Raster VALUES ('Watershed', '" & Grid("1 1 2 2", "1 1 2 2", "1 1 2 2", "1 1 2 2") & "')",
              "INSERT INTO GDB_Raster VALUES ('Slope', '" & Grid("2.0 2.0 2.0 2.0", "2.0 2.0 2.0 2.0", "2.0 2.0 2.0 2.0", "8.0 8.0 8.0 8.0") & "')",
              "INSERT INTO GDB_Raster VALUES ('ClipDem', '" & Grid("300 300 300 300", "300 300 300 300", "300 300 300 300", "300 300 300 300") & "')")
-        ClassGrid("LandUse1", "LUArea1.dbf", "LUSwat", New Dictionary(Of Integer, String) From {{11, "CORN"}, {21, "PAST"}},
-                  "11 11 11 11", "11 11 11 11", "11 11 11 11", "21 21 21 21")
-        ClassGrid("LandSoils1", "SoilsArea1.dbf", "Soil", New Dictionary(Of Integer, String) From {{1, "SOILA"}, {2, "SOILB"}},
-                  "1 2 2 2", "1 2 1 2", "1 1 1 2", "1 1 1 2")
+        ClassGrid("LandUse1", "LUArea1.dbf", New String() {"ObjectID", "Areaper", "LUSwat"}, "21 21 21 21", "21 21 21 21", "21 21 21 21", "22 22 22 22")
+        ClassGrid("LandSoils1", "SoilsArea1.dbf", New String() {"ObjectID", "Areaper", "Stmuid", "Muid", "Seqn", "S5id", "Name", "Soil"}, "1 2 2 2", "1 2 1 2", "1 1 1 2", "1 1 1 2")
         ' The project opened as part 1 opens it (mSWMain.OpenProject).
         Dim apex As Assembly = AppDomain.CurrentDomain.GetAssemblies().First(Function(a) a.GetName().Name = "APEX")
         Assert.True(CBool(apex.GetType("APEX.mSWMain").GetMethod("OpenProject").Invoke(Nothing, New Object() {Db})))
@@ -54,29 +52,77 @@ Public NotInheritable Class OverlayProject
         Return "ncols 4" & vbLf & "nrows 4" & vbLf & "xllcorner 0" & vbLf & "yllcorner 0" & vbLf & "cellsize 100" & vbLf & "NODATA_value -9999" & vbLf & String.Join(vbLf, rows) & vbLf
     End Function
 
-    ''' <summary>A class grid in Watershed\Grid and its join table (ObjectID = Rowid of the grid's attribute table, class field).</summary>
-    Public Sub ClassGrid(ByVal name As String, ByVal joinTable As String, ByVal field As String, ByVal classes As Dictionary(Of Integer, String), ByVal ParamArray rows() As String)
+    ''' <summary>
+    ''' A class grid in Watershed\Grid and its join table as the land use and soil steps make them (ObjectID = Rowid of
+    ''' the grid's attribute table, Areaper = share of the cells in %, the other fields empty).
+    ''' </summary>
+    Public Sub ClassGrid(ByVal name As String, ByVal joinTable As String, ByVal fields() As String, ByVal ParamArray rows() As String)
         Directory.CreateDirectory(Path.Combine(GridFolder.Replace("\", "/"), name))
         File.WriteAllText(Path.Combine(GridFolder.Replace("\", "/"), name, "grid.asc"), Grid(rows))
         Dim ws As IFeatureWorkspace = CType(New ShapefileWorkspaceFactory().OpenFromFile(GridFolder, 0), IFeatureWorkspace)
-        Dim vat As ITable = CType(CType(ws, ESRI.ArcGIS.DataSourcesRaster.IRasterWorkspace).OpenRasterDataset(name).CreateDefaultRaster(), ESRI.ArcGIS.DataSourcesRaster.IRasterBandCollection).Item(0).AttributeTable
+        Dim vat As ITable = CType(CType(New ESRI.ArcGIS.DataSourcesRaster.RasterWorkspaceFactory().OpenFromFile(GridFolder, 0), ESRI.ArcGIS.DataSourcesRaster.IRasterWorkspace).OpenRasterDataset(name).CreateDefaultRaster(), ESRI.ArcGIS.DataSourcesRaster.IRasterBandCollection).Item(0).AttributeTable
         Dim flds As IFieldsEdit = New Fields()
-        For Each f As String() In New String()() {New String() {"ObjectID", "I"}, New String() {"Areaper", "D"}, New String() {field, "S"}}
+        For Each f As String In fields
             Dim fe As IFieldEdit = New Field()
-            fe.Name_2 = f(0)
-            fe.Type_2 = If(f(1) = "I", esriFieldType.esriFieldTypeInteger, If(f(1) = "D", esriFieldType.esriFieldTypeDouble, esriFieldType.esriFieldTypeString))
+            fe.Name_2 = f
+            fe.Type_2 = If(f = "ObjectID", esriFieldType.esriFieldTypeInteger, If(f = "Areaper", esriFieldType.esriFieldTypeDouble, esriFieldType.esriFieldTypeString))
             flds.AddField(fe)
         Next
+        If File.Exists(Path.Combine(GridFolder.Replace("\", "/"), joinTable)) Then CType(ws.OpenTable(joinTable), IDataset).Delete()
         Dim t As ITable = ws.CreateTable(joinTable, flds, Nothing, Nothing, "")
         Dim cur As ICursor = vat.Search(Nothing, False)
         Dim r As IRow = cur.NextRow()
         Do Until r Is Nothing
             Dim nr As IRow = t.CreateRow()
             nr.Value(t.FindField("ObjectID")) = r.Value(vat.FindField("Rowid"))
-            nr.Value(t.FindField(field)) = classes(CInt(r.Value(vat.FindField("VALUE"))))
+            nr.Value(t.FindField("Areaper")) = CInt(r.Value(vat.FindField("COUNT"))) / 16.0 * 100
             nr.Store()
             r = cur.NextRow()
         Loop
+    End Sub
+
+    ''' <summary>The grid as a map layer joined to its table, as the land use and soil steps leave it (frmChoose0).</summary>
+    Public Sub AddJoinedLayer(ByVal name As String, ByVal joinTable As String)
+        Dim lyr As ESRI.ArcGIS.Carto.IRasterLayer = New ESRI.ArcGIS.Carto.RasterLayer()
+        lyr.CreateFromDataset(CType(New ESRI.ArcGIS.DataSourcesRaster.RasterWorkspaceFactory().OpenFromFile(GridFolder, 0), ESRI.ArcGIS.DataSourcesRaster.IRasterWorkspace).OpenRasterDataset(name))
+        CType(Host.Application, ESRI.ArcGIS.Framework.IApplication).Document.AddLayer(lyr)
+        Dim t As ITable = CType(New ShapefileWorkspaceFactory().OpenFromFile(GridFolder, 0), IFeatureWorkspace).OpenTable(joinTable)
+        Dim apex As Assembly = AppDomain.CurrentDomain.GetAssemblies().First(Function(a) a.GetName().Name = "APEX")
+        apex.GetType("APEX.LULSfunctions").GetMethod("JoinTables").Invoke(Nothing, New Object() {lyr, t, "ObjectID"})
+    End Sub
+
+    ''' <summary>The subarea polygons (feature class watershed of the project database): subarea 1 x 0-200, 2 x 200-400 (y 0-400), moved by dx.</summary>
+    Public Sub AddWatershedPolygons(Optional ByVal dx As Double = 0)
+        Dim ws As IFeatureWorkspace = CType(New ESRI.ArcGIS.DataSourcesGDB.AccessWorkspaceFactory().OpenFromFile(Db, 0), IFeatureWorkspace)
+        Dim flds As IFieldsEdit = New Fields()
+        Dim fe As IFieldEdit = New Field()
+        fe.Name_2 = "OBJECTID"
+        fe.Type_2 = esriFieldType.esriFieldTypeOID
+        flds.AddField(fe)
+        fe = New Field()
+        fe.Name_2 = "Shape"
+        fe.Type_2 = esriFieldType.esriFieldTypeGeometry
+        Dim gd As IGeometryDefEdit = New GeometryDef()
+        gd.GeometryType_2 = ESRI.ArcGIS.Geometry.esriGeometryType.esriGeometryPolygon
+        fe.GeometryDef_2 = gd
+        flds.AddField(fe)
+        fe = New Field()
+        fe.Name_2 = "GRIDCODE"
+        fe.Type_2 = esriFieldType.esriFieldTypeInteger
+        flds.AddField(fe)
+        Dim fc As IFeatureClass = ws.CreateFeatureClass("watershed", flds, Nothing, Nothing, esriFeatureType.esriFTSimple, "Shape", "")
+        For n As Integer = 1 To 2
+            Dim poly As ESRI.ArcGIS.Geometry.IPointCollection = New ESRI.ArcGIS.Geometry.Polygon()
+            For Each xy As Double() In New Double()() {New Double() {0, 0}, New Double() {0, 400}, New Double() {200, 400}, New Double() {200, 0}, New Double() {0, 0}}
+                Dim pt As ESRI.ArcGIS.Geometry.IPoint = New ESRI.ArcGIS.Geometry.Point()
+                pt.PutCoords(xy(0) + (n - 1) * 200 + dx, xy(1))
+                poly.AddPoint(pt)
+            Next
+            Dim feat As IFeature = fc.CreateFeature()
+            feat.Shape = CType(poly, ESRI.ArcGIS.Geometry.IGeometry)
+            feat.Value(fc.FindField("GRIDCODE")) = n
+            feat.Store()
+        Next
     End Sub
 
     Public Shared Sub Exec(ByVal db As String, ByVal ParamArray sql() As String)
@@ -101,6 +147,16 @@ Public NotInheritable Class OverlayProject
         Return tb.Select()
     End Function
 
+    ''' <summary>The rows of a query on the project database, each as its values joined by blanks.</summary>
+    Public Function Lines(ByVal sql As String) As String()
+        Return Rows(sql).Select(Function(r) String.Join(" ", r.ItemArray.Select(Function(o) Convert.ToString(o, Globalization.CultureInfo.InvariantCulture)))).ToArray()
+    End Function
+
+    Public Shared Function GetGlobal(ByVal name As String) As Object
+        Dim apex As Assembly = AppDomain.CurrentDomain.GetAssemblies().First(Function(a) a.GetName().Name = "APEX")
+        Return apex.GetType("APEX.mGlobals").GetField(name).GetValue(Nothing)
+    End Function
+
     Public Shared Sub SetGlobal(ByVal name As String, ByVal value As Object)
         Dim apex As Assembly = AppDomain.CurrentDomain.GetAssemblies().First(Function(a) a.GetName().Name = "APEX")
         apex.GetType("APEX.mGlobals").GetField(name).SetValue(Nothing, value)
@@ -114,8 +170,11 @@ Public NotInheritable Class OverlayProject
         Return CType(Host.FindCommand(progId), ESRI.ArcGIS.SystemUI.ICommand)
     End Function
 
-    ''' <summary>Clicks a command; its modal forms go to <paramref name="dialog"/> (from their own message loop), message boxes are answered OK. Returns their texts.</summary>
-    Public Function Click(ByVal progId As String, ByVal dialog As Action(Of Form)) As List(Of String)
+    ''' <summary>
+    ''' Clicks a command; its modal forms go to <paramref name="dialog"/> (from their own message loop), message boxes are
+    ''' answered by <paramref name="answer"/> (OK when none). Returns their texts.
+    ''' </summary>
+    Public Function Click(ByVal progId As String, ByVal dialog As Action(Of Form), Optional ByVal answer As Func(Of String, DialogResult) = Nothing) As List(Of String)
         Dim failure As Exception = Nothing
         Dim messages As New List(Of String)
         Dim seen As New HashSet(Of Form)
@@ -126,7 +185,7 @@ Public NotInheritable Class OverlayProject
                                        Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                        If text IsNot Nothing Then
                                            messages.Add(CStr(text.GetValue(f)))
-                                           f.DialogResult = DialogResult.OK
+                                           f.DialogResult = If(answer Is Nothing, DialogResult.OK, answer(CStr(text.GetValue(f))))
                                        ElseIf seen.Add(f) Then
                                            f.BeginInvoke(New MethodInvoker(Sub()
                                                                                Try
@@ -147,29 +206,70 @@ Public NotInheritable Class OverlayProject
             timer.Stop()
             timer.Dispose()
         End Try
-        If failure IsNot Nothing Then Throw New Exception(progId & ": " & failure.ToString() & vbLf & String.Join(vbLf, messages))
+        If failure IsNot Nothing Then Throw New Exception(progId & ": " & String.Join(" | ", messages) & vbLf & failure.ToString())
         Return messages
     End Function
 
     ''' <summary>
-    ''' Land use and soils marked reclassified (their grids and join tables are in place), two slope classes
-    ''' (0-5, 5-9999) reclassified on the Slope tab, then Overlay.
+    ''' The grids on the map as frmChoose0 leaves them (joined to their tables), then the land use step: by VALUE,
+    ''' looked up in the USGS table (frmChoose2), reclassified. Returns the look-up form when it stays open.
     ''' </summary>
-    Public Function Overlay() As List(Of String)
+    Public Function LandUse(ByVal f As Form) As Form
+        AddJoinedLayer("LandUse1", "LUArea1.dbf")
+        AddJoinedLayer("LandSoils1", "SoilsArea1.dbf")
+        SetGlobal("sTableLUJoinName", "LUArea1.dbf")
+        SetGlobal("sLandUseLyrName", "ApexLandUseClass(LandUse1)")
+        SetGlobal("sTableLSJoinName", "SoilsArea1.dbf")
+        SetGlobal("sLandSoilLyrName", "ApexSoilClass(LandSoils1)")
+        Ctl(Of Label)(f, "lblLUGrid").Text = GridFolder & "\LandUse1"
+        Ctl(Of Label)(f, "lblSoilsGrid").Text = GridFolder & "\LandSoils1"
+        Ctl(Of TabControl)(f, "SSTabl1").SelectedTab = Ctl(Of TabPage)(f, "TabLandUse")
+        Ctl(Of ComboBox)(f, "cmbGFields").Items.Add("VALUE")
+        Ctl(Of ComboBox)(f, "cmbGFields").SelectedItem = "VALUE"
+        Ctl(Of Button)(f, "cmdOK5").PerformClick()
+        Ctl(Of Button)(f, "cmdLookUpLU").PerformClick()
+        Dim lookUp As Form = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "frmChoose2")
+        Ctl(Of RadioButton)(lookUp, "optUSGS").Checked = True
+        Ctl(Of Button)(lookUp, "cmdOK4").PerformClick()
+        Ctl(Of Button)(f, "cmdReclassify").PerformClick()
+        Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Name = "frmChoose2")
+    End Function
+
+    ''' <summary>The soil step: by VALUE, option Name, the names USERLOAM and USERCLAY typed in, reclassified.</summary>
+    Public Sub Soils(ByVal f As Form)
+        Ctl(Of TabControl)(f, "SSTabl1").SelectedTab = Ctl(Of TabPage)(f, "TabSoilData")
+        Ctl(Of ComboBox)(f, "cmbGFields2").Items.Add("VALUE")
+        Ctl(Of ComboBox)(f, "cmbGFields2").SelectedItem = "VALUE"
+        Ctl(Of Button)(f, "cmdOK6").PerformClick()
+        Ctl(Of RadioButton)(f, "optName").PerformClick()
+        Dim grid As Object = Ctl(Of Control)(f, "FlexGridSoils")
+        grid.set_TextMatrix(1, 2, "USERLOAM")
+        grid.set_TextMatrix(2, 2, "USERCLAY")
+        Ctl(Of Button)(f, "cmdReclassify2").PerformClick()
+    End Sub
+
+    ''' <summary>The slope step: two classes, 0-5 and 5-9999.</summary>
+    Public Sub Slope(ByVal f As Form)
+        Ctl(Of TabControl)(f, "SSTabl1").SelectedTab = Ctl(Of TabPage)(f, "TabSlope")
+        Ctl(Of RadioButton)(f, "optMulti").PerformClick()
+        Ctl(Of ComboBox)(f, "cboClasses").SelectedItem = "2"
+        Ctl(Of ComboBox)(f, "cboClass").SelectedIndex = 0
+        Ctl(Of TextBox)(f, "txtUpLimit").Text = "5"
+        Ctl(Of Button)(f, "cmdAdd").PerformClick()
+        Ctl(Of Button)(f, "cmdReclassSlp").PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Land use, soils and slope, then Overlay. <paramref name="beforeOverlay"/> may change the project before the
+    ''' overlay runs.
+    ''' </summary>
+    Public Function Overlay(Optional ByVal beforeOverlay As Action = Nothing) As List(Of String)
         Return Click("APEX.comApexLuSoils", Sub(f)
-                                                 Ctl(Of Label)(f, "lblLUGrid").Text = GridFolder & "\LandUse1"
-                                                 Ctl(Of Label)(f, "lblSoilsGrid").Text = GridFolder & "\LandSoils1"
-                                                 SetGlobal("sTableLUJoinName", "LUArea1.dbf")
-                                                 SetGlobal("sTableLSJoinName", "SoilsArea1.dbf")
-                                                 f.GetType().GetField("bReclassLU").SetValue(f, True)
-                                                 f.GetType().GetField("bReclassLS").SetValue(f, True)
-                                                 Ctl(Of RadioButton)(f, "optMulti").PerformClick()
-                                                 Ctl(Of ComboBox)(f, "cboClasses").SelectedItem = "2"
-                                                 Ctl(Of ComboBox)(f, "cboClass").SelectedItem = "1"
-                                                 Ctl(Of TextBox)(f, "txtUpLimit").Text = "5"
-                                                 Ctl(Of Button)(f, "cmdAdd").PerformClick()
-                                                 Ctl(Of Button)(f, "cmdReclassSlp").PerformClick()
-                                                 Assert.True(Ctl(Of Button)(f, "cmdOverlay").Enabled)
+                                                 LandUse(f)
+                                                 Soils(f)
+                                                 Slope(f)
+                                                 Assert.True(Ctl(Of Button)(f, "cmdOverlay").Enabled, "Overlay is not enabled")
+                                                 If beforeOverlay IsNot Nothing Then beforeOverlay()
                                                  Ctl(Of Button)(f, "cmdOverlay").PerformClick()
                                              End Sub)
     End Function
@@ -189,18 +289,20 @@ Public Class OverlayTests
         Using p As New OverlayProject()
             Dim msgs As List(Of String) = p.Overlay()
             Assert.Contains("Overlay completed!", msgs)
-            Dim unc As String() = p.Rows("SELECT SUBBASIN, uncomb, AREA FROM uncomb ORDER BY SUBBASIN, uncomb").Select(Function(r) r(0) & " " & r(1) & " " & CDbl(r(2))).ToArray()
-            Assert.Equal(New String() {"1 CORN_SOILA_0-5 4", "1 CORN_SOILB_0-5 2", "1 PAST_SOILA_5-9999 2",
-                                       "2 CORN_SOILA_0-5 2", "2 CORN_SOILB_0-5 4", "2 PAST_SOILA_5-9999 1", "2 PAST_SOILB_5-9999 1"}, unc)
+            Dim unc As String() = p.Lines("SELECT SUBBASIN, uncomb, AREA FROM uncomb ORDER BY SUBBASIN, uncomb")
+            Assert.Equal(New String() {"1 CORN_USERCLAY_0-5 2", "1 CORN_USERLOAM_0-5 4", "1 PAST_USERLOAM_5-9999 2",
+                                       "2 CORN_USERCLAY_0-5 4", "2 CORN_USERLOAM_0-5 2", "2 PAST_USERCLAY_5-9999 1", "2 PAST_USERLOAM_5-9999 1"}, unc)
             For Each t As String In New String() {"hru_temp", "hrus"}
-                Dim h As String() = p.Rows("SELECT SUBBASIN, LANDUSE, SOIL, SLP FROM " & t & " ORDER BY SUBBASIN").Select(Function(r) r(0) & " " & r(1) & " " & r(2) & " " & r(3)).ToArray()
-                Assert.Equal(New String() {"1 CORN SOILA 0-5", "2 CORN SOILB 0-5"}, h)
+                Dim h As String() = p.Lines("SELECT SUBBASIN, LANDUSE, SOIL, SLP FROM " & t & " ORDER BY SUBBASIN")
+                Assert.Equal(New String() {"1 CORN USERLOAM 0-5", "2 CORN USERCLAY 0-5"}, h)
             Next
-            Assert.Equal(New String() {"0-5", "5-9999"}, p.Rows("SELECT SlopeName FROM slope ORDER BY SlopeLo").Select(Function(r) CStr(r(0))).ToArray())
-            Assert.Equal(2L, CLng(p.Rows("SELECT NumLuClasses FROM MasterProgress")(0)(0)))
+            Assert.Equal(New String() {"0-5", "5-9999"}, p.Lines("SELECT SlopeName FROM slope ORDER BY SlopeLo"))
+            Assert.Equal(New String() {"2"}, p.Lines("SELECT NumLuClasses FROM MasterProgress"))
+            ' The soil option the input part's soil step reads.
+            Assert.Equal("name", OverlayProject.GetGlobal("sSoilOption"))
             Dim report As String = File.ReadAllText(p.Folder.Replace("\", "/") & "/Watershed/text/LandUseSoilsReport.txt")
             Assert.Contains("Subarea 2", report)
-            Assert.Contains("SOILB", report)
+            Assert.Contains("USERCLAY", report)
             ' Subarea reports are enabled by the land use classes and list the overlay report.
             Assert.True(p.Command("APEX.cmdSaReports1").Enabled)
             Dim items As New List(Of String)
@@ -218,7 +320,7 @@ Public Class OverlayTests
                                                                         OverlayProject.Ctl(Of Button)(f, "cmdOk").PerformClick()
                                                                     End Sub)
             Assert.Contains("Subareas defined.", msgs)
-            Assert.Equal(New String() {"1 CORN SOILA 0-5", "2 CORN SOILB 0-5"}, p.Rows("SELECT SUBBASIN, LANDUSE, SOIL, SLP FROM hrus ORDER BY SUBBASIN").Select(Function(r) r(0) & " " & r(1) & " " & r(2) & " " & r(3)).ToArray())
+            Assert.Equal(New String() {"1 CORN USERLOAM 0-5", "2 CORN USERCLAY 0-5"}, p.Lines("SELECT SUBBASIN, LANDUSE, SOIL, SLP FROM hrus ORDER BY SUBBASIN"))
             ' User-defined: subarea 1 takes pasture on its slope class 5-9999.
             msgs = p.Click("APEX.comApexSA", Sub(f)
                                                  OverlayProject.Ctl(Of RadioButton)(f, "optUser").Checked = True
@@ -229,9 +331,108 @@ Public Class OverlayTests
                                                  OverlayProject.Ctl(Of Button)(f, "cmdOk").PerformClick()
                                              End Sub)
             Assert.Contains("Subarea successfully updated.", msgs)
-            Assert.Equal(New String() {"1 PAST SOILA 5-9999", "2 CORN SOILB 0-5"}, p.Rows("SELECT SUBBASIN, LANDUSE, SOIL, SLP FROM hrus ORDER BY SUBBASIN").Select(Function(r) r(0) & " " & r(1) & " " & r(2) & " " & r(3)).ToArray())
+            Assert.Equal(New String() {"1 PAST USERLOAM 5-9999", "2 CORN USERCLAY 0-5"}, p.Lines("SELECT SUBBASIN, LANDUSE, SOIL, SLP FROM hrus ORDER BY SUBBASIN"))
             Dim report As String = File.ReadAllText(p.Folder.Replace("\", "/") & "/Watershed/text/SubareaLandUseSoilsReport.txt")
             Assert.Contains("PAST", report)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LandUseMissingFromTheLookUpIsNotClassified()
+        Using p As New OverlayProject()
+            p.ClassGrid("LandUse1", "LUArea1.dbf", New String() {"ObjectID", "Areaper", "LUSwat"}, "21 21 21 21", "21 21 21 21", "99 99 99 99", "22 22 22 22")
+            Dim stillOpen As Form = Nothing
+            Dim msgs As List(Of String) = p.Click("APEX.comApexLuSoils", Sub(f)
+                                                                               stillOpen = p.LandUse(f)
+                                                                               If stillOpen IsNot Nothing Then stillOpen.Close()
+                                                                           End Sub)
+            ' The look-up finds no crop for 99: it says so and stays open; Reclassify finds the class undefined.
+            Assert.Contains("The land cover:  is not found in the crop database. Please fix and try again.", msgs)
+            Assert.NotNull(stillOpen)
+            Assert.Contains(msgs, Function(m) m.StartsWith("The grid value 99 has not been defined."))
+            Assert.DoesNotContain("Land use reclassify completed!", msgs)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SoilsWithoutTheSoilTableAreNotClassified()
+        Using p As New OverlayProject()
+            OverlayProject.Exec(p.Folder & "\APEX.mdb", "DROP TABLE usersoil")
+            Dim msgs As List(Of String) = p.Click("APEX.comApexLuSoils", Sub(f)
+                                                                               p.LandUse(f)
+                                                                               p.Soils(f)
+                                                                           End Sub)
+            Assert.Contains("Land use reclassify completed!", msgs)
+            Assert.DoesNotContain("Soils reclassify completed!", msgs)
+            Assert.Contains(msgs, Function(m) m.Contains("usersoil"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OverlayOfAGridOutsideTheSubareasIsRefused()
+        Using p As New OverlayProject()
+            ' The soil grid moved away from the subareas after its classification.
+            Dim msgs As List(Of String) = p.Overlay(Sub() File.WriteAllText(p.GridFolder.Replace("\", "/") & "/LandSoils1/grid.asc",
+                                                                            OverlayProject.Grid("1 2 2 2", "1 2 1 2", "1 1 1 2", "1 1 1 2").Replace("xllcorner 0", "xllcorner 5000")))
+            Assert.Contains("The land use, soil and slope grids do not overlap the subareas.", msgs)
+            Assert.Empty(p.Rows("SELECT name FROM sqlite_master WHERE name = 'uncomb'"))
+            Assert.Equal(New String() {"0"}, p.Lines("SELECT NumLuClasses FROM MasterProgress"))
+            Assert.False(p.Command("APEX.cmdSaReports1").Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SoilGridWithNoCellInTheWatershedIsNotLoaded()
+        Using p As New OverlayProject()
+            p.AddWatershedPolygons()
+            ' The US STATSGO grid of the soils database: its cells (10000 km) hold no cell centre inside the subareas.
+            Dim msgs As List(Of String) = p.Click("APEX.comApexLuSoils", Sub(f)
+                                                                               OverlayProject.Ctl(Of TabControl)(f, "SSTabl1").SelectedTab = OverlayProject.Ctl(Of TabPage)(f, "TabSoilData")
+                                                                               OverlayProject.Ctl(Of Button)(f, "cmdOpen4").PerformClick()
+                                                                               Dim choose As Form = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "frmChoose0")
+                                                                               OverlayProject.Ctl(Of RadioButton)(choose, "optStatsgo").Checked = True
+                                                                               OverlayProject.Ctl(Of Button)(choose, "cmdOpen2").PerformClick()
+                                                                               If Not choose.IsDisposed Then choose.Close()
+                                                                           End Sub)
+            Assert.Contains("There is no overlap with the watershed grid", msgs)
+            Assert.False(Directory.Exists(p.GridFolder.Replace("\", "/") & "/LandSoils"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LandUseGridFromDiskIsClippedToTheWatershedAndTabulated()
+        Using p As New OverlayProject()
+            p.AddWatershedPolygons()
+            Dim src As String = p.Folder.Replace("\", "/") & "/src/lugrid"
+            Directory.CreateDirectory(src)
+            File.WriteAllText(src & "/grid.asc", OverlayProject.Grid("21 21 21 21", "21 21 21 21", "21 21 21 21", "22 22 22 22"))
+            ' The catalog dialog opens where it was last left: on the grid.
+            GetType(ESRI.ArcGIS.CatalogUI.GxDialog).GetField("s_lastFolder", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, src)
+            Dim rows As New List(Of String)
+            Dim msgs As List(Of String) = p.Click("APEX.comApexLuSoils",
+                Sub(f)
+                    If f.Name <> "frmLULS" Then
+                        ' The folder picker of the catalog dialog: OK on the grid.
+                        f.Controls.Cast(Of Control)().SelectMany(Function(c) If(TypeOf c Is Button, New Control() {c}, c.Controls.Cast(Of Control)())).OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                        Return
+                    End If
+                    OverlayProject.Ctl(Of TabControl)(f, "SSTabl1").SelectedTab = OverlayProject.Ctl(Of TabPage)(f, "TabLandUse")
+                    OverlayProject.Ctl(Of Button)(f, "cmdOpen1").PerformClick()
+                    Dim choose As Form = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "frmChoose0")
+                    OverlayProject.Ctl(Of RadioButton)(choose, "optDisk").Checked = True
+                    OverlayProject.Ctl(Of Button)(choose, "cmdOpen2").PerformClick()
+                    OverlayProject.Ctl(Of ComboBox)(f, "cmbGFields").SelectedItem = "VALUE"
+                    OverlayProject.Ctl(Of Button)(f, "cmdOK5").PerformClick()
+                    Dim grid As Object = OverlayProject.Ctl(Of Control)(f, "FlexGridLU")
+                    For r As Integer = 1 To CInt(grid.Rows) - 1
+                        rows.Add(CStr(grid.get_TextMatrix(r, 0)) & " " & CStr(grid.get_TextMatrix(r, 1)))
+                    Next
+                    rows.Insert(0, OverlayProject.Ctl(Of Label)(f, "lblLUGrid").Text)
+                End Sub,
+                Function(m) If(m.StartsWith("Is the grid or the shapefile projected?"), DialogResult.Yes, DialogResult.OK))
+            Assert.Contains(msgs, Function(m) m.StartsWith("The landuse data have been succesfully loaded and clipped to"))
+            ' The land use grid of the project, its values with their share of the watershed (%).
+            Assert.Equal(New String() {p.GridFolder & "\LandUse", "21 75.00", "22 25.00"}, rows.ToArray())
         End Using
     End Sub
 End Class

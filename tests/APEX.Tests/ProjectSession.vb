@@ -63,17 +63,21 @@ Public NotInheritable Class ProjectSession
     End Function
 
     ''' <summary>
-    ''' A new project as a user makes it: New APEX Project, the raster database named in its browse window (which also
-    ''' gives the project folder and the project database name), the installed parameter database picked, OK.
+    ''' A new project as a user makes it: New APEX Project, the project folder picked (which names the project
+    ''' database), the raster database named in the folder, the installed parameter database picked, OK.
     ''' Returns the texts of the message boxes.
     ''' </summary>
     Public Function NewProject(ByVal folder As String, Optional ByVal rasterName As String = "RasterStore") As List(Of String)
         Dim files As New Queue(Of String)({folder & "/" & rasterName & ".mdb", ParamDb})
         Return Click("APEX.comProjectNew", Sub(f)
                                                If f.Name = "frmProjectSetUp" Then
+                                                   Ctl(Of Button)(f, "cmdBrowseOpenPath").PerformClick()
                                                    Ctl(Of Button)(f, "cmdBrowseRasterGDB").PerformClick()
                                                    Ctl(Of Button)(f, "cmdBrowseSwatGDB").PerformClick()
                                                    Ctl(Of Button)(f, "cmdOk").PerformClick()
+                                                   If f.Visible Then f.Close()
+                                               ElseIf f.Text = "Browse For Folder" Then
+                                                   PickFolder(f, folder)
                                                Else
                                                    PickFile(f, files.Dequeue())
                                                End If
@@ -93,10 +97,11 @@ Public NotInheritable Class ProjectSession
         f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
     End Sub
 
-    ''' <summary>Selects a folder in the folder window and presses OK.</summary>
+    ''' <summary>Selects a folder in the folder window (Mono's folder dialog) and presses OK.</summary>
     Public Shared Sub PickFolder(ByVal f As Form, ByVal folder As String)
         Dim tree As TreeView = f.Controls.OfType(Of TreeView)().First()
-        tree.GetType().GetProperty("SelectedPath").SetValue(tree, folder)
+        Dim dlg As FolderBrowserDialog = CType(tree.GetType().GetField("parentDialog", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(tree), FolderBrowserDialog)
+        dlg.SelectedPath = folder
         f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
     End Sub
 

@@ -1,0 +1,694 @@
+Option Strict Off
+Option Explicit On
+Imports ESRI.ArcGIS.esriSystem
+Imports ESRI.ArcGIS.Framework
+Imports ESRI.ArcGIS.ArcMapUI
+Imports ESRI.ArcGIS.Carto
+Imports ESRI.ArcGIS.Catalog
+Imports ESRI.ArcGIS.CatalogUI
+Imports ESRI.ArcGIS.Geometry
+Imports ESRI.ArcGIS.Geodatabase
+Imports ESRI.ArcGIS.DataSourcesRaster
+Imports ESRI.ArcGIS.GeoAnalyst
+Imports ESRI.ArcGIS.SpatialAnalyst
+Imports ESRI.ArcGIS.SpatialAnalystTools
+
+''' <summary>
+''' The steps of the delineation form integrated with a SWAT project: the SWAT project and the DEM
+''' source (a new DEM masked by the selected SWAT subbasins, or the SWAT DEM), flow direction and
+''' accumulation, streams with their outlets, user watersheds, delineation of the selected outlets and
+''' the subbasin and reach parameters (with the SWAT subbasin of each outlet) in the project database.
+''' </summary>
+Partial Friend Class frmMainSwatApex
+    Inherits System.Windows.Forms.Form
+
+    Private Sub frmMain_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+        On Error GoTo ErrHandler
+        If m_wsnOutGDB = "" Then
+            MsgBox("Project is not setup... " + vbCrLf + "Set up the project first...")
+            Me.Close()
+            Exit Sub
+        End If
+        m_pMxDoc = m_pApp.Document
+        m_pMap = m_pMxDoc.FocusMap
+        m_pActView = m_pMap
+        m_pWS = New SWWorkspace
+        m_pGridWS = m_pWS.workspace(SWWorkspace.mxeSWWSType.mxeSWWSTypeRaster)
+        m_pShapeWS = ws_openWorkspace(m_pWS.wsn(SWWorkspace.mxeSWDir.mxeSWDirShape), mxeWSType.mxeWSTypeShape)
+        m_pTempWS = ws_openWorkspace(m_wsnProject & "\Watershed\Temp", mxeWSType.mxeWSTypeShape)
+        m_pFGDBWS = m_pWS.workspace(SWWorkspace.mxeSWWSType.mxeSWWSTypeFGDB)
+        m_pRGDBWS = ws_openWorkspace(m_wsnRasGDB & ".mdb", mxeWSType.mxeWSTypeFGDB)
+        bRasterInGDB = New Hashtable
+        bRasterInGrid = New Hashtable
+        m_pHydroOp = New RasterHydrologyOp
+        m_pConvOp = New RasterConversionOp
+        m_pExtrOp = New RasterExtractionOp
+        m_pRAEnv = m_pHydroOp
+        AddHandler m_HelpItem.Click, AddressOf m_HelpItem_Click
+        optStreamDef(0).Checked = True
+        Call EnableProcedure(False, False, False, False, False, False, False, False, False, False, False)
+        chkSubbasinMask.Enabled = False
+        optNew.Enabled = False
+        optCurr.Enabled = False
+        lblOutlets.Text = "Number of Outlets: "
+        lblSubs.Text = "Number of Sub-areas: "
+        bolWshdFormOpen = True
+        bFormLoaded = True
+        SetupEvents()
+        Exit Sub
+ErrHandler:
+        Call ErrHandler(Err.Number, Err.Description, "WatershedDelineation", "Form_Load", gxerl)
+    End Sub
+
+    Private Sub cmdOpenDem_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOpenDem.Click
+        On Error GoTo ErrHandler
+        Dim pGxDlg As IGxDialog = New GxDialog
+        Dim pGxEnum As IEnumGxObject = Nothing
+        Dim pGxObj As IGxObject
+        pGxDlg.ObjectFilter = New GxFilterRasterDatasetsClass
+        pGxDlg.Title = "Open DEM Grid"
+        pGxDlg.DoModalOpen(Me.Handle.ToInt32, pGxEnum)
+        pGxObj = pGxEnum.Next
+        '   cancel was selected
+        If pGxObj Is Nothing Then Exit Sub
+
+        gxerl = "1"
+        Call RemoveWshdLayers()
+        Call MakeAllfeaturesNothing()
+        m_sdemrl = Nothing
+        bWshdDone = False
+        txtDemPath.Text = pGxObj.FullName
+        '   copy the DEM into the grid workspace as SourceDem
+        Dim pRDS As IRasterDataset = CType(m_sdemgds, IRasterBandCollection).SaveAs(ws_uniqueFilename(m_pGridWS.PathName, "SourceDem", ""), m_pGridWS, "GRID")
+        m_sdemgds = pRDS.CreateDefaultRaster
+        m_sdemrl = lyr_create(m_pApp, pRDS, "SourceDEM", True, False)
+        gxerl = "2"
+        If Not GetDEMParams(m_sdemrl) Then
+            Call EnableProcedure(True, False, False, False, False, False, False, False, False, False, False)
+            Exit Sub
+        End If
+        saveVariantToDictionary(gxdic, mxePST.ePST_propDEMSource, txtDemPath.Text)
+        Call EnableProcedure(True, True, True, False, False, False, False, False, False, False, False)
+        m_pMxDoc.UpdateContents()
+        Exit Sub
+ErrHandler:
+        Call ErrHandler(Err.Number, Err.Description, "WatershedDelineation", "cmdOpenDem", gxerl)
+    End Sub
+
+    ''' <summary>
+    ''' Opens a SWAT project database whose watershed delineation is done: its raster database and its
+    ''' subbasins as the layer "SWAT Subbasins", from which the subbasins of the APEX watershed are chosen.
+    ''' </summary>
+    Private Sub cmdOpenSWAT_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOpenSWAT.Click
+        On Error GoTo ErrHandler
+        Dim strSwatGDB As String = m_wsnProject
+        If Not Dialogs_BrowseToPickData(strSwatGDB, mshDATATYPE_OPENLAYER.eGDB_mshDATATYPE_OPENLAYER) Then Exit Sub
+        txtSwatProject.Text = strSwatGDB
+        pSwatProjectGDB = ws_OpenAccessDatabase(strSwatGDB)
+        Dim strRasterGDB As String = CheckSWATProjectStatus(pSwatProjectGDB)
+        If strRasterGDB = "" Then
+            MsgBox("The watershed delineation of this SWAT project is not done.", MsgBoxStyle.Exclamation, "ArcAPEX")
+            Exit Sub
+        End If
+        If LCase(Strings.Right(strRasterGDB, 4)) <> ".mdb" Then strRasterGDB = strRasterGDB & ".mdb"
+        If InStr(strRasterGDB, "\") = 0 Then strRasterGDB = ws_fileDir(strSwatGDB) & "\" & strRasterGDB
+        pSwatRasterGDB = ws_openWorkspace(strRasterGDB, mxeWSType.mxeWSTypeFGDB)
+        If Not pSwatWatershedsFl Is Nothing Then m_pMap.DeleteLayer(pSwatWatershedsFl)
+        pSwatWatershedsFl = New FeatureLayer
+        pSwatWatershedsFl.FeatureClass = pSwatProjectGDB.OpenFeatureClass("Watershed")
+        pSwatWatershedsFl.Name = "SWAT Subbasins"
+        m_pMap.AddLayer(pSwatWatershedsFl)
+        m_pMxDoc.UpdateContents()
+        chkSubbasinMask.Enabled = True
+        Exit Sub
+ErrHandler:
+        Call ErrHandler(Err.Number, Err.Description, "WatershedDelineation", "cmdOpenSWAT", gxerl)
+    End Sub
+
+    ''' <summary>
+    ''' The SWAT DEM: the DEM, flow direction and accumulation of the SWAT raster database within the
+    ''' selected SWAT subbasins (grid Mask, as optNew makes it) become those of the APEX watershed, so the
+    ''' streams come next.
+    ''' </summary>
+    Private Sub optCurr_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optCurr.CheckedChanged
+        If bFormLoaded = False Then Exit Sub
+        On Error GoTo ErrHandler
+        If optCurr.Checked = False Then Exit Sub
+        If MsgBox("SWAT DEM will be imported ... continue operation?", MsgBoxStyle.YesNo, "ArcAPEX") <> MsgBoxResult.Yes Then
+            optCurr.Checked = False
+            Exit Sub
+        End If
+        System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
+        Dim pFeatSel As IFeatureSelection = lyr_getByLayerName("SWAT Subbasins", m_pApp)
+        Dim pFCursor As ICursor = Nothing
+        Dim pFeat As IFeature
+        Dim sss As String = ""
+        pFeatSel.SelectionSet.Search(Nothing, False, pFCursor)
+        pFeat = CType(pFCursor, IFeatureCursor).NextFeature
+        Do While Not (pFeat Is Nothing)
+            If sss <> "" Then sss = sss & " or "
+            sss = sss & "Value = " & pFeat.Value(pFeat.Fields.FindField("GRIDCODE"))
+            pFeat = CType(pFCursor, IFeatureCursor).NextFeature
+        Loop
+        Dim pQF As IQueryFilter = New QueryFilter
+        pQF.WhereClause = sss
+        Dim pRDesc As IRasterDescriptor = New RasterDescriptorClass
+        pRDesc.Create(pSwatRasterGDB.OpenRasterDataset("Watershed").CreateDefaultRaster, pQF, "Value")
+        Dim pMaskGDS As IGeoDataset = SaveGrid(m_pExtrOp.Attribute(pRDesc), "Mask")
+        m_maskrl = lyr_create(m_pApp, pMaskGDS, "Mask", True, False)
+        Dim pRDS As IRasterDataset = CType(m_pExtrOp.Raster(pSwatRasterGDB.OpenRasterDataset("SourceDem").CreateDefaultRaster, pMaskGDS), IRasterBandCollection).SaveAs(ws_uniqueFilename(m_pGridWS.PathName, "SourceDem", ""), m_pGridWS, "GRID")
+        m_sdemgds = pRDS.CreateDefaultRaster
+        m_sdemrl = lyr_create(m_pApp, pRDS, "SourceDEM", True, False)
+        If Not GetDEMParams(m_sdemrl) Then Exit Sub
+        m_tdemgds = m_sdemgds
+        m_tdemrl = New RasterLayer
+        m_tdemrl.CreateFromRaster(m_tdemgds)
+        m_pFDgds = SaveGrid(m_pExtrOp.Raster(pSwatRasterGDB.OpenRasterDataset("FlowDir").CreateDefaultRaster, pMaskGDS), "FlowDir")
+        m_pFAgds = SaveGrid(m_pExtrOp.Raster(pSwatRasterGDB.OpenRasterDataset("FlowAcc").CreateDefaultRaster, pMaskGDS), "FlowAcc")
+        m_farl = lyr_create(m_pApp, m_pFAgds, "FlowAcc", False, False)
+        txtThresholdArea.Text = Format(m_lColCount * m_lRowCount * m_dblCellArea / 100, "0.00")
+        optCurr.Enabled = False
+        optNew.Enabled = False
+        saveVariantToDictionary(gxdic, mxePST.ePST_propDEMSource, "SWAT")
+        gxe_btnIDClicked = mxeBTN.mxeBTN_flowdirAcc
+        Call EnableProcedure(False, True, False, True, False, False, False, False, False, False, False)
+        m_pMap.ClearSelection()
+        m_pActView.Refresh()
+        System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+        MsgBox("Done importing rasters to APEX.", MsgBoxStyle.Information, "ArcAPEX")
+        Exit Sub
+ErrHandler:
+        System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+        Call ErrHandler(Err.Number, Err.Description, "WatershedDelineation", "optCurr", gxerl)
+    End Sub
+
+    ''' <summary>The grid saved under the first free name of a base in the grid workspace.</summary>
+    Private Function SaveGrid(ByVal pGDS As IGeoDataset, ByVal strBase As String) As IGeoDataset
+        Dim pRDS As IRasterDataset = CType(pGDS, IRasterBandCollection).SaveAs(ws_uniqueFilename(m_pGridWS.PathName, strBase, ""), m_pGridWS, "GRID")
+        bRasterInGrid(strBase) = 1
+        Return pRDS.CreateDefaultRaster
+    End Function
+
+    Private Sub cmdFlowDirAndAcc_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdFlowDirAndAcc.Click
+        On Error GoTo ErrHandler
+        gxe_btnIDClicked = mxeBTN.mxeBTN_flowdirAcc
+        System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
+        gxerl = "1"
+        '   the elevation unit chosen in the map units
+        If gxdic.Exists(mxePST.ePST_propZfactor) Then m_dblZUnit = gxdic.Item(mxePST.ePST_propZfactor)
+        m_pRAEnv.Reset()
+        m_pRAEnv.SetCellSize(esriRasterEnvSettingEnum.esriRasterEnvValue, m_sdemgds)
+        m_pRAEnv.SetExtent(esriRasterEnvSettingEnum.esriRasterEnvValue, m_sdemgds)
+        m_pRAEnv.OutSpatialReference = m_pSR
+        m_pRAEnv.OutWorkspace = m_pGridWS
+        '   mask: the selected SWAT subbasins
+        If Not m_maskrl Is Nothing Then m_pRAEnv.Mask = m_maskrl.Raster
+        gxerl = "2"
+        m_tdemgds = m_sdemgds
+        m_tdemgds = SaveGrid(m_pExtrOp.Raster(m_tdemgds, m_sdemgds), "TargetDem")
+        m_tdemrl = New RasterLayer
+        m_tdemrl.CreateFromRaster(m_tdemgds)
+        gxerl = "3"
+        m_pFGgds = SaveGrid(m_pHydroOp.Fill(m_tdemgds), "FillDem")
+        m_pFDgds = SaveGrid(m_pHydroOp.FlowDirection(m_pFGgds, True, False), "FlowDir")
+        m_pFAgds = SaveGrid(m_pHydroOp.FlowAccumulation(m_pFDgds), "FlowAcc")
+        If Not m_farl Is Nothing Then m_pMap.DeleteLayer(m_farl)
+        m_farl = lyr_create(m_pApp, m_pFAgds, "FlowAcc", False, False)
+        '   default threshold: 1% of the DEM area [ha]
+        txtThresholdArea.Text = Format(m_lColCount * m_lRowCount * m_dblCellArea / 100, "0.00")
+        System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+        Call EnableProcedure(True, True, True, True, False, False, False, False, False, False, False)
+        Exit Sub
+ErrHandler:
+        System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+        Call ErrHandler(Err.Number, Err.Description, "WatershedDelineation", "cmdFlowDirAndAcc", gxerl)
+    End Sub
+
+    ''' <summary>Fields of a new feature class: OBJECTID, Shape and the named fields.</summary>
+    Private Function NewFields(ByVal eGeomType As esriGeometryType, ByVal strNames() As String, ByVal eTypes() As esriFieldType) As IFields
+        Dim pFields As IFields = New Fields
+        Dim pFieldsEdit As IFieldsEdit = pFields
+        Dim pField As IField = New Field
+        Dim pFieldEdit As IFieldEdit = pField
+        pFieldEdit.Name_2 = "OBJECTID"
+        pFieldEdit.Type_2 = esriFieldType.esriFieldTypeOID
+        pFieldsEdit.AddField(pField)
+        pField = New Field
+        pFieldEdit = pField
+        pFieldEdit.Name_2 = "Shape"
+        pFieldEdit.Type_2 = esriFieldType.esriFieldTypeGeometry
+        Dim pGeomDef As IGeometryDefEdit = New GeometryDef
+        pGeomDef.GeometryType_2 = eGeomType
+        pGeomDef.SpatialReference_2 = m_pSR
+        pFieldEdit.GeometryDef_2 = pGeomDef
+        pFieldsEdit.AddField(pField)
+        Dim i As Integer
+        For i = 0 To UBound(strNames)
+            pField = New Field
+            pFieldEdit = pField
+            pFieldEdit.Name_2 = strNames(i)
+            pFieldEdit.Type_2 = eTypes(i)
+            If eTypes(i) = esriFieldType.esriFieldTypeString Then pFieldEdit.Length_2 = 50
+            pFieldsEdit.AddField(pField)
+        Next
+        Return pFields
+    End Function
+
+    ''' <summary>Deletes a dataset of the project database when it is there.</summary>
+    Private Sub DeleteFGDBDataset(ByVal strName As String)
+        Dim pDS As IDataset = Nothing
+        Try
+            pDS = m_pFGDBWS.OpenFeatureClass(strName)
+        Catch
+            Try
+                pDS = m_pFGDBWS.OpenTable(strName)
+            Catch
+            End Try
+        End Try
+        If Not pDS Is Nothing Then pDS.Delete()
+    End Sub
+
+    ''' <summary>
+    ''' Streams of the cells draining more than the threshold area, their links, the reach lines WDREACH
+    ''' (layer Reach) and an outlet (Type L) at the lowest cell of each link in MonitoringPoint.
+    ''' </summary>
+    Private Sub cmdStream_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdStream.Click
+        On Error GoTo ErrHandler
+        If Val(txtThresholdArea.Text) <= 0 Then
+            MsgBox("Please enter a threshold area [Ha].", MsgBoxStyle.Exclamation, "ArcAPEX")
+            Exit Sub
+        End If
+        System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
+        Call RemoveLuLayers(m_pMxDoc, m_pGridWS, m_pFGDBWS)
+        Call ResetMasterProgress_NewReclass(m_wsnOutGDB)
+        bWshdDone = False
+        If Not m_dsrl Is Nothing Then m_pMap.DeleteLayer(m_dsrl)
+        If Not m_pHEFL Is Nothing Then m_pMap.DeleteLayer(m_pHEFL)
+        If Not m_pMPFL Is Nothing Then m_pMap.DeleteLayer(m_pMPFL)
+        If Not m_pWSDFL Is Nothing Then m_pMap.DeleteLayer(m_pWSDFL)
+        m_pWSDFL = Nothing
+        gxerl = "1"
+        m_lngThreshold = Val(txtThresholdArea.Text) / m_dblCellArea
+        lblThresholdCellNum.Text = CStr(m_lngThreshold)
+        '   stream cells: accumulation above the threshold
+        Dim pRemap As INumberRemap = New NumberRemap
+        pRemap.MapRange(m_lngThreshold, Double.MaxValue, 1)
+        Dim pReclassOp As IReclassOp = New RasterReclassOp
+        Dim pStreamGDS As IGeoDataset = pReclassOp.ReclassByRemap(m_pFAgds, pRemap, True)
+        m_pSLgds = SaveGrid(m_pHydroOp.StreamLink(pStreamGDS, m_pFDgds), "StreamLink")
+        m_dsrl = lyr_create(m_pApp, SaveGrid(pStreamGDS, "DigitStream"), "DigitStream", False, False)
+        gxerl = "2"
+        '   reach lines
+        Dim pGP As New ESRI.ArcGIS.Geoprocessor.Geoprocessor
+        Dim pStF As New StreamToFeature
+        pGP.OverwriteOutput = True
+        pGP.AddOutputsToMap = False
+        pStF.in_stream_raster = m_pSLgds
+        pStF.in_flow_direction_raster = m_pFDgds
+        pStF.out_polyline_features = m_wsnOutGDB & "\WDREACH"
+        pStF.simplify = "NO_SIMPLIFY"
+        pGP.Execute(pStF, Nothing)
+        Dim pStm As IFeatureClass = m_pWS.opends(SWWorkspace.mxeSWDir.mxeSWDirFGDB, SWWorkspace.mxeSWDSN.mxeSWDSN_WDFREACH, SWWorkspace.mxeSWWSType.mxeSWWSTypeFGDB, esriDatasetType.esriDTFeatureClass)
+        Table_AddField(pStm, "Subbasin", True, esriFieldType.esriFieldTypeInteger, 0, 0, 0)
+        Table_AddField(pStm, "SubbasinR", True, esriFieldType.esriFieldTypeInteger, 0, 0, 0)
+        m_pHEFL = m_pWS.createlayer(pStm, SWWorkspace.mxeSWDSN.mxeSWDSN_WDFREACH, True)
+        m_pHEFL.Name = "Reach"
+        Call Rend_ApplyLyrFile(m_pApp, m_pHEFL, "ARCID", strAppPath & "LayerFiles\Reach.lyr")
+        gxerl = "3"
+        '   outlets at the end of each link
+        DeleteFGDBDataset("MonitoringPoint")
+        Dim pMPFC As IFeatureClass = m_pFGDBWS.CreateFeatureClass("MonitoringPoint", NewFields(esriGeometryType.esriGeometryPoint, _
+            New String() {"POINTID", "GRID_CODE", "XPR", "YPR", "LAT", "LONG_", "ELEV", "NAME", "TYPE", "SUBBASIN", "HydroID", "OutletID"}, _
+            New esriFieldType() {esriFieldType.esriFieldTypeInteger, esriFieldType.esriFieldTypeInteger, esriFieldType.esriFieldTypeDouble, esriFieldType.esriFieldTypeDouble, _
+                esriFieldType.esriFieldTypeDouble, esriFieldType.esriFieldTypeDouble, esriFieldType.esriFieldTypeDouble, esriFieldType.esriFieldTypeString, _
+                esriFieldType.esriFieldTypeString, esriFieldType.esriFieldTypeInteger, esriFieldType.esriFieldTypeInteger, esriFieldType.esriFieldTypeInteger}), _
+            Nothing, Nothing, esriFeatureType.esriFTSimple, "Shape", "")
+        Dim pCur As IFeatureCursor = pStm.Search(Nothing, False)
+        Dim pFeat As IFeature = pCur.NextFeature
+        Dim pOut As IFeature
+        Dim pPnt As IPoint
+        Dim pGPnt As IPoint
+        Do Until pFeat Is Nothing
+            pPnt = New Point
+            CType(pFeat.Shape, IPolyline).QueryPoint(esriSegmentExtension.esriNoExtension, 1, True, pPnt)
+            pOut = pMPFC.CreateFeature
+            pOut.Shape = pPnt
+            pGPnt = pOut.ShapeCopy
+            pGPnt.Project(m_pGCS)
+            pOut.Value(pMPFC.FindField("GRID_CODE")) = pFeat.Value(pStm.FindField("GRID_CODE"))
+            pOut.Value(pMPFC.FindField("XPR")) = pPnt.X
+            pOut.Value(pMPFC.FindField("YPR")) = pPnt.Y
+            pOut.Value(pMPFC.FindField("LAT")) = pGPnt.Y
+            pOut.Value(pMPFC.FindField("LONG_")) = pGPnt.X
+            pOut.Value(pMPFC.FindField("TYPE")) = "L"
+            pOut.Store()
+            pOut.Value(pMPFC.FindField("POINTID")) = pOut.Value(0)
+            pOut.Value(pMPFC.FindField("HydroID")) = 400000 + pOut.Value(0)
+            pOut.Store()
+            pFeat = pCur.NextFeature
+        Loop
+        m_pMPFL = New FeatureLayer
+        m_pMPFL.FeatureClass = pMPFC
+        m_pMPFL.Name = "MonitoringPoint"
+        m_pMap.AddLayer(m_pMPFL)
+        Rend_ApplyLyrFile(m_pApp, m_pMPFL, "Type", strAppPath & "LayerFiles\MonitoringPoint.lyr")
+        lblOutlets.Text = "Number of Outlets: " & pMPFC.FeatureCount(Nothing)
+        lblSubs.Text = "Number of Sub-areas: "
+        saveVariantToDictionary(gxdic, mxePST.ePST_ntmNumOutlets, pMPFC.FeatureCount(Nothing))
+        saveVariantToDictionary(gxdic, mxePST.ePST_ntmNumSubs, 0)
+        m_pMxDoc.UpdateContents()
+        m_pActView.Refresh()
+        System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+        Call EnableProcedure(True, True, True, True, True, True, True, False, False, False, False)
+        Exit Sub
+ErrHandler:
+        System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+        Call ErrHandler(Err.Number, Err.Description, "WatershedDelineation", "cmdStream", gxerl)
+    End Sub
+
+    ''' <summary>User watershed polygons, copied into the project database as Watershed (layer Watershed).</summary>
+    Private Sub cmdOpenWs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOpenWs.Click
+        On Error GoTo ErrorHandler
+        Dim pFC As IFeatureClass = Nothing
+        Dim pDS As IDataset
+        Dim strFCItm As String
+        frmMainSwatApexForm.Hide()
+        Call dialogBoxSetting(mxeDlg.mxeDlg_openDataset, "Open User Watersheds", "Select Option", mxeListBox.mxeListBox_selectSingle)
+        frmDialogBox.DefInstance.ShowDialog()
+        If gxe_loadDataSelected = mxeDataLoad.mxeDataLoad_disk Then
+            Dim pGxDialog As IGxDialog = New GxDialog
+            Dim pEnumGx As IEnumGxObject = Nothing
+            pGxDialog.ObjectFilter = New GxFilterPolygonFeatureClassesClass
+            pGxDialog.DoModalOpen(frmMainSwatApexForm.Handle.ToInt32, pEnumGx)
+            Dim pGxO As IGxObject = pEnumGx.Next
+            If Not pGxO Is Nothing Then pFC = CType(pGxO, IGxDataset).Dataset
+        ElseIf gxe_loadDataSelected = mxeDataLoad.mxeDataLoad_TOC Then
+            Call dialogBoxSetting(mxeDlg.mxeDlg_showFeatLyrs, "Select User Watersheds Layer", "Select User Watersheds Layer", mxeListBox.mxeListBox_selectSingle)
+            frmDialogBox.DefInstance.ShowDialog()
+            If Not gx_pArryFLs Is Nothing Then pFC = CType(gx_pArryFLs.Element(0), IFeatureLayer).FeatureClass
+        End If
+        If pFC Is Nothing Then
+            frmMainSwatApexForm.Show()
+            Exit Sub
+        End If
+        If TypeOf CType(pFC, IGeoDataset).SpatialReference Is IUnknownCoordinateSystem Then
+            Call MsgBox("Dataset projection not defined ... must define projection.", MsgBoxStyle.OkOnly Or MsgBoxStyle.Information, "ArcAPEX")
+            frmMainSwatApexForm.Show()
+            Exit Sub
+        End If
+        pDS = pFC
+        strFCItm = pDS.Workspace.PathName & "\" & pDS.Name
+        If LCase(Strings.Right(pDS.Workspace.PathName, 4)) <> ".mdb" Then strFCItm = strFCItm & ".shp"
+        If FeatureClass2FeatureClass(strFCItm, m_wsnOutGDB, "Watershed") = False Then
+            frmMainSwatApexForm.Show()
+            Exit Sub
+        End If
+        If Not m_pUDWSDFL Is Nothing Then m_pMap.DeleteLayer(m_pUDWSDFL)
+        m_pUDWSDFL = New FeatureLayer
+        m_pUDWSDFL.FeatureClass = m_pFGDBWS.OpenFeatureClass("Watershed")
+        m_pUDWSDFL.Name = "Watershed"
+        m_pMap.AddLayer(m_pUDWSDFL)
+        m_pWSDFL = m_pUDWSDFL
+        txtUserWs.Text = strFCItm
+        saveVariantToDictionary(gxdic, mxePST.ePST_txtUserWshds, txtUserWs.Text)
+        txtUserSt.Enabled = True
+        cmdOpenSt.Enabled = True
+        m_pMxDoc.UpdateContents()
+        frmMainSwatApexForm.Show()
+        Exit Sub
+ErrorHandler:
+        Call ErrHandler(Err.Number, Err.Description, "WatershedDelineation", "cmdOpenWs", gxerl)
+    End Sub
+
+    ''' <summary>
+    ''' The watershed of each selected outlet (subbasin numbers 1, 2, ...): raster Watershed, polygons
+    ''' Watershed in the project database, the DEM clipped to them (ClipDem).
+    ''' </summary>
+    Private Sub cmdDelineateWatershed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDelineateWatershed.Click
+        On Error GoTo ErrHandler
+        System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
+        Dim pFSel As IFeatureSelection = m_pMPFL
+        Dim pCursor As ICursor = Nothing
+        gxerl = "1"
+        '   the selected outlets as pour points (OutletOnly)
+        pFSel.SelectionSet.Search(Nothing, False, pCursor)
+        Dim pOutletFC As IFeatureClass = fc_CopyFeatures(m_pMPFL.FeatureClass, pCursor, m_pFGDBWS, "OutletOnly")
+        m_pOutletOnlyGDS = pOutletFC
+        gxerl = "2"
+        m_pWSDGDS = SaveGrid(m_pHydroOp.Watershed(m_pFDgds, pOutletFC), "Watershed")
+        If Not m_pWSDFL Is Nothing Then m_pMap.DeleteLayer(m_pWSDFL)
+        DeleteFGDBDataset("Watershed")
+        Dim pWsdFC As IFeatureClass = m_pConvOp.RasterDataToPolygonFeatureData(m_pWSDGDS, m_pFGDBWS, "Watershed", False)
+        m_pWSDFL = New FeatureLayer
+        m_pWSDFL.FeatureClass = pWsdFC
+        m_pWSDFL.Name = "Watershed"
+        m_pMap.AddLayer(m_pWSDFL)
+        gxerl = "3"
+        m_pClipDEMGDS = SaveGrid(m_pExtrOp.Raster(m_sdemgds, m_pWSDGDS), "ClipDem")
+        lblSubs.Text = "Number of Sub-areas: " & pWsdFC.FeatureCount(Nothing)
+        saveVariantToDictionary(gxdic, mxePST.ePST_ntmNumSubs, pWsdFC.FeatureCount(Nothing))
+        bWshdDone = True
+        m_pMxDoc.UpdateContents()
+        m_pActView.Refresh()
+        System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+        Call EnableProcedure(True, True, True, True, True, True, True, True, True, True, False)
+        Exit Sub
+ErrHandler:
+        System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+        Call ErrHandler(Err.Number, Err.Description, "WatershedDelineation", "cmdDelineateWatershed", gxerl)
+    End Sub
+
+    ''' <summary>The zonal statistics of a value raster over a zone raster, by zone value.</summary>
+    Private Function ZoneStats(ByVal pZones As IGeoDataset, ByVal pValues As IGeoDataset) As Hashtable
+        Dim pZonalOp As IZonalOp = New RasterZonalOp
+        Dim pTable As ITable = pZonalOp.ZonalStatisticsAsTable(pZones, pValues, True)
+        Dim ht As New Hashtable
+        Dim pCur As ICursor = pTable.Search(Nothing, False)
+        Dim pRow As IRow = pCur.NextRow
+        Do Until pRow Is Nothing
+            ht(CInt(pRow.Value(pTable.FindField("VALUE")))) = pRow
+            pRow = pCur.NextRow
+        Loop
+        Return ht
+    End Function
+
+    Private Function StatValue(ByVal ht As Hashtable, ByVal iZone As Integer, ByVal strStat As String) As Double
+        If Not ht.ContainsKey(iZone) Then Return 0
+        Dim pRow As IRow = ht(iZone)
+        Return Val(pRow.Value(pRow.Fields.FindField(strStat)) & "")
+    End Function
+
+    ''' <summary>
+    ''' Subbasin parameters into Watershed, the reach of each subbasin into Reach, the subbasin of each
+    ''' point into MonitoringPoint; the Slope raster, TopoRep.txt and DoneWSDDel; then the clean-up and the
+    ''' reservoir, point source and inlet tables.
+    ''' </summary>
+    Private Sub cmdCalSubbainParam_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCalSubbainParam.Click
+        On Error GoTo ErrHandler
+        System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
+        bolSubParms = True
+        Dim i As Integer
+        Dim strName As String
+        gxerl = "1"
+        '   slope [%]
+        Dim pSurfOp As ISurfaceOp = New RasterSurfaceOp
+        Dim pSlopeGDS As IGeoDataset = SaveGrid(pSurfOp.Slope(m_pClipDEMGDS, esriGeoAnalysisSlopeEnum.esriGeoAnalysisSlopePercentrise, m_dblZUnit / m_dblXYUnit), "Slope")
+        Dim htSlope As Hashtable = ZoneStats(m_pWSDGDS, pSlopeGDS)
+        Dim htElev As Hashtable = ZoneStats(m_pWSDGDS, m_pClipDEMGDS)
+        Dim htLinkElev As Hashtable = ZoneStats(m_pSLgds, m_sdemgds)
+        Dim htLinkAcc As Hashtable = ZoneStats(m_pSLgds, m_pFAgds)
+        gxerl = "2"
+        '   reaches: the link leaving each subbasin
+        Dim pWsdFC As IFeatureClass = m_pWSDFL.FeatureClass
+        Dim pStm As IFeatureClass = m_pHEFL.FeatureClass
+        Dim htLinkSub As New Hashtable
+        Dim htNodeSub As New Hashtable
+        Dim pCur As IFeatureCursor = pStm.Update(Nothing, False)
+        Dim pFeat As IFeature = pCur.NextFeature
+        Dim pSubFeat As IFeature
+        Dim pCentroid As IPoint
+        Do Until pFeat Is Nothing
+            pCentroid = New Point
+            CType(pFeat.Shape, IPolyline).QueryPoint(esriSegmentExtension.esriNoExtension, 1, True, pCentroid)
+            pSubFeat = ExtractFeatureFromOnePoint(m_pWSDFL, pCentroid)
+            If pSubFeat Is Nothing Then
+                pFeat.Value(pStm.FindField("Subbasin")) = 0
+            Else
+                pFeat.Value(pStm.FindField("Subbasin")) = pSubFeat.Value(pWsdFC.FindField("GRIDCODE"))
+            End If
+            htNodeSub(pFeat.Value(pStm.FindField("FROM_NODE"))) = pFeat.Value(pStm.FindField("Subbasin"))
+            pCur.UpdateFeature(pFeat)
+            pFeat = pCur.NextFeature
+        Loop
+        pCur = pStm.Update(Nothing, False)
+        pFeat = pCur.NextFeature
+        Do Until pFeat Is Nothing
+            pFeat.Value(pStm.FindField("SubbasinR")) = Val(htNodeSub(pFeat.Value(pStm.FindField("TO_NODE"))) & "")
+            pCur.UpdateFeature(pFeat)
+            pFeat = pCur.NextFeature
+        Loop
+        DeleteFGDBDataset("Reach")
+        Dim pQF As IQueryFilter = New QueryFilter
+        pQF.WhereClause = "Subbasin > 0 AND Subbasin <> SubbasinR"
+        Dim pReachFC As IFeatureClass = fc_CopyFeatures(pStm, pStm.Search(pQF, False), m_pFGDBWS, "Reach")
+        For Each strName In New String() {"AreaC", "Len2", "Slo2", "Wid2", "Dep2", "MinEl", "MaxEl"}
+            Table_AddField(pReachFC, strName, True, esriFieldType.esriFieldTypeDouble, 0, 0, 0)
+        Next
+        Dim htReach As New Hashtable
+        Dim dblAreaC, dblLen, dblMin, dblMax As Double
+        Dim iLink As Integer
+        pCur = pReachFC.Update(Nothing, False)
+        pFeat = pCur.NextFeature
+        Do Until pFeat Is Nothing
+            iLink = pFeat.Value(pReachFC.FindField("GRID_CODE"))
+            dblAreaC = (StatValue(htLinkAcc, iLink, "MAX") + 1) * m_dblCellArea
+            dblLen = CType(pFeat.Shape, IPolyline).Length * m_dblXYUnit
+            If dblLen <= 0 Then dblLen = m_dblCellsize
+            dblMin = StatValue(htLinkElev, iLink, "MIN") * m_dblZUnit
+            dblMax = StatValue(htLinkElev, iLink, "MAX") * m_dblZUnit
+            pFeat.Value(pReachFC.FindField("AreaC")) = dblAreaC
+            pFeat.Value(pReachFC.FindField("Len2")) = dblLen
+            pFeat.Value(pReachFC.FindField("Slo2")) = (dblMax - dblMin) / dblLen * 100
+            pFeat.Value(pReachFC.FindField("Wid2")) = 1.29 * (dblAreaC / 100) ^ 0.6
+            pFeat.Value(pReachFC.FindField("Dep2")) = 0.13 * (dblAreaC / 100) ^ 0.4
+            pFeat.Value(pReachFC.FindField("MinEl")) = dblMin
+            pFeat.Value(pReachFC.FindField("MaxEl")) = dblMax
+            pCur.UpdateFeature(pFeat)
+            htReach(CInt(pFeat.Value(pReachFC.FindField("Subbasin")))) = New Double() {dblLen, (dblMax - dblMin) / dblLen * 100, 1.29 * (dblAreaC / 100) ^ 0.6, 0.13 * (dblAreaC / 100) ^ 0.4}
+            pFeat = pCur.NextFeature
+        Loop
+        gxerl = "3"
+        '   subbasins
+        For Each strName In New String() {"Subbasin", "Area", "Slo1", "Len1", "Sll", "Csl", "Wid1", "Dep1", "Lat", "Long_", "Elev", "ElevMin", "ElevMax"}
+            If strName = "Subbasin" Then
+                Table_AddField(pWsdFC, strName, True, esriFieldType.esriFieldTypeInteger, 0, 0, 0)
+            Else
+                Table_AddField(pWsdFC, strName, True, esriFieldType.esriFieldTypeDouble, 0, 0, 0)
+            End If
+        Next
+        Dim iSub As Integer
+        Dim dblSlope As Double
+        Dim dReach() As Double
+        pCur = pWsdFC.Update(Nothing, False)
+        pFeat = pCur.NextFeature
+        Do Until pFeat Is Nothing
+            iSub = pFeat.Value(pWsdFC.FindField("GRIDCODE"))
+            dblSlope = StatValue(htSlope, iSub, "MEAN")
+            If htReach.ContainsKey(iSub) Then
+                dReach = htReach(iSub)
+            Else
+                dReach = New Double() {m_dblCellsize, 0, 0, 0}
+            End If
+            pCentroid = New Point
+            CType(pFeat.ShapeCopy, IArea).QueryLabelPoint(pCentroid)
+            pCentroid.Project(m_pGCS)
+            pFeat.Value(pWsdFC.FindField("Subbasin")) = iSub
+            pFeat.Value(pWsdFC.FindField("Area")) = StatValue(htElev, iSub, "COUNT") * m_dblCellArea
+            pFeat.Value(pWsdFC.FindField("Slo1")) = dblSlope
+            pFeat.Value(pWsdFC.FindField("Len1")) = dReach(0)
+            pFeat.Value(pWsdFC.FindField("Sll")) = SlopeLength(dblSlope)
+            pFeat.Value(pWsdFC.FindField("Csl")) = dReach(1)
+            pFeat.Value(pWsdFC.FindField("Wid1")) = dReach(2)
+            pFeat.Value(pWsdFC.FindField("Dep1")) = dReach(3)
+            pFeat.Value(pWsdFC.FindField("Lat")) = pCentroid.Y
+            pFeat.Value(pWsdFC.FindField("Long_")) = pCentroid.X
+            pFeat.Value(pWsdFC.FindField("Elev")) = StatValue(htElev, iSub, "MEAN") * m_dblZUnit
+            pFeat.Value(pWsdFC.FindField("ElevMin")) = StatValue(htElev, iSub, "MIN") * m_dblZUnit
+            pFeat.Value(pWsdFC.FindField("ElevMax")) = StatValue(htElev, iSub, "MAX") * m_dblZUnit
+            pCur.UpdateFeature(pFeat)
+            pFeat = pCur.NextFeature
+        Loop
+        gxerl = "4"
+        '   subbasin and elevation of each point
+        Dim pMPFC As IFeatureClass = m_pMPFL.FeatureClass
+        pCur = pMPFC.Update(Nothing, False)
+        pFeat = pCur.NextFeature
+        Do Until pFeat Is Nothing
+            pSubFeat = ExtractFeatureFromOnePoint(m_pWSDFL, pFeat.ShapeCopy)
+            If Not pSubFeat Is Nothing Then
+                iSub = pSubFeat.Value(pWsdFC.FindField("GRIDCODE"))
+                pFeat.Value(pMPFC.FindField("SUBBASIN")) = iSub
+                pFeat.Value(pMPFC.FindField("ELEV")) = StatValue(htElev, iSub, "MIN") * m_dblZUnit
+            End If
+            pCur.UpdateFeature(pFeat)
+            pFeat = pCur.NextFeature
+        Loop
+        gxerl = "5"
+        '   the SWAT subbasin of each outlet reach
+        Dim pReachFL As IFeatureLayer = New FeatureLayer
+        pReachFL.FeatureClass = pReachFC
+        Call CreateSWATSub(pReachFL, pSwatWatershedsFl)
+        Call WriteTopoReport(pWsdFC)
+        Dim cn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & m_wsnOutGDB)
+        cn.Open()
+        Dim cmd As New System.Data.OleDb.OleDbCommand("UPDATE MasterProgress SET DoneWSDDel = 1, SwatIntegrate = 1", cn)
+        cmd.ExecuteNonQuery()
+        cn.Close()
+        m_pMxDoc.UpdateContents()
+        System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+        Call DatasetCleanUp()
+        Call SetupResData()
+        Call setPPdataAPEX()
+        Call SetUpInletInfo()
+        Call EnableProcedure(True, True, True, True, True, True, True, True, True, True, True)
+        MsgBox("Subbasin parameters calculated.", MsgBoxStyle.Information, "ArcAPEX")
+        Exit Sub
+ErrHandler:
+        System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+        Call ErrHandler(Err.Number, Err.Description, "WatershedDelineation", "cmdCalSubbainParam", gxerl)
+    End Sub
+
+    ''' <summary>Slope length [m] of a subbasin estimated from its mean slope [%] by slope class.</summary>
+    Private Function SlopeLength(ByVal dblSlope As Double) As Double
+        If dblSlope < 2 Then Return 121.9
+        If dblSlope < 5 Then Return 91.4
+        If dblSlope < 8 Then Return 61.0
+        If dblSlope < 12 Then Return 30.5
+        If dblSlope < 16 Then Return 24.4
+        Return 15.2
+    End Function
+
+    ''' <summary>
+    ''' TopoRep.txt: the elevation statistics of the watershed and, unless the reduced report is chosen, of
+    ''' each subbasin (from the Watershed table).
+    ''' </summary>
+    Private Sub WriteTopoReport(ByVal pWsdFC As IFeatureClass)
+        Dim sw As New System.IO.StreamWriter(m_wsnText & "\TopoRep.txt", False)
+        Dim pCur As IFeatureCursor
+        Dim pFeat As IFeature
+        Dim dblArea, dblMean, dblMin, dblMax As Double
+        dblMin = Double.MaxValue
+        dblMax = Double.MinValue
+        pCur = pWsdFC.Search(Nothing, False)
+        pFeat = pCur.NextFeature
+        Do Until pFeat Is Nothing
+            dblArea = dblArea + pFeat.Value(pWsdFC.FindField("Area"))
+            dblMean = dblMean + pFeat.Value(pWsdFC.FindField("Area")) * pFeat.Value(pWsdFC.FindField("Elev"))
+            If pFeat.Value(pWsdFC.FindField("ElevMin")) < dblMin Then dblMin = pFeat.Value(pWsdFC.FindField("ElevMin"))
+            If pFeat.Value(pWsdFC.FindField("ElevMax")) > dblMax Then dblMax = pFeat.Value(pWsdFC.FindField("ElevMax"))
+            pFeat = pCur.NextFeature
+        Loop
+        If dblArea > 0 Then dblMean = dblMean / dblArea
+        sw.WriteLine("Topographic Report")
+        sw.WriteLine("Statistics: Elevation")
+        sw.WriteLine(Format(Now(), "MM/dd/yyyy hh:mm:ss tt"))
+        sw.WriteLine("")
+        sw.WriteLine("Watershed")
+        sw.WriteLine("Area [ha]: " & Format(dblArea, "0.00"))
+        sw.WriteLine("Min. Elevation: " & Format(dblMin, "0.00") & "  Max. Elevation: " & Format(dblMax, "0.00") & "  Mean Elevation: " & Format(dblMean, "0.00"))
+        If chkTopoRpt.CheckState <> System.Windows.Forms.CheckState.Checked Then
+            sw.WriteLine("")
+            sw.WriteLine("Subbasin  Area [ha]  Min. Elevation  Max. Elevation  Mean Elevation  Slope [%]")
+            pCur = pWsdFC.Search(Nothing, False)
+            pFeat = pCur.NextFeature
+            Do Until pFeat Is Nothing
+                sw.WriteLine(pFeat.Value(pWsdFC.FindField("Subbasin")) & "  " & Format(pFeat.Value(pWsdFC.FindField("Area")), "0.00") & "  " & _
+                    Format(pFeat.Value(pWsdFC.FindField("ElevMin")), "0.00") & "  " & Format(pFeat.Value(pWsdFC.FindField("ElevMax")), "0.00") & "  " & _
+                    Format(pFeat.Value(pWsdFC.FindField("Elev")), "0.00") & "  " & Format(pFeat.Value(pWsdFC.FindField("Slo1")), "0.00"))
+                pFeat = pCur.NextFeature
+            Loop
+        End If
+        sw.Close()
+    End Sub
+
+End Class

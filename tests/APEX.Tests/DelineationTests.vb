@@ -1,0 +1,303 @@
+Imports System.Reflection
+Imports ArcMap
+Imports Mono.Data.Sqlite
+
+''' <summary>
+''' Job 9: watershed delineation from a DEM (APEX.comAutoDelin -> frmMain) on a project made by the new-project job.
+''' The DEM is a 7 x 7 grid of 30 m cells (UTM) with a valley along its middle column draining south.
+''' </summary>
+Public Class DelineationTests
+
+    Private Const Utm As String = "PROJCS[""NAD_1983_UTM_Zone_15N"",GEOGCS[""GCS_North_American_1983"",DATUM[""D_North_American_1983"",SPHEROID[""GRS_1980"",6378137.0,298.257222101]],PRIMEM[""Greenwich"",0.0],UNIT[""Degree"",0.0174532925199433]],PROJECTION[""Transverse_Mercator""],PARAMETER[""Central_Meridian"",-93.0],UNIT[""Meter"",1.0]]"
+
+    ''' <summary>The host started, a new project made through comProjectNew, and the delineation form opened.</summary>
+    Private NotInheritable Class Session
+        Implements IDisposable
+        Public ReadOnly Host As Host
+        Public ReadOnly Folder As String
+        Public Db As String
+        Public Main As Form
+
+        Public Sub New(Optional ByVal openForm As Boolean = True)
+            Host = New Host(AppDomain.CurrentDomain.BaseDirectory)
+            Host.Start()
+            Folder = Path.Combine(Path.GetTempPath(), "apexdelin" & Guid.NewGuid().ToString("N").Substring(0, 8))
+            Directory.CreateDirectory(Folder)
+            NewProject("prj")
+            If Not openForm Then Return
+            Main = Open("APEX.comAutoDelin", "frmMainForm")
+        End Sub
+
+        ''' <summary>A new project in Folder\name through comProjectNew (project database name.mdb, raster database nameRaster).</summary>
+        Public Sub NewProject(ByVal name As String)
+            Dim appDir As String = AppDomain.CurrentDomain.BaseDirectory
+            Using a As New ModalAnswerer(Sub(f) f.BeginInvoke(New MethodInvoker(Sub()
+                                                                                    Ctl(Of TextBox)(f, "txtOpenPath").Text = Folder & "\" & name
+                                                                                    Ctl(Of TextBox)(f, "txtRasterGDB").Text = name & "Raster"
+                                                                                    Ctl(Of TextBox)(f, "txtAPEXGDB").Text = Path.Combine(appDir, "Databases", "APEX.mdb")
+                                                                                    Ctl(Of Button)(f, "cmdOk").PerformClick()
+                                                                                End Sub)))
+                a.MessageAnswer = DialogResult.No
+                CType(Host.FindCommand("APEX.comProjectNew"), ESRI.ArcGIS.SystemUI.ICommand).OnClick()
+            End Using
+            Db = Folder & "\" & name & "\" & name & ".mdb"
+            Assert.True(File.Exists(Db), "no project database")
+        End Sub
+
+        ''' <summary>Clicks a delineation command and returns the form it opens (the global that holds it).</summary>
+        Public Function Open(ByVal progId As String, ByVal formGlobal As String) As Form
+            CType(Host.FindCommand(progId), ESRI.ArcGIS.SystemUI.ICommand).OnClick()
+            Main = CType(Part1Global(formGlobal), Form)
+            Assert.True(Main.Visible)
+            Return Main
+        End Function
+
+        Public Shared Function Part1Global(ByVal name As String) As Object
+            Dim apex As Assembly = AppDomain.CurrentDomain.GetAssemblies().First(Function(a) a.GetName().Name = "APEX")
+            Return apex.GetType("APEX.mGlobals").GetField(name).GetValue(Nothing)
+        End Function
+
+        Public Function Ctl(Of T As Control)(ByVal name As String) As T
+            Return Ctl(Of T)(Main, name)
+        End Function
+
+        Public Shared Function Ctl(Of T As Control)(ByVal f As Form, ByVal name As String) As T
+            Return CType(f.Controls.Find(name, True)(0), T)
+        End Function
+
+        ''' <summary>Presses an enabled button of the form; modal forms go to <paramref name="dialog"/>. Returns the message box texts.</summary>
+        Public Function Press(ByVal button As String, Optional ByVal dialog As Action(Of Form) = Nothing, Optional ByVal answer As DialogResult = DialogResult.OK) As List(Of String)
+            Dim b As Button = Ctl(Of Button)(button)
+            Assert.True(b.Enabled, button & " is not enabled")
+            Using a As New ModalAnswerer(dialog)
+                a.MessageAnswer = answer
+                b.PerformClick()
+                Return a.Messages
+            End Using
+        End Function
+
+        ''' <summary>Answers the host's folder picker (a raster dataset is a folder) with a path, or cancels it.</summary>
+        Public Shared Sub PickFolder(ByVal f As Form, ByVal folderPath As String)
+            Dim owner As Object = f.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+            If folderPath Is Nothing Then
+                f.DialogResult = DialogResult.Cancel
+                Return
+            End If
+            owner.GetType().GetField("selectedPath", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(owner, folderPath)
+            f.DialogResult = DialogResult.OK
+        End Sub
+
+        ''' <summary>A DEM grid (folder with grid.asc): a valley along column 3 falling 5 m a row to the south.</summary>
+        Public Function MakeDem(ByVal name As String, ByVal projection As String) As String
+            Dim lines As New List(Of String) From {"ncols 7", "nrows 7", "xllcorner 500000", "yllcorner 4000000", "cellsize 30", "NODATA_value -9999"}
+            If projection <> "" Then lines.Add("projection " & projection)
+            For r As Integer = 0 To 6
+                Dim row As New List(Of String)
+                For c As Integer = 0 To 6
+                    row.Add(CStr(100 + 10 * Math.Abs(c - 3) + 5 * (6 - r)))
+                Next
+                lines.Add(String.Join(" ", row))
+            Next
+            Directory.CreateDirectory(Path.Combine(Folder, name))
+            File.WriteAllLines(Path.Combine(Folder, name, "grid.asc"), lines)
+            Return Folder & "\" & name
+        End Function
+
+        ''' <summary>Types a file path into a file window and presses its Open/Save button.</summary>
+        Public Shared Sub PickFile(ByVal f As Form, ByVal filePath As String)
+            f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = filePath
+            f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+        End Sub
+
+        Public Function OpenDem(ByVal demPath As String) As List(Of String)
+            Return Press("cmdOpenDem", Sub(f) PickFolder(f, demPath))
+        End Function
+
+        ''' <summary>Clicks the current map tool at a map point (pixels of the host's map panel).</summary>
+        Public Sub ClickMap(ByVal x As Double, ByVal y As Double)
+            Dim disp As ESRI.ArcGIS.Display.ScreenDisplay = Host.Application.MxDocument.Map.HostDisplay
+            Dim a() As Double = disp.ToMapXY(0, 0), b() As Double = disp.ToMapXY(100, 100)
+            Dim px As Integer = CInt((x - a(0)) / ((b(0) - a(0)) / 100)), py As Integer = CInt((y - a(1)) / ((b(1) - a(1)) / 100))
+            Dim tool As ESRI.ArcGIS.SystemUI.ITool = CType(Host.Application.CurrentTool.Command, ESRI.ArcGIS.SystemUI.ITool)
+            tool.OnMouseDown(1, 0, px, py)
+            tool.OnMouseUp(1, 0, px, py)
+        End Sub
+
+        Public Function Rows(ByVal sql As String, Optional ByVal dbPath As String = Nothing) As DataRow()
+            Dim tb As New DataTable
+            Using cn As New SqliteConnection("Data Source=" & If(dbPath, Db).Replace("\", "/"))
+                cn.Open()
+                Using da As New SqliteDataAdapter(sql, cn)
+                    da.Fill(tb)
+                End Using
+            End Using
+            Return tb.Select()
+        End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            If Main IsNot Nothing Then
+                Main.Close()
+                Main.Dispose()
+            End If
+            Host.Shutdown()
+        End Sub
+    End Class
+
+    ''' <summary>Flow direction and accumulation, streams, the outlet selected (after an undo), delineation, subbasin parameters.</summary>
+    Private Shared Sub Delineate(ByVal s As Session)
+        Assert.True(s.Ctl(Of Button)("cmdFlowDirAndAcc").Enabled)
+        s.Press("cmdFlowDirAndAcc")
+        s.Ctl(Of TextBox)("txtThresholdArea").Text = "0.45"
+        s.Press("cmdStream")
+        Assert.Equal("Number of Outlets: 1", s.Ctl(Of Label)("lblOutlets").Text)
+        Assert.False(s.Ctl(Of Button)("cmdDelineateWatershed").Enabled)
+        ' the outlet at the lowest cell of the valley (the select tool takes the point nearest to the click)
+        s.Press("cmdSelect")
+        Using a As New ModalAnswerer()
+            s.ClickMap(500095, 4000025)
+            Assert.Contains("1 outlets selected.", a.Messages)
+        End Using
+        Assert.True(s.Ctl(Of Button)("cmdDelineateWatershed").Enabled)
+        ' undo: no outlet selected, no delineation
+        s.Press("cmdUndo")
+        Assert.False(s.Ctl(Of Button)("cmdDelineateWatershed").Enabled)
+        s.Press("cmdSelect")
+        Using a As New ModalAnswerer()
+            s.ClickMap(500105, 4000015)
+            Assert.Contains("1 outlets selected.", a.Messages)
+        End Using
+        s.Press("cmdDelineateWatershed")
+        Assert.Equal("Number of Sub-areas: 1", s.Ctl(Of Label)("lblSubs").Text)
+        Assert.Contains("Subbasin parameters calculated.", s.Press("cmdCalSubbainParam"))
+    End Sub
+
+    <Fact>
+    Public Sub DelineateFromDemWritesSubbasinsReachesAndOutlets()
+        Using s As New Session()
+            Dim msgs As List(Of String) = s.OpenDem(s.MakeDem("dem", Utm))
+            Assert.Empty(msgs)
+            Delineate(s)
+
+            Dim w() As DataRow = s.Rows("SELECT Subbasin, Area, Slo1, Len1, Dep1, Elev FROM Watershed")
+            Assert.Single(w)
+            Assert.Equal(1L, CLng(w(0)("Subbasin")))
+            Assert.True(CDbl(w(0)("Area")) > 0.09 AndAlso CDbl(w(0)("Area")) <= 49 * 0.09)
+            Assert.True(CDbl(w(0)("Slo1")) > 0 AndAlso CDbl(w(0)("Len1")) > 0 AndAlso CDbl(w(0)("Dep1")) > 0)
+            Dim r() As DataRow = s.Rows("SELECT Subbasin, SubbasinR, Len2, Dep2, MinEl, MaxEl FROM Reach")
+            Assert.Single(r)
+            Assert.Equal(1L, CLng(r(0)("Subbasin")))
+            Assert.Equal(0L, CLng(r(0)("SubbasinR")))
+            Assert.True(CDbl(r(0)("Len2")) >= 30 AndAlso CDbl(r(0)("MaxEl")) > CDbl(r(0)("MinEl")))
+            Dim p() As DataRow = s.Rows("SELECT Type, Subbasin FROM MonitoringPoint")
+            Assert.Single(p)
+            Assert.Equal("L", CStr(p(0)("Type")))
+            Assert.Equal(1L, CLng(p(0)("Subbasin")))
+            Assert.Equal(1L, CLng(s.Rows("SELECT DoneWSDDel FROM MasterProgress")(0)("DoneWSDDel")))
+            Assert.True(File.Exists(s.Folder & "/prj/Watershed/text/TopoRep.txt"))
+            Assert.NotEmpty(s.Rows("SELECT * FROM GDB_Raster WHERE Name = 'Slope'", s.Folder & "/prj/prjRaster.mdb"))
+        End Using
+    End Sub
+
+    ''' <summary>Map units: elevations in feet (frmMapInfo) give the subbasin elevations in metres.</summary>
+    <Fact>
+    Public Sub MapUnitsInFeetScaleTheElevations()
+        Using s As New Session()
+            s.OpenDem(s.MakeDem("dem", Utm))
+            s.Press("cmdMapInfo")
+            Assert.False(s.Main.Visible)
+            Dim info As Form = Application.OpenForms.Cast(Of Form)().First(Function(f) f.Name = "frmMapInfo" AndAlso f.Visible)
+            Session.Ctl(Of ComboBox)(info, "cboZUnit").SelectedIndex = 1
+            Session.Ctl(Of Button)(info, "cmdOk").PerformClick()
+            Assert.True(s.Main.Visible)
+            Delineate(s)
+            Dim w As DataRow = s.Rows("SELECT ElevMin, ElevMax FROM Watershed")(0)
+            Assert.Equal(100 * 0.3048, CDbl(w("ElevMin")), 3)
+            Assert.Equal(145 * 0.3048, CDbl(w("ElevMax")), 3)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Job 10: delineation integrated with a SWAT project (APEX.comIntSwatAutoDelin -> frmMainSwatApex): the SWAT project is
+    ''' a delineated project of this program (its project and raster databases), its subbasin 1 the mask of a new DEM.
+    ''' </summary>
+    <Fact>
+    Public Sub IntegrateWithSwatWritesTheSwatSubbasinOfTheOutlet()
+        Using s As New Session()
+            s.OpenDem(s.MakeDem("dem", Utm))
+            Delineate(s)
+            Dim swatDb As String = s.Db
+            s.Main.Close()
+            s.NewProject("apx")
+            s.Open("APEX.comIntSwatAutoDelin", "frmMainSwatApexForm")
+            Assert.False(s.Ctl(Of Button)("cmdOpenDem").Enabled)
+            Assert.Empty(s.Press("cmdOpenSWAT", Sub(f) Session.PickFile(f, swatDb)))
+            Assert.True(s.Ctl(Of CheckBox)("chkSubbasinMask").Enabled)
+            s.Ctl(Of CheckBox)("chkSubbasinMask").CheckState = CheckState.Checked
+            Dim sel As Form = CType(Session.Part1Global("frmSelSubbasinsForm"), Form)
+            Session.Ctl(Of ListBox)(sel, "lstSubs").SelectedIndex = 0
+            Session.Ctl(Of Button)(sel, "cmdOK").PerformClick()
+            Using a As New ModalAnswerer()
+                a.MessageAnswer = DialogResult.Yes
+                s.Ctl(Of RadioButton)("optNew").Checked = True
+                Assert.Contains("Done importing rasters to APEX.", a.Messages)
+            End Using
+            Assert.Empty(s.OpenDem(s.Folder & "\dem"))
+            Delineate(s)
+            Dim r() As DataRow = s.Rows("SELECT Subbasin, SubbasinR, SwatOutSub FROM Reach")
+            Assert.Single(r)
+            Assert.Equal(1L, CLng(r(0)("SwatOutSub")))
+            Assert.Equal(1L, CLng(s.Rows("SELECT SwatIntegrate FROM MasterProgress")(0)("SwatIntegrate")))
+            Assert.Single(s.Rows("SELECT * FROM Watershed"))
+        End Using
+    End Sub
+
+    ''' <summary>Job 11: Watershed Reports shows TopoRep.txt of the project in the text viewer (closed again by the test).</summary>
+    <Fact>
+    Public Sub WatershedReportOpensTopoRepInTheViewer()
+        Using s As New Session(False)
+            Dim report As String = s.Folder & "/prj/Watershed/text/TopoRep.txt"
+            File.WriteAllText(report, "Topographic Report")
+            Using a As New ModalAnswerer(Sub(f)
+                                             Session.Ctl(Of ListBox)(f, "lstReports").SelectedItem = "Topographic Report"
+                                             Session.Ctl(Of Button)(f, "cmdOK").PerformClick()
+                                             f.Close()
+                                         End Sub)
+                CType(s.Host.FindCommand("APEX.comWdReports"), ESRI.ArcGIS.SystemUI.ICommand).OnClick()
+            End Using
+            ' the viewer process showing the report (its command line names the viewer and the file)
+            Dim viewer As Integer = 0
+            Dim t As Date = Now
+            Do While viewer = 0 AndAlso (Now - t).TotalSeconds < 10
+                For Each d As String In Directory.GetDirectories("/proc")
+                    Dim cmdLine As String = ""
+                    Try
+                        cmdLine = File.ReadAllText(d & "/cmdline")
+                    Catch
+                    End Try
+                    If cmdLine.Contains("NotepadViewer.exe") AndAlso cmdLine.Contains(s.Folder) AndAlso cmdLine.Contains("TopoRep.txt") Then viewer = CInt(Path.GetFileName(d))
+                Next
+                If viewer = 0 Then Threading.Thread.Sleep(100)
+            Loop
+            Assert.True(viewer <> 0, "the text viewer was not started on TopoRep.txt")
+            Process.GetProcessById(viewer).Kill()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OpenDemCancelledLeavesTheStepsOff()
+        Using s As New Session()
+            s.Press("cmdOpenDem", Sub(f) Session.PickFolder(f, Nothing))
+            Assert.False(s.Ctl(Of Button)("cmdFlowDirAndAcc").Enabled)
+            Assert.False(Directory.Exists(s.Folder & "/prj/Watershed/Grid/SourceDem"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OpenDemWithoutProjectedCoordinateSystemIsRefused()
+        Using s As New Session()
+            Dim msgs As List(Of String) = s.OpenDem(s.MakeDem("demnosr", ""))
+            Assert.Contains(msgs, Function(m) m.Contains("must have a projected coordinate system"))
+            Assert.False(s.Ctl(Of Button)("cmdFlowDirAndAcc").Enabled)
+        End Using
+    End Sub
+End Class

@@ -1,0 +1,185 @@
+' Jobs of the input part that edit tables (weather stations, the reference databases and the project's input tables)
+' and the rules they rest on, through the commands the host finds by ProgId and the forms they open.
+Public Class InputsEditorTests
+
+    ' Job 17 and the nearest-station rule: each subbasin gets the monthly weather and wind station nearest to it, the
+    ' files hold just those stations, and MasterProgress records the step.
+    <Fact>
+    Public Sub WeatherInputsPickTheNearestStations()
+        Using p As New InputsProject()
+            Assert.Equal(New String() {"Weather stations successfully imported."}, p.Weather().ToArray())
+            Dim sw() As DataRow = p.Rows("SELECT * FROM SubWeather ORDER BY Subbasin")
+            ' Subbasins 1 and 2 lie near station 1 (42.0, -93.6), subbasin 3 near station 2 (31.1, -97.3).
+            Assert.Equal(New Integer() {1, 1, 2}, sw.Select(Function(r) CInt(r("WpmID"))).ToArray())
+            Assert.Equal(New Integer() {1, 1, 2}, sw.Select(Function(r) CInt(r("WindID"))).ToArray())
+            Dim mp As DataRow = p.Rows("SELECT * FROM MasterProgress")(0)
+            Assert.Equal(1, CInt(mp("DoneWeather")))
+            Assert.Equal("tblWPM1MO_US", mp("WPMOption"))
+            Dim wpm() As String = p.Lines("WPM10604.DAT")
+            Assert.Equal("1", p.DefField(wpm, "tblWPM1MO_Def", "WID").Trim())
+            Assert.Equal("2", p.DefField(wpm, "tblWPM1MO_Def", "WID", wpm.Length \ 2).Trim())
+        End Using
+    End Sub
+
+    ' The missing-input-file rule of job 17: a daily station whose file is not beside the station list stops the step
+    ' with a message, before the daily list is written.
+    <Fact>
+    Public Sub WeatherInputsStopAtAMissingDailyFile()
+        Using p As New InputsProject()
+            File.WriteAllText(Path.Combine(p.Folder, "stations.txt"), "WID,FILENAME,LAT,LON,STYR,STMO,STDY,ENYR" & vbLf & "7,IA7.DLY,42.0,-93.6,1990,1,1,2000" & vbLf)
+            Dim msgs As List(Of String) = p.Click("APEX_Inputs.cmdWeatherInputs", Sub(f)
+                                                                                     InputsProject.UserClick(InputsProject.Ctl(Of CheckBox)(f, "chkPcp"))
+                                                                                     InputsProject.Ctl(Of TextBox)(f, "txtObs").Text = p.Folder & "\stations.txt"
+                                                                                     InputsProject.Ctl(Of Button)(f, "cmdOK").PerformClick()
+                                                                                     f.Close()
+                                                                                 End Sub)
+            Assert.Equal(New String() {"The file IA7.DLY is not found in the APEX project folder."}, msgs.ToArray())
+            Assert.Equal(7, CInt(p.Rows("SELECT WID FROM tblUserDly")(0)(0)))
+            Assert.False(File.Exists(Path.Combine(p.TxtInOut, "WDLSTCOM.DAT")))
+            Assert.Equal(0, CInt(p.Rows("SELECT DoneWeather FROM MasterProgress")(0)(0)))
+        End Using
+    End Sub
+
+    ' Job 20 (control editor) and the Min/Max rule: a value out of its Def range is refused with a message and the old
+    ' value put back; a value in range stays and is written when the editor closes.
+    <Fact>
+    Public Sub ControlEditorRefusesAValueOutOfItsRange()
+        Using p As New InputsProject()
+            p.Weather()
+            p.WriteDefaults()
+            Dim imo, ida As String
+            Dim msgs As List(Of String) = p.Edit("APEX_Inputs.cmdEditApexInputs", "APEX Control", Sub(f)
+                                                                                                   InputsProject.Ctl(Of Button)(f, "cmdEdit").PerformClick()
+                                                                                                   InputsProject.Ctl(Of TabControl)(f, "TabControl1").SelectedIndex = 1
+                                                                                                   InputsProject.TypeInto(InputsProject.Ctl(Of TextBox)(f, "txtIMO"), "13")
+                                                                                                   imo = InputsProject.Ctl(Of TextBox)(f, "txtIMO").Text
+                                                                                                   InputsProject.TypeInto(InputsProject.Ctl(Of TextBox)(f, "txtIDA"), "15")
+                                                                                                   ida = InputsProject.Ctl(Of TextBox)(f, "txtIDA").Text
+                                                                                                   InputsProject.Ctl(Of Button)(f, "cmdSave").PerformClick()
+                                                                                                   InputsProject.Ctl(Of Button)(f, "cmdCancel").PerformClick()
+                                                                                               End Sub)
+            Assert.Equal(New String() {"IMO must be between 1 and 12."}, msgs.ToArray())
+            Assert.Equal("1", imo)
+            Assert.Equal("15", ida)
+            Dim cont As DataRow = p.Rows("SELECT IMO, IDA FROM APEXCONT")(0)
+            Assert.Equal(New Integer() {1, 15}, New Integer() {CInt(cont("IMO")), CInt(cont("IDA"))})
+        End Using
+    End Sub
+
+    ' Job 16 (crop database): an edited value is written to the parameter database when the editor closes.
+    <Fact>
+    Public Sub CropEditorWritesTheParameterDatabaseOnClose()
+        Using p As New InputsProject()
+            Dim crop As String = Nothing
+            p.Edit("APEX_Inputs.cmdEditDatabases", "Crop", Sub(f)
+                                                               crop = InputsProject.Ctl(Of TextBox)(f, "txtCPNM").Text
+                                                               InputsProject.Ctl(Of Button)(f, "cmdEdit").PerformClick()
+                                                               InputsProject.TypeInto(InputsProject.Ctl(Of TextBox)(f, "txtWA"), "41.5")
+                                                               InputsProject.Ctl(Of Button)(f, "cmdSave").PerformClick()
+                                                               InputsProject.Ctl(Of Button)(f, "cmdCancel").PerformClick()
+                                                           End Sub)
+            Assert.Equal(41.5, CDbl(p.Rows("SELECT WA FROM tblCROPCOM WHERE CPNM = '" & crop & "'", p.ParamDb)(0)(0)))
+        End Using
+    End Sub
+
+    ' Job 20 (subarea editor, from the customize list): choosing a site shows the subareas of the file Write Default
+    ' Inputs wrote for it.
+    <Fact>
+    Public Sub SubareaEditorShowsTheSubareasOfTheChosenSite()
+        Using p As New InputsProject()
+            p.Weather()
+            p.WriteDefaults()
+            Dim shown As New List(Of String)
+            p.Click("APEX_Inputs.cmdSubAreaEdit", Sub(f)
+                                                      Dim lst As ListBox = InputsProject.Ctl(Of ListBox)(f, "lstSNUM")
+                                                      For Each site As String In New String() {"Outlet 3", "Outlet 2"}
+                                                          InputsProject.Ctl(Of ComboBox)(f, "cboSite").SelectedItem = site
+                                                          shown.Add(String.Join(",", Enumerable.Range(0, lst.Items.Count).Select(Function(i) lst.GetItemText(lst.Items(i)))))
+                                                      Next
+                                                      InputsProject.Ctl(Of Button)(f, "cmdCancel").PerformClick()
+                                                  End Sub)
+            Assert.Equal(New String() {"3", "1,2"}, shown.ToArray())
+        End Using
+    End Sub
+
+    ' Job 24: a saved scenario becomes the default one: its TxtInOut replaces Default's and its project database the
+    ' project's.
+    <Fact>
+    Public Sub SetDefaultSimulationCopiesTheScenarioBack()
+        Using p As New InputsProject()
+            Dim run1 As String = Path.Combine(p.Folder, "Scenarios", "Run1")
+            Directory.CreateDirectory(Path.Combine(run1, "TxtInOut"))
+            Directory.CreateDirectory(Path.Combine(run1, "TablesIn"))
+            File.WriteAllText(Path.Combine(run1, "TxtInOut", "APEXCONT.DAT"), "run1")
+            File.WriteAllText(Path.Combine(p.TxtInOut, "OLD.DAT"), "old")
+            File.Copy(Path.Combine(p.Folder, "Demo.mdb"), Path.Combine(run1, "TablesIn", "Demo.mdb"))
+            p.Exec("UPDATE MasterProgress SET DoneWeather = 1")
+            Dim msgs As List(Of String) = p.Click("APEX_Inputs.cmdSetDefaultApexSim", Sub(f)
+                                                                                         Dim lst As ListBox = InputsProject.Ctl(Of ListBox)(f, "lstSims")
+                                                                                         Assert.Equal(New Object() {"Run1"}, lst.Items.Cast(Of Object)().ToArray())
+                                                                                         lst.SelectedIndex = 0
+                                                                                         InputsProject.Ctl(Of Button)(f, "cmdCopy").PerformClick()
+                                                                                         f.Close()
+                                                                                     End Sub, DialogResult.Yes)
+            Assert.Equal("Simulation 'Run1' copied to default simulation.", msgs.Last())
+            Assert.Equal("run1", File.ReadAllText(Path.Combine(p.TxtInOut, "APEXCONT.DAT")))
+            Assert.False(File.Exists(Path.Combine(p.TxtInOut, "OLD.DAT")))
+            Assert.Equal(0, CInt(p.Rows("SELECT DoneWeather FROM MasterProgress")(0)(0)))
+        End Using
+    End Sub
+
+    ' Job 18 and the empty-table rule: with no point sources in the project's pp table the dialog says so and lists none.
+    <Fact>
+    Public Sub PointSourcesWithAnEmptyTableSaySo()
+        Using p As New InputsProject()
+            p.Exec("CREATE TABLE pp (OBJECTID INTEGER PRIMARY KEY, SUBBASIN INTEGER, FLOCNST REAL, SEDCNST REAL, TYPE TEXT)")
+            Dim msgs As List(Of String) = p.Click("APEX_Inputs.cmdPointSourceApex", Sub(f)
+                                                                                       Assert.Empty(InputsProject.Ctl(Of ComboBox)(f, "cboSubbasin").Items)
+                                                                                       f.Close()
+                                                                                   End Sub)
+            Assert.Equal(New String() {"There are no point sources in the watershed."}, msgs.ToArray())
+        End Using
+    End Sub
+    ' Job 20 (site editor, from the customize list) and its rule that the station fractions sum to 1: a grid summing to
+    ' 2 is refused; halved, the stations are written into every site.
+    <Fact>
+    Public Sub SiteEditorWritesTheWeatherStationsWhenTheFractionsSumToOne()
+        Using p As New InputsProject()
+            p.Weather()
+            p.WriteDefaults()
+            Dim msgs As List(Of String) = p.Click("APEX_Inputs.cmdSiteEdit", Sub(f)
+                                                                                InputsProject.Ctl(Of Button)(f, "cmdEdit").PerformClick()
+                                                                                Dim lst As ListBox = InputsProject.Ctl(Of ListBox)(f, "lstStations")
+                                                                                For Each station As String In New String() {"IA: CENTRAL IA", "TX: CENTRAL TX"}
+                                                                                    lst.SelectedItem = station
+                                                                                    InputsProject.Ctl(Of Button)(f, "cmdAddSta").PerformClick()
+                                                                                Next
+                                                                                InputsProject.Ctl(Of Button)(f, "cmdSave").PerformClick()
+                                                                                Dim grid As DataGridView = InputsProject.Ctl(Of DataGridView)(f, "dgWeather")
+                                                                                grid.Rows(0).Cells(2).Value = 0.25
+                                                                                grid.Rows(1).Cells(2).Value = 0.75
+                                                                                InputsProject.Ctl(Of Button)(f, "cmdSave").PerformClick()
+                                                                                InputsProject.Ctl(Of Button)(f, "cmdCancel").PerformClick()
+                                                                            End Sub)
+            Assert.Equal(New String() {"Weather station area fractions must sum to 1. Please correct and try again."}, msgs.ToArray())
+            For Each site As DataRow In p.Rows("SELECT IWPM_1, FWSA_1, IWPM_2, FWSA_2, IWPM_3 FROM APEXSITE")
+                Assert.Equal(New Double() {1, 0.25, 2, 0.75, 0}, site.ItemArray.Select(Function(v) CDbl(v)).ToArray())
+            Next
+        End Using
+    End Sub
+    ' Job 20 (herd editor): an edited herd is written to the project database when the editor closes.
+    <Fact>
+    Public Sub HerdEditorWritesTheProjectDatabaseOnClose()
+        Using p As New InputsProject()
+            p.Weather()
+            p.WriteDefaults()
+            p.Edit("APEX_Inputs.cmdEditApexInputs", "APEX Herd", Sub(f)
+                                                                     InputsProject.Ctl(Of Button)(f, "cmdEdit").PerformClick()
+                                                                     InputsProject.TypeInto(InputsProject.Ctl(Of TextBox)(f, "txtNCOW"), "25")
+                                                                     InputsProject.Ctl(Of Button)(f, "cmdSave").PerformClick()
+                                                                     InputsProject.Ctl(Of Button)(f, "cmdCancel").PerformClick()
+                                                                 End Sub)
+            Assert.Equal(25, CInt(p.Rows("SELECT NCOW FROM APEXHERD")(0)(0)))
+        End Using
+    End Sub
+End Class
