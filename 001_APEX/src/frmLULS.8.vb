@@ -31,7 +31,6 @@ Partial Friend Class frmLULS
         Dim dCell, dArea, dTotal As Double
         Dim cn As OleDbConnection
         Dim cmd As OleDbCommand
-        Dim i As Integer
 
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 

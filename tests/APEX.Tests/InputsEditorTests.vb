@@ -182,4 +182,22 @@ Public Class InputsEditorTests
             Assert.Equal(25, CInt(p.Rows("SELECT NCOW FROM APEXHERD")(0)(0)))
         End Using
     End Sub
+    ' Job 16 (monthly wind database): a station value and a monthly value past the first update command's columns
+    ' (DIR10 of January) are written to the parameter database when the editor closes.
+    <Fact>
+    Public Sub WindEditorWritesTheParameterDatabaseOnClose()
+        Using p As New InputsProject()
+            Dim wid As String = Nothing
+            p.Edit("APEX_Inputs.cmdEditDatabases", "User Monthly Wind", Sub(f)
+                                                                            wid = InputsProject.Ctl(Of TextBox)(f, "txtWID").Text
+                                                                            InputsProject.Ctl(Of Button)(f, "cmdEdit").PerformClick()
+                                                                            InputsProject.TypeInto(InputsProject.Ctl(Of TextBox)(f, "txtELEV"), "333")
+                                                                            InputsProject.TypeInto(InputsProject.Ctl(Of TextBox)(f, "txtDIR10_01"), "7.5")
+                                                                            InputsProject.Ctl(Of Button)(f, "cmdSave").PerformClick()
+                                                                            InputsProject.Ctl(Of Button)(f, "cmdCancel").PerformClick()
+                                                                        End Sub)
+            Dim row As DataRow = p.Rows("SELECT ELEV, DIR10_01 FROM tblWINDMO WHERE WID = " & wid, p.ParamDb)(0)
+            Assert.Equal(New Double() {333, 7.5}, New Double() {CDbl(row("ELEV")), CDbl(row("DIR10_01"))})
+        End Using
+    End Sub
 End Class

@@ -62,7 +62,7 @@ Public NotInheritable Class InputsProject
         End Get
     End Property
 
-    Public Shared Sub SetPart1Global(ByVal name As String, ByVal value As Object)
+    Private Shared Sub SetPart1Global(ByVal name As String, ByVal value As Object)
         Dim apex As Assembly = AppDomain.CurrentDomain.GetAssemblies().First(Function(a) a.GetName().Name = "APEX")
         apex.GetType("APEX.mGlobals").GetField(name).SetValue(Nothing, value)
     End Sub

@@ -46,6 +46,18 @@ Public Class MenuWalkTests
     End Sub
 
     <Fact>
+    Public Sub Explore2()
+        File.WriteAllText(log, "")
+        Using p As New InputsProject()
+            p.Weather() : p.WriteDefaults()
+            L("---- after weather and defaults")
+            For Each id In New String() {"cmdEditDatabases", "cmdWeatherInputs", "cmdPointSourceApex", "cmdWriteDefaults", "cmdEditApexInputs", "cmdWriteFiles", "cmdRunApex", "cmdApexOutput", "cmdSetDefaultApexSim", "cmdContEdit", "cmdCropEdit", "cmdFertEdit", "cmdHerdEdit", "cmdSiteEdit", "cmdSoilsEdit", "cmdSubAreaEdit", "cmdTillEdit", "cmdWeatherEdit", "cmdWindEdit"}
+                L(id & " enabled=" & p.Command("APEX_Inputs." & id).Enabled)
+                ClickLog(p.Host, "APEX_Inputs." & id)
+            Next
+        End Using
+    End Sub
+
     Public Sub Explore()
         File.WriteAllText(log, "")
         Dim host As New Host(AppDomain.CurrentDomain.BaseDirectory)

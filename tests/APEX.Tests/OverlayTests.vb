@@ -260,6 +260,34 @@ Public NotInheritable Class OverlayProject
     End Sub
 
     ''' <summary>
+    ''' Land use from disk: a GRID (the land use grid's values, src\lugrid) picked in the catalog dialog of frmChoose0
+    ''' (projected: Yes), clipped to the subarea polygons; then <paramref name="after"/> on the land use form.
+    ''' </summary>
+    Public Function LandUseFromDisk(ByVal after As Action(Of Form)) As List(Of String)
+        Dim src As String = Folder.Replace("\", "/") & "/src/lugrid"
+        Directory.CreateDirectory(src)
+        File.WriteAllText(src & "/grid.asc", Grid("21 21 21 21", "21 21 21 21", "21 21 21 21", "22 22 22 22"))
+        ' The catalog dialog opens where it was last left: on the grid.
+        GetType(ESRI.ArcGIS.CatalogUI.GxDialog).GetField("s_lastFolder", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, src)
+        Return Click("APEX.comApexLuSoils",
+                     Sub(f)
+                         If f.Name <> "frmLULS" Then
+                             ' The folder picker of the catalog dialog: OK on the grid.
+                             f.Controls.Cast(Of Control)().SelectMany(Function(c) If(TypeOf c Is Button, New Control() {c}, c.Controls.Cast(Of Control)())).OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                             Return
+                         End If
+                         Ctl(Of TabControl)(f, "SSTabl1").SelectedTab = Ctl(Of TabPage)(f, "TabLandUse")
+                         Ctl(Of Button)(f, "cmdOpen1").PerformClick()
+                         Dim choose As Form = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "frmChoose0")
+                         Ctl(Of RadioButton)(choose, "optDisk").Checked = True
+                         Ctl(Of Button)(choose, "cmdOpen2").PerformClick()
+                         If Not choose.IsDisposed Then choose.Close()
+                         If after IsNot Nothing Then after(f)
+                     End Sub,
+                     Function(m) If(m.StartsWith("Is the grid or the shapefile projected?"), DialogResult.Yes, DialogResult.OK))
+    End Function
+
+    ''' <summary>
     ''' Land use, soils and slope, then Overlay. <paramref name="beforeOverlay"/> may change the project before the
     ''' overlay runs.
     ''' </summary>
@@ -382,57 +410,32 @@ Public Class OverlayTests
     End Sub
 
     <Fact>
-    Public Sub SoilGridWithNoCellInTheWatershedIsNotLoaded()
+    Public Sub LandUseGridFromDiskIsClippedToTheWatershedAndTabulated()
         Using p As New OverlayProject()
             p.AddWatershedPolygons()
-            ' The US STATSGO grid of the soils database: its cells (10000 km) hold no cell centre inside the subareas.
-            Dim msgs As List(Of String) = p.Click("APEX.comApexLuSoils", Sub(f)
-                                                                               OverlayProject.Ctl(Of TabControl)(f, "SSTabl1").SelectedTab = OverlayProject.Ctl(Of TabPage)(f, "TabSoilData")
-                                                                               OverlayProject.Ctl(Of Button)(f, "cmdOpen4").PerformClick()
-                                                                               Dim choose As Form = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "frmChoose0")
-                                                                               OverlayProject.Ctl(Of RadioButton)(choose, "optStatsgo").Checked = True
-                                                                               OverlayProject.Ctl(Of Button)(choose, "cmdOpen2").PerformClick()
-                                                                               If Not choose.IsDisposed Then choose.Close()
-                                                                           End Sub)
-            Assert.Contains("There is no overlap with the watershed grid", msgs)
-            Assert.False(Directory.Exists(p.GridFolder.Replace("\", "/") & "/LandSoils"))
+            Dim rows As New List(Of String)
+            Dim msgs As List(Of String) = p.LandUseFromDisk(Sub(f)
+                                                                OverlayProject.Ctl(Of ComboBox)(f, "cmbGFields").SelectedItem = "VALUE"
+                                                                OverlayProject.Ctl(Of Button)(f, "cmdOK5").PerformClick()
+                                                                Dim grid As Object = OverlayProject.Ctl(Of Control)(f, "FlexGridLU")
+                                                                rows.Add(OverlayProject.Ctl(Of Label)(f, "lblLUGrid").Text)
+                                                                For r As Integer = 1 To CInt(grid.Rows) - 1
+                                                                    rows.Add(CStr(grid.get_TextMatrix(r, 0)) & " " & CStr(grid.get_TextMatrix(r, 1)))
+                                                                Next
+                                                            End Sub)
+            Assert.Contains(msgs, Function(m) m.StartsWith("The landuse data have been succesfully loaded and clipped to"))
+            ' The land use grid of the project, its values with their share of the watershed (%).
+            Assert.Equal(New String() {p.GridFolder & "\LandUse", "21 75.00", "22 25.00"}, rows.ToArray())
         End Using
     End Sub
 
     <Fact>
-    Public Sub LandUseGridFromDiskIsClippedToTheWatershedAndTabulated()
+    Public Sub LandUseGridOutsideTheWatershedIsNotLoaded()
         Using p As New OverlayProject()
-            p.AddWatershedPolygons()
-            Dim src As String = p.Folder.Replace("\", "/") & "/src/lugrid"
-            Directory.CreateDirectory(src)
-            File.WriteAllText(src & "/grid.asc", OverlayProject.Grid("21 21 21 21", "21 21 21 21", "21 21 21 21", "22 22 22 22"))
-            ' The catalog dialog opens where it was last left: on the grid.
-            GetType(ESRI.ArcGIS.CatalogUI.GxDialog).GetField("s_lastFolder", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, src)
-            Dim rows As New List(Of String)
-            Dim msgs As List(Of String) = p.Click("APEX.comApexLuSoils",
-                Sub(f)
-                    If f.Name <> "frmLULS" Then
-                        ' The folder picker of the catalog dialog: OK on the grid.
-                        f.Controls.Cast(Of Control)().SelectMany(Function(c) If(TypeOf c Is Button, New Control() {c}, c.Controls.Cast(Of Control)())).OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
-                        Return
-                    End If
-                    OverlayProject.Ctl(Of TabControl)(f, "SSTabl1").SelectedTab = OverlayProject.Ctl(Of TabPage)(f, "TabLandUse")
-                    OverlayProject.Ctl(Of Button)(f, "cmdOpen1").PerformClick()
-                    Dim choose As Form = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "frmChoose0")
-                    OverlayProject.Ctl(Of RadioButton)(choose, "optDisk").Checked = True
-                    OverlayProject.Ctl(Of Button)(choose, "cmdOpen2").PerformClick()
-                    OverlayProject.Ctl(Of ComboBox)(f, "cmbGFields").SelectedItem = "VALUE"
-                    OverlayProject.Ctl(Of Button)(f, "cmdOK5").PerformClick()
-                    Dim grid As Object = OverlayProject.Ctl(Of Control)(f, "FlexGridLU")
-                    For r As Integer = 1 To CInt(grid.Rows) - 1
-                        rows.Add(CStr(grid.get_TextMatrix(r, 0)) & " " & CStr(grid.get_TextMatrix(r, 1)))
-                    Next
-                    rows.Insert(0, OverlayProject.Ctl(Of Label)(f, "lblLUGrid").Text)
-                End Sub,
-                Function(m) If(m.StartsWith("Is the grid or the shapefile projected?"), DialogResult.Yes, DialogResult.OK))
-            Assert.Contains(msgs, Function(m) m.StartsWith("The landuse data have been succesfully loaded and clipped to"))
-            ' The land use grid of the project, its values with their share of the watershed (%).
-            Assert.Equal(New String() {p.GridFolder & "\LandUse", "21 75.00", "22 25.00"}, rows.ToArray())
+            p.AddWatershedPolygons(100000)
+            Dim msgs As List(Of String) = p.LandUseFromDisk(Nothing)
+            Assert.Contains("There is no overlap with the watershed grid", msgs)
+            Assert.False(Directory.Exists(p.GridFolder.Replace("\", "/") & "/LandUse"))
         End Using
     End Sub
 End Class
