@@ -200,4 +200,28 @@ Public Class InputsEditorTests
             Assert.Equal(New Double() {333, 7.5}, New Double() {CDbl(row("ELEV")), CDbl(row("DIR10_01"))})
         End Using
     End Sub
+    ' Job 17 with daily stations: the stations of a text list go into tblUserDly, their files into TxtInOut, each
+    ' subbasin gets the nearest daily station, and the daily list file and the weather code follow.
+    <Fact>
+    Public Sub WeatherInputsTakeDailyStationsFromATextList()
+        Using p As New InputsProject()
+            File.WriteAllText(Path.Combine(p.Folder, "stations.txt"), "WID,FILENAME,LAT,LON,STYR,STMO,STDY,ENYR" & vbLf &
+                              "7,IA7.DLY,42.0,-93.6,1990,1,1,2000" & vbLf & "8,TX8.DLY,31.0,-97.0,1990,1,1,2000" & vbLf)
+            File.WriteAllText(Path.Combine(p.Folder, "IA7.DLY"), "ia")
+            File.WriteAllText(Path.Combine(p.Folder, "TX8.DLY"), "tx")
+            Dim msgs As List(Of String) = p.Click("APEX_Inputs.cmdWeatherInputs", Sub(f)
+                                                                                     InputsProject.UserClick(InputsProject.Ctl(Of CheckBox)(f, "chkPcp"))
+                                                                                     InputsProject.Ctl(Of TextBox)(f, "txtObs").Text = p.Folder & "\stations.txt"
+                                                                                     InputsProject.Ctl(Of Button)(f, "cmdOK").PerformClick()
+                                                                                 End Sub)
+            Assert.Equal(New String() {"Weather stations successfully imported."}, msgs.ToArray())
+            Dim sw() As DataRow = p.Rows("SELECT * FROM SubWeather ORDER BY Subbasin")
+            Assert.Equal(New Integer() {7, 7, 8}, sw.Select(Function(r) CInt(r("WDayID"))).ToArray())
+            Assert.Equal("1", CStr(sw(0)("NGN")))
+            Assert.Equal("tx", File.ReadAllText(Path.Combine(p.TxtInOut, "TX8.DLY")))
+            Dim lst() As String = p.Lines("WDLSTCOM.DAT")
+            Assert.Equal(2, lst.Length)
+            Assert.StartsWith("    7   IA7.DLY", lst(0))
+        End Using
+    End Sub
 End Class
