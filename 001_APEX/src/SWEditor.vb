@@ -302,9 +302,8 @@ Partial Public Class SWEditor
                     If pTmpFeat1.Value(lyrTypeIdx) = "L" Or pTmpFeat1.Value(lyrTypeIdx) = "T" Or pTmpFeat1.Value(lyrTypeIdx) = "O" Then
                         pOutPoint = CType(pTmpFeat1.ShapeCopy, IPoint)
                     End If
-                    ' The Jet data source is the application's caption text, so the caption must
-                    ' hold the database path.
-                    pCon = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & m_pApp.Caption)
+                    ' The reservoirs already placed are read from the project database.
+                    pCon = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & m_wsnOutGDB)
                     pCon.Open()
                     pCMD = New OleDb.OleDbCommand("SELECT * FROM MonitoringPoint WHERE Type = 'R';", pCon)
                     pCMD.CommandTimeout = 30

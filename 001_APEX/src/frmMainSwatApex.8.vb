@@ -309,8 +309,6 @@ ErrHandler:
         pStF.simplify = "NO_SIMPLIFY"
         pGP.Execute(pStF, Nothing)
         Dim pStm As IFeatureClass = m_pWS.opends(SWWorkspace.mxeSWDir.mxeSWDirFGDB, SWWorkspace.mxeSWDSN.mxeSWDSN_WDFREACH, SWWorkspace.mxeSWWSType.mxeSWWSTypeFGDB, esriDatasetType.esriDTFeatureClass)
-        Table_AddField(pStm, "Subbasin", True, esriFieldType.esriFieldTypeInteger, 0, 0, 0)
-        Table_AddField(pStm, "SubbasinR", True, esriFieldType.esriFieldTypeInteger, 0, 0, 0)
         m_pHEFL = m_pWS.createlayer(pStm, SWWorkspace.mxeSWDSN.mxeSWDSN_WDFREACH, True)
         m_pHEFL.Name = "Reach"
         Call Rend_ApplyLyrFile(m_pApp, m_pHEFL, "ARCID", strAppPath & "LayerFiles\Reach.lyr")
@@ -434,6 +432,17 @@ ErrorHandler:
         pFSel.SelectionSet.Search(Nothing, False, pCursor)
         Dim pOutletFC As IFeatureClass = fc_CopyFeatures(m_pMPFL.FeatureClass, pCursor, m_pFGDBWS, "OutletOnly")
         m_pOutletOnlyGDS = pOutletFC
+        '   the outlets of the subbasins (layer Outlet): GRID_CODE is the subbasin number
+        Dim pOutCur As IFeatureCursor = pOutletFC.Update(Nothing, False)
+        Dim pOutFeat As IFeature = pOutCur.NextFeature
+        Do Until pOutFeat Is Nothing
+            pOutFeat.Value(pOutletFC.FindField("GRID_CODE")) = pOutFeat.Value(0)
+            pOutCur.UpdateFeature(pOutFeat)
+            pOutFeat = pOutCur.NextFeature
+        Loop
+        m_pHJFL = New FeatureLayer
+        m_pHJFL.FeatureClass = pOutletFC
+        m_pHJFL.Name = "Outlet"
         gxerl = "2"
         m_pWSDGDS = SaveGrid(m_pHydroOp.Watershed(m_pFDgds, pOutletFC), "Watershed")
         If Not m_pWSDFL Is Nothing Then m_pMap.DeleteLayer(m_pWSDFL)
@@ -495,42 +504,75 @@ ErrHandler:
         Dim pSlopeGDS As IGeoDataset = SaveGrid(pSurfOp.Slope(m_pClipDEMGDS, esriGeoAnalysisSlopeEnum.esriGeoAnalysisSlopePercentrise, m_dblZUnit / m_dblXYUnit), "Slope")
         Dim htSlope As Hashtable = ZoneStats(m_pWSDGDS, pSlopeGDS)
         Dim htElev As Hashtable = ZoneStats(m_pWSDGDS, m_pClipDEMGDS)
-        Dim htLinkElev As Hashtable = ZoneStats(m_pSLgds, m_sdemgds)
-        Dim htLinkAcc As Hashtable = ZoneStats(m_pSLgds, m_pFAgds)
         gxerl = "2"
-        '   reaches: the link leaving each subbasin
+        '   reaches: the stream cells of each subbasin (streams coded by subbasin), the line ending at its outlet
         Dim pWsdFC As IFeatureClass = m_pWSDFL.FeatureClass
-        Dim pStm As IFeatureClass = m_pHEFL.FeatureClass
-        Dim htLinkSub As New Hashtable
-        Dim htNodeSub As New Hashtable
-        Dim pCur As IFeatureCursor = pStm.Update(Nothing, False)
+        Dim pCondOp As IConditionalOp = New RasterConditionalOp
+        Dim pSubStream As IGeoDataset = pCondOp.Con(m_pSLgds, m_pWSDGDS)
+        Dim htLinkElev As Hashtable = ZoneStats(pSubStream, m_sdemgds)
+        Dim htLinkAcc As Hashtable = ZoneStats(pSubStream, m_pFAgds)
+        DeleteFGDBDataset("Reach")
+        Dim pGP As New ESRI.ArcGIS.Geoprocessor.Geoprocessor
+        Dim pStF As New StreamToFeature
+        pGP.OverwriteOutput = True
+        pGP.AddOutputsToMap = False
+        pStF.in_stream_raster = pSubStream
+        pStF.in_flow_direction_raster = m_pFDgds
+        pStF.out_polyline_features = m_wsnOutGDB & "\Reach"
+        pStF.simplify = "NO_SIMPLIFY"
+        pGP.Execute(pStF, Nothing)
+        Dim pReachFC As IFeatureClass = m_pFGDBWS.OpenFeatureClass("Reach")
+        For Each strName In New String() {"Subbasin", "SubbasinR"}
+            Table_AddField(pReachFC, strName, True, esriFieldType.esriFieldTypeInteger, 0, 0, 0)
+        Next
+        '   the outlet of each subbasin and the flow direction there: the subbasin its water goes to
+        Dim htOutlet As New Hashtable
+        Dim pCur As IFeatureCursor = CType(m_pOutletOnlyGDS, IFeatureClass).Search(Nothing, False)
         Dim pFeat As IFeature = pCur.NextFeature
+        Do Until pFeat Is Nothing
+            htOutlet(CInt(pFeat.Value(0))) = pFeat.ShapeCopy
+            pFeat = pCur.NextFeature
+        Loop
+        Dim pFCD As IFeatureClassDescriptor = New FeatureClassDescriptor
+        pFCD.Create(m_pOutletOnlyGDS, Nothing, CType(m_pOutletOnlyGDS, IFeatureClass).Fields.Field(0).Name)
+        m_pRAEnv.SetCellSize(esriRasterEnvSettingEnum.esriRasterEnvValue, m_pFDgds)
+        m_pRAEnv.SetExtent(esriRasterEnvSettingEnum.esriRasterEnvValue, m_pFDgds)
+        Dim pConv As IRasterConvertHelper = New RasterConvertHelper
+        Dim htOutDir As Hashtable = ZoneStats(pConv.ToRaster1(pFCD, "GRID", m_pRAEnv), m_pFDgds)
         Dim pSubFeat As IFeature
         Dim pCentroid As IPoint
-        Do Until pFeat Is Nothing
-            pCentroid = New Point
-            CType(pFeat.Shape, IPolyline).QueryPoint(esriSegmentExtension.esriNoExtension, 1, True, pCentroid)
-            pSubFeat = ExtractFeatureFromOnePoint(m_pWSDFL, pCentroid)
-            If pSubFeat Is Nothing Then
-                pFeat.Value(pStm.FindField("Subbasin")) = 0
-            Else
-                pFeat.Value(pStm.FindField("Subbasin")) = pSubFeat.Value(pWsdFC.FindField("GRIDCODE"))
-            End If
-            htNodeSub(pFeat.Value(pStm.FindField("FROM_NODE"))) = pFeat.Value(pStm.FindField("Subbasin"))
-            pCur.UpdateFeature(pFeat)
-            pFeat = pCur.NextFeature
-        Loop
-        pCur = pStm.Update(Nothing, False)
+        Dim pOutPnt As IPoint
+        Dim iSub, iDir As Integer
+        Dim dblCell As Double = m_dblCellsize / m_dblXYUnit
+        pCur = pReachFC.Update(Nothing, False)
         pFeat = pCur.NextFeature
         Do Until pFeat Is Nothing
-            pFeat.Value(pStm.FindField("SubbasinR")) = Val(htNodeSub(pFeat.Value(pStm.FindField("TO_NODE"))) & "")
-            pCur.UpdateFeature(pFeat)
+            iSub = pFeat.Value(pReachFC.FindField("GRID_CODE"))
+            pCentroid = New Point
+            CType(pFeat.Shape, IPolyline).QueryPoint(esriSegmentExtension.esriNoExtension, 1, True, pCentroid)
+            pOutPnt = htOutlet(iSub)
+            If pOutPnt Is Nothing OrElse Math.Abs(pCentroid.X - pOutPnt.X) > dblCell / 2 OrElse Math.Abs(pCentroid.Y - pOutPnt.Y) > dblCell / 2 Then
+                '   a branch of the streams inside the subbasin
+                pCur.DeleteFeature()
+            Else
+                pFeat.Value(pReachFC.FindField("Subbasin")) = iSub
+                '   D8 codes 1 E, 2 SE, 4 S, 8 SW, 16 W, 32 NW, 64 N, 128 NE
+                iDir = System.Array.IndexOf(New Integer() {1, 2, 4, 8, 16, 32, 64, 128}, CInt(StatValue(htOutDir, iSub, "MAX")))
+                pSubFeat = Nothing
+                If iDir >= 0 Then
+                    pCentroid = New Point
+                    pCentroid.PutCoords(pOutPnt.X + dblCell * (New Integer() {1, 1, 0, -1, -1, -1, 0, 1})(iDir), pOutPnt.Y + dblCell * (New Integer() {0, -1, -1, -1, 0, 1, 1, 1})(iDir))
+                    pSubFeat = ExtractFeatureFromOnePoint(m_pWSDFL, pCentroid)
+                End If
+                If pSubFeat Is Nothing Then
+                    pFeat.Value(pReachFC.FindField("SubbasinR")) = 0
+                Else
+                    pFeat.Value(pReachFC.FindField("SubbasinR")) = pSubFeat.Value(pWsdFC.FindField("GRIDCODE"))
+                End If
+                pCur.UpdateFeature(pFeat)
+            End If
             pFeat = pCur.NextFeature
         Loop
-        DeleteFGDBDataset("Reach")
-        Dim pQF As IQueryFilter = New QueryFilter
-        pQF.WhereClause = "Subbasin > 0 AND Subbasin <> SubbasinR"
-        Dim pReachFC As IFeatureClass = fc_CopyFeatures(pStm, pStm.Search(pQF, False), m_pFGDBWS, "Reach")
         For Each strName In New String() {"AreaC", "Len2", "Slo2", "Wid2", "Dep2", "MinEl", "MaxEl"}
             Table_AddField(pReachFC, strName, True, esriFieldType.esriFieldTypeDouble, 0, 0, 0)
         Next
@@ -566,7 +608,6 @@ ErrHandler:
                 Table_AddField(pWsdFC, strName, True, esriFieldType.esriFieldTypeDouble, 0, 0, 0)
             End If
         Next
-        Dim iSub As Integer
         Dim dblSlope As Double
         Dim dReach() As Double
         pCur = pWsdFC.Update(Nothing, False)

@@ -273,6 +273,12 @@ Module mAGUtil
         i = pFC.FindField("YPR")
         If i >= 0 Then pFeat.Value(i) = dblY
         pFeat.Store()
+        ' the point's id, as the editor gives it to the points it adds
+        i = pFC.FindField("POINTID")
+        If i >= 0 Then
+            pFeat.Value(i) = pFeat.Value(0)
+            pFeat.Store()
+        End If
     End Sub
 
     ''' <summary>The feature of a layer that lies at the point, within a tolerance of the cell size.</summary>

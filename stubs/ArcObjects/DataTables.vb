@@ -679,9 +679,32 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
                     r = m_cursor.NextRow()
                 Loop
                 vals.Sort(AddressOf StoreUtil.CompareValues)
-                Return vals.GetEnumerator()
+                Return New ValueEnum(vals)
             End Get
         End Property
+
+        ''' <summary>The host's enumerator of values: Current is Nothing before the first and after the last value.</summary>
+        Private Class ValueEnum
+            Implements IEnumerator
+            Private ReadOnly m_vals As List(Of Object)
+            Private m_i As Integer = -1
+            Public Sub New(ByVal vals As List(Of Object))
+                m_vals = vals
+            End Sub
+            Public ReadOnly Property Current() As Object Implements IEnumerator.Current
+                Get
+                    If m_i < 0 OrElse m_i >= m_vals.Count Then Return Nothing
+                    Return m_vals(m_i)
+                End Get
+            End Property
+            Public Function MoveNext() As Boolean Implements IEnumerator.MoveNext
+                If m_i < m_vals.Count Then m_i += 1
+                Return m_i < m_vals.Count
+            End Function
+            Public Sub Reset() Implements IEnumerator.Reset
+                m_i = -1
+            End Sub
+        End Class
     End Class
 
     ''' <summary>The rows of a table that meet a filter, sorted on one or more fields.</summary>

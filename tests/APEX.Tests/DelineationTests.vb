@@ -114,13 +114,13 @@ Public Class DelineationTests
         End Function
 
         ''' <summary>Clicks the current map tool at a map point (pixels of the host's map panel).</summary>
-        Public Sub ClickMap(ByVal x As Double, ByVal y As Double)
+        Public Sub ClickMap(ByVal x As Double, ByVal y As Double, Optional ByVal shift As Integer = 0)
             Dim disp As ESRI.ArcGIS.Display.ScreenDisplay = Host.Application.MxDocument.Map.HostDisplay
             Dim a() As Double = disp.ToMapXY(0, 0), b() As Double = disp.ToMapXY(100, 100)
             Dim px As Integer = CInt((x - a(0)) / ((b(0) - a(0)) / 100)), py As Integer = CInt((y - a(1)) / ((b(1) - a(1)) / 100))
             Dim tool As ESRI.ArcGIS.SystemUI.ITool = CType(Host.Application.CurrentTool.Command, ESRI.ArcGIS.SystemUI.ITool)
-            tool.OnMouseDown(1, 0, px, py)
-            tool.OnMouseUp(1, 0, px, py)
+            tool.OnMouseDown(1, shift, px, py)
+            tool.OnMouseUp(1, shift, px, py)
         End Sub
 
         Public Function Rows(ByVal sql As String, Optional ByVal dbPath As String = Nothing) As DataRow()
@@ -144,9 +144,8 @@ Public Class DelineationTests
     End Class
 
     ''' <summary>Flow direction and accumulation, streams, the outlet selected (after an undo), delineation, subbasin parameters.</summary>
-    Private Shared Sub Delineate(ByVal s As Session)
-        Assert.True(s.Ctl(Of Button)("cmdFlowDirAndAcc").Enabled)
-        s.Press("cmdFlowDirAndAcc")
+    Private Shared Sub Delineate(ByVal s As Session, Optional ByVal flowDirAndAcc As Boolean = True)
+        If flowDirAndAcc Then s.Press("cmdFlowDirAndAcc")
         s.Ctl(Of TextBox)("txtThresholdArea").Text = "0.45"
         s.Press("cmdStream")
         Assert.Equal("Number of Outlets: 1", s.Ctl(Of Label)("lblOutlets").Text)
@@ -195,6 +194,99 @@ Public Class DelineationTests
             Assert.Equal(1L, CLng(s.Rows("SELECT DoneWSDDel FROM MasterProgress")(0)("DoneWSDDel")))
             Assert.True(File.Exists(s.Folder & "/prj/Watershed/text/TopoRep.txt"))
             Assert.NotEmpty(s.Rows("SELECT * FROM GDB_Raster WHERE Name = 'Slope'", s.Folder & "/prj/prjRaster.mdb"))
+        End Using
+    End Sub
+
+    ''' <summary>An outlet added with the editor in the middle of the valley: two subbasins, the upper one draining into the lower.</summary>
+    <Fact>
+    Public Sub AddedOutletSplitsTheWatershed()
+        Using s As New Session()
+            s.OpenDem(s.MakeDem("dem", Utm))
+            s.Press("cmdFlowDirAndAcc")
+            s.Ctl(Of TextBox)("txtThresholdArea").Text = "0.45"
+            s.Press("cmdStream")
+            Assert.True(s.Ctl(Of RadioButton)("optOutlet").Checked)
+            s.Press("cmdAdd")
+            Assert.False(s.Main.Visible)
+            s.ClickMap(500105, 4000075)
+            Dim uid As New ESRI.ArcGIS.esriSystem.UID
+            uid.Value = "esriEditor.Editor"
+            Using a As New ModalAnswerer()
+                CType(s.Host.Application.FindExtensionByCLSID(uid), ESRI.ArcGIS.Editor.IEditor).StopEditing(True)
+            End Using
+            Assert.True(s.Main.Visible)
+            Assert.Equal("Number of Outlets: 2", s.Ctl(Of Label)("lblOutlets").Text)
+            s.Press("cmdSelect")
+            Using a As New ModalAnswerer()
+                s.ClickMap(500105, 4000015)
+                s.Press("cmdSelect")
+                s.ClickMap(500105, 4000075, 1)
+                Assert.Contains("2 outlets selected.", a.Messages)
+            End Using
+            s.Press("cmdDelineateWatershed")
+            Assert.Equal("Number of Sub-areas: 2", s.Ctl(Of Label)("lblSubs").Text)
+            Assert.Contains("Subbasin parameters calculated.", s.Press("cmdCalSubbainParam"))
+            Dim r() As DataRow = s.Rows("SELECT Subbasin, SubbasinR FROM Reach ORDER BY SubbasinR")
+            Assert.Equal(2, r.Length)
+            Assert.Equal(0L, CLng(r(0)("SubbasinR")))
+            Assert.Equal(CLng(r(0)("Subbasin")), CLng(r(1)("SubbasinR")))
+            Assert.Equal(2, s.Rows("SELECT * FROM Watershed").Length)
+            Assert.Equal(New String() {"L", "T"}, s.Rows("SELECT Type FROM MonitoringPoint ORDER BY Type").Select(Function(x) CStr(x("Type"))).ToArray())
+        End Using
+    End Sub
+
+    ''' <summary>An outlet from a table (Type O, projected Xpr/Ypr) in the middle of the valley, snapped to the stream: two subbasins.</summary>
+    <Fact>
+    Public Sub OutletFromTableSplitsTheWatershed()
+        Using s As New Session()
+            s.OpenDem(s.MakeDem("dem", Utm))
+            s.Press("cmdFlowDirAndAcc")
+            s.Ctl(Of TextBox)("txtThresholdArea").Text = "0.45"
+            s.Press("cmdStream")
+            Dim table As String = Path.Combine(s.Folder, "outlets.dbf")
+            File.WriteAllLines(table, New String() {"#STANDIN-TABLE", "#SHAPE 0", "#FIELDS OID:6:0" & vbTab & "Type:4:1" & vbTab & "Xpr:3:0" & vbTab & "Ypr:3:0" & vbTab & "Lat:3:0" & vbTab & "Long:3:0",
+                                                    "0" & vbTab & "O" & vbTab & "500110" & vbTab & "4000070" & vbTab & "36.1" & vbTab & "-93.0"})
+            Dim msgs As List(Of String) = s.Press("cmdOpenTable", Sub(f) Session.PickFile(f, table))
+            Assert.Contains("Outlets added to current set.", msgs)
+            Assert.Equal("Number of Outlets: 2", s.Ctl(Of Label)("lblOutlets").Text)
+            Dim p As DataRow = s.Rows("SELECT XPR, YPR, Shape FROM MonitoringPoint WHERE Type = 'O'")(0)
+            Assert.Equal("POINT (500105 4000070)", CStr(p("Shape")))
+            s.Press("cmdSelect")
+            Using a As New ModalAnswerer()
+                s.ClickMap(500105, 4000015)
+                s.Press("cmdSelect")
+                s.ClickMap(500105, 4000070, 1)
+                Assert.Contains("2 outlets selected.", a.Messages)
+            End Using
+            s.Press("cmdDelineateWatershed")
+            Assert.Equal("Number of Sub-areas: 2", s.Ctl(Of Label)("lblSubs").Text)
+        End Using
+    End Sub
+
+    ''' <summary>A reservoir added with the editor after the delineation: a point of Type R and its row in res.</summary>
+    <Fact>
+    Public Sub ReservoirAddedGoesIntoTheResTable()
+        Using s As New Session()
+            s.OpenDem(s.MakeDem("dem", Utm))
+            s.Press("cmdFlowDirAndAcc")
+            s.Ctl(Of TextBox)("txtThresholdArea").Text = "0.45"
+            s.Press("cmdStream")
+            s.Press("cmdSelect")
+            Using a As New ModalAnswerer()
+                s.ClickMap(500105, 4000015)
+            End Using
+            s.Press("cmdDelineateWatershed")
+            s.Press("cmdResvAdd")
+            s.ClickMap(500105, 4000105)
+            Dim uid As New ESRI.ArcGIS.esriSystem.UID
+            uid.Value = "esriEditor.Editor"
+            Using a As New ModalAnswerer()
+                CType(s.Host.Application.FindExtensionByCLSID(uid), ESRI.ArcGIS.Editor.IEditor).StopEditing(True)
+            End Using
+            Assert.True(s.Main.Visible)
+            Assert.Contains("Subbasin parameters calculated.", s.Press("cmdCalSubbainParam"))
+            Assert.Single(s.Rows("SELECT * FROM MonitoringPoint WHERE Type = 'R'"))
+            Assert.Equal(1L, CLng(s.Rows("SELECT SUBBASIN FROM res")(0)("SUBBASIN")))
         End Using
     End Sub
 
@@ -251,6 +343,33 @@ Public Class DelineationTests
         End Using
     End Sub
 
+    ''' <summary>Job 10 with the SWAT DEM: the DEM, flow direction and accumulation of the SWAT project within its subbasin 1.</summary>
+    <Fact>
+    Public Sub IntegrateWithSwatDemUsesTheSwatRasters()
+        Using s As New Session()
+            s.OpenDem(s.MakeDem("dem", Utm))
+            Delineate(s)
+            Dim swatDb As String = s.Db
+            s.Main.Close()
+            s.NewProject("apx")
+            s.Open("APEX.comIntSwatAutoDelin", "frmMainSwatApexForm")
+            s.Press("cmdOpenSWAT", Sub(f) Session.PickFile(f, swatDb))
+            s.Ctl(Of CheckBox)("chkSubbasinMask").CheckState = CheckState.Checked
+            Dim sel As Form = CType(Session.Part1Global("frmSelSubbasinsForm"), Form)
+            Session.Ctl(Of ListBox)(sel, "lstSubs").SelectedIndex = 0
+            Session.Ctl(Of Button)(sel, "cmdOK").PerformClick()
+            Using a As New ModalAnswerer()
+                a.MessageAnswer = DialogResult.Yes
+                s.Ctl(Of RadioButton)("optCurr").Checked = True
+                Assert.Contains("Done importing rasters to APEX.", a.Messages)
+            End Using
+            Assert.False(s.Ctl(Of Button)("cmdFlowDirAndAcc").Enabled)
+            Delineate(s, False)
+            Assert.Equal(1L, CLng(s.Rows("SELECT SwatOutSub FROM Reach")(0)("SwatOutSub")))
+            Assert.True(CDbl(s.Rows("SELECT Area FROM Watershed")(0)("Area")) > 0)
+        End Using
+    End Sub
+
     ''' <summary>Job 11: Watershed Reports shows TopoRep.txt of the project in the text viewer (closed again by the test).</summary>
     <Fact>
     Public Sub WatershedReportOpensTopoRepInTheViewer()
@@ -289,6 +408,10 @@ Public Class DelineationTests
             s.Press("cmdOpenDem", Sub(f) Session.PickFolder(f, Nothing))
             Assert.False(s.Ctl(Of Button)("cmdFlowDirAndAcc").Enabled)
             Assert.False(Directory.Exists(s.Folder & "/prj/Watershed/Grid/SourceDem"))
+            ' exit: the form goes and the tools no longer serve it
+            s.Press("cmdExit")
+            Assert.False(s.Main.Visible)
+            Assert.Null(Session.Part1Global("frmMainForm"))
         End Using
     End Sub
 
