@@ -496,7 +496,6 @@ ErrHandler:
         On Error GoTo ErrHandler
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
         bolSubParms = True
-        Dim i As Integer
         Dim strName As String
         gxerl = "1"
         '   slope [%]

@@ -263,6 +263,25 @@ Public Class DelineationTests
         End Using
     End Sub
 
+    ''' <summary>Remove: the outlet picked with the editor is deleted after the question is answered.</summary>
+    <Fact>
+    Public Sub RemovedOutletIsDeleted()
+        Using s As New Session()
+            s.OpenDem(s.MakeDem("dem", Utm))
+            s.Press("cmdFlowDirAndAcc")
+            s.Ctl(Of TextBox)("txtThresholdArea").Text = "0.45"
+            s.Press("cmdStream")
+            s.Press("cmdRemove")
+            Using a As New ModalAnswerer()
+                s.ClickMap(500105, 4000015)
+                Assert.Contains("Delete (1) outlet(s)/inlet(s)?", a.Messages)
+            End Using
+            Assert.True(s.Main.Visible)
+            Assert.Equal("Number of Outlets: 0", s.Ctl(Of Label)("lblOutlets").Text)
+            Assert.Empty(s.Rows("SELECT * FROM MonitoringPoint"))
+        End Using
+    End Sub
+
     ''' <summary>A reservoir added with the editor after the delineation: a point of Type R and its row in res.</summary>
     <Fact>
     Public Sub ReservoirAddedGoesIntoTheResTable()

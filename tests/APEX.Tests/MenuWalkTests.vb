@@ -158,7 +158,6 @@ Public Class MenuWalkTests
                 {"APEX.cmdSaReports1", {"frmSAReports"}}}
             Dim items As List(Of HostMenuItem) = menus.SelectMany(Function(m) Leaves(m)).ToList()
             Assert.Equal(expected.Keys.ToArray(), items.Select(Function(i) i.ProgId).ToArray())
-            Dim report As New List(Of String)
             For Each it As HostMenuItem In items
                 Dim cmd As ICommand = CType(it.Item.Command, ICommand)
                 Dim dialog As Func(Of Form, Boolean) = Nothing
@@ -174,7 +173,15 @@ Public Class MenuWalkTests
                                  End Function
                     Case "APEX.comMxdOpen"
                         Assert.False(host.RootMenus()(2).Items.Last().IsEnabled(), "Subarea Analysis Reports is enabled before the overlay")
-                        Exec(db, "UPDATE MasterProgress SET NumLuClasses = 3")
+                        ' What the delineation (Slope raster) and the overlay (class count, slope classes, subarea choices)
+                        ' leave in the project, as frmLULS writes them, so that the forms that read them load.
+                        Exec(db, "UPDATE MasterProgress SET NumLuClasses = 3, DoneWSDDel = 1",
+                             "CREATE TABLE hru_temp (SUBBASIN INTEGER, LANDUSE TEXT(50), SOIL TEXT(50), SLP TEXT(50))",
+                             "INSERT INTO hru_temp VALUES (1, 'CORN', 'USERLOAM', '0-2')",
+                             "CREATE TABLE slope (SlopeClass INTEGER, SlopeLo DOUBLE, SlopeHi DOUBLE, SlopeName TEXT(12))",
+                             "INSERT INTO slope VALUES (1, 0, 2, '0-2')")
+                        Exec(dir & "/RasterStore.mdb", "CREATE TABLE IF NOT EXISTS GDB_Raster (Name TEXT PRIMARY KEY, Data TEXT)",
+                             "INSERT INTO GDB_Raster VALUES ('Slope', 'ncols 2" & vbLf & "nrows 2" & vbLf & "xllcorner 0" & vbLf & "yllcorner 0" & vbLf & "cellsize 100" & vbLf & "NODATA_value -9999" & vbLf & "1.0 2.0" & vbLf & "1.5 0.5" & vbLf & "')")
                         dialog = Function(f)
                                      If f.Text <> "Open APEX Map Document" Then Return False
                                      PickFile(f, mxd)
@@ -185,15 +192,16 @@ Public Class MenuWalkTests
                 End Select
                 Assert.True(it.IsEnabled(), it.ProgId & " is not enabled")
                 Dim s As Shown = Click(cmd, dialog)
-                report.Add(it.ProgId & ": forms " & String.Join(", ", s.Forms) & "; messages " & String.Join(" | ", s.Messages) & "; errors " & String.Join(" | ", s.Errors))
-                Select Case it.ProgId
-                    Case "APEX.comProjectNew"
-                        Assert.True(File.Exists(db), "no project database")
-                    Case "APEX.comSaveProj"
-                        Assert.True(File.Exists(mxd), "the project map document was not saved")
-                End Select
+                Assert.True(expected(it.ProgId).SequenceEqual(s.Forms), it.ProgId & " opened " & String.Join(", ", s.Forms) & " (errors: " & String.Join(" | ", s.Errors) & ")")
+                Assert.True(s.Errors.Count = 0, it.ProgId & ": " & String.Join(" | ", s.Errors))
+                If it.ProgId = "APEX.comProjectNew" Then
+                    Assert.Equal(New String() {"Save current document?", "Project setup is done."}, s.Messages.ToArray())
+                    Assert.True(File.Exists(db), "no project database")
+                Else
+                    Assert.True(s.Messages.Count = 0, it.ProgId & ": " & String.Join(" | ", s.Messages))
+                End If
+                If it.ProgId = "APEX.comSaveProj" Then Assert.True(File.Exists(mxd), "the project map document was not saved")
             Next
-            Console.WriteLine(String.Join(vbLf, report))
         Finally
             host.Shutdown()
             SqliteConnection.ClearAllPools()
@@ -202,5 +210,70 @@ Public Class MenuWalkTests
             Catch
             End Try
         End Try
+    End Sub
+
+    ' Issue 6: the two menus of part 2 and the single edit commands that only the host's customize list shows, on a
+    ' project as part 1 leaves it (InputsProject) with the point-source table its subarea definition writes. Weather
+    ' Inputs, Write Default Inputs, Write APEX Input Files and Run APEX Model are answered with OK (every item selected),
+    ' which enables the items that wait for them.
+    <Fact>
+    Public Sub EveryItemOfThe002MenusAndEveryEditCommandOpensItsForm()
+        Using p As New InputsProject()
+            p.Exec("CREATE TABLE IF NOT EXISTS pp (OID INTEGER PRIMARY KEY, SUBAREA DOUBLE, PESTID DOUBLE)",
+                   "INSERT OR IGNORE INTO pp VALUES (1, 1, 0)")
+            Dim menus As List(Of HostMenu) = p.Host.RootMenus().Skip(3).ToList()
+            Assert.Equal(New String() {"APEX Input Files", "Run APEX Model"}, menus.Select(Function(m) m.Caption).ToArray())
+            Dim items As List(Of HostMenuItem) = menus.SelectMany(Function(m) Leaves(m)).ToList()
+            Dim onMenus As New HashSet(Of Object)(items.Select(Function(i) i.Item.Command))
+            Dim expected As New Dictionary(Of String, String) From {
+                {"APEX_Inputs.cmdEditDatabases", "frmSelectDatabase"},
+                {"APEX_Inputs.cmdWeatherInputs", "frmWeather"},
+                {"APEX_Inputs.cmdPointSourceApex", "frmSelPtSrc"},
+                {"APEX_Inputs.cmdWriteDefaults", "frmWriteDefaults"},
+                {"APEX_Inputs.cmdEditApexInputs", "frmSelectDatabase"},
+                {"APEX_Inputs.cmdWriteFiles", "frmWriteApexFiles"},
+                {"APEX_Inputs.cmdRunApex", "frmRunApex"},
+                {"APEX_Inputs.cmdApexOutput", "frmApexOutput"},
+                {"APEX_Inputs.cmdSetDefaultApexSim", "frmSetDefaultSim"}}
+            Assert.Equal(expected.Keys.ToArray(), items.Select(Function(i) i.ProgId).ToArray())
+            ' The items that wait for a step of the project.
+            For Each id As String In New String() {"APEX_Inputs.cmdWriteDefaults", "APEX_Inputs.cmdEditApexInputs", "APEX_Inputs.cmdWriteFiles"}
+                Assert.False(items.First(Function(i) i.ProgId = id).IsEnabled(), id & " is enabled before its step")
+            Next
+            For Each it As HostMenuItem In items
+                Dim dialog As Func(Of Form, Boolean) = Nothing
+                Select Case it.ProgId
+                    Case "APEX_Inputs.cmdWeatherInputs"
+                        dialog = Function(f)
+                                     Ctl(Of Button)(f, "cmdOK").PerformClick()
+                                     Return True
+                                 End Function
+                    Case "APEX_Inputs.cmdWriteDefaults", "APEX_Inputs.cmdWriteFiles"
+                        dialog = Function(f)
+                                     If f.Name <> expected(it.ProgId) Then Return False
+                                     Ctl(Of Button)(f, "cmdSelAll").PerformClick()
+                                     Ctl(Of Button)(f, "cmdOK").PerformClick()
+                                     f.Close()
+                                     Return True
+                                 End Function
+                    Case "APEX_Inputs.cmdRunApex"
+                        dialog = Function(f)
+                                     If f.Name <> "frmRunApex" Then Return False
+                                     Ctl(Of Button)(f, "cmdOK").PerformClick()
+                                     f.Close()
+                                     Return True
+                                 End Function
+                End Select
+                Assert.True(it.IsEnabled(), it.ProgId & " is not enabled")
+                Dim s As Shown = Click(CType(it.Item.Command, ICommand), dialog)
+                Console.WriteLine(it.ProgId & ": forms " & String.Join(", ", s.Forms) & "; messages " & String.Join(" | ", s.Messages) & "; errors " & String.Join(" | ", s.Errors))
+            Next
+            ' The single edit commands: every command of part 2 that no menu holds.
+            Dim edits As List(Of ESRI.ArcGIS.Framework.CommandItem) = p.Host.CommandsByCategory().Values.SelectMany(Function(l) l).Where(Function(c) c.Command.GetType().Assembly.GetName().Name = "APEX_Inputs" AndAlso Not onMenus.Contains(c.Command)).ToList()
+            For Each c In edits
+                Dim s As Shown = Click(CType(c.Command, ICommand))
+                Console.WriteLine(c.Command.GetType().Name & ": forms " & String.Join(", ", s.Forms) & "; messages " & String.Join(" | ", s.Messages) & "; errors " & String.Join(" | ", s.Errors))
+            Next
+        End Using
     End Sub
 End Class
