@@ -132,8 +132,9 @@ Partial Friend Class frmLULS
         '*** number of land use classes
         Dim tbLU As DataTable = tbUncomb.DefaultView.ToTable(True, "LANDUSE")
         lNumberOfLUClasses = tbLU.Rows.Count
-        cmd = New OleDbCommand("UPDATE MasterProgress SET NumLuClasses = ?;", cn)
+        cmd = New OleDbCommand("UPDATE MasterProgress SET NumLuClasses = ?, SoilOption = ?;", cn)
         cmd.Parameters.AddWithValue("@NumLuClasses", lNumberOfLUClasses)
+        cmd.Parameters.AddWithValue("@SoilOption", sSoilOption)
         cmd.ExecuteNonQuery()
         cn.Close()
 

@@ -54,7 +54,7 @@ Module mSWMain
             pFieldEdit.Name_2 = "OBJECTID"
             pFieldEdit.Type_2 = esriFieldType.esriFieldTypeOID
             pFieldsEdit.AddField(pField)
-            For Each strName In New String() {"WorkDir", "RasterGDB", "ApexGDB", "WPMOption", "WNDOption"}
+            For Each strName In New String() {"WorkDir", "RasterGDB", "ApexGDB", "WPMOption", "WNDOption", "SoilOption"}
                 pField = New Field
                 pFieldEdit = pField
                 pFieldEdit.Name_2 = strName
@@ -76,6 +76,7 @@ Module mSWMain
             pRow.Value(pTable.FindField("ApexGDB")) = strApexGDB
             pRow.Value(pTable.FindField("WPMOption")) = ""
             pRow.Value(pTable.FindField("WNDOption")) = ""
+            pRow.Value(pTable.FindField("SoilOption")) = ""
             For Each strName In New String() {"NumLuClasses", "DoneWSDDel", "SwatIntegrate", "DoneWeather", "DoneModelSetup"}
                 pRow.Value(pTable.FindField(strName)) = 0
             Next

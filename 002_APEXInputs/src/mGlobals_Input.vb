@@ -97,9 +97,6 @@ Friend Module mGlobals_Input
         m_ApexTxtInOut = m_wsnProject & "\Scenarios\Default\TxtInOut"
         bDoneWeather = Val(tb.Rows(0)("DoneWeather") & "") = 1
         bDoneModelSetup = Val(tb.Rows(0)("DoneModelSetup") & "") = 1
-        ' The soil option of the land use and soil step is kept by part 1 in memory only.
-        For Each asm As Assembly In AppDomain.CurrentDomain.GetAssemblies()
-            If asm.GetName().Name = "APEX" Then sSoilOption = asm.GetType("APEX.mGlobals").GetField("sSoilOption").GetValue(Nothing)
-        Next
+        sSoilOption = tb.Rows(0)("SoilOption") & ""
     End Sub
 End Module

@@ -140,6 +140,10 @@ Public Class DelineationTests
                 Main.Dispose()
             End If
             Host.Shutdown()
+            Try
+                Directory.Delete(Folder, True)
+            Catch
+            End Try
         End Sub
     End Class
 
@@ -279,6 +283,23 @@ Public Class DelineationTests
             Assert.True(s.Main.Visible)
             Assert.Equal("Number of Outlets: 0", s.Ctl(Of Label)("lblOutlets").Text)
             Assert.Empty(s.Rows("SELECT * FROM MonitoringPoint"))
+        End Using
+    End Sub
+
+    ''' <summary>Redefine: the outlet picked becomes the inlet of a draining watershed (Type W).</summary>
+    <Fact>
+    Public Sub RedefinedOutletBecomesAnInlet()
+        Using s As New Session()
+            s.OpenDem(s.MakeDem("dem", Utm))
+            s.Press("cmdFlowDirAndAcc")
+            s.Ctl(Of TextBox)("txtThresholdArea").Text = "0.45"
+            s.Press("cmdStream")
+            s.Press("cmdRedefine")
+            Using a As New ModalAnswerer()
+                s.ClickMap(500105, 4000015)
+                Assert.Contains("Switch to Inlet of discharging Watershed", a.Messages)
+            End Using
+            Assert.Equal("W", CStr(s.Rows("SELECT Type FROM MonitoringPoint")(0)("Type")))
         End Using
     End Sub
 

@@ -30,8 +30,8 @@ Public NotInheritable Class InputsProject
         ParamDb = Folder & "\APEX.mdb"
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Databases", "APEX.mdb"), Path.Combine(Folder, "APEX.mdb"))
         Db = Folder & "\Demo.mdb"
-        Exec("CREATE TABLE MasterProgress (OBJECTID INTEGER PRIMARY KEY, WorkDir TEXT, RasterGDB TEXT, ApexGDB TEXT, WPMOption TEXT, WNDOption TEXT, NumLuClasses INTEGER, DoneWSDDel INTEGER, SwatIntegrate INTEGER, DoneWeather INTEGER, DoneModelSetup INTEGER)",
-             "INSERT INTO MasterProgress VALUES (1, '" & Folder & "', 'DemoRaster', '" & ParamDb & "', 'tblWPM1MO_US', 'tblWINDMO_US', 3, 1, 0, " & doneWeather & ", " & doneModelSetup & ")",
+        Exec("CREATE TABLE MasterProgress (OBJECTID INTEGER PRIMARY KEY, WorkDir TEXT, RasterGDB TEXT, ApexGDB TEXT, WPMOption TEXT, WNDOption TEXT, SoilOption TEXT, NumLuClasses INTEGER, DoneWSDDel INTEGER, SwatIntegrate INTEGER, DoneWeather INTEGER, DoneModelSetup INTEGER)",
+             "INSERT INTO MasterProgress VALUES (1, '" & Folder & "', 'DemoRaster', '" & ParamDb & "', 'tblWPM1MO_US', 'tblWINDMO_US', 'name', 3, 1, 0, " & doneWeather & ", " & doneModelSetup & ")",
              "CREATE TABLE Watershed (OBJECTID INTEGER PRIMARY KEY, Shape TEXT, GRIDCODE INTEGER, Subbasin INTEGER, Area REAL, Slo1 REAL, Len1 REAL, Sll REAL, Csl REAL, Wid1 REAL, Dep1 REAL, Lat REAL, Long_ REAL, Elev REAL, ElevMin REAL, ElevMax REAL)",
              "INSERT INTO Watershed VALUES (1, NULL, 1, 1, 30.0, 2.0, 1200.0, 60.0, 1.5, 3.0, 0.4, 42.1, -93.5, 310.0, 290.0, 330.0)",
              "INSERT INTO Watershed VALUES (2, NULL, 2, 2, 10.0, 3.0, 800.0, 40.0, 1.0, 4.0, 0.5, 41.9, -93.7, 300.0, 280.0, 320.0)",
@@ -48,7 +48,6 @@ Public NotInheritable Class InputsProject
              "INSERT INTO hrus VALUES (2, 2, 1, 'PAST', 'USERCLAY', '0-2', 10.0)",
              "INSERT INTO hrus VALUES (3, 3, 1, 'URBN', 'USERLOAM', '2-5', 20.0)")
         ' Part 1 keeps the soil option of its land use and soil step in memory (frmLULS sets it).
-        SetPart1Global("sSoilOption", "name")
         ' What part 1 writes when the project is opened (mSWMain.OpenProject).
         System.Windows.Forms.Application.UserAppDataRegistry.SetValue("ApexProjDB", Db)
         Using k As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\ArcGISAPEX")
@@ -61,11 +60,6 @@ Public NotInheritable Class InputsProject
             Return Path.Combine(Folder, "Scenarios", "Default", "TxtInOut")
         End Get
     End Property
-
-    Private Shared Sub SetPart1Global(ByVal name As String, ByVal value As Object)
-        Dim apex As Assembly = AppDomain.CurrentDomain.GetAssemblies().First(Function(a) a.GetName().Name = "APEX")
-        apex.GetType("APEX.mGlobals").GetField(name).SetValue(Nothing, value)
-    End Sub
 
     ''' <summary>Runs SQL on the project database (a SQLite file named .mdb).</summary>
     Public Sub Exec(ByVal ParamArray sql() As String)

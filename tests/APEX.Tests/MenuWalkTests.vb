@@ -8,6 +8,7 @@ Imports Mono.Data.Sqlite
 ' modeless ones (Application.OpenForms) after the click returns. A step that another item needs is done as a user does
 ' it (the new project, its map document opened, the weather and default inputs, the model run).
 Public Class MenuWalkTests
+    Implements IDisposable
 
     ''' <summary>What one click showed: the forms (by Name, or the title of a host dialog), the message boxes, and the
     ''' exceptions thrown by the click or by the handlers of its windows.</summary>
@@ -37,22 +38,24 @@ Public Class MenuWalkTests
                                        If text IsNot Nothing Then
                                            shown.Messages.Add(CStr(text.GetValue(f)))
                                            f.DialogResult = answer
-                                       ElseIf Not ticks.ContainsKey(f) Then
-                                           ticks(f) = 0
-                                           shown.Forms.Add(If(f.Name = "", f.Text, f.Name))
-                                           f.BeginInvoke(New MethodInvoker(Sub()
-                                                                               Try
-                                                                                   If dialog Is Nothing OrElse Not dialog(f) Then f.Close()
-                                                                               Catch ex As Exception
-                                                                                   shown.Errors.Add(If(f.Name = "", f.Text, f.Name) & ": " & ex.GetType().Name & ": " & ex.Message & " at " & TopFrame(ex))
-                                                                               End Try
-                                                                           End Sub))
                                        Else
-                                           ticks(f) += 1
-                                           If ticks(f) = 40 Then
+                                           Dim n As Integer = If(ticks.ContainsKey(f), ticks(f) + 1, 0)
+                                           ticks(f) = n
+                                           If n = 0 Then shown.Forms.Add(If(f.Name = "", f.Text, f.Name))
+                                           ' Answered at once, and again after 1 s (a host file window that first
+                                           ' reported its start folder missing takes the path only then).
+                                           If n = 0 OrElse n = 20 Then
+                                               f.BeginInvoke(New MethodInvoker(Sub()
+                                                                                   Try
+                                                                                       If dialog Is Nothing OrElse Not dialog(f) Then f.Close()
+                                                                                   Catch ex As Exception
+                                                                                       shown.Errors.Add(If(f.Name = "", f.Text, f.Name) & ": " & ex.GetType().Name & ": " & ex.Message & " at " & TopFrame(ex))
+                                                                                   End Try
+                                                                               End Sub))
+                                           ElseIf n = 40 Then
                                                shown.Errors.Add(If(f.Name = "", f.Text, f.Name) & ": still open 2 s after it was answered")
                                                f.DialogResult = DialogResult.Cancel
-                                           ElseIf ticks(f) = 60 Then
+                                           ElseIf n = 60 Then
                                                f.Dispose()
                                            End If
                                        End If
@@ -110,10 +113,25 @@ Public Class MenuWalkTests
         Return CType(f.Controls.Find(name, True)(0), T)
     End Function
 
-    ''' <summary>Types a path into the host's file window and presses Open.</summary>
+    ''' <summary>Types the folder into the host's file window and presses Open (it goes there), then the file name.</summary>
     Private Shared Sub PickFile(ByVal f As Form, ByVal file As String)
-        f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-        f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+        Dim box As ComboBox = f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+        Dim open As Button = f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save")
+        box.Text = Path.GetDirectoryName(file)
+        open.PerformClick()
+        box.Text = Path.GetFileName(file)
+        open.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' The project as part 1 leaves it open (ApexProjDB and the project key), written again before each click: the
+    ''' user's registry is shared by every program the user runs, and part 2 reads it at each click.
+    ''' </summary>
+    Private Shared Sub Reopen(ByVal p As InputsProject)
+        Application.UserAppDataRegistry.SetValue("ApexProjDB", p.Db)
+        Using k As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\ArcGISAPEX")
+            k.SetValue("CurrentProject", p.Db)
+        End Using
     End Sub
 
     Private Shared Sub Exec(ByVal db As String, ByVal ParamArray sql() As String)
@@ -128,8 +146,10 @@ Public Class MenuWalkTests
     End Sub
 
     ' Issue 5: the three menus of part 1. The walk starts with New APEX Project (folder, raster database name and the
-    ' installed parameter database typed in, OK); Open APEX Map Document then opens the new project's .mxd, after its
-    ' MasterProgress row was given the land use class count the overlay leaves, which enables Subarea Analysis Reports.
+    ' installed parameter database typed in, OK). Before Open APEX Map Document opens the new project's .mxd, the
+    ' project is given what the delineation and the overlay leave in it (the Slope raster; the land use class count in
+    ' MasterProgress, which enables Subarea Analysis Reports; the slope and hru_temp tables), so that Land Use and Soil
+    ' Definition, Define Subareas and the reports load. Save APEX Project opens no form: it writes the project's .mxd.
     <Fact>
     Public Sub EveryItemOfThe001MenusOpensItsForm()
         Dim host As New Host(AppDomain.CurrentDomain.BaseDirectory)
@@ -172,7 +192,7 @@ Public Class MenuWalkTests
                                      Return True
                                  End Function
                     Case "APEX.comMxdOpen"
-                        Assert.False(host.RootMenus()(2).Items.Last().IsEnabled(), "Subarea Analysis Reports is enabled before the overlay")
+                        Assert.False(items.First(Function(i) i.ProgId = "APEX.cmdSaReports1").IsEnabled(), "Subarea Analysis Reports is enabled before the overlay")
                         ' What the delineation (Slope raster) and the overlay (class count, slope classes, subarea choices)
                         ' leave in the project, as frmLULS writes them, so that the forms that read them load.
                         Exec(db, "UPDATE MasterProgress SET NumLuClasses = 3, DoneWSDDel = 1",
@@ -193,12 +213,13 @@ Public Class MenuWalkTests
                 Assert.True(it.IsEnabled(), it.ProgId & " is not enabled")
                 Dim s As Shown = Click(cmd, dialog)
                 Assert.True(expected(it.ProgId).SequenceEqual(s.Forms), it.ProgId & " opened " & String.Join(", ", s.Forms) & " (errors: " & String.Join(" | ", s.Errors) & ")")
-                Assert.True(s.Errors.Count = 0, it.ProgId & ": " & String.Join(" | ", s.Errors))
+                Assert.True(s.Errors.Count = 0, it.ProgId & ": " & String.Join(" | ", s.Errors) & " (messages: " & String.Join(" | ", s.Messages) & ")")
                 If it.ProgId = "APEX.comProjectNew" Then
                     Assert.Equal(New String() {"Save current document?", "Project setup is done."}, s.Messages.ToArray())
                     Assert.True(File.Exists(db), "no project database")
                 Else
-                    Assert.True(s.Messages.Count = 0, it.ProgId & ": " & String.Join(" | ", s.Messages))
+                    ' (The host's file window may first say that the folder it last showed is gone.)
+                    Assert.True(s.Messages.All(Function(m) it.ProgId = "APEX.comMxdOpen" AndAlso m.EndsWith("does not exist. Please verify that you have entered the correct directory name.")), it.ProgId & ": " & String.Join(" | ", s.Messages))
                 End If
                 If it.ProgId = "APEX.comSaveProj" Then Assert.True(File.Exists(mxd), "the project map document was not saved")
             Next
@@ -240,11 +261,18 @@ Public Class MenuWalkTests
             For Each id As String In New String() {"APEX_Inputs.cmdWriteDefaults", "APEX_Inputs.cmdEditApexInputs", "APEX_Inputs.cmdWriteFiles"}
                 Assert.False(items.First(Function(i) i.ProgId = id).IsEnabled(), id & " is enabled before its step")
             Next
+            ' The message each step ends with.
+            Dim done As New Dictionary(Of String, String) From {
+                {"APEX_Inputs.cmdWeatherInputs", "Weather stations successfully imported."},
+                {"APEX_Inputs.cmdWriteDefaults", "Done"},
+                {"APEX_Inputs.cmdWriteFiles", "APEX file writing completed."},
+                {"APEX_Inputs.cmdRunApex", "APEX run successful."}}
             For Each it As HostMenuItem In items
                 Dim dialog As Func(Of Form, Boolean) = Nothing
                 Select Case it.ProgId
                     Case "APEX_Inputs.cmdWeatherInputs"
                         dialog = Function(f)
+                                     If f.Name <> "frmWeather" Then Return False
                                      Ctl(Of Button)(f, "cmdOK").PerformClick()
                                      Return True
                                  End Function
@@ -264,16 +292,37 @@ Public Class MenuWalkTests
                                      Return True
                                  End Function
                 End Select
+                Reopen(p)
                 Assert.True(it.IsEnabled(), it.ProgId & " is not enabled")
                 Dim s As Shown = Click(CType(it.Item.Command, ICommand), dialog)
-                Console.WriteLine(it.ProgId & ": forms " & String.Join(", ", s.Forms) & "; messages " & String.Join(" | ", s.Messages) & "; errors " & String.Join(" | ", s.Errors))
+                Assert.True(New String() {expected(it.ProgId)}.SequenceEqual(s.Forms), it.ProgId & " opened " & String.Join(", ", s.Forms) & " (errors: " & String.Join(" | ", s.Errors) & ")")
+                Assert.True(s.Errors.Count = 0, it.ProgId & ": " & String.Join(" | ", s.Errors) & " (messages: " & String.Join(" | ", s.Messages) & ")")
+                Assert.Equal(If(done.ContainsKey(it.ProgId), {done(it.ProgId)}, New String() {}), s.Messages.ToArray())
             Next
             ' The single edit commands: every command of part 2 that no menu holds.
             Dim edits As List(Of ESRI.ArcGIS.Framework.CommandItem) = p.Host.CommandsByCategory().Values.SelectMany(Function(l) l).Where(Function(c) c.Command.GetType().Assembly.GetName().Name = "APEX_Inputs" AndAlso Not onMenus.Contains(c.Command)).ToList()
+            Dim editors As New Dictionary(Of String, String) From {
+                {"cmdContEdit", "frmContEdit"}, {"cmdCropEdit", "frmCropEdit"}, {"cmdFertEdit", "frmFertEdit"},
+                {"cmdHerdEdit", "frmHerdEdit"}, {"cmdSiteEdit", "frmSiteEdit"}, {"cmdSoilsEdit", "frmSoilsEdit"},
+                {"cmdSubAreaEdit", "frmSubAreaEdit"}, {"cmdTillEdit", "frmTillEdit"}, {"cmdWeatherEdit", "frmWeatherEdit"},
+                {"cmdWindEdit", "frmWindEdit"}}
+            Assert.Equal(editors.Keys.OrderBy(Function(k) k).ToArray(), edits.Select(Function(c) c.Command.GetType().Name).OrderBy(Function(k) k).ToArray())
             For Each c In edits
+                Reopen(p)
+                Dim name As String = c.Command.GetType().Name
+                Assert.True(CType(c.Command, ICommand).Enabled, name & " is not enabled")
                 Dim s As Shown = Click(CType(c.Command, ICommand))
-                Console.WriteLine(c.Command.GetType().Name & ": forms " & String.Join(", ", s.Forms) & "; messages " & String.Join(" | ", s.Messages) & "; errors " & String.Join(" | ", s.Errors))
+                Assert.True(New String() {editors(name)}.SequenceEqual(s.Forms), name & " opened " & String.Join(", ", s.Forms) & " (errors: " & String.Join(" | ", s.Errors) & ")")
+                Assert.True(s.Errors.Count = 0, name & ": " & String.Join(" | ", s.Errors) & " (messages: " & String.Join(" | ", s.Messages) & ")")
+                Assert.True(s.Messages.Count = 0, name & ": " & String.Join(" | ", s.Messages))
             Next
         End Using
+    End Sub
+
+    ' Part 2 stays loaded for the tests that follow: its run flag goes back to its value at the program's start, so
+    ' that Save APEX Model Output waits for a run of their own.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Dim inputs As Assembly = AppDomain.CurrentDomain.GetAssemblies().FirstOrDefault(Function(a) a.GetName().Name = "APEX_Inputs")
+        If inputs IsNot Nothing Then inputs.GetType("APEX_Inputs.mGlobals_Input").GetField("bApexRun").SetValue(Nothing, False)
     End Sub
 End Class

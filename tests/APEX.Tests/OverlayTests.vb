@@ -28,8 +28,8 @@ Public NotInheritable Class OverlayProject
         Next
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Databases", "APEX.mdb"), Path.Combine(Folder, "APEX.mdb"))
         Db = Folder & "\Demo.mdb"
-        Exec(Db, "CREATE TABLE MasterProgress (OBJECTID INTEGER PRIMARY KEY, WorkDir TEXT, RasterGDB TEXT, ApexGDB TEXT, WPMOption TEXT, WNDOption TEXT, NumLuClasses INTEGER, DoneWSDDel INTEGER, SwatIntegrate INTEGER, DoneWeather INTEGER, DoneModelSetup INTEGER)",
-             "INSERT INTO MasterProgress VALUES (1, '" & Folder & "', 'DemoRaster', '" & Folder & "\APEX.mdb', '', '', 0, 1, 0, 0, 0)")
+        Exec(Db, "CREATE TABLE MasterProgress (OBJECTID INTEGER PRIMARY KEY, WorkDir TEXT, RasterGDB TEXT, ApexGDB TEXT, WPMOption TEXT, WNDOption TEXT, SoilOption TEXT, NumLuClasses INTEGER, DoneWSDDel INTEGER, SwatIntegrate INTEGER, DoneWeather INTEGER, DoneModelSetup INTEGER)",
+             "INSERT INTO MasterProgress VALUES (1, '" & Folder & "', 'DemoRaster', '" & Folder & "\APEX.mdb', '', '', '', 0, 1, 0, 0, 0)")
         Exec(Folder & "\DemoRaster.mdb", "CREATE TABLE GDB_Raster (Name TEXT PRIMARY KEY, Data TEXT)",
              "INSERT INTO GDB_Raster VALUES ('Watershed', '" & Grid("1 1 2 2", "1 1 2 2", "1 1 2 2", "1 1 2 2") & "')",
              "INSERT INTO GDB_Raster VALUES ('Slope', '" & Grid("2.0 2.0 2.0 2.0", "2.0 2.0 2.0 2.0", "2.0 2.0 2.0 2.0", "8.0 8.0 8.0 8.0") & "')",
@@ -150,11 +150,6 @@ Public NotInheritable Class OverlayProject
     ''' <summary>The rows of a query on the project database, each as its values joined by blanks.</summary>
     Public Function Lines(ByVal sql As String) As String()
         Return Rows(sql).Select(Function(r) String.Join(" ", r.ItemArray.Select(Function(o) Convert.ToString(o, Globalization.CultureInfo.InvariantCulture)))).ToArray()
-    End Function
-
-    Public Shared Function GetGlobal(ByVal name As String) As Object
-        Dim apex As Assembly = AppDomain.CurrentDomain.GetAssemblies().First(Function(a) a.GetName().Name = "APEX")
-        Return apex.GetType("APEX.mGlobals").GetField(name).GetValue(Nothing)
     End Function
 
     Public Shared Sub SetGlobal(ByVal name As String, ByVal value As Object)
@@ -327,7 +322,7 @@ Public Class OverlayTests
             Assert.Equal(New String() {"0-5", "5-9999"}, p.Lines("SELECT SlopeName FROM slope ORDER BY SlopeLo"))
             Assert.Equal(New String() {"2"}, p.Lines("SELECT NumLuClasses FROM MasterProgress"))
             ' The soil option the input part's soil step reads.
-            Assert.Equal("name", OverlayProject.GetGlobal("sSoilOption"))
+            Assert.Equal(New String() {"name"}, p.Lines("SELECT SoilOption FROM MasterProgress"))
             Dim report As String = File.ReadAllText(p.Folder.Replace("\", "/") & "/Watershed/text/LandUseSoilsReport.txt")
             Assert.Contains("Subarea 2", report)
             Assert.Contains("USERCLAY", report)
