@@ -103,54 +103,11 @@ Public NotInheritable Class InputsProject
         Throw New Exception(progId & " is not in the host's menus or customize list")
     End Function
 
-    ''' <summary>
-    ''' Clicks a command as a user does: it must be enabled; its modal forms go to <paramref name="dialog"/>, its message
-    ''' boxes get <paramref name="answer"/>. Returns the texts of the message boxes.
-    ''' The topmost modal window is answered (ModalAnswerer hands on the first modal form it lists, which is the one
-    ''' beneath a message box or a nested dialog), and a form is filled in from its own message loop after the tick, so
-    ''' that the windows its buttons open are answered in turn.
-    ''' </summary>
+    ''' <summary>Clicks a command as a user does: it must be enabled (see ModalAnswerer.Click).</summary>
     Public Function Click(ByVal progId As String, ByVal dialog As Action(Of Form), Optional ByVal answer As DialogResult = DialogResult.OK) As List(Of String)
         Dim cmd As ESRI.ArcGIS.SystemUI.ICommand = Command(progId)
         Assert.True(cmd.Enabled, progId & " is not enabled")
-        Dim failure As Exception = Nothing
-        Dim messages As New List(Of String)
-        Dim seen As New HashSet(Of Form)
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().Reverse()
-                                       If Not f.Modal OrElse Not f.Visible Then Continue For
-                                       Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                       If text IsNot Nothing Then
-                                           messages.Add(CStr(text.GetValue(f)))
-                                           f.DialogResult = answer
-                                       ElseIf seen.Add(f) Then
-                                           f.BeginInvoke(New MethodInvoker(Sub()
-                                                                               Try
-                                                                                   dialog(f)
-                                                                                   If f.Visible Then Throw New Exception(f.Name & " stayed open")
-                                                                               Catch ex As Exception
-                                                                                   If failure Is Nothing Then failure = ex
-                                                                                   f.Dispose()
-                                                                               End Try
-                                                                           End Sub))
-                                       End If
-                                       Return
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            cmd.OnClick()
-        Finally
-            timer.Stop()
-            timer.Dispose()
-            ' A closed modal form is not disposed; left to the finalizer at the end of the run it fails there.
-            For Each f As Form In seen
-                f.Dispose()
-            Next
-        End Try
-        If failure IsNot Nothing Then Throw New Exception(progId & ": " & failure.ToString() & vbLf & String.Join(vbLf, messages))
-        Return messages
+        Return ModalAnswerer.Click(cmd, dialog, Function(t) answer)
     End Function
 
     ''' <summary>A control of a form by name (designer field).</summary>

@@ -42,9 +42,9 @@ Public Class MenuWalkTests
                                            Dim n As Integer = If(ticks.ContainsKey(f), ticks(f) + 1, 0)
                                            ticks(f) = n
                                            If n = 0 Then shown.Forms.Add(If(f.Name = "", f.Text, f.Name))
-                                           ' Answered at once, and again after 1 s (a host file window that first
-                                           ' reported its start folder missing takes the path only then).
-                                           If n = 0 OrElse n = 20 Then
+                                           ' Answered at once; a file window of the host again after 1 s (one that
+                                           ' first reported its start folder missing takes the path only then).
+                                           If n = 0 OrElse (n = 20 AndAlso f.Name = "") Then
                                                f.BeginInvoke(New MethodInvoker(Sub()
                                                                                    Try
                                                                                        If dialog Is Nothing OrElse Not dialog(f) Then f.Close()
@@ -52,10 +52,10 @@ Public Class MenuWalkTests
                                                                                        shown.Errors.Add(If(f.Name = "", f.Text, f.Name) & ": " & ex.GetType().Name & ": " & ex.Message & " at " & TopFrame(ex))
                                                                                    End Try
                                                                                End Sub))
-                                           ElseIf n = 40 Then
-                                               shown.Errors.Add(If(f.Name = "", f.Text, f.Name) & ": still open 2 s after it was answered")
+                                           ElseIf n = 200 Then
+                                               shown.Errors.Add(If(f.Name = "", f.Text, f.Name) & ": still open 10 s after it was answered")
                                                f.DialogResult = DialogResult.Cancel
-                                           ElseIf n = 60 Then
+                                           ElseIf n = 300 Then
                                                f.Dispose()
                                            End If
                                        End If

@@ -36,6 +36,52 @@ Public NotInheritable Class ModalAnswerer
         Next
     End Sub
 
+    ''' <summary>
+    ''' Clicks a command as a person does. Each modal form it opens (the topmost first, also one that a button of another
+    ''' opens) goes to <paramref name="dialog"/> from its own message loop, so that the windows its buttons open are
+    ''' answered in turn, and is closed after it (closed at once when there is no handler); message boxes get
+    ''' <paramref name="answer"/> (OK when none). Throws the first failure of the handler; returns the messages' texts.
+    ''' </summary>
+    Public Shared Function Click(ByVal cmd As ESRI.ArcGIS.SystemUI.ICommand, Optional ByVal dialog As Action(Of Form) = Nothing, Optional ByVal answer As Func(Of String, DialogResult) = Nothing) As List(Of String)
+        Dim failure As Exception = Nothing
+        Dim messages As New List(Of String)
+        Dim seen As New HashSet(Of Form)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse()
+                                       If Not f.Modal OrElse Not f.Visible Then Continue For
+                                       Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                       If text IsNot Nothing Then
+                                           messages.Add(CStr(text.GetValue(f)))
+                                           f.DialogResult = If(answer Is Nothing, DialogResult.OK, answer(CStr(text.GetValue(f))))
+                                       ElseIf seen.Add(f) Then
+                                           f.BeginInvoke(New MethodInvoker(Sub()
+                                                                               Try
+                                                                                   If dialog IsNot Nothing Then dialog(f)
+                                                                               Catch ex As Exception
+                                                                                   If failure Is Nothing Then failure = ex
+                                                                               End Try
+                                                                               If f.Visible Then f.Close()
+                                                                           End Sub))
+                                       End If
+                                       Return
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            cmd.OnClick()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+            ' A closed modal form is not disposed; left to the finalizer at the end of the run it fails there.
+            For Each f As Form In seen
+                f.Dispose()
+            Next
+        End Try
+        If failure IsNot Nothing Then Throw New Exception(failure.ToString() & vbLf & String.Join(vbLf, messages))
+        Return messages
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         m_timer.Stop()
         m_timer.Dispose()

@@ -165,44 +165,9 @@ Public NotInheritable Class OverlayProject
         Return CType(Host.FindCommand(progId), ESRI.ArcGIS.SystemUI.ICommand)
     End Function
 
-    ''' <summary>
-    ''' Clicks a command; its modal forms go to <paramref name="dialog"/> (from their own message loop), message boxes are
-    ''' answered by <paramref name="answer"/> (OK when none). Returns their texts.
-    ''' </summary>
+    ''' <summary>Clicks a command (see ModalAnswerer.Click).</summary>
     Public Function Click(ByVal progId As String, ByVal dialog As Action(Of Form), Optional ByVal answer As Func(Of String, DialogResult) = Nothing) As List(Of String)
-        Dim failure As Exception = Nothing
-        Dim messages As New List(Of String)
-        Dim seen As New HashSet(Of Form)
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse()
-                                       If Not f.Modal OrElse Not f.Visible Then Continue For
-                                       Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                       If text IsNot Nothing Then
-                                           messages.Add(CStr(text.GetValue(f)))
-                                           f.DialogResult = If(answer Is Nothing, DialogResult.OK, answer(CStr(text.GetValue(f))))
-                                       ElseIf seen.Add(f) Then
-                                           f.BeginInvoke(New MethodInvoker(Sub()
-                                                                               Try
-                                                                                   dialog(f)
-                                                                               Catch ex As Exception
-                                                                                   If failure Is Nothing Then failure = ex
-                                                                               End Try
-                                                                               f.Close()
-                                                                           End Sub))
-                                       End If
-                                       Return
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            Command(progId).OnClick()
-        Finally
-            timer.Stop()
-            timer.Dispose()
-        End Try
-        If failure IsNot Nothing Then Throw New Exception(progId & ": " & String.Join(" | ", messages) & vbLf & failure.ToString())
-        Return messages
+        Return ModalAnswerer.Click(Command(progId), dialog, answer)
     End Function
 
     ''' <summary>

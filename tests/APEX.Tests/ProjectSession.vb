@@ -21,45 +21,9 @@ Public NotInheritable Class ProjectSession
         Directory.CreateDirectory(Root)
     End Sub
 
-    ''' <summary>
-    ''' Clicks a command of the host; each modal window it opens (the topmost one first, also a window that a button of
-    ''' another opens) goes to <paramref name="dialog"/>; message boxes get <paramref name="answer"/>. Returns their texts.
-    ''' </summary>
+    ''' <summary>Clicks a command of the host (see ModalAnswerer.Click); message boxes get <paramref name="answer"/>.</summary>
     Public Function Click(ByVal progId As String, Optional ByVal dialog As Action(Of Form) = Nothing, Optional ByVal answer As DialogResult = DialogResult.OK) As List(Of String)
-        Dim cmd As ESRI.ArcGIS.SystemUI.ICommand = CType(Host.FindCommand(progId), ESRI.ArcGIS.SystemUI.ICommand)
-        Dim failure As Exception = Nothing
-        Dim messages As New List(Of String)
-        Dim seen As New HashSet(Of Form)
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().Reverse()
-                                       If Not f.Modal OrElse Not f.Visible Then Continue For
-                                       Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                       If text IsNot Nothing Then
-                                           messages.Add(CStr(text.GetValue(f)))
-                                           f.DialogResult = answer
-                                       ElseIf seen.Add(f) Then
-                                           f.BeginInvoke(New MethodInvoker(Sub()
-                                                                               Try
-                                                                                   If dialog IsNot Nothing Then dialog(f) Else f.Close()
-                                                                               Catch ex As Exception
-                                                                                   If failure Is Nothing Then failure = ex
-                                                                                   f.Close()
-                                                                               End Try
-                                                                           End Sub))
-                                       End If
-                                       Return
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            cmd.OnClick()
-        Finally
-            timer.Stop()
-            timer.Dispose()
-        End Try
-        If failure IsNot Nothing Then Throw New Exception(progId & ": " & failure.ToString() & vbLf & String.Join(vbLf, messages))
-        Return messages
+        Return ModalAnswerer.Click(CType(Host.FindCommand(progId), ESRI.ArcGIS.SystemUI.ICommand), dialog, Function(t) answer)
     End Function
 
     ''' <summary>
