@@ -82,6 +82,21 @@ Module mSWMain
             Next
             pRow.Store()
 
+            ' The point-source loadings (frmSelPtSrc) are kept in TimeSeries, by series type (TSType).
+            If Not TSTypeIsExit(strPrjDir & "\" & strOutGDB) Then
+                pFields = New Fields
+                pFieldsEdit = pFields
+                CreateSeriesTable(pFieldsEdit, "TSTypeID", 4, esriFieldType.esriFieldTypeInteger)
+                CreatePGDBTable(pFWS, "TSType", pFields)
+                pFields = New Fields
+                pFieldsEdit = pFields
+                CreateSeriesTable(pFieldsEdit, "FeatureID", 4, esriFieldType.esriFieldTypeInteger)
+                CreateSeriesTable(pFieldsEdit, "TSTypeID", 4, esriFieldType.esriFieldTypeInteger)
+                CreateSeriesTable(pFieldsEdit, "TSDateTime", 8, esriFieldType.esriFieldTypeDate)
+                CreateSeriesTable(pFieldsEdit, "TSValue", 8, esriFieldType.esriFieldTypeDouble)
+                CreatePGDBTable(pFWS, "TimeSeries", pFields)
+            End If
+
             Return OpenProject(strPrjDir & "\" & strOutGDB)
         Catch ex As Exception
             MsgBox("Project setup failed: " & ex.Message, MsgBoxStyle.Critical, "ArcAPEX")

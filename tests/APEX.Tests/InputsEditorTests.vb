@@ -132,12 +132,45 @@ Public Class InputsEditorTests
     <Fact>
     Public Sub PointSourcesWithAnEmptyTableSaySo()
         Using p As New InputsProject()
-            p.Exec("CREATE TABLE pp (OBJECTID INTEGER PRIMARY KEY, SUBBASIN INTEGER, FLOCNST REAL, SEDCNST REAL, TYPE TEXT)")
+            p.Exec("DELETE FROM pp")
             Dim msgs As List(Of String) = p.Click("APEX_Inputs.cmdPointSourceApex", Sub(f)
                                                                                        Assert.Empty(InputsProject.Ctl(Of ComboBox)(f, "cboSubbasin").Items)
                                                                                        f.Close()
                                                                                    End Sub)
             Assert.Equal(New String() {"There are no point sources in the watershed."}, msgs.ToArray())
+        End Using
+    End Sub
+
+    ' Job 18: a delimited text file of daily loadings with two dates, for the point source of subbasin 1, goes into
+    ' TimeSeries under the point's HydroID, 18 rows per date (types 1, 3, ..., 35 from the 18 columns after DATE).
+    <Fact>
+    Public Sub PointSourceLoadingsImportADelimitedTextFile()
+        Using p As New InputsProject()
+            Dim loads As String = Path.Combine(p.Folder, "Temp", "load.txt")
+            Dim cols As IEnumerable(Of Integer) = Enumerable.Range(1, 18)
+            File.WriteAllLines(loads, New String() {"DATE," & String.Join(",", cols.Select(Function(i) "C" & i)),
+                                                    "01/01/2000," & String.Join(",", cols.Select(Function(i) CStr(i))),
+                                                    "01/02/2000," & String.Join(",", cols.Select(Function(i) CStr(100 + i)))})
+            Dim msgs As List(Of String) = p.Click("APEX_Inputs.cmdPointSourceApex", Sub(f)
+                                                                                       ' What Browse sets for the file picked (the text file as the table of its folder).
+                                                                                       Dim t As Type = f.GetType()
+                                                                                       t.GetField("strFileName", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(f, p.Folder & "\Temp\load.txt")
+                                                                                       t.GetField("strFolderName", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(f, p.Folder & "\Temp\")
+                                                                                       t.GetField("strTableName", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(f, "load.txt")
+                                                                                       Dim cbo As ComboBox = InputsProject.Ctl(Of ComboBox)(f, "cboSubbasin")
+                                                                                       cbo.SelectedIndex = 0
+                                                                                       InputsProject.Ctl(Of ComboBox)(f, "cboPest").SelectedItem = "None"
+                                                                                       InputsProject.Ctl(Of Button)(f, "cmdOK").PerformClick()
+                                                                                       f.Close()
+                                                                                   End Sub)
+            Assert.Equal(New String() {"Point source loading complete."}, msgs.ToArray())
+            Dim ts() As DataRow = p.Rows("SELECT * FROM TimeSeries ORDER BY TSDateTime, TSTypeID")
+            Assert.Equal(36, ts.Length)
+            Assert.True(ts.All(Function(r) CInt(r("FeatureID")) = 400002))
+            Assert.Equal(Enumerable.Range(0, 18).Select(Function(i) 2 * i + 1).ToArray(), ts.Take(18).Select(Function(r) CInt(r("TSTypeID"))).ToArray())
+            Assert.Equal(New Date() {#1/1/2000#, #1/2/2000#}, ts.Select(Function(r) CDate(r("TSDateTime"))).Distinct().ToArray())
+            Assert.Equal(cols.Select(Function(i) CDbl(i)).Concat(cols.Select(Function(i) CDbl(100 + i))).ToArray(), ts.Select(Function(r) CDbl(r("TSValue"))).ToArray())
+            Assert.Equal(1, CInt(p.Rows("SELECT PESTID FROM pp WHERE SUBAREA = 1")(0)(0)))
         End Using
     End Sub
     ' Job 20 (site editor, from the customize list) and its rule that the station fractions sum to 1: a grid summing to

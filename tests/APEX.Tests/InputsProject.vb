@@ -6,7 +6,7 @@ Imports Mono.Data.Sqlite
 ''' <summary>
 ''' Test helper for the jobs of the input part: the host started, and a project in a temporary folder as part 1 leaves
 ''' it after delineation, the land use/soil overlay and the subarea definition (its folder tree, the project database
-''' with MasterProgress, Watershed, Reach, MonitoringPoint and hrus, a copy of the parameter database APEX.mdb) and opens
+''' with MasterProgress, Watershed, Reach, MonitoringPoint, hrus, pp and the empty TSType and TimeSeries, a copy of the parameter database APEX.mdb) and opens
 ''' it (ApexProjDB in the user registry and the project key, as part 1's OpenProject writes them).
 ''' Two outlets: subbasin 1 drains into 2 (outlet), subbasin 3 is an outlet of its own.
 ''' </summary>
@@ -40,9 +40,13 @@ Public NotInheritable Class InputsProject
              "INSERT INTO Reach VALUES (1, NULL, 1, 1, 1, 2, 1, 2, 3000.0, 1500.0, 0.8, 5.0, 0.6, 300.0, 320.0)",
              "INSERT INTO Reach VALUES (2, NULL, 2, 2, 2, 0, 2, 0, 4000.0, 900.0, 0.5, 6.0, 0.7, 290.0, 300.0)",
              "INSERT INTO Reach VALUES (3, NULL, 3, 3, 3, 0, 3, 0, 2000.0, 1100.0, 1.2, 4.0, 0.5, 200.0, 220.0)",
-             "CREATE TABLE MonitoringPoint (OBJECTID INTEGER PRIMARY KEY, Shape TEXT, Xpr REAL, Ypr REAL, Lat REAL, Long_ REAL, Elev REAL, Name TEXT, Type TEXT, Subbasin INTEGER)",
-             "INSERT INTO MonitoringPoint VALUES (1, NULL, 0, 0, 41.9, -93.7, 300.0, 'Outlet 2', 'L', 2)",
-             "INSERT INTO MonitoringPoint VALUES (2, NULL, 0, 0, 42.1, -93.5, 310.0, 'Plant 1', 'P', 1)",
+             "CREATE TABLE MonitoringPoint (OBJECTID INTEGER PRIMARY KEY, Shape TEXT, Xpr REAL, Ypr REAL, Lat REAL, Long_ REAL, Elev REAL, Name TEXT, Type TEXT, Subbasin INTEGER, HydroID INTEGER)",
+             "INSERT INTO MonitoringPoint VALUES (1, NULL, 0, 0, 41.9, -93.7, 300.0, 'Outlet 2', 'L', 2, 400001)",
+             "INSERT INTO MonitoringPoint VALUES (2, NULL, 0, 0, 42.1, -93.5, 310.0, 'Plant 1', 'P', 1, 400002)",
+             "CREATE TABLE pp (OBJECTID INTEGER PRIMARY KEY, SUBAREA REAL, PESTID REAL)",
+             "INSERT INTO pp VALUES (1, 1, 0)",
+             "CREATE TABLE TSType (OBJECTID INTEGER PRIMARY KEY, TSTypeID INTEGER)",
+             "CREATE TABLE TimeSeries (OBJECTID INTEGER PRIMARY KEY, FeatureID INTEGER, TSTypeID INTEGER, TSDateTime TEXT, TSValue REAL)",
              "CREATE TABLE hrus (OBJECTID INTEGER PRIMARY KEY, SUBBASIN INTEGER, HRU INTEGER, LANDUSE TEXT, SOIL TEXT, SLOPE_CD TEXT, AREA REAL)",
              "INSERT INTO hrus VALUES (1, 1, 1, 'CORN', 'USERLOAM', '0-2', 30.0)",
              "INSERT INTO hrus VALUES (2, 2, 1, 'PAST', 'USERCLAY', '0-2', 10.0)",
