@@ -1,6 +1,7 @@
 -- US soils database (SWAT_US_Soils.mdb): a table of map-unit soils per state (<St>MUIDs) and the
 -- look-up of the soils grid values (Stats_grd_lu), and the soils grid statsgo_grd as a raster of the
--- ArcObjects stand-in (table GDB_Raster: Name, Data = ASCII grid text).
+-- ArcObjects stand-in (table GDB_Raster: Name, Data = ASCII grid text, then its attribute table with
+-- the STMUID of each grid value).
 BEGIN TRANSACTION;
 CREATE TABLE IaMUIDs (
   MUID TEXT,
@@ -95,5 +96,13 @@ NODATA_value -9999
 inttype 1
 1 2
 3 4
+#STANDIN-TABLE
+#SHAPE 0
+#SR 
+#FIELDS Rowid:6:0	VALUE:1:0	COUNT:1:0	STMUID:4:5
+\N	1	1	IA001
+\N	2	1	IA002
+\N	3	1	TX001
+\N	4	1	TX002
 ');
 COMMIT;

@@ -114,6 +114,7 @@ Public Class frmRunApex
         FileCopy(strAppPath + "Databases\PRNT1501.DAT", m_ApexTxtInOut + "\PRNT1501.DAT")
         FileCopy(strAppPath + "Databases\MLRN1501.DAT", m_ApexTxtInOut + "\MLRN1501.DAT")
         FileCopy(strAppPath + "Databases\APEXDIM.DAT", m_ApexTxtInOut + "\APEXDIM.DAT")
+        PrintPsoFiles(cnApexProj)
         'These files are duplicated in the fpm-APEX tables therefore check if this files exist before overwriting.
         If My.Computer.FileSystem.FileExists(m_ApexTxtInOut + "\PSOCOM.DAT") Then
         Else
@@ -411,7 +412,7 @@ Public Class frmRunApex
                 HydroID = CInt(sRow(0)("HydroID"))
 
                 'Select the appropriate time period and reach (HydroID) from the table tbTs
-                sRowTs = tbTs.Select("FeatureID = " + CStr(HydroID) + " AND TsDateTime >= '#" + theDates.ToString + "#' AND TsDateTime <= '#" + theDatef.ToString + "#'", "TsDateTime, TsTypeID")
+                sRowTs = tbTs.Select("FeatureID = " + CStr(HydroID) + " AND TsDateTime >= #" + theDates.ToString + "# AND TsDateTime <= #" + theDatef.ToString + "#", "TsDateTime, TsTypeID")
 
                 ' File number 1 is reused for every subbasin, so each file must be closed before
                 ' the next one opens.

@@ -4,7 +4,8 @@
 ' zonal statistics) and the analysis environment. It is not the host's library: a plain replacement written from the
 ' add-in's calls. Each operation computes its result from the input cells in the plainest way; results are rasters in
 ' memory (SaveAs writes them). Inputs on other grids are read at the result's cell centres. The environment's mask
-' (NoData outside it) is applied to every result; its extent and cell size are used by the feature-to-raster step.
+' (NoData outside it) is applied to every result; its extent and cell size are used by the feature-to-raster step and
+' the extraction by mask.
 ' D8 directions: 1 E, 2 SE, 4 S, 8 SW, 16 W, 32 NW, 64 N, 128 NE (0 = none, e.g. a pit).
 Imports ESRI.ArcGIS.Geometry
 Imports ESRI.ArcGIS.Geodatabase
@@ -904,9 +905,17 @@ Namespace Global.ESRI.ArcGIS.SpatialAnalyst
             Return Result(CType(RasterDescriptor, Global.ESRI.ArcGIS.GeoAnalyst.RasterDescriptor).Cells())
         End Function
 
-        ''' <summary>The cells inside the mask (raster cells with data, or polygons) keep their value.</summary>
+        ''' <summary>The cells inside the mask (raster cells with data, or polygons) keep their value; with a cell size and an
+        ''' extent in the environment the input is read at the cell centres of that frame (nearest cell).</summary>
         Public Function Raster(ByVal inRaster As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset, ByVal maskDataset As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset) As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset Implements IExtractionOp.Raster
             Dim g As Global.ESRI.ArcGIS.Geodatabase.Grid = Cells(inRaster)
+            If Not Double.IsNaN(Env.CellSize) AndAlso Env.Extent IsNot Nothing AndAlso Not g.IsConst Then
+                Dim t As New Global.ESRI.ArcGIS.Geodatabase.Grid()
+                t.Cell = Env.CellSize : t.XMin = Env.Extent(0) : t.YMin = Env.Extent(1) : t.Sr = g.Sr
+                t.NCols = Math.Max(1, CInt(Math.Round((Env.Extent(2) - Env.Extent(0)) / t.Cell)))
+                t.NRows = Math.Max(1, CInt(Math.Round((Env.Extent(3) - Env.Extent(1)) / t.Cell)))
+                g = Global.ESRI.ArcGIS.Geodatabase.RasterOps.OnGrid(g, t)
+            End If
             Dim saved As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset = Env.Mask
             Env.Mask = maskDataset
             Try

@@ -111,6 +111,7 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
                 Case esriFieldType.esriFieldTypeSmallInteger, esriFieldType.esriFieldTypeInteger, esriFieldType.esriFieldTypeOID : Return "INTEGER"
                 Case esriFieldType.esriFieldTypeSingle, esriFieldType.esriFieldTypeDouble : Return "REAL"
                 Case esriFieldType.esriFieldTypeBlob : Return "BLOB"
+                Case esriFieldType.esriFieldTypeDate : Return "DATETIME"
                 Case Else : Return "TEXT"
             End Select
         End Function

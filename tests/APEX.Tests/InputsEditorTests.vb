@@ -146,23 +146,8 @@ Public Class InputsEditorTests
     <Fact>
     Public Sub PointSourceLoadingsImportADelimitedTextFile()
         Using p As New InputsProject()
-            Dim loads As String = Path.Combine(p.Folder, "Temp", "load.txt")
             Dim cols As IEnumerable(Of Integer) = Enumerable.Range(1, 18)
-            File.WriteAllLines(loads, New String() {"DATE," & String.Join(",", cols.Select(Function(i) "C" & i)),
-                                                    "01/01/2000," & String.Join(",", cols.Select(Function(i) CStr(i))),
-                                                    "01/02/2000," & String.Join(",", cols.Select(Function(i) CStr(100 + i)))})
-            Dim msgs As List(Of String) = p.Click("APEX_Inputs.cmdPointSourceApex", Sub(f)
-                                                                                       ' What Browse sets for the file picked (the text file as the table of its folder).
-                                                                                       Dim t As Type = f.GetType()
-                                                                                       t.GetField("strFileName", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(f, p.Folder & "\Temp\load.txt")
-                                                                                       t.GetField("strFolderName", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(f, p.Folder & "\Temp\")
-                                                                                       t.GetField("strTableName", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(f, "load.txt")
-                                                                                       Dim cbo As ComboBox = InputsProject.Ctl(Of ComboBox)(f, "cboSubbasin")
-                                                                                       cbo.SelectedIndex = 0
-                                                                                       InputsProject.Ctl(Of ComboBox)(f, "cboPest").SelectedItem = "None"
-                                                                                       InputsProject.Ctl(Of Button)(f, "cmdOK").PerformClick()
-                                                                                       f.Close()
-                                                                                   End Sub)
+            Dim msgs As List(Of String) = p.PointSourceLoadings()
             Assert.Equal(New String() {"Point source loading complete."}, msgs.ToArray())
             Dim ts() As DataRow = p.Rows("SELECT * FROM TimeSeries ORDER BY TSDateTime, TSTypeID")
             Assert.Equal(36, ts.Length)

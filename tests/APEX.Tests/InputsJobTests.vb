@@ -42,14 +42,15 @@ Public Class InputsJobTests
         End Using
     End Sub
 
-    ' Jobs 21-23: the files of the reference databases are written, the model runs on the written inputs, and its
-    ' output is imported and saved as a named scenario.
+    ' Jobs 21-23: the files of the reference databases are written, the model runs on the written inputs (with the
+    ' point-source loadings imported before), and its output is imported and saved as a named scenario.
     <Fact>
     Public Sub WriteFilesRunAndSaveOutput()
         Using p As New InputsProject()
             p.Weather()
             p.WriteDefaults()
             Assert.False(p.Command("APEX_Inputs.cmdApexOutput").Enabled)
+            p.PointSourceLoadings()
 
             Assert.Equal(New String() {"APEX file writing completed."}, p.WriteFiles().ToArray())
             Dim crop() As String = p.Lines("CROPCOM.DAT")
@@ -60,6 +61,14 @@ Public Class InputsJobTests
             Assert.Equal("SITE2           1      0      0      1      0      0", run(0))
             Assert.StartsWith("XXXXXXXXXX", run(2))
             Assert.True(File.Exists(Path.Combine(p.TxtInOut, "SITE2.SAO")))
+            ' The point source of subarea 1 (IPTS 1): its loadings of the simulated years, one line of the 18 values
+            ' per day (day of year, year), with its pesticide.
+            Assert.Equal(New String() {"    1 1p.PSO"}, p.Lines("PSOCOM.DAT"))
+            Dim pso() As String = p.Lines("1p.PSO")
+            Assert.Equal(8, pso.Length)
+            Assert.StartsWith(" DAY YEAR        FLOCNST", pso(5))
+            Assert.Equal("   1 2000   " & String.Concat(Enumerable.Range(1, 18).Select(Function(i) " " & Format(i, "0.00000E+00"))) & "  1", pso(6))
+            Assert.Equal("   2 2000   " & String.Concat(Enumerable.Range(101, 18).Select(Function(i) " " & Format(i, "0.00000E+00"))) & "  1", pso(7))
 
             Assert.True(p.Command("APEX_Inputs.cmdApexOutput").Enabled)
             Dim msgs As List(Of String) = p.Click("APEX_Inputs.cmdApexOutput", Sub(f)

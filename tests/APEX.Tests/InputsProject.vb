@@ -46,7 +46,7 @@ Public NotInheritable Class InputsProject
              "CREATE TABLE pp (OBJECTID INTEGER PRIMARY KEY, SUBAREA REAL, PESTID REAL)",
              "INSERT INTO pp VALUES (1, 1, 0)",
              "CREATE TABLE TSType (OBJECTID INTEGER PRIMARY KEY, TSTypeID INTEGER)",
-             "CREATE TABLE TimeSeries (OBJECTID INTEGER PRIMARY KEY, FeatureID INTEGER, TSTypeID INTEGER, TSDateTime TEXT, TSValue REAL)",
+             "CREATE TABLE TimeSeries (OBJECTID INTEGER PRIMARY KEY, FeatureID INTEGER, TSTypeID INTEGER, TSDateTime DATETIME, TSValue REAL)",
              "CREATE TABLE hrus (OBJECTID INTEGER PRIMARY KEY, SUBBASIN INTEGER, HRU INTEGER, LANDUSE TEXT, SOIL TEXT, SLOPE_CD TEXT, AREA REAL)",
              "INSERT INTO hrus VALUES (1, 1, 1, 'CORN', 'USERLOAM', '0-2', 30.0)",
              "INSERT INTO hrus VALUES (2, 2, 1, 'PAST', 'USERCLAY', '0-2', 10.0)",
@@ -122,6 +122,28 @@ Public NotInheritable Class InputsProject
     ''' <summary>Weather inputs with the US monthly stations and no daily stations (the job before Write Default Inputs).</summary>
     Public Function Weather() As List(Of String)
         Return Click("APEX_Inputs.cmdWeatherInputs", Sub(f) Ctl(Of Button)(f, "cmdOK").PerformClick())
+    End Function
+
+    ''' <summary>
+    ''' Point-source loadings for the point source of subbasin 1: a delimited text file of daily loadings with two dates
+    ''' (1/1/2000: 1 ... 18, 1/2/2000: 101 ... 118 in the 18 columns after DATE), picked as Browse picks it, no pesticide.
+    ''' </summary>
+    Public Function PointSourceLoadings() As List(Of String)
+        Dim cols As IEnumerable(Of Integer) = Enumerable.Range(1, 18)
+        File.WriteAllLines(Path.Combine(Folder, "Temp", "load.txt"), New String() {"DATE," & String.Join(",", cols.Select(Function(i) "C" & i)),
+                                                                                    "01/01/2000," & String.Join(",", cols.Select(Function(i) CStr(i))),
+                                                                                    "01/02/2000," & String.Join(",", cols.Select(Function(i) CStr(100 + i)))})
+        Return Click("APEX_Inputs.cmdPointSourceApex", Sub(f)
+                                                           ' What Browse sets for the file picked (the text file as the table of its folder).
+                                                           Dim t As Type = f.GetType()
+                                                           t.GetField("strFileName", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, Folder & "\Temp\load.txt")
+                                                           t.GetField("strFolderName", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, Folder & "\Temp\")
+                                                           t.GetField("strTableName", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, "load.txt")
+                                                           Ctl(Of ComboBox)(f, "cboSubbasin").SelectedIndex = 0
+                                                           Ctl(Of ComboBox)(f, "cboPest").SelectedItem = "None"
+                                                           Ctl(Of Button)(f, "cmdOK").PerformClick()
+                                                           f.Close()
+                                                       End Sub)
     End Function
 
     ''' <summary>Write Default Inputs with every step selected, as the job before the file, run and output jobs.</summary>

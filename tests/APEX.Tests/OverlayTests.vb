@@ -390,6 +390,37 @@ Public Class OverlayTests
     End Sub
 
     <Fact>
+    Public Sub UsSoilsGridIsClippedToTheWatershedAndTakesTheStmuids()
+        Using p As New OverlayProject()
+            p.AddWatershedPolygons()
+            Dim rows As New List(Of String)
+            Dim msgs As List(Of String) = p.Click("APEX.comApexLuSoils",
+                                                  Sub(f)
+                                                      OverlayProject.Ctl(Of TabControl)(f, "SSTabl1").SelectedTab = OverlayProject.Ctl(Of TabPage)(f, "TabSoilData")
+                                                      OverlayProject.Ctl(Of Button)(f, "cmdOpen4").PerformClick()
+                                                      Dim choose As Form = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "frmChoose0")
+                                                      Assert.True(OverlayProject.Ctl(Of RadioButton)(choose, "optStatsgo").Visible)
+                                                      OverlayProject.Ctl(Of RadioButton)(choose, "optStatsgo").Checked = True
+                                                      OverlayProject.Ctl(Of Button)(choose, "cmdOpen2").PerformClick()
+                                                      Dim grid As Object = OverlayProject.Ctl(Of Control)(f, "FlexGridSoils")
+                                                      For r As Integer = 1 To CInt(grid.Rows) - 1
+                                                          rows.Add(CStr(grid.get_TextMatrix(r, 0)) & " " & CStr(grid.get_TextMatrix(r, 1)) & " " & CStr(grid.get_TextMatrix(r, 2)))
+                                                      Next
+                                                      OverlayProject.Ctl(Of Button)(f, "cmdReclassify2").PerformClick()
+                                                  End Sub)
+            Assert.Contains(msgs, Function(m) m.StartsWith("The soils data have been succesfully loaded and clipped to"))
+            ' The watershed lies in the grid cell of value 2, the map unit IA002 of the US soils database.
+            Assert.Equal(New String() {"2 100.00 IA002"}, rows.ToArray())
+            Assert.Contains("Soils reclassify completed!", msgs)
+            ' The soil class of the grid value in its join table: Stmuid, Muid and Soil.
+            Dim apex As Assembly = AppDomain.CurrentDomain.GetAssemblies().First(Function(a) a.GetName().Name = "APEX")
+            Dim t As ITable = CType(New ShapefileWorkspaceFactory().OpenFromFile(p.GridFolder, 0), IFeatureWorkspace).OpenTable(CStr(apex.GetType("APEX.mGlobals").GetField("sTableLSJoinName").GetValue(Nothing)))
+            Dim row As IRow = t.Search(Nothing, False).NextRow()
+            Assert.Equal("IA002 IA002 IA002", row.Value(t.FindField("Stmuid")) & " " & row.Value(t.FindField("Muid")) & " " & row.Value(t.FindField("Soil")))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LandUseGridOutsideTheWatershedIsNotLoaded()
         Using p As New OverlayProject()
             p.AddWatershedPolygons(100000)
