@@ -5,6 +5,9 @@ cd "$(dirname "$0")"
 BIN="${BUILD_ROOT:-$PWD}/bin"
 RUNNER=$(ls "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 export MONO_IOMAP=all LANG=C.UTF-8 PATH="$BIN:$PATH"
+# A home of its own: Mono keeps the registry and the file dialogs' last folder there.
+export HOME=$(mktemp -d)
+mkdir -p "$HOME/Desktop"
 LOG=$(mktemp)
 if [ -z "$DISPLAY" ]; then X="xvfb-run -a"; else X=""; fi
 $X mono "$RUNNER" "$BIN/APEX.Tests.dll" -noshadow -parallel none "$@" 2>&1 | tee "$LOG"

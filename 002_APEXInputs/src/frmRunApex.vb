@@ -475,6 +475,7 @@ Public Class frmRunApex
                 GC.Collect()
             Next J
         Catch ex As Exception
+            FileClose(1)
             MsgBox(ex.Message, MsgBoxStyle.Information, "ArcAPEX")
         End Try
     End Sub
