@@ -467,26 +467,6 @@ ErrHandler:
         Call ErrHandler(Err.Number, Err.Description, "WatershedDelineation", "cmdDelineateWatershed", gxerl)
     End Sub
 
-    ''' <summary>The zonal statistics of a value raster over a zone raster, by zone value.</summary>
-    Private Function ZoneStats(ByVal pZones As IGeoDataset, ByVal pValues As IGeoDataset) As Hashtable
-        Dim pZonalOp As IZonalOp = New RasterZonalOp
-        Dim pTable As ITable = pZonalOp.ZonalStatisticsAsTable(pZones, pValues, True)
-        Dim ht As New Hashtable
-        Dim pCur As ICursor = pTable.Search(Nothing, False)
-        Dim pRow As IRow = pCur.NextRow
-        Do Until pRow Is Nothing
-            ht(CInt(pRow.Value(pTable.FindField("VALUE")))) = pRow
-            pRow = pCur.NextRow
-        Loop
-        Return ht
-    End Function
-
-    Private Function StatValue(ByVal ht As Hashtable, ByVal iZone As Integer, ByVal strStat As String) As Double
-        If Not ht.ContainsKey(iZone) Then Return 0
-        Dim pRow As IRow = ht(iZone)
-        Return Val(pRow.Value(pRow.Fields.FindField(strStat)) & "")
-    End Function
-
     ''' <summary>
     ''' Subbasin parameters into Watershed, the reach of each subbasin into Reach, the subbasin of each
     ''' point into MonitoringPoint; the Slope raster, TopoRep.txt and DoneWSDDel; then the clean-up and the
@@ -677,16 +657,6 @@ ErrHandler:
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
         Call ErrHandler(Err.Number, Err.Description, "WatershedDelineation", "cmdCalSubbainParam", gxerl)
     End Sub
-
-    ''' <summary>Slope length [m] of a subbasin estimated from its mean slope [%] by slope class.</summary>
-    Private Function SlopeLength(ByVal dblSlope As Double) As Double
-        If dblSlope < 2 Then Return 121.9
-        If dblSlope < 5 Then Return 91.4
-        If dblSlope < 8 Then Return 61.0
-        If dblSlope < 12 Then Return 30.5
-        If dblSlope < 16 Then Return 24.4
-        Return 15.2
-    End Function
 
     ''' <summary>
     ''' TopoRep.txt: the elevation statistics of the watershed and, unless the reduced report is chosen, of

@@ -14,6 +14,7 @@ Imports ESRI.ArcGIS.CatalogUI
 Imports ESRI.ArcGIS.Catalog
 Imports ESRI.ArcGIS.Geoprocessor
 Imports ESRI.ArcGIS.ConversionTools
+Imports ESRI.ArcGIS.SpatialAnalyst
 
 ''' <summary>
 ''' Host utility routines of the delineation forms, tools and editor sink: workspaces, layers,
@@ -551,5 +552,35 @@ Module mAGUtil
     Public Sub dialogBoxSetting(ByVal eDlg As mxeDlg, ByVal strMsg As String, ByVal strCaption As String, ByVal eListBox As mxeListBox)
         frmDialogBox.DefInstance.Setup(eDlg, strMsg, strCaption, eListBox)
     End Sub
+
+    ''' <summary>The zonal statistics of a value raster over a zone raster, by zone value.</summary>
+    Public Function ZoneStats(ByVal pZones As IGeoDataset, ByVal pValues As IGeoDataset) As Hashtable
+        Dim pZonalOp As IZonalOp = New RasterZonalOp
+        Dim pTable As ITable = pZonalOp.ZonalStatisticsAsTable(pZones, pValues, True)
+        Dim ht As New Hashtable
+        Dim pCur As ICursor = pTable.Search(Nothing, False)
+        Dim pRow As IRow = pCur.NextRow
+        Do Until pRow Is Nothing
+            ht(CInt(pRow.Value(pTable.FindField("VALUE")))) = pRow
+            pRow = pCur.NextRow
+        Loop
+        Return ht
+    End Function
+
+    Public Function StatValue(ByVal ht As Hashtable, ByVal iZone As Integer, ByVal strStat As String) As Double
+        If Not ht.ContainsKey(iZone) Then Return 0
+        Dim pRow As IRow = ht(iZone)
+        Return Val(pRow.Value(pRow.Fields.FindField(strStat)) & "")
+    End Function
+
+    ''' <summary>Slope length [m] of a subbasin estimated from its mean slope [%] by slope class.</summary>
+    Public Function SlopeLength(ByVal dblSlope As Double) As Double
+        If dblSlope < 2 Then Return 121.9
+        If dblSlope < 5 Then Return 91.4
+        If dblSlope < 8 Then Return 61.0
+        If dblSlope < 12 Then Return 30.5
+        If dblSlope < 16 Then Return 24.4
+        Return 15.2
+    End Function
 
 End Module
