@@ -2,7 +2,7 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Test helper: answers the modal windows a job opens (message boxes and the program's own dialogs), as a person
-''' would. A WinForms timer ticks inside the modal loop; each tick hands the top modal form to the test's handler, and
+''' would. A WinForms timer ticks inside the modal loop; each tick hands the topmost modal form to the test's handler, and
 ''' closes a message box with <see cref="MessageAnswer"/> after noting its text in <see cref="Messages"/>.
 ''' </summary>
 Public NotInheritable Class ModalAnswerer
@@ -23,7 +23,7 @@ Public NotInheritable Class ModalAnswerer
     End Sub
 
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
             If Not f.Modal OrElse Not f.Visible Then Continue For
             Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             If text IsNot Nothing Then
