@@ -836,7 +836,8 @@ Namespace Global.ESRI.ArcGIS.GeoAnalyst
             If d IsNot Nothing Then
                 g = Global.ESRI.ArcGIS.Geodatabase.RasterOps.FromFeatures(d.FC, d.Filter, d.FieldName, e.CellSize, e.Extent)
             Else
-                g = Global.ESRI.ArcGIS.Geodatabase.RasterOps.FromFeatures(CType(inGeoData, Global.ESRI.ArcGIS.Geodatabase.FeatureClass), Nothing, "", e.CellSize, e.Extent)
+                Dim fc As Global.ESRI.ArcGIS.Geodatabase.FeatureClass = CType(inGeoData, Global.ESRI.ArcGIS.Geodatabase.FeatureClass)
+                g = Global.ESRI.ArcGIS.Geodatabase.RasterOps.FromFeatures(fc, Nothing, fc.Store.Fields.Field(Math.Max(0, fc.Store.OidIndex)).Name, e.CellSize, e.Extent)
             End If
             Return New Global.ESRI.ArcGIS.DataSourcesRaster.Raster(g, New Global.ESRI.ArcGIS.Geodatabase.RasterDataset(g))
         End Function

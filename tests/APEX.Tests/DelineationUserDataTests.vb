@@ -1,0 +1,149 @@
+' Job 9, the user-data steps of the delineation form (frmMain): a mask grid and burn-in streams picked from disk, user
+' watersheds and user streams ("Pre-defined streams and watersheds"), on the session and DEM of DelineationTests (this is
+' part of that class, so its session and steps serve here too).
+Partial Public Class DelineationTests
+
+    ''' <summary>The cells of a GRID of the project's grid workspace (NaN = NoData), row 0 the top row.</summary>
+    Private Shared Function GridCells(ByVal s As Session, ByVal name As String) As Double(,)
+        Dim lines() As String = File.ReadAllLines(s.Folder & "/prj/Watershed/Grid/" & name & "/grid.asc")
+        Dim head As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+        Dim k As Integer = 0
+        Do While k < lines.Length AndAlso lines(k) <> "" AndAlso Char.IsLetter(lines(k)(0))
+            Dim p As Integer = lines(k).IndexOf(" "c)
+            head(lines(k).Substring(0, p)) = lines(k).Substring(p + 1).Trim()
+            k += 1
+        Loop
+        Dim nc As Integer = CInt(head("ncols")), nr As Integer = CInt(head("nrows"))
+        Dim nd As Double = Double.Parse(head("NODATA_value"), Globalization.CultureInfo.InvariantCulture)
+        Dim v(nr - 1, nc - 1) As Double
+        For r As Integer = 0 To nr - 1
+            Dim parts() As String = lines(k + r).Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+            For c As Integer = 0 To nc - 1
+                Dim x As Double = Double.Parse(parts(c), Globalization.CultureInfo.InvariantCulture)
+                v(r, c) = If(x = nd, Double.NaN, x)
+            Next
+        Next
+        Return v
+    End Function
+
+    ''' <summary>The names of the map's layers.</summary>
+    Private Shared Function LayerNames(ByVal s As Session) As List(Of String)
+        Dim names As New List(Of String)
+        Dim e As ESRI.ArcGIS.Carto.IEnumLayer = s.Host.Application.MxDocument.FocusMap.Layers(Nothing, True)
+        e.Reset()
+        Dim l As ESRI.ArcGIS.Carto.ILayer = e.Next
+        Do Until l Is Nothing
+            names.Add(l.Name)
+            l = e.Next
+        Loop
+        Return names
+    End Function
+
+    ''' <summary>A mask grid from disk (columns 1 to 5 of the DEM): the Mask grid and layer, and a smaller watershed.</summary>
+    <Fact>
+    Public Sub MaskGridFromDiskLimitsTheWatershed()
+        Using s As New Session()
+            s.OpenDem(s.MakeDem("dem", Utm))
+            Dim lines As New List(Of String) From {"ncols 7", "nrows 7", "xllcorner 500000", "yllcorner 4000000", "cellsize 30", "NODATA_value -9999", "projection " & Utm}
+            For r As Integer = 0 To 6
+                lines.Add("-9999 1 1 1 1 1 -9999")
+            Next
+            Directory.CreateDirectory(Path.Combine(s.Folder, "mask"))
+            File.WriteAllLines(Path.Combine(s.Folder, "mask", "grid.asc"), lines)
+            s.Press("cmdOpenMask", Sub(f) Session.PickFolder(f, s.Folder & "\mask"), DialogResult.No)
+            Assert.EndsWith("mask", s.Ctl(Of TextBox)("txtMask").Text)
+            s.Ctl(Of CheckBox)("chkMask").CheckState = CheckState.Checked
+            Assert.Empty(s.Press("cmdFlowDirAndAcc"))
+            Dim m(,) As Double = GridCells(s, "Mask")
+            Assert.True(Double.IsNaN(m(3, 0)) AndAlso m(3, 1) = 1)
+            Dim acc(,) As Double = GridCells(s, "FlowAcc")
+            Assert.True(Double.IsNaN(acc(3, 0)) AndAlso Double.IsNaN(acc(3, 6)) AndAlso Not Double.IsNaN(acc(3, 3)))
+            Assert.Contains(LayerNames(s), Function(n) n = "Mask")
+            Delineate(s, False)
+            Assert.True(CDbl(s.Rows("SELECT Area FROM Watershed")(0)("Area")) <= 35 * 0.09 + 0.001)
+        End Using
+    End Sub
+
+    ''' <summary>Burn-in streams from disk (a line down column 1): the target DEM lowered by 1000 along it (BurnDem).</summary>
+    <Fact>
+    Public Sub BurnInStreamsLowerTheTargetDem()
+        Using s As New Session()
+            s.OpenDem(s.MakeDem("dem", Utm))
+            Dim shp As String = Path.Combine(s.Folder, "burn.shp")
+            File.WriteAllLines(shp, New String() {"#STANDIN-TABLE", "#SHAPE 3", "#SR " & Utm, "#FIELDS FID:6:0" & vbTab & "Shape:7:0" & vbTab & "Id:1:0",
+                                                  "0" & vbTab & "MULTILINESTRING ((500045 4000195, 500045 4000165, 500045 4000135, 500045 4000105, 500045 4000075, 500045 4000045, 500045 4000015))" & vbTab & "1"})
+            s.Press("cmdOpenBurnIn", Sub(f) Session.PickFile(f, shp))
+            Assert.NotEqual("", s.Ctl(Of TextBox)("txtBurnIn").Text)
+            s.Ctl(Of CheckBox)("chkBurnIn").CheckState = CheckState.Checked
+            Assert.Empty(s.Press("cmdFlowDirAndAcc"))
+            Dim t(,) As Double = GridCells(s, "TargetDem")
+            For r As Integer = 0 To 6
+                Assert.Equal(100 + 20 + 5 * (6 - r) - 1000, t(r, 1), 3)
+                Assert.Equal(100 + 30 + 5 * (6 - r), t(r, 0), 3)
+            Next
+            Assert.Contains(LayerNames(s), Function(n) n = "BurnedDem")
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Mono's modal loop disables every form whose window exists, the hidden delineation form too (cmdOpenWs hides it while its
+    ''' dialogs are open), and leaves it disabled once shown again; Windows passes over hidden windows. Enabled again here.
+    ''' </summary>
+    Private Shared Sub Reenable(ByVal s As Session)
+        s.Main.Enabled = True
+    End Sub
+
+    ''' <summary>Answers the option dialog (frmDialogBox: "Load from disk") and then the file window with a path.</summary>
+    Private Shared Sub FromDisk(ByVal f As Form, ByVal filePath As String)
+        If f.Controls.Find("lstItems", True).Length > 0 Then
+            Session.Ctl(Of ListBox)(f, "lstItems").SelectedIndex = 0
+            Session.Ctl(Of Button)(f, "cmdOK").PerformClick()
+        Else
+            Session.PickFile(f, filePath)
+        End If
+    End Sub
+
+    ''' <summary>Pre-defined streams and watersheds: user watershed polygons from disk, copied into the project database; the user streams next.</summary>
+    <Fact>
+    Public Sub UserWatershedsAreCopiedIntoTheProject()
+        Using s As New Session()
+            s.OpenDem(s.MakeDem("dem", Utm))
+            s.Ctl(Of RadioButton)("_optStreamDef_1").Checked = True
+            Assert.False(s.Ctl(Of Button)("cmdOpenSt").Enabled)
+            Dim ws As String = Path.Combine(s.Folder, "userws.shp")
+            File.WriteAllLines(ws, New String() {"#STANDIN-TABLE", "#SHAPE 4", "#SR " & Utm, "#FIELDS FID:6:0" & vbTab & "Shape:7:0" & vbTab & "GRIDCODE:1:0",
+                                                 "0" & vbTab & "POLYGON ((500000 4000000, 500000 4000210, 500210 4000210, 500210 4000000, 500000 4000000))" & vbTab & "1"})
+            Dim wm As List(Of String) = s.Press("cmdOpenWs", Sub(f) FromDisk(f, ws))
+            Assert.True(wm.Count = 0, String.Join(" / ", wm))
+            Reenable(s)
+            Assert.True(s.Main.Visible)
+            Assert.EndsWith("userws.shp", s.Ctl(Of TextBox)("txtUserWs").Text)
+            Dim w() As DataRow = s.Rows("SELECT GRIDCODE, Shape FROM Watershed")
+            Assert.Single(w)
+            Assert.StartsWith("POLYGON", CStr(w(0)("Shape")))
+            Assert.Contains(LayerNames(s), Function(n) n = "Watershed")
+            Assert.True(s.Ctl(Of Button)("cmdOpenSt").Enabled)
+        End Using
+    End Sub
+
+    ''' <summary>User streams with a field missing (no SubbasinR) are refused and nothing is copied.</summary>
+    <Fact>
+    Public Sub UserStreamsWithoutSubbasinRAreRefused()
+        Using s As New Session()
+            s.OpenDem(s.MakeDem("dem", Utm))
+            s.Ctl(Of RadioButton)("_optStreamDef_1").Checked = True
+            Dim ws As String = Path.Combine(s.Folder, "userws.shp")
+            File.WriteAllLines(ws, New String() {"#STANDIN-TABLE", "#SHAPE 4", "#SR " & Utm, "#FIELDS FID:6:0" & vbTab & "Shape:7:0" & vbTab & "GRIDCODE:1:0",
+                                                 "0" & vbTab & "POLYGON ((500000 4000000, 500000 4000210, 500210 4000210, 500210 4000000, 500000 4000000))" & vbTab & "1"})
+            s.Press("cmdOpenWs", Sub(f) FromDisk(f, ws))
+            Reenable(s)
+            Dim st As String = Path.Combine(s.Folder, "userst.shp")
+            File.WriteAllLines(st, New String() {"#STANDIN-TABLE", "#SHAPE 3", "#SR " & Utm,
+                                                 "#FIELDS FID:6:0" & vbTab & "Shape:7:0" & vbTab & "ARCID:1:0" & vbTab & "GRID_CODE:1:0" & vbTab & "FROM_NODE:1:0" & vbTab & "TO_NODE:1:0" & vbTab & "Subbasin:1:0",
+                                                 "0" & vbTab & "MULTILINESTRING ((500105 4000195, 500105 4000015))" & vbTab & "1" & vbTab & "1" & vbTab & "1" & vbTab & "2" & vbTab & "1"})
+            Dim msgs As List(Of String) = s.Press("cmdOpenSt", Sub(f) FromDisk(f, st))
+            Assert.Contains(msgs, Function(m) m.Contains("'SubbasinR' in field position 7"))
+            Assert.Empty(s.Rows("SELECT name FROM sqlite_master WHERE name = 'WDREACH'"))
+        End Using
+    End Sub
+End Class
