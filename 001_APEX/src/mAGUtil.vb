@@ -470,7 +470,8 @@ Module mAGUtil
         pRender.Field(0) = strField
         Dim pCursor As IFeatureCursor = pFL.FeatureClass.Search(Nothing, False)
         Dim iField As Integer = pFL.FeatureClass.FindField(strField)
-        Dim pFeat As IFeature = pCursor.NextFeature
+        ' A layer without the field (user streams have no Type) has no values to draw by.
+        Dim pFeat As IFeature = If(iField < 0, Nothing, pCursor.NextFeature)
         Do Until pFeat Is Nothing
             Dim v As String = pFeat.Value(iField) & ""
             Dim bFound As Boolean = False
