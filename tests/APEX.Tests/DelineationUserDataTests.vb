@@ -146,4 +146,35 @@ Partial Public Class DelineationTests
             Assert.Empty(s.Rows("SELECT name FROM sqlite_master WHERE name = 'WDREACH'"))
         End Using
     End Sub
+
+    ''' <summary>User streams with every field (SubbasinR too) from disk after the user watersheds: copied as WDREACH, shown as the Reach layer.</summary>
+    <Fact>
+    Public Sub UserStreamsAreCopiedIntoTheProject()
+        Using s As New Session()
+            s.OpenDem(s.MakeDem("dem", Utm))
+            s.Ctl(Of RadioButton)("_optStreamDef_1").Checked = True
+            Dim ws As String = Path.Combine(s.Folder, "userws.shp")
+            File.WriteAllLines(ws, New String() {"#STANDIN-TABLE", "#SHAPE 4", "#SR " & Utm, "#FIELDS FID:6:0" & vbTab & "Shape:7:0" & vbTab & "GRIDCODE:1:0",
+                                                 "0" & vbTab & "POLYGON ((500000 4000000, 500000 4000210, 500210 4000210, 500210 4000000, 500000 4000000))" & vbTab & "1"})
+            s.Press("cmdOpenWs", Sub(f) FromDisk(f, ws))
+            Reenable(s)
+            Dim st As String = Path.Combine(s.Folder, "userst.shp")
+            File.WriteAllLines(st, New String() {"#STANDIN-TABLE", "#SHAPE 3", "#SR " & Utm,
+                                                 "#FIELDS FID:6:0" & vbTab & "Shape:7:0" & vbTab & "ARCID:1:0" & vbTab & "GRID_CODE:1:0" & vbTab & "FROM_NODE:1:0" & vbTab & "TO_NODE:1:0" & vbTab & "Subbasin:1:0" & vbTab & "SubbasinR:1:0",
+                                                 "0" & vbTab & "MULTILINESTRING ((500105 4000195, 500105 4000015))" & vbTab & "1" & vbTab & "1" & vbTab & "1" & vbTab & "2" & vbTab & "1" & vbTab & "0"})
+            Dim msgs As List(Of String) = s.Press("cmdOpenSt", Sub(f) FromDisk(f, st))
+            Assert.True(msgs.Count = 0, String.Join(" / ", msgs))
+            Reenable(s)
+            Assert.True(s.Main.Visible)
+            Assert.EndsWith("userst", s.Ctl(Of TextBox)("txtUserSt").Text)
+            Dim r() As DataRow = s.Rows("SELECT ARCID, GRID_CODE, FROM_NODE, TO_NODE, Subbasin, SubbasinR, Shape FROM WDREACH")
+            Assert.Single(r)
+            Assert.Equal(1, CInt(r(0)("ARCID")))
+            Assert.Equal(2, CInt(r(0)("TO_NODE")))
+            Assert.Equal(1, CInt(r(0)("Subbasin")))
+            Assert.Equal(0, CInt(r(0)("SubbasinR")))
+            Assert.StartsWith("MULTILINESTRING", CStr(r(0)("Shape")))
+            Assert.Contains(LayerNames(s), Function(n) n = "Reach")
+        End Using
+    End Sub
 End Class
