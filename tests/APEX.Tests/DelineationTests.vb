@@ -113,13 +113,21 @@ Public Class DelineationTests
             Return Press("cmdOpenDem", Sub(f) PickFolder(f, demPath))
         End Function
 
-        ''' <summary>Clicks the current map tool at a map point (pixels of the host's map panel).</summary>
-        Public Sub ClickMap(ByVal x As Double, ByVal y As Double, Optional ByVal shift As Integer = 0)
+        ''' <summary>
+        ''' Clicks the current map tool at a map point (pixels of the host's map panel); given a second point, drags there
+        ''' (the host passes the move between press and release).
+        ''' </summary>
+        Public Sub ClickMap(ByVal x As Double, ByVal y As Double, Optional ByVal shift As Integer = 0, Optional ByVal toX As Double = Double.NaN, Optional ByVal toY As Double = Double.NaN)
             Dim disp As ESRI.ArcGIS.Display.ScreenDisplay = Host.Application.MxDocument.Map.HostDisplay
             Dim a() As Double = disp.ToMapXY(0, 0), b() As Double = disp.ToMapXY(100, 100)
             Dim px As Integer = CInt((x - a(0)) / ((b(0) - a(0)) / 100)), py As Integer = CInt((y - a(1)) / ((b(1) - a(1)) / 100))
             Dim tool As ESRI.ArcGIS.SystemUI.ITool = CType(Host.Application.CurrentTool.Command, ESRI.ArcGIS.SystemUI.ITool)
             tool.OnMouseDown(1, shift, px, py)
+            If Not Double.IsNaN(toX) Then
+                px = CInt((toX - a(0)) / ((b(0) - a(0)) / 100))
+                py = CInt((toY - a(1)) / ((b(1) - a(1)) / 100))
+                tool.OnMouseMove(1, shift, px, py)
+            End If
             tool.OnMouseUp(1, shift, px, py)
         End Sub
 
@@ -366,7 +374,13 @@ Public Class DelineationTests
             Assert.True(s.Ctl(Of CheckBox)("chkSubbasinMask").Enabled)
             s.Ctl(Of CheckBox)("chkSubbasinMask").CheckState = CheckState.Checked
             Dim sel As Form = CType(Session.Part1Global("frmSelSubbasinsForm"), Form)
-            Session.Ctl(Of ListBox)(sel, "lstSubs").SelectedIndex = 0
+            ' subbasin 1 picked on the map with the tool APEX.SelectApexSubs
+            Session.Ctl(Of Button)(sel, "cmdSelect").PerformClick()
+            Using a As New ModalAnswerer()
+                s.ClickMap(500105, 4000105)
+                Assert.Empty(a.Messages)
+            End Using
+            Assert.Equal(0, Session.Ctl(Of ListBox)(sel, "lstSubs").SelectedIndex)
             Session.Ctl(Of Button)(sel, "cmdOK").PerformClick()
             Using a As New ModalAnswerer()
                 a.MessageAnswer = DialogResult.Yes
@@ -380,6 +394,34 @@ Public Class DelineationTests
             Assert.Equal(1L, CLng(r(0)("SwatOutSub")))
             Assert.Equal(1L, CLng(s.Rows("SELECT SwatIntegrate FROM MasterProgress")(0)("SwatIntegrate")))
             Assert.Single(s.Rows("SELECT * FROM Watershed"))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Job 10, picking on the map: a click beside the SWAT subbasins selects none and says so; a drag whose ends are both
+    ''' beside the DEM selects subbasin 1 by the envelope from press to release.
+    ''' </summary>
+    <Fact>
+    Public Sub SelectApexSubsMissSaysNoneAndDragSelectsByEnvelope()
+        Using s As New Session()
+            s.OpenDem(s.MakeDem("dem", Utm))
+            Delineate(s)
+            Dim swatDb As String = s.Db
+            s.Main.Close()
+            s.NewProject("apx")
+            s.Open("APEX.comIntSwatAutoDelin", "frmMainSwatApexForm")
+            s.Press("cmdOpenSWAT", Sub(f) Session.PickFile(f, swatDb))
+            s.Ctl(Of CheckBox)("chkSubbasinMask").CheckState = CheckState.Checked
+            Dim sel As Form = CType(Session.Part1Global("frmSelSubbasinsForm"), Form)
+            Session.Ctl(Of Button)(sel, "cmdSelect").PerformClick()
+            Using a As New ModalAnswerer()
+                s.ClickMap(499900, 4000100)
+                Assert.Equal({"None is selected"}, a.Messages)
+                Assert.Equal(-1, Session.Ctl(Of ListBox)(sel, "lstSubs").SelectedIndex)
+                s.ClickMap(499900, 4000100, 0, 500300, 4000110)
+                Assert.Single(a.Messages)
+            End Using
+            Assert.Equal(0, Session.Ctl(Of ListBox)(sel, "lstSubs").SelectedIndex)
         End Using
     End Sub
 
