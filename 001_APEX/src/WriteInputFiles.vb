@@ -20,12 +20,12 @@ Module WriteInputFiles
 
     ''' <summary>
     ''' Writes the default point-source file of a subbasin, &lt;subbasin&gt;p.dat, from its row of
-    ''' the pp table (the point type in sPointType).
+    ''' the pp table, or of ppi for an inlet (the point type in sPointType).
     ''' </summary>
     Public Sub PrintPpDatFileDefault(ByVal intSubbasin As Integer)
         Dim cn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & m_wsnOutGDB)
         cn.Open()
-        Dim cmd As New System.Data.OleDb.OleDbCommand("SELECT * FROM pp WHERE SUBBASIN = ?", cn)
+        Dim cmd As New System.Data.OleDb.OleDbCommand("SELECT * FROM " & IIf(sPointType = "INLET", "ppi", "pp") & " WHERE SUBBASIN = ?", cn)
         cmd.Parameters.AddWithValue("SUBBASIN", intSubbasin)
         Dim tbl As New System.Data.DataTable
         Dim da As New System.Data.OleDb.OleDbDataAdapter(cmd)

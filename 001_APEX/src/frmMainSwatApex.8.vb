@@ -619,7 +619,7 @@ ErrHandler:
             pFeat = pCur.NextFeature
         Loop
         gxerl = "4"
-        '   subbasin and elevation of each point
+        '   subbasin, elevation and HydroID of each point (400000 + id, as the stream outlets and reservoirs have it)
         Dim pMPFC As IFeatureClass = m_pMPFL.FeatureClass
         pCur = pMPFC.Update(Nothing, False)
         pFeat = pCur.NextFeature
@@ -630,6 +630,7 @@ ErrHandler:
                 pFeat.Value(pMPFC.FindField("SUBBASIN")) = iSub
                 pFeat.Value(pMPFC.FindField("ELEV")) = StatValue(htElev, iSub, "MIN") * m_dblZUnit
             End If
+            pFeat.Value(pMPFC.FindField("HydroID")) = 400000 + pFeat.Value(0)
             pCur.UpdateFeature(pFeat)
             pFeat = pCur.NextFeature
         Loop

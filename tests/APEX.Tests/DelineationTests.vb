@@ -303,6 +303,46 @@ Public Class DelineationTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A point source added with the editor and an added outlet redefined as an inlet (W), up the valley above the selected
+    ''' outlet: after the subbasin parameters, their subbasin and HydroID (the key of the loadings), their rows in pp (SUBAREA) and
+    ''' ppi and the inlet's default point-source file.
+    ''' </summary>
+    <Fact>
+    Public Sub PointSourceAndInletGoIntoThePpTables()
+        Using s As New Session()
+            s.OpenDem(s.MakeDem("dem", Utm))
+            s.Press("cmdFlowDirAndAcc")
+            s.Ctl(Of TextBox)("txtThresholdArea").Text = "0.45"
+            s.Press("cmdStream")
+            Dim uid As New ESRI.ArcGIS.esriSystem.UID
+            uid.Value = "esriEditor.Editor"
+            For Each opt As String In New String() {"optPntSource", "optOutlet"}
+                s.Ctl(Of RadioButton)(opt).Checked = True
+                s.Press("cmdAdd")
+                s.ClickMap(500105, If(opt = "optOutlet", 4000105, 4000075))
+                Using a As New ModalAnswerer()
+                    CType(s.Host.Application.FindExtensionByCLSID(uid), ESRI.ArcGIS.Editor.IEditor).StopEditing(True)
+                End Using
+            Next
+            s.Press("cmdRedefine")
+            Using a As New ModalAnswerer()
+                s.ClickMap(500105, 4000105)
+                s.Press("cmdSelect")
+                s.ClickMap(500105, 4000015)
+                Assert.Contains("1 outlets selected.", a.Messages)
+            End Using
+            s.Press("cmdDelineateWatershed")
+            Assert.Equal(New String() {"Subbasin parameters calculated."}, s.Press("cmdCalSubbainParam"))
+            Assert.Equal(New String() {"L:1:400001", "P:1:400002", "W:1:400003"}, s.Rows("SELECT Type, SUBBASIN, HydroID FROM MonitoringPoint ORDER BY Type").Select(Function(x) x("Type") & ":" & x("SUBBASIN") & ":" & x("HydroID")).ToArray())
+            Assert.Equal(New Double() {1}, s.Rows("SELECT SUBAREA FROM pp").Select(Function(x) CDbl(x(0))).ToArray())
+            Assert.Equal(New Double() {1}, s.Rows("SELECT SUBBASIN FROM ppi").Select(Function(x) CDbl(x(0))).ToArray())
+            Dim dat() As String = File.ReadAllLines(s.Folder & "/prj/Scenarios/Default/TxtInOut/00001p.dat")
+            Assert.Equal("INLET 1", dat(0))
+            Assert.Equal(2, dat.Length)
+        End Using
+    End Sub
+
     ''' <summary>A reservoir added with the editor after the delineation: a point of Type R and its row in res.</summary>
     <Fact>
     Public Sub ReservoirAddedGoesIntoTheResTable()
