@@ -453,6 +453,9 @@ ErrHandler:
         Dim pSlopeGDS As IGeoDataset = SaveGrid(pSurfOp.Slope(m_pClipDEMGDS, esriGeoAnalysisSlopeEnum.esriGeoAnalysisSlopePercentrise, m_dblZUnit / m_dblXYUnit), "Slope")
         Dim htSlope As Hashtable = ZoneStats(m_pWSDGDS, pSlopeGDS)
         Dim htElev As Hashtable = ZoneStats(m_pWSDGDS, m_pClipDEMGDS)
+        '   longest flow path of each subbasin, unless skipped
+        Dim htLfp As Hashtable = Nothing
+        If chkSkipLongPath.CheckState <> System.Windows.Forms.CheckState.Checked Then htLfp = ZoneStats(m_pWSDGDS, m_pHydroOp.FlowLength(m_pFDgds, False))
         gxerl = "2"
         '   reaches: the stream cells of each subbasin (streams coded by subbasin), the line ending at its outlet
         Dim pWsdFC As IFeatureClass = m_pWSDFL.FeatureClass
@@ -575,7 +578,7 @@ ErrHandler:
             pFeat.Value(pWsdFC.FindField("Subbasin")) = iSub
             pFeat.Value(pWsdFC.FindField("Area")) = StatValue(htElev, iSub, "COUNT") * m_dblCellArea
             pFeat.Value(pWsdFC.FindField("Slo1")) = dblSlope
-            pFeat.Value(pWsdFC.FindField("Len1")) = dReach(0)
+            pFeat.Value(pWsdFC.FindField("Len1")) = If(htLfp Is Nothing, dReach(0), Math.Max((StatValue(htLfp, iSub, "MAX") - StatValue(htLfp, iSub, "MIN")) * m_dblXYUnit, dReach(0)))
             pFeat.Value(pWsdFC.FindField("Sll")) = SlopeLength(dblSlope)
             pFeat.Value(pWsdFC.FindField("Csl")) = dReach(1)
             pFeat.Value(pWsdFC.FindField("Wid1")) = dReach(2)

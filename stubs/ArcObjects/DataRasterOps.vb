@@ -1,6 +1,6 @@
 ' Stand-in for the host's object library (ArcObjects), namespaces GeoAnalyst and SpatialAnalyst: the raster operations
 ' (reclass, con/isnull, minus, constant, extraction by attribute or mask, raster to points or polygons, features to
-' raster, mosaic, slope, fill, D8 flow direction, flow accumulation, stream link and order, watershed from pour cells,
+' raster, mosaic, slope, fill, D8 flow direction, flow accumulation and length, stream link and order, watershed from pour cells,
 ' zonal statistics) and the analysis environment. It is not the host's library: a plain replacement written from the
 ' add-in's calls. Each operation computes its result from the input cells in the plainest way; results are rasters in
 ' memory (SaveAs writes them). Inputs on other grids are read at the result's cell centres. The environment's mask
@@ -227,6 +227,23 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
                     If Double.IsNaN(wi) Then wi = 0
                 End If
                 g.V(d) += g.V(i) + wi
+            Next
+            Return g
+        End Function
+
+        ''' <summary>Length of the D8 path of each cell [map units]: downstream to where it leaves the grid, or upstream the longest path draining to it.</summary>
+        Friend Function FlowLength(ByVal dir As Grid, ByVal upstream As Boolean) As Grid
+            Dim g As Grid = dir.Blank(False)
+            Dim order As List(Of Integer) = TopoOrder(dir)
+            For Each i As Integer In order
+                g.V(i) = 0
+            Next
+            If Not upstream Then order.Reverse()
+            For Each i As Integer In order
+                Dim d As Integer = Downstream(dir, i)
+                If d < 0 Then Continue For
+                Dim s As Double = dir.Cell * If(i \ dir.NCols <> d \ dir.NCols AndAlso i Mod dir.NCols <> d Mod dir.NCols, Math.Sqrt(2), 1)
+                If upstream Then g.V(d) = Math.Max(g.V(d), g.V(i) + s) Else g.V(i) = g.V(d) + s
             Next
             Return g
         End Function
@@ -958,6 +975,10 @@ Namespace Global.ESRI.ArcGIS.SpatialAnalyst
 
         Public Function FlowAccumulation(ByVal directionRaster As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset, Optional ByRef weightRaster As Object = Nothing) As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset Implements IHydrologyOp.FlowAccumulation
             Return Result(Global.ESRI.ArcGIS.Geodatabase.RasterOps.FlowAccumulation(Cells(directionRaster), If(weightRaster Is Nothing, Nothing, Cells(weightRaster))))
+        End Function
+
+        Public Function FlowLength(ByVal directionRaster As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset, ByVal upstream As Boolean) As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset Implements IHydrologyOp.FlowLength
+            Return Result(Global.ESRI.ArcGIS.Geodatabase.RasterOps.FlowLength(Cells(directionRaster), upstream))
         End Function
 
         Public Function StreamLink(ByVal streamRaster As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset, ByVal directionRaster As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset) As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset Implements IHydrologyOp.StreamLink

@@ -12,6 +12,7 @@ Namespace Global.ESRI.ArcGIS.SpatialAnalyst
         Function Fill(ByVal surfaceRaster As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset, Optional ByRef zLimit As Object = Nothing) As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset
         Function FlowDirection(ByVal surfaceRaster As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset, ByVal forceFlowAtEdge As Boolean, ByVal createDrop As Boolean) As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset
         Function FlowAccumulation(ByVal directionRaster As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset, Optional ByRef weightRaster As Object = Nothing) As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset
+        Function FlowLength(ByVal directionRaster As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset, ByVal upstream As Boolean) As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset
         Function StreamLink(ByVal streamRaster As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset, ByVal directionRaster As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset) As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset
         Function StreamOrder(ByVal streamRaster As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset, ByVal directionRaster As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset, ByVal orderType As esriGeoAnalysisStreamOrderEnum) As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset
         Function Watershed(ByVal directionRaster As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset, ByVal sourceDataset As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset) As Global.ESRI.ArcGIS.Geodatabase.IGeoDataset

@@ -185,7 +185,9 @@ Public Class DelineationTests
             Assert.Single(w)
             Assert.Equal(1L, CLng(w(0)("Subbasin")))
             Assert.True(CDbl(w(0)("Area")) > 0.09 AndAlso CDbl(w(0)("Area")) <= 49 * 0.09)
-            Assert.True(CDbl(w(0)("Slo1")) > 0 AndAlso CDbl(w(0)("Len1")) > 0 AndAlso CDbl(w(0)("Dep1")) > 0)
+            Assert.True(CDbl(w(0)("Slo1")) > 0 AndAlso CDbl(w(0)("Dep1")) > 0)
+            ' the longest flow path: two cells down the side diagonally, then three down the valley
+            Assert.Equal(60 * Math.Sqrt(2) + 90, CDbl(w(0)("Len1")), 3)
             Dim r() As DataRow = s.Rows("SELECT Subbasin, SubbasinR, Len2, Dep2, MinEl, MaxEl FROM Reach")
             Assert.Single(r)
             Assert.Equal(1L, CLng(r(0)("Subbasin")))
