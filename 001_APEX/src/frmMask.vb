@@ -49,6 +49,7 @@ Public Class frmMask
             frmMainForm.chkMask.Checked = True
         End If
         Me.Hide()
+        frmMainForm.WindowState = System.Windows.Forms.FormWindowState.Normal
         frmMainForm.Show()
     End Sub
 
@@ -59,6 +60,7 @@ Public Class frmMask
             frmMainForm.txtMask.Text = ""
         End If
         Me.Hide()
+        frmMainForm.WindowState = System.Windows.Forms.FormWindowState.Normal
         frmMainForm.Show()
     End Sub
 

@@ -53,14 +53,14 @@ Module mAGUtil
 
     ''' <summary>
     ''' The first free name base, base1, base2 ... in a folder (a file base &amp; ext, or a grid
-    ''' folder of that name when ext is empty).
+    ''' folder or a shapefile of that name when ext is empty).
     ''' </summary>
     Public Function ws_uniqueFilename(ByVal strDir As String, ByVal strBase As String, ByVal strExt As String) As String
         Dim strFolder As String = strDir
         If Right(strFolder, 1) <> "\" Then strFolder = strFolder & "\"
         Dim strName As String = strBase
         Dim n As Integer = 0
-        Do While System.IO.File.Exists(strFolder & strName & strExt) Or System.IO.Directory.Exists(strFolder & strName & strExt)
+        Do While System.IO.File.Exists(strFolder & strName & strExt) Or System.IO.Directory.Exists(strFolder & strName & strExt) Or (strExt = "" And System.IO.File.Exists(strFolder & strName & ".shp"))
             n = n + 1
             strName = strBase & Trim(Str(n))
         Loop

@@ -171,7 +171,7 @@ Public Class MainForm
 
     Private Sub WithTool(ByVal action As Action(Of ITool))
         Dim item As ICommandItem = m_host.Application.CurrentTool
-        If item Is Nothing OrElse Not TypeOf item.Command Is ITool Then Return
+        If item Is Nothing OrElse Not TypeOf item.Command Is ITool OrElse m_host.Application.MxDocument.Map.HostDisplay.Tracking Then Return
         Guard(Sub() action(CType(item.Command, ITool)))
     End Sub
 

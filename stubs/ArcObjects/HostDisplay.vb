@@ -46,6 +46,9 @@ Namespace Global.ESRI.ArcGIS.Display
             Return HostGeometry.MakePoint(xy(0), xy(1))
         End Function
 
+        ''' <summary>True while a rubber band takes points: the host gives the panel's mouse to it, not to the current tool.</summary>
+        Public ReadOnly Property Tracking() As Boolean
+
         ''' <summary>Takes points from the map panel: where the mouse is now, then each click; a double click or right click ends.</summary>
         Public Function TrackPoints() As List(Of Double())
             Dim pts As New List(Of Double())
@@ -64,12 +67,14 @@ Namespace Global.ESRI.ArcGIS.Display
             Dim dbl As MouseEventHandler = Sub(s, e) done = True
             AddHandler m_control.MouseDown, down
             AddHandler m_control.MouseDoubleClick, dbl
+            _Tracking = True
             Try
                 Do While Not done AndAlso Not m_control.IsDisposed
                     System.Windows.Forms.Application.DoEvents()
                     System.Threading.Thread.Sleep(10)
                 Loop
             Finally
+                _Tracking = False
                 RemoveHandler m_control.MouseDown, down
                 RemoveHandler m_control.MouseDoubleClick, dbl
             End Try

@@ -64,6 +64,79 @@ Partial Public Class DelineationTests
         End Using
     End Sub
 
+    ''' <summary>Raises a mouse event of a control (OnMouseDown, OnMouseDoubleClick) at a pixel, as a left press there does.</summary>
+    Private Shared Sub Mouse(ByVal c As Control, ByVal onEvent As String, ByVal p As Drawing.Point)
+        GetType(Control).GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0)})
+    End Sub
+
+    ''' <summary>
+    ''' Draws the mask on the host window's map (Yes to cmdOpenMask's question): a rectangle over columns 1 to 5 of the DEM,
+    ''' started by a press at its first corner (under the cursor), a click at each other corner, a double click; returns the mask form.
+    ''' </summary>
+    Private Shared Function DrawMask(ByVal s As Session) As Form
+        Assert.Single(s.Press("cmdOpenMask", answer:=DialogResult.Yes))
+        Dim disp As ESRI.ArcGIS.Display.ScreenDisplay = s.Host.Application.MxDocument.Map.HostDisplay
+        Dim a() As Double = disp.ToMapXY(0, 0), b() As Double = disp.ToMapXY(100, 100)
+        Dim px = Function(x As Double, y As Double) New Drawing.Point(CInt((x - a(0)) * 100 / (b(0) - a(0))), CInt((y - a(1)) * 100 / (b(1) - a(1))))
+        Dim corners() As Drawing.Point = {px(500032, 4000208), px(500178, 4000208), px(500178, 4000002), px(500032, 4000002)}
+        Cursor.Position = disp.Control.PointToScreen(corners(0))
+        For Each p As Drawing.Point In corners.Skip(1)
+            disp.Control.BeginInvoke(New MethodInvoker(Sub() Mouse(disp.Control, "OnMouseDown", p)))
+        Next
+        disp.Control.BeginInvoke(New MethodInvoker(Sub() Mouse(disp.Control, "OnMouseDoubleClick", corners(3))))
+        Using m As New ModalAnswerer()
+            Mouse(disp.Control, "OnMouseDown", corners(0))
+            Assert.True(m.Messages.Count = 0, String.Join(" / ", m.Messages))
+        End Using
+        Dim f As Form = Application.OpenForms("frmMask")
+        Assert.True(f.Visible)
+        Return f
+    End Function
+
+    ''' <summary>A mask drawn on the map and taken with OK: the Mask grid (columns 1 to 5), and a smaller watershed.</summary>
+    <Fact>
+    Public Sub MaskDrawnOnTheMapLimitsTheWatershed()
+        Using s As New Session(), w As New ArcMap.MainForm(s.Host)
+            w.Show()
+            s.OpenDem(s.MakeDem("dem", Utm))
+            Session.Ctl(Of Button)(DrawMask(s), "cmdOK").PerformClick()
+            Assert.True(s.Ctl(Of CheckBox)("chkMask").Checked)
+            Assert.Contains(LayerNames(s), Function(n) n = "mask")
+            Assert.Empty(s.Press("cmdFlowDirAndAcc"))
+            Dim mk(,) As Double = GridCells(s, "Mask")
+            For r As Integer = 0 To 6
+                For c As Integer = 0 To 6
+                    Assert.Equal(c = 0 OrElse c = 6, Double.IsNaN(mk(r, c)))
+                Next
+            Next
+            Dim acc(,) As Double = GridCells(s, "FlowAcc")
+            Assert.True(Double.IsNaN(acc(3, 0)) AndAlso Double.IsNaN(acc(3, 6)) AndAlso Not Double.IsNaN(acc(3, 3)))
+            Delineate(s, False)
+            Assert.True(CDbl(s.Rows("SELECT Area FROM Watershed")(0)("Area")) <= 35 * 0.09 + 0.001)
+        End Using
+    End Sub
+
+    ''' <summary>The mask form's other buttons: Edit hides it until editing stops; Cancel removes the drawn mask, and a mask drawn again gets a new shapefile.</summary>
+    <Fact>
+    Public Sub DrawnMaskEditedThenCancelledThenDrawnAgain()
+        Using s As New Session(), w As New ArcMap.MainForm(s.Host)
+            w.Show()
+            s.OpenDem(s.MakeDem("dem", Utm))
+            Dim f As Form = DrawMask(s)
+            Session.Ctl(Of Button)(f, "cmdEdit").PerformClick()
+            Assert.False(f.Visible)
+            Dim uid As New ESRI.ArcGIS.esriSystem.UID
+            uid.Value = "esriEditor.Editor"
+            CType(s.Host.Application.FindExtensionByCLSID(uid), ESRI.ArcGIS.Editor.IEditor).StopEditing(True)
+            Assert.True(f.Visible)
+            Session.Ctl(Of Button)(f, "cmdCancel").PerformClick()
+            Assert.DoesNotContain(LayerNames(s), Function(n) n = "mask")
+            Assert.False(s.Ctl(Of CheckBox)("chkMask").Checked)
+            DrawMask(s)
+            Assert.Contains(LayerNames(s), Function(n) n = "mask1")
+        End Using
+    End Sub
+
     ''' <summary>Burn-in streams from disk (a line down column 1): the target DEM lowered by 1000 along it (BurnDem).</summary>
     <Fact>
     Public Sub BurnInStreamsLowerTheTargetDem()
