@@ -270,11 +270,13 @@ ErrHandler:
 
     ''' <summary>
     ''' Streams of the cells draining more than the threshold area, their links, the reach lines WDREACH
-    ''' (layer Reach) and an outlet (Type L) at the lowest cell of each link in MonitoringPoint.
+    ''' (layer Reach) and an outlet (Type L) at the lowest cell of each link in MonitoringPoint. Pre-defined
+    ''' streams and watersheds: the flow direction and accumulation of a new DEM (those of the SWAT DEM stay),
+    ''' the links from the user's reaches (WDREACH, by GRID_CODE) and their outlets; the user watersheds stay.
     ''' </summary>
     Private Sub cmdStream_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdStream.Click
         On Error GoTo ErrHandler
-        If Val(txtThresholdArea.Text) <= 0 Then
+        If optStreamDef(0).Checked AndAlso Val(txtThresholdArea.Text) <= 0 Then
             MsgBox("Please enter a threshold area [Ha].", MsgBoxStyle.Exclamation, "ArcAPEX")
             Exit Sub
         End If
@@ -285,29 +287,40 @@ ErrHandler:
         If Not m_dsrl Is Nothing Then m_pMap.DeleteLayer(m_dsrl)
         If Not m_pHEFL Is Nothing Then m_pMap.DeleteLayer(m_pHEFL)
         If Not m_pMPFL Is Nothing Then m_pMap.DeleteLayer(m_pMPFL)
-        If Not m_pWSDFL Is Nothing Then m_pMap.DeleteLayer(m_pWSDFL)
-        m_pWSDFL = Nothing
+        If optStreamDef(0).Checked Then
+            If Not m_pWSDFL Is Nothing Then m_pMap.DeleteLayer(m_pWSDFL)
+            m_pWSDFL = Nothing
+        End If
         gxerl = "1"
-        m_lngThreshold = Val(txtThresholdArea.Text) / m_dblCellArea
-        lblThresholdCellNum.Text = CStr(m_lngThreshold)
-        '   stream cells: accumulation above the threshold
-        Dim pRemap As INumberRemap = New NumberRemap
-        pRemap.MapRange(m_lngThreshold, Double.MaxValue, 1)
-        Dim pReclassOp As IReclassOp = New RasterReclassOp
-        Dim pStreamGDS As IGeoDataset = pReclassOp.ReclassByRemap(m_pFAgds, pRemap, True)
-        m_pSLgds = SaveGrid(m_pHydroOp.StreamLink(pStreamGDS, m_pFDgds), "StreamLink")
-        m_dsrl = lyr_create(m_pApp, SaveGrid(pStreamGDS, "DigitStream"), "DigitStream", False, False)
-        gxerl = "2"
-        '   reach lines
-        Dim pGP As New ESRI.ArcGIS.Geoprocessor.Geoprocessor
-        Dim pStF As New StreamToFeature
-        pGP.OverwriteOutput = True
-        pGP.AddOutputsToMap = False
-        pStF.in_stream_raster = m_pSLgds
-        pStF.in_flow_direction_raster = m_pFDgds
-        pStF.out_polyline_features = m_wsnOutGDB & "\WDREACH"
-        pStF.simplify = "NO_SIMPLIFY"
-        pGP.Execute(pStF, Nothing)
+        If optStreamDef(1).Checked Then
+            If optNew.Checked Then Call cmdFlowDirAndAcc_Click(cmdFlowDirAndAcc, New System.EventArgs)
+            m_pRAEnv.SetCellSize(esriRasterEnvSettingEnum.esriRasterEnvValue, m_pFDgds)
+            m_pRAEnv.SetExtent(esriRasterEnvSettingEnum.esriRasterEnvValue, m_pFDgds)
+            Dim pFCD As IFeatureClassDescriptor = New FeatureClassDescriptor
+            pFCD.Create(m_pHEFL.FeatureClass, Nothing, "GRID_CODE")
+            m_pSLgds = SaveGrid(CType(New RasterConvertHelper, IRasterConvertHelper).ToRaster1(pFCD, "GRID", m_pRAEnv), "StreamLink")
+        Else
+            m_lngThreshold = Val(txtThresholdArea.Text) / m_dblCellArea
+            lblThresholdCellNum.Text = CStr(m_lngThreshold)
+            '   stream cells: accumulation above the threshold
+            Dim pRemap As INumberRemap = New NumberRemap
+            pRemap.MapRange(m_lngThreshold, Double.MaxValue, 1)
+            Dim pReclassOp As IReclassOp = New RasterReclassOp
+            Dim pStreamGDS As IGeoDataset = pReclassOp.ReclassByRemap(m_pFAgds, pRemap, True)
+            m_pSLgds = SaveGrid(m_pHydroOp.StreamLink(pStreamGDS, m_pFDgds), "StreamLink")
+            m_dsrl = lyr_create(m_pApp, SaveGrid(pStreamGDS, "DigitStream"), "DigitStream", False, False)
+            gxerl = "2"
+            '   reach lines
+            Dim pGP As New ESRI.ArcGIS.Geoprocessor.Geoprocessor
+            Dim pStF As New StreamToFeature
+            pGP.OverwriteOutput = True
+            pGP.AddOutputsToMap = False
+            pStF.in_stream_raster = m_pSLgds
+            pStF.in_flow_direction_raster = m_pFDgds
+            pStF.out_polyline_features = m_wsnOutGDB & "\WDREACH"
+            pStF.simplify = "NO_SIMPLIFY"
+            pGP.Execute(pStF, Nothing)
+        End If
         Dim pStm As IFeatureClass = m_pWS.opends(SWWorkspace.mxeSWDir.mxeSWDirFGDB, SWWorkspace.mxeSWDSN.mxeSWDSN_WDFREACH, SWWorkspace.mxeSWWSType.mxeSWWSTypeFGDB, esriDatasetType.esriDTFeatureClass)
         m_pHEFL = m_pWS.createlayer(pStm, SWWorkspace.mxeSWDSN.mxeSWDSN_WDFREACH, True)
         m_pHEFL.Name = "Reach"
@@ -470,7 +483,8 @@ ErrHandler:
     ''' <summary>
     ''' Subbasin parameters into Watershed, the reach of each subbasin into Reach, the subbasin of each
     ''' point into MonitoringPoint; the Slope raster, TopoRep.txt and DoneWSDDel; then the clean-up and the
-    ''' reservoir, point source and inlet tables.
+    ''' reservoir, point source and inlet tables. Pre-defined streams and watersheds: the subbasin raster from
+    ''' the user watersheds (GRIDCODE), the reaches with their Subbasin and SubbasinR from the user's WDREACH.
     ''' </summary>
     Private Sub cmdCalSubbainParam_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCalSubbainParam.Click
         On Error GoTo ErrHandler
@@ -478,6 +492,13 @@ ErrHandler:
         bolSubParms = True
         Dim strName As String
         gxerl = "1"
+        Dim pConv As IRasterConvertHelper = New RasterConvertHelper
+        Dim pFCD As IFeatureClassDescriptor = New FeatureClassDescriptor
+        If optStreamDef(1).Checked Then
+            pFCD.Create(m_pWSDFL.FeatureClass, Nothing, "GRIDCODE")
+            m_pWSDGDS = SaveGrid(pConv.ToRaster1(pFCD, "GRID", m_pRAEnv), "Watershed")
+            m_pClipDEMGDS = SaveGrid(m_pExtrOp.Raster(m_sdemgds, m_pWSDGDS), "ClipDem")
+        End If
         '   slope [%]
         Dim pSurfOp As ISurfaceOp = New RasterSurfaceOp
         Dim pSlopeGDS As IGeoDataset = SaveGrid(pSurfOp.Slope(m_pClipDEMGDS, esriGeoAnalysisSlopeEnum.esriGeoAnalysisSlopePercentrise, m_dblZUnit / m_dblXYUnit), "Slope")
@@ -501,59 +522,62 @@ ErrHandler:
         pStF.in_flow_direction_raster = m_pFDgds
         pStF.out_polyline_features = m_wsnOutGDB & "\Reach"
         pStF.simplify = "NO_SIMPLIFY"
-        pGP.Execute(pStF, Nothing)
+        If optStreamDef(0).Checked Then pGP.Execute(pStF, Nothing) Else fc_CopyFeatures(m_pHEFL.FeatureClass, m_pHEFL.FeatureClass.Search(Nothing, False), m_pFGDBWS, "Reach")
         Dim pReachFC As IFeatureClass = m_pFGDBWS.OpenFeatureClass("Reach")
         For Each strName In New String() {"Subbasin", "SubbasinR"}
             Table_AddField(pReachFC, strName, True, esriFieldType.esriFieldTypeInteger, 0, 0, 0)
         Next
-        '   the outlet of each subbasin and the flow direction there: the subbasin its water goes to
-        Dim htOutlet As New Hashtable
-        Dim pCur As IFeatureCursor = CType(m_pOutletOnlyGDS, IFeatureClass).Search(Nothing, False)
-        Dim pFeat As IFeature = pCur.NextFeature
-        Do Until pFeat Is Nothing
-            htOutlet(CInt(pFeat.Value(0))) = pFeat.ShapeCopy
-            pFeat = pCur.NextFeature
-        Loop
-        Dim pFCD As IFeatureClassDescriptor = New FeatureClassDescriptor
-        pFCD.Create(m_pOutletOnlyGDS, Nothing, CType(m_pOutletOnlyGDS, IFeatureClass).Fields.Field(0).Name)
-        m_pRAEnv.SetCellSize(esriRasterEnvSettingEnum.esriRasterEnvValue, m_pFDgds)
-        m_pRAEnv.SetExtent(esriRasterEnvSettingEnum.esriRasterEnvValue, m_pFDgds)
-        Dim pConv As IRasterConvertHelper = New RasterConvertHelper
-        Dim htOutDir As Hashtable = ZoneStats(pConv.ToRaster1(pFCD, "GRID", m_pRAEnv), m_pFDgds)
+        Dim pCur As IFeatureCursor
+        Dim pFeat As IFeature
         Dim pSubFeat As IFeature
         Dim pCentroid As IPoint
-        Dim pOutPnt As IPoint
-        Dim iSub, iDir As Integer
-        Dim dblCell As Double = m_dblCellsize / m_dblXYUnit
-        pCur = pReachFC.Update(Nothing, False)
-        pFeat = pCur.NextFeature
-        Do Until pFeat Is Nothing
-            iSub = pFeat.Value(pReachFC.FindField("GRID_CODE"))
-            pCentroid = New Point
-            CType(pFeat.Shape, IPolyline).QueryPoint(esriSegmentExtension.esriNoExtension, 1, True, pCentroid)
-            pOutPnt = htOutlet(iSub)
-            If pOutPnt Is Nothing OrElse Math.Abs(pCentroid.X - pOutPnt.X) > dblCell / 2 OrElse Math.Abs(pCentroid.Y - pOutPnt.Y) > dblCell / 2 Then
-                '   a branch of the streams inside the subbasin
-                pCur.DeleteFeature()
-            Else
-                pFeat.Value(pReachFC.FindField("Subbasin")) = iSub
-                '   D8 codes 1 E, 2 SE, 4 S, 8 SW, 16 W, 32 NW, 64 N, 128 NE
-                iDir = System.Array.IndexOf(New Integer() {1, 2, 4, 8, 16, 32, 64, 128}, CInt(StatValue(htOutDir, iSub, "MAX")))
-                pSubFeat = Nothing
-                If iDir >= 0 Then
-                    pCentroid = New Point
-                    pCentroid.PutCoords(pOutPnt.X + dblCell * (New Integer() {1, 1, 0, -1, -1, -1, 0, 1})(iDir), pOutPnt.Y + dblCell * (New Integer() {0, -1, -1, -1, 0, 1, 1, 1})(iDir))
-                    pSubFeat = ExtractFeatureFromOnePoint(m_pWSDFL, pCentroid)
-                End If
-                If pSubFeat Is Nothing Then
-                    pFeat.Value(pReachFC.FindField("SubbasinR")) = 0
-                Else
-                    pFeat.Value(pReachFC.FindField("SubbasinR")) = pSubFeat.Value(pWsdFC.FindField("GRIDCODE"))
-                End If
-                pCur.UpdateFeature(pFeat)
-            End If
+        Dim iSub As Integer
+        If optStreamDef(0).Checked Then
+            '   the outlet of each subbasin and the flow direction there: the subbasin its water goes to
+            Dim htOutlet As New Hashtable
+            pCur = CType(m_pOutletOnlyGDS, IFeatureClass).Search(Nothing, False)
             pFeat = pCur.NextFeature
-        Loop
+            Do Until pFeat Is Nothing
+                htOutlet(CInt(pFeat.Value(0))) = pFeat.ShapeCopy
+                pFeat = pCur.NextFeature
+            Loop
+            pFCD.Create(m_pOutletOnlyGDS, Nothing, CType(m_pOutletOnlyGDS, IFeatureClass).Fields.Field(0).Name)
+            m_pRAEnv.SetCellSize(esriRasterEnvSettingEnum.esriRasterEnvValue, m_pFDgds)
+            m_pRAEnv.SetExtent(esriRasterEnvSettingEnum.esriRasterEnvValue, m_pFDgds)
+            Dim htOutDir As Hashtable = ZoneStats(pConv.ToRaster1(pFCD, "GRID", m_pRAEnv), m_pFDgds)
+            Dim pOutPnt As IPoint
+            Dim iDir As Integer
+            Dim dblCell As Double = m_dblCellsize / m_dblXYUnit
+            pCur = pReachFC.Update(Nothing, False)
+            pFeat = pCur.NextFeature
+            Do Until pFeat Is Nothing
+                iSub = pFeat.Value(pReachFC.FindField("GRID_CODE"))
+                pCentroid = New Point
+                CType(pFeat.Shape, IPolyline).QueryPoint(esriSegmentExtension.esriNoExtension, 1, True, pCentroid)
+                pOutPnt = htOutlet(iSub)
+                If pOutPnt Is Nothing OrElse Math.Abs(pCentroid.X - pOutPnt.X) > dblCell / 2 OrElse Math.Abs(pCentroid.Y - pOutPnt.Y) > dblCell / 2 Then
+                    '   a branch of the streams inside the subbasin
+                    pCur.DeleteFeature()
+                Else
+                    pFeat.Value(pReachFC.FindField("Subbasin")) = iSub
+                    '   D8 codes 1 E, 2 SE, 4 S, 8 SW, 16 W, 32 NW, 64 N, 128 NE
+                    iDir = System.Array.IndexOf(New Integer() {1, 2, 4, 8, 16, 32, 64, 128}, CInt(StatValue(htOutDir, iSub, "MAX")))
+                    pSubFeat = Nothing
+                    If iDir >= 0 Then
+                        pCentroid = New Point
+                        pCentroid.PutCoords(pOutPnt.X + dblCell * (New Integer() {1, 1, 0, -1, -1, -1, 0, 1})(iDir), pOutPnt.Y + dblCell * (New Integer() {0, -1, -1, -1, 0, 1, 1, 1})(iDir))
+                        pSubFeat = ExtractFeatureFromOnePoint(m_pWSDFL, pCentroid)
+                    End If
+                    If pSubFeat Is Nothing Then
+                        pFeat.Value(pReachFC.FindField("SubbasinR")) = 0
+                    Else
+                        pFeat.Value(pReachFC.FindField("SubbasinR")) = pSubFeat.Value(pWsdFC.FindField("GRIDCODE"))
+                    End If
+                    pCur.UpdateFeature(pFeat)
+                End If
+                pFeat = pCur.NextFeature
+            Loop
+        End If
         For Each strName In New String() {"AreaC", "Len2", "Slo2", "Wid2", "Dep2", "MinEl", "MaxEl"}
             Table_AddField(pReachFC, strName, True, esriFieldType.esriFieldTypeDouble, 0, 0, 0)
         Next
@@ -563,7 +587,7 @@ ErrHandler:
         pCur = pReachFC.Update(Nothing, False)
         pFeat = pCur.NextFeature
         Do Until pFeat Is Nothing
-            iLink = pFeat.Value(pReachFC.FindField("GRID_CODE"))
+            iLink = pFeat.Value(pReachFC.FindField("Subbasin"))
             dblAreaC = (StatValue(htLinkAcc, iLink, "MAX") + 1) * m_dblCellArea
             dblLen = CType(pFeat.Shape, IPolyline).Length * m_dblXYUnit
             If dblLen <= 0 Then dblLen = m_dblCellsize

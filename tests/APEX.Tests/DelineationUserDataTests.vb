@@ -147,34 +147,45 @@ Partial Public Class DelineationTests
         End Using
     End Sub
 
-    ''' <summary>User streams with every field (SubbasinR too) from disk after the user watersheds: copied as WDREACH, shown as the Reach layer.</summary>
+    ''' <summary>
+    ''' Pre-defined streams and watersheds run whole: two user watersheds (GRIDCODE 1 below, 2 above) and their reaches with
+    ''' every field (SubbasinR too) from disk, copied as Watershed and WDREACH (layer Reach); the stream step makes an outlet at
+    ''' the end of each reach; the subbasin parameters keep the user's routing (2 into 1) and add a point source to each subarea.
+    ''' </summary>
     <Fact>
-    Public Sub UserStreamsAreCopiedIntoTheProject()
+    Public Sub PreDefinedStreamsAndWatershedsRunToTheSubbasinParameters()
         Using s As New Session()
             s.OpenDem(s.MakeDem("dem", Utm))
             s.Ctl(Of RadioButton)("_optStreamDef_1").Checked = True
             Dim ws As String = Path.Combine(s.Folder, "userws.shp")
             File.WriteAllLines(ws, New String() {"#STANDIN-TABLE", "#SHAPE 4", "#SR " & Utm, "#FIELDS FID:6:0" & vbTab & "Shape:7:0" & vbTab & "GRIDCODE:1:0",
-                                                 "0" & vbTab & "POLYGON ((500000 4000000, 500000 4000210, 500210 4000210, 500210 4000000, 500000 4000000))" & vbTab & "1"})
+                                                 "0" & vbTab & "POLYGON ((500000 4000000, 500000 4000090, 500210 4000090, 500210 4000000, 500000 4000000))" & vbTab & "1",
+                                                 "1" & vbTab & "POLYGON ((500000 4000090, 500000 4000210, 500210 4000210, 500210 4000090, 500000 4000090))" & vbTab & "2"})
             s.Press("cmdOpenWs", Sub(f) FromDisk(f, ws))
             Reenable(s)
             Dim st As String = Path.Combine(s.Folder, "userst.shp")
             File.WriteAllLines(st, New String() {"#STANDIN-TABLE", "#SHAPE 3", "#SR " & Utm,
                                                  "#FIELDS FID:6:0" & vbTab & "Shape:7:0" & vbTab & "ARCID:1:0" & vbTab & "GRID_CODE:1:0" & vbTab & "FROM_NODE:1:0" & vbTab & "TO_NODE:1:0" & vbTab & "Subbasin:1:0" & vbTab & "SubbasinR:1:0",
-                                                 "0" & vbTab & "MULTILINESTRING ((500105 4000195, 500105 4000015))" & vbTab & "1" & vbTab & "1" & vbTab & "1" & vbTab & "2" & vbTab & "1" & vbTab & "0"})
+                                                 "0" & vbTab & "MULTILINESTRING ((500105 4000075, 500105 4000015))" & vbTab & "1" & vbTab & "1" & vbTab & "2" & vbTab & "3" & vbTab & "1" & vbTab & "0",
+                                                 "1" & vbTab & "MULTILINESTRING ((500105 4000195, 500105 4000105))" & vbTab & "2" & vbTab & "2" & vbTab & "1" & vbTab & "2" & vbTab & "2" & vbTab & "1"})
             Dim msgs As List(Of String) = s.Press("cmdOpenSt", Sub(f) FromDisk(f, st))
             Assert.True(msgs.Count = 0, String.Join(" / ", msgs))
             Reenable(s)
             Assert.True(s.Main.Visible)
             Assert.EndsWith("userst", s.Ctl(Of TextBox)("txtUserSt").Text)
-            Dim r() As DataRow = s.Rows("SELECT ARCID, GRID_CODE, FROM_NODE, TO_NODE, Subbasin, SubbasinR, Shape FROM WDREACH")
-            Assert.Single(r)
-            Assert.Equal(1, CInt(r(0)("ARCID")))
-            Assert.Equal(2, CInt(r(0)("TO_NODE")))
-            Assert.Equal(1, CInt(r(0)("Subbasin")))
-            Assert.Equal(0, CInt(r(0)("SubbasinR")))
-            Assert.StartsWith("MULTILINESTRING", CStr(r(0)("Shape")))
+            Assert.Equal(New String() {"1:1:2:3:1:0:MULTILINESTRING", "2:2:1:2:2:1:MULTILINESTRING"}, s.Rows("SELECT ARCID, GRID_CODE, FROM_NODE, TO_NODE, Subbasin, SubbasinR, Shape FROM WDREACH ORDER BY ARCID").Select(Function(x) String.Join(":", x.ItemArray.Take(6)) & ":" & Split(CStr(x("Shape")), " ")(0)).ToArray())
             Assert.Contains(LayerNames(s), Function(n) n = "Reach")
+            msgs = s.Press("cmdStream")
+            Assert.True(msgs.Count = 0, String.Join(" / ", msgs))
+            Assert.Equal("Number of Outlets: 2", s.Ctl(Of Label)("lblOutlets").Text)
+            Assert.Equal(2, s.Rows("SELECT * FROM Watershed").Length)
+            Assert.False(s.Ctl(Of Button)("cmdDelineateWatershed").Enabled)
+            s.Ctl(Of CheckBox)("chkAllPntSrc").Checked = True
+            Assert.Equal(New String() {"Subbasin parameters calculated."}, s.Press("cmdCalSubbainParam"))
+            Assert.Equal(New String() {"1:1.89", "2:2.52"}, s.Rows("SELECT Subbasin, Area FROM Watershed ORDER BY Subbasin").Select(Function(x) x(0) & ":" & Format(CDbl(x(1)), "0.00")).ToArray())
+            Assert.Equal(New String() {"1:0", "2:1"}, s.Rows("SELECT Subbasin, SubbasinR FROM Reach ORDER BY Subbasin").Select(Function(x) x(0) & ":" & x(1)).ToArray())
+            Assert.Equal(New String() {"L:1", "L:2", "P:1", "P:2"}, s.Rows("SELECT Type, SUBBASIN FROM MonitoringPoint ORDER BY Type, SUBBASIN").Select(Function(x) x(0) & ":" & x(1)).ToArray())
+            Assert.NotEmpty(s.Rows("SELECT * FROM GDB_Raster WHERE Name = 'Watershed'", s.Folder & "/prj/prjRaster.mdb"))
         End Using
     End Sub
 End Class
