@@ -399,23 +399,31 @@ Public Class DelineationTests
     End Sub
 
     ''' <summary>
+    ''' A delineated project of this program as the SWAT project of a new project "apx": frmMainSwatApex opened (DEM step off until
+    ''' a SWAT project is open), the SWAT project opened, the subbasin mask checked; returns the subbasin selection form.
+    ''' </summary>
+    Private Shared Function OpenSwatProject(ByVal s As Session) As Form
+        s.OpenDem(s.MakeDem("dem", Utm))
+        Delineate(s)
+        Dim swatDb As String = s.Db
+        s.Main.Close()
+        s.NewProject("apx")
+        s.Open("APEX.comIntSwatAutoDelin", "frmMainSwatApexForm")
+        Assert.False(s.Ctl(Of Button)("cmdOpenDem").Enabled)
+        Assert.Empty(s.Press("cmdOpenSWAT", Sub(f) Session.PickFile(f, swatDb)))
+        Assert.True(s.Ctl(Of CheckBox)("chkSubbasinMask").Enabled)
+        s.Ctl(Of CheckBox)("chkSubbasinMask").CheckState = CheckState.Checked
+        Return CType(Session.Part1Global("frmSelSubbasinsForm"), Form)
+    End Function
+
+    ''' <summary>
     ''' Job 10: delineation integrated with a SWAT project (APEX.comIntSwatAutoDelin -> frmMainSwatApex): the SWAT project is
     ''' a delineated project of this program (its project and raster databases), its subbasin 1 the mask of a new DEM.
     ''' </summary>
     <Fact>
     Public Sub IntegrateWithSwatWritesTheSwatSubbasinOfTheOutlet()
         Using s As New Session()
-            s.OpenDem(s.MakeDem("dem", Utm))
-            Delineate(s)
-            Dim swatDb As String = s.Db
-            s.Main.Close()
-            s.NewProject("apx")
-            s.Open("APEX.comIntSwatAutoDelin", "frmMainSwatApexForm")
-            Assert.False(s.Ctl(Of Button)("cmdOpenDem").Enabled)
-            Assert.Empty(s.Press("cmdOpenSWAT", Sub(f) Session.PickFile(f, swatDb)))
-            Assert.True(s.Ctl(Of CheckBox)("chkSubbasinMask").Enabled)
-            s.Ctl(Of CheckBox)("chkSubbasinMask").CheckState = CheckState.Checked
-            Dim sel As Form = CType(Session.Part1Global("frmSelSubbasinsForm"), Form)
+            Dim sel As Form = OpenSwatProject(s)
             ' subbasin 1 picked on the map with the tool APEX.SelectApexSubs
             Session.Ctl(Of Button)(sel, "cmdSelect").PerformClick()
             Using a As New ModalAnswerer()
@@ -446,15 +454,7 @@ Public Class DelineationTests
     <Fact>
     Public Sub SelectApexSubsMissSaysNoneAndDragSelectsByEnvelope()
         Using s As New Session()
-            s.OpenDem(s.MakeDem("dem", Utm))
-            Delineate(s)
-            Dim swatDb As String = s.Db
-            s.Main.Close()
-            s.NewProject("apx")
-            s.Open("APEX.comIntSwatAutoDelin", "frmMainSwatApexForm")
-            s.Press("cmdOpenSWAT", Sub(f) Session.PickFile(f, swatDb))
-            s.Ctl(Of CheckBox)("chkSubbasinMask").CheckState = CheckState.Checked
-            Dim sel As Form = CType(Session.Part1Global("frmSelSubbasinsForm"), Form)
+            Dim sel As Form = OpenSwatProject(s)
             Session.Ctl(Of Button)(sel, "cmdSelect").PerformClick()
             Using a As New ModalAnswerer()
                 s.ClickMap(499900, 4000100)
@@ -471,15 +471,7 @@ Public Class DelineationTests
     <Fact>
     Public Sub IntegrateWithSwatDemUsesTheSwatRasters()
         Using s As New Session()
-            s.OpenDem(s.MakeDem("dem", Utm))
-            Delineate(s)
-            Dim swatDb As String = s.Db
-            s.Main.Close()
-            s.NewProject("apx")
-            s.Open("APEX.comIntSwatAutoDelin", "frmMainSwatApexForm")
-            s.Press("cmdOpenSWAT", Sub(f) Session.PickFile(f, swatDb))
-            s.Ctl(Of CheckBox)("chkSubbasinMask").CheckState = CheckState.Checked
-            Dim sel As Form = CType(Session.Part1Global("frmSelSubbasinsForm"), Form)
+            Dim sel As Form = OpenSwatProject(s)
             Session.Ctl(Of ListBox)(sel, "lstSubs").SelectedIndex = 0
             Session.Ctl(Of Button)(sel, "cmdOK").PerformClick()
             Using a As New ModalAnswerer()
