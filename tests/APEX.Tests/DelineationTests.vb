@@ -131,6 +131,15 @@ Public Class DelineationTests
             tool.OnMouseUp(1, shift, px, py)
         End Sub
 
+        ''' <summary>Stops the host editor's session, saving the edits (SWEditor acts on it); message boxes are answered.</summary>
+        Public Sub StopEditing()
+            Dim uid As New ESRI.ArcGIS.esriSystem.UID
+            uid.Value = "esriEditor.Editor"
+            Using a As New ModalAnswerer()
+                CType(Host.Application.FindExtensionByCLSID(uid), ESRI.ArcGIS.Editor.IEditor).StopEditing(True)
+            End Using
+        End Sub
+
         Public Function Rows(ByVal sql As String, Optional ByVal dbPath As String = Nothing) As DataRow()
             Dim tb As New DataTable
             Using cn As New SqliteConnection("Data Source=" & If(dbPath, Db).Replace("\", "/"))
@@ -223,11 +232,7 @@ Public Class DelineationTests
             s.Press("cmdAdd")
             Assert.False(s.Main.Visible)
             s.ClickMap(500105, 4000075)
-            Dim uid As New ESRI.ArcGIS.esriSystem.UID
-            uid.Value = "esriEditor.Editor"
-            Using a As New ModalAnswerer()
-                CType(s.Host.Application.FindExtensionByCLSID(uid), ESRI.ArcGIS.Editor.IEditor).StopEditing(True)
-            End Using
+            s.StopEditing()
             Assert.True(s.Main.Visible)
             Assert.Equal("Number of Outlets: 2", s.Ctl(Of Label)("lblOutlets").Text)
             s.Press("cmdSelect")
@@ -325,15 +330,11 @@ Public Class DelineationTests
             s.Press("cmdFlowDirAndAcc")
             s.Ctl(Of TextBox)("txtThresholdArea").Text = "0.45"
             s.Press("cmdStream")
-            Dim uid As New ESRI.ArcGIS.esriSystem.UID
-            uid.Value = "esriEditor.Editor"
             For Each opt As String In New String() {"optPntSource", "optOutlet"}
                 s.Ctl(Of RadioButton)(opt).Checked = True
                 s.Press("cmdAdd")
                 s.ClickMap(500105, If(opt = "optOutlet", 4000105, 4000075))
-                Using a As New ModalAnswerer()
-                    CType(s.Host.Application.FindExtensionByCLSID(uid), ESRI.ArcGIS.Editor.IEditor).StopEditing(True)
-                End Using
+                s.StopEditing()
             Next
             s.Press("cmdRedefine")
             Using a As New ModalAnswerer()
@@ -368,11 +369,7 @@ Public Class DelineationTests
             s.Press("cmdDelineateWatershed")
             s.Press("cmdResvAdd")
             s.ClickMap(500105, 4000105)
-            Dim uid As New ESRI.ArcGIS.esriSystem.UID
-            uid.Value = "esriEditor.Editor"
-            Using a As New ModalAnswerer()
-                CType(s.Host.Application.FindExtensionByCLSID(uid), ESRI.ArcGIS.Editor.IEditor).StopEditing(True)
-            End Using
+            s.StopEditing()
             Assert.True(s.Main.Visible)
             Assert.Contains("Subbasin parameters calculated.", s.Press("cmdCalSubbainParam"))
             Assert.Single(s.Rows("SELECT * FROM MonitoringPoint WHERE Type = 'R'"))

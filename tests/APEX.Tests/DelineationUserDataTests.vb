@@ -125,9 +125,7 @@ Partial Public Class DelineationTests
             Dim f As Form = DrawMask(s)
             Session.Ctl(Of Button)(f, "cmdEdit").PerformClick()
             Assert.False(f.Visible)
-            Dim uid As New ESRI.ArcGIS.esriSystem.UID
-            uid.Value = "esriEditor.Editor"
-            CType(s.Host.Application.FindExtensionByCLSID(uid), ESRI.ArcGIS.Editor.IEditor).StopEditing(True)
+            s.StopEditing()
             Assert.True(f.Visible)
             Session.Ctl(Of Button)(f, "cmdCancel").PerformClick()
             Assert.DoesNotContain(LayerNames(s), Function(n) n = "mask")
