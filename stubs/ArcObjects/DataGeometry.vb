@@ -1,9 +1,11 @@
 ' Stand-in for the host's object library (ArcObjects), namespace Geometry: points, multipoints, polylines, polygons,
 ' envelopes, geometry bags and spatial references. It is not the host's library: a plain replacement written from the
 ' add-in's calls. Geometries are lists of parts of (x, y) points; relational tests are plain (point in polygon, segment
-' crossing, distances); a buffer is the envelope grown by the distance; nothing is projected (Project only attaches
-' the new spatial reference). Spatial references are kept as their WKT-like text ("PROJCS[...]", "GEOGCS[...]").
+' crossing, distances); a buffer is the envelope grown by the distance; Project hands the points on to the ProjNET
+' package. Spatial references are kept as their WKT text ("PROJCS[...]", "GEOGCS[...]").
 Imports System.Globalization
+Imports ProjNet.CoordinateSystems
+Imports ProjNet.CoordinateSystems.Transformations
 
 Namespace Global.ESRI.ArcGIS.Geometry
 
@@ -58,8 +60,24 @@ Namespace Global.ESRI.ArcGIS.Geometry
             End Set
         End Property
 
-        ''' <summary>No projection engine: the geometry keeps its coordinates and takes the new reference.</summary>
+        ''' <summary>
+        ''' The points carried from the geometry's reference to the new one by ProjNET (from the WKT of both); a geometry
+        ''' without a reference (or of the same one) keeps its coordinates and takes the new reference.
+        ''' </summary>
         Public Sub Project(ByVal newReferenceSystem As ISpatialReference) Implements IGeometry.Project
+            Dim fromWkt As String = SpatialReferenceBase.ToText(m_sr), toWkt As String = SpatialReferenceBase.ToText(newReferenceSystem)
+            If fromWkt <> "" AndAlso toWkt <> "" AndAlso fromWkt <> toWkt Then
+                Dim f As New CoordinateSystemFactory()
+                Dim t As MathTransform = New CoordinateTransformationFactory().CreateFromCoordinateSystems(f.CreateFromWkt(fromWkt), f.CreateFromWkt(toWkt)).MathTransform
+                For Each p As List(Of Double()) In Parts
+                    For Each xy As Double() In p
+                        Dim r() As Double = t.Transform(New Double() {xy(0), xy(1)})
+                        xy(0) = r(0)
+                        xy(1) = r(1)
+                    Next
+                Next
+                PartsChanged()
+            End If
             m_sr = newReferenceSystem
         End Sub
 
@@ -222,6 +240,7 @@ Namespace Global.ESRI.ArcGIS.Geometry
 
         ''' <summary>The point at a distance (or ratio of the length) along the line; past the ends on the end segment's tangent when extended.</summary>
         Public Sub QueryPoint(ByVal extension As esriSegmentExtension, ByVal DistanceAlongCurve As Double, ByVal asRatio As Boolean, ByVal outPoint As IPoint) Implements IPolyline.QueryPoint
+            outPoint.SpatialReference = SpatialReference
             Dim pts As New List(Of Double())(AllPoints())
             If pts.Count = 0 Then Return
             Dim d As Double = If(asRatio, DistanceAlongCurve * Length, DistanceAlongCurve)
@@ -263,6 +282,7 @@ Namespace Global.ESRI.ArcGIS.Geometry
 
         ''' <summary>A point inside the polygon: the centroid when inside, else the middle of the widest inside run across it.</summary>
         Public Sub QueryLabelPoint(ByVal LabelPoint As IPoint) Implements IArea.QueryLabelPoint
+            LabelPoint.SpatialReference = SpatialReference
             Dim c() As Double = GeoUtil.Centroid(Parts)
             If Not GeoUtil.InRings(Parts, c(0), c(1)) Then c = GeoUtil.InsidePoint(Parts, c(1))
             LabelPoint.PutCoords(c(0), c(1))
@@ -686,6 +706,8 @@ Namespace Global.ESRI.ArcGIS.Geometry
     Friend Class WktNode
         Friend Name As String = ""
         Friend Args As New List(Of Object)
+        ''' <summary>The node's own text, NAME[...].</summary>
+        Friend Source As String = ""
 
         Friend Shared Function Parse(ByVal s As String) As WktNode
             Dim pos As Integer = 0
@@ -723,6 +745,7 @@ Namespace Global.ESRI.ArcGIS.Geometry
                     End If
                 End If
             Loop
+            n.Source = s.Substring(st, pos - st).Trim()
             Return n
         End Function
 
@@ -948,8 +971,7 @@ Namespace Global.ESRI.ArcGIS.Geometry
             Get
                 Dim g As New GeographicCoordinateSystem()
                 Dim n As WktNode = Root.Child("GEOGCS")
-                g.Init("")
-                If n IsNot Nothing Then g.Root = n
+                g.Init(If(n Is Nothing, "", n.Source))
                 Return g
             End Get
         End Property

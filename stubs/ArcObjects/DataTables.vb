@@ -561,11 +561,14 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
             End Set
         End Property
 
+        ''' <summary>A copy of the shape, in the feature class's reference when the shape was given none.</summary>
         Public ReadOnly Property ShapeCopy() As IGeometry Implements IFeature.ShapeCopy
             Get
                 Dim g As GeometryBase = TryCast(Shape, GeometryBase)
                 If g Is Nothing Then Return Nothing
-                Return g.Copy()
+                g = g.Copy()
+                If g.SpatialReference Is Nothing AndAlso T.Store.SrText <> "" Then g.SpatialReference = SpatialReferenceBase.FromText(T.Store.SrText)
+                Return g
             End Get
         End Property
     End Class
