@@ -8,7 +8,7 @@ Imports Mono.Data.Sqlite
 ''' </summary>
 Public Class DelineationTests
 
-    Private Const Utm As String = "PROJCS[""NAD_1983_UTM_Zone_15N"",GEOGCS[""GCS_North_American_1983"",DATUM[""D_North_American_1983"",SPHEROID[""GRS_1980"",6378137.0,298.257222101]],PRIMEM[""Greenwich"",0.0],UNIT[""Degree"",0.0174532925199433]],PROJECTION[""Transverse_Mercator""],PARAMETER[""Central_Meridian"",-93.0],UNIT[""Meter"",1.0]]"
+    Private Const Utm As String = "PROJCS[""NAD_1983_UTM_Zone_15N"",GEOGCS[""GCS_North_American_1983"",DATUM[""D_North_American_1983"",SPHEROID[""GRS_1980"",6378137.0,298.257222101]],PRIMEM[""Greenwich"",0.0],UNIT[""Degree"",0.0174532925199433]],PROJECTION[""Transverse_Mercator""],PARAMETER[""False_Easting"",500000.0],PARAMETER[""False_Northing"",0.0],PARAMETER[""Central_Meridian"",-93.0],PARAMETER[""Scale_Factor"",0.9996],PARAMETER[""Latitude_Of_Origin"",0.0],UNIT[""Meter"",1.0]]"
 
     ''' <summary>The host started, a new project made through comProjectNew, and the delineation form opened.</summary>
     Private NotInheritable Class Session
@@ -88,8 +88,8 @@ Public Class DelineationTests
         End Sub
 
         ''' <summary>A DEM grid (folder with grid.asc): a valley along column 3 falling 5 m a row to the south.</summary>
-        Public Function MakeDem(ByVal name As String, ByVal projection As String) As String
-            Dim lines As New List(Of String) From {"ncols 7", "nrows 7", "xllcorner 500000", "yllcorner 4000000", "cellsize 30", "NODATA_value -9999"}
+        Public Function MakeDem(ByVal name As String, ByVal projection As String, Optional ByVal yll As Integer = 4000000) As String
+            Dim lines As New List(Of String) From {"ncols 7", "nrows 7", "xllcorner 500000", "yllcorner " & yll, "cellsize 30", "NODATA_value -9999"}
             If projection <> "" Then lines.Add("projection " & projection)
             For r As Integer = 0 To 6
                 Dim row As New List(Of String)
@@ -165,7 +165,7 @@ Public Class DelineationTests
     End Class
 
     ''' <summary>Flow direction and accumulation, streams, the outlet selected (after an undo), delineation, subbasin parameters.</summary>
-    Private Shared Sub Delineate(ByVal s As Session, Optional ByVal flowDirAndAcc As Boolean = True)
+    Private Shared Sub Delineate(ByVal s As Session, Optional ByVal flowDirAndAcc As Boolean = True, Optional ByVal yll As Integer = 4000000)
         If flowDirAndAcc Then s.Press("cmdFlowDirAndAcc")
         s.Ctl(Of TextBox)("txtThresholdArea").Text = "0.45"
         s.Press("cmdStream")
@@ -174,7 +174,7 @@ Public Class DelineationTests
         ' the outlet at the lowest cell of the valley (the select tool takes the point nearest to the click)
         s.Press("cmdSelect")
         Using a As New ModalAnswerer()
-            s.ClickMap(500095, 4000025)
+            s.ClickMap(500095, yll + 25)
             Assert.Contains("1 outlets selected.", a.Messages)
         End Using
         Assert.True(s.Ctl(Of Button)("cmdDelineateWatershed").Enabled)
@@ -183,7 +183,7 @@ Public Class DelineationTests
         Assert.False(s.Ctl(Of Button)("cmdDelineateWatershed").Enabled)
         s.Press("cmdSelect")
         Using a As New ModalAnswerer()
-            s.ClickMap(500105, 4000015)
+            s.ClickMap(500105, yll + 15)
             Assert.Contains("1 outlets selected.", a.Messages)
         End Using
         s.Press("cmdDelineateWatershed")
@@ -191,20 +191,27 @@ Public Class DelineationTests
         Assert.Contains("Subbasin parameters calculated.", s.Press("cmdCalSubbainParam"))
     End Sub
 
+    ''' <summary>
+    ''' The DEM lies in central Iowa; Weather Inputs (job 17) then gives the subarea the nearest monthly weather and wind
+    ''' station of the shipped database.
+    ''' </summary>
     <Fact>
     Public Sub DelineateFromDemWritesSubbasinsReachesAndOutlets()
         Using s As New Session()
-            Dim msgs As List(Of String) = s.OpenDem(s.MakeDem("dem", Utm))
+            Dim msgs As List(Of String) = s.OpenDem(s.MakeDem("dem", Utm, 4650000))
             Assert.Empty(msgs)
-            Delineate(s)
+            Delineate(s, True, 4650000)
 
-            Dim w() As DataRow = s.Rows("SELECT Subbasin, Area, Slo1, Len1, Dep1, Elev FROM Watershed")
+            Dim w() As DataRow = s.Rows("SELECT Subbasin, Area, Slo1, Len1, Dep1, Elev, Lat, Long_ FROM Watershed")
             Assert.Single(w)
             Assert.Equal(1L, CLng(w(0)("Subbasin")))
             Assert.True(CDbl(w(0)("Area")) > 0.09 AndAlso CDbl(w(0)("Area")) <= 49 * 0.09)
             Assert.True(CDbl(w(0)("Slo1")) > 0 AndAlso CDbl(w(0)("Dep1")) > 0)
             ' the longest flow path: two cells down the side diagonally, then three down the valley
             Assert.Equal(60 * Math.Sqrt(2) + 90, CDbl(w(0)("Len1")), 3)
+            ' the label point (500105, 4650106.25) of the subarea in degrees (inverse Transverse Mercator, GRS 1980, by hand)
+            Assert.Equal(42.00297, CDbl(w(0)("Lat")), 4)
+            Assert.Equal(-92.99873, CDbl(w(0)("Long_")), 4)
             Dim r() As DataRow = s.Rows("SELECT Subbasin, SubbasinR, Len2, Dep2, MinEl, MaxEl FROM Reach")
             Assert.Single(r)
             Assert.Equal(1L, CLng(r(0)("Subbasin")))
@@ -217,6 +224,13 @@ Public Class DelineationTests
             Assert.Equal(1L, CLng(s.Rows("SELECT DoneWSDDel FROM MasterProgress")(0)("DoneWSDDel")))
             Assert.True(File.Exists(s.Folder & "/prj/Watershed/text/TopoRep.txt"))
             Assert.NotEmpty(s.Rows("SELECT * FROM GDB_Raster WHERE Name = 'Slope'", s.Folder & "/prj/prjRaster.mdb"))
+
+            ' station 1 (42.0, -93.6): 0.6013 degrees away, the others (41.2, -96.0) and (31.1, -97.3) 3.1 and 11.7
+            Assert.Contains("Weather stations successfully imported.", ModalAnswerer.Click(CType(s.Host.FindCommand("APEX_Inputs.cmdWeatherInputs"), ESRI.ArcGIS.SystemUI.ICommand), Sub(f) Session.Ctl(Of Button)(f, "cmdOK").PerformClick()))
+            Dim sw As DataRow = s.Rows("SELECT * FROM SubWeather")(0)
+            Assert.Equal(1L, CLng(sw("WpmID")))
+            Assert.Equal(1L, CLng(sw("WindID")))
+            Assert.Equal(0.6013, CDbl(sw("WpmDist")), 4)
         End Using
     End Sub
 
