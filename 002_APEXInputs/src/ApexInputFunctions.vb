@@ -491,7 +491,8 @@ Public Module ApexInputFunctions
         sw.Close()
 
         Dim myProcess As New Process()
-        myProcess.StartInfo.FileName = m_wsnProject & "\Temp\APSUBLDM.EXE"
+        ' The project paths are kept with "\"; the program's name goes out in the system's own form.
+        myProcess.StartInfo.FileName = (m_wsnProject & "\Temp\APSUBLDM.EXE").Replace("\"c, Path.DirectorySeparatorChar)
         myProcess.StartInfo.WorkingDirectory = m_wsnProject & "\Temp"
         myProcess.StartInfo.UseShellExecute = False
         myProcess.Start()

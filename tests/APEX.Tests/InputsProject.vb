@@ -7,14 +7,15 @@ Imports Mono.Data.Sqlite
 ''' Test helper for the jobs of the input part: the host started, and a project in a temporary folder as part 1 leaves
 ''' it after delineation, the land use/soil overlay and the subarea definition (its folder tree, the project database
 ''' with MasterProgress, Watershed, Reach, MonitoringPoint, hrus, pp and the empty TSType and TimeSeries, a copy of the parameter database APEX.mdb) and opens
-''' it (ApexProjDB in the user registry and the project key, as part 1's OpenProject writes them).
+''' it (ApexProjDB in the user registry and the project key, as part 1's OpenProject writes them). The paths are
+''' stored as the folder picker gives them (with \ for /).
 ''' Two outlets: subbasin 1 drains into 2 (outlet), subbasin 3 is an outlet of its own.
 ''' </summary>
 Public NotInheritable Class InputsProject
     Implements IDisposable
 
     Public ReadOnly Host As Host
-    ''' <summary>The project folder and the project database (named as part 1 names them: folder\name.mdb).</summary>
+    ''' <summary>The project folder, and the project database as part 1 names it (folder\name.mdb).</summary>
     Public ReadOnly Folder As String
     Public ReadOnly Db As String
     Public ReadOnly ParamDb As String
@@ -27,11 +28,12 @@ Public NotInheritable Class InputsProject
                                               "Scenarios/Default/Scen", "Scenarios/Default/TablesIn", "Scenarios/Default/TablesOut", "Scenarios/Default/TxtInOut"}
             Directory.CreateDirectory(Path.Combine(Folder, d))
         Next
-        ParamDb = Folder & "\APEX.mdb"
+        Dim picked As String = Folder.Replace("/", "\")
+        ParamDb = picked & "\APEX.mdb"
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Databases", "APEX.mdb"), Path.Combine(Folder, "APEX.mdb"))
-        Db = Folder & "\Demo.mdb"
+        Db = picked & "\Demo.mdb"
         Exec("CREATE TABLE MasterProgress (OBJECTID INTEGER PRIMARY KEY, WorkDir TEXT, RasterGDB TEXT, ApexGDB TEXT, WPMOption TEXT, WNDOption TEXT, SoilOption TEXT, NumLuClasses INTEGER, DoneWSDDel INTEGER, SwatIntegrate INTEGER, DoneWeather INTEGER, DoneModelSetup INTEGER)",
-             "INSERT INTO MasterProgress VALUES (1, '" & Folder & "', 'DemoRaster', '" & ParamDb & "', 'tblWPM1MO_US', 'tblWINDMO_US', 'name', 3, 1, 0, " & doneWeather & ", " & doneModelSetup & ")",
+             "INSERT INTO MasterProgress VALUES (1, '" & picked & "', 'DemoRaster', '" & ParamDb & "', 'tblWPM1MO_US', 'tblWINDMO_US', 'name', 3, 1, 0, " & doneWeather & ", " & doneModelSetup & ")",
              "CREATE TABLE Watershed (OBJECTID INTEGER PRIMARY KEY, Shape TEXT, GRIDCODE INTEGER, Subbasin INTEGER, Area REAL, Slo1 REAL, Len1 REAL, Sll REAL, Csl REAL, Wid1 REAL, Dep1 REAL, Lat REAL, Long_ REAL, Elev REAL, ElevMin REAL, ElevMax REAL)",
              "INSERT INTO Watershed VALUES (1, NULL, 1, 1, 30.0, 2.0, 1200.0, 60.0, 1.5, 3.0, 0.4, 42.1, -93.5, 310.0, 290.0, 330.0)",
              "INSERT INTO Watershed VALUES (2, NULL, 2, 2, 10.0, 3.0, 800.0, 40.0, 1.0, 4.0, 0.5, 41.9, -93.7, 300.0, 280.0, 320.0)",
