@@ -111,7 +111,7 @@ Public Class frmSelPtSrc
         OpenFileDialog1.RestoreDirectory = False
         OpenFileDialog1.Title = "Open Daily Loading File"
         If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then     'Find File Name
-            strFileName = OpenFileDialog1.FileName
+            strFileName = OpenFileDialog1.FileName.Replace("/", "\")
         End If
         ' If the dialog is cancelled, the previous file name is kept and processed again.
         strFolderName = Microsoft.VisualBasic.Left(strFileName, InStrRev(strFileName, "\"))     'Find Folder Name

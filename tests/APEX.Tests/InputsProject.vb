@@ -128,7 +128,7 @@ Public NotInheritable Class InputsProject
 
     ''' <summary>
     ''' Point-source loadings for the point source of subbasin 1: a delimited text file of daily loadings with two dates
-    ''' (1/1/2000: 1 ... 18, 1/2/2000: 101 ... 118 in the 18 columns after DATE), picked as Browse picks it, no pesticide.
+    ''' (1/1/2000: 1 ... 18, 1/2/2000: 101 ... 118 in the 18 columns after DATE), picked through Browse's file window, no pesticide.
     ''' </summary>
     Public Function PointSourceLoadings() As List(Of String)
         Dim cols As IEnumerable(Of Integer) = Enumerable.Range(1, 18)
@@ -136,11 +136,11 @@ Public NotInheritable Class InputsProject
                                                                                     "01/01/2000," & String.Join(",", cols.Select(Function(i) CStr(i))),
                                                                                     "01/02/2000," & String.Join(",", cols.Select(Function(i) CStr(100 + i)))})
         Return Click("APEX_Inputs.cmdPointSourceApex", Sub(f)
-                                                           ' What Browse sets for the file picked (the text file as the table of its folder).
-                                                           Dim t As Type = f.GetType()
-                                                           t.GetField("strFileName", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, Folder & "\Temp\load.txt")
-                                                           t.GetField("strFolderName", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, Folder & "\Temp\")
-                                                           t.GetField("strTableName", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, "load.txt")
+                                                           If f.Name <> "frmSelPtSrc" Then
+                                                               ProjectSession.PickFile(f, Path.Combine(Folder, "Temp", "load.txt"))
+                                                               Return
+                                                           End If
+                                                           Ctl(Of Button)(f, "cmdBrowseFile").PerformClick()
                                                            Ctl(Of ComboBox)(f, "cboSubbasin").SelectedIndex = 0
                                                            Ctl(Of ComboBox)(f, "cboPest").SelectedItem = "None"
                                                            Ctl(Of Button)(f, "cmdOK").PerformClick()
