@@ -66,10 +66,10 @@ Public Module ApexInputFunctions
 #Region "Paths, tables and text"
     ''' <summary>
     ''' Folder part of a path, without the closing "\" (or "/", as Mono gives paths from file
-    ''' dialogs and file lists).
+    ''' dialogs and file lists); "" for a name without a folder.
     ''' </summary>
     Public Function FileDir(ByVal strPath As String) As String
-        Return Strings.Left(strPath, Math.Max(InStrRev(strPath, "\"), InStrRev(strPath, "/")) - 1)
+        Return Strings.Left(strPath, Math.Max(Math.Max(InStrRev(strPath, "\"), InStrRev(strPath, "/")) - 1, 0))
     End Function
 
     ''' <summary>

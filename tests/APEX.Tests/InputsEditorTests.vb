@@ -21,18 +21,21 @@ Public Class InputsEditorTests
         End Using
     End Sub
 
-    ' The missing-input-file rule of job 17: a daily station whose file is not beside the station list stops the step
-    ' with a message, before the daily list is written.
+    ' The missing-input rules of job 17: with an observed-data box ticked, an empty Locations Table is not imported, and
+    ' a daily station whose file is not beside the station list stops the step with a message, before the daily list
+    ' is written.
     <Fact>
-    Public Sub WeatherInputsStopAtAMissingDailyFile()
+    Public Sub WeatherInputsStopAtAMissingStationListOrDailyFile()
         Using p As New InputsProject()
             File.WriteAllText(Path.Combine(p.Folder, "stations.txt"), "WID,FILENAME,LAT,LON,STYR,STMO,STDY,ENYR" & vbLf & "7,IA7.DLY,42.0,-93.6,1990,1,1,2000" & vbLf)
-            Dim msgs As List(Of String) = p.Click("APEX_Inputs.cmdWeatherInputs", Sub(f)
-                                                                                     InputsProject.UserClick(InputsProject.Ctl(Of CheckBox)(f, "chkPcp"))
-                                                                                     InputsProject.Ctl(Of TextBox)(f, "txtObs").Text = p.Folder & "\stations.txt"
-                                                                                     InputsProject.Ctl(Of Button)(f, "cmdOK").PerformClick()
-                                                                                     f.Close()
-                                                                                 End Sub)
+            Dim weather = Function(stationList As String) p.Click("APEX_Inputs.cmdWeatherInputs", Sub(f)
+                                                                                                     InputsProject.UserClick(InputsProject.Ctl(Of CheckBox)(f, "chkPcp"))
+                                                                                                     InputsProject.Ctl(Of TextBox)(f, "txtObs").Text = stationList
+                                                                                                     InputsProject.Ctl(Of Button)(f, "cmdOK").PerformClick()
+                                                                                                     f.Close()
+                                                                                                 End Sub)
+            Assert.Equal("Weather Station locations file NOT imported.", weather("").Last())
+            Dim msgs As List(Of String) = weather(p.Folder & "\stations.txt")
             Assert.Equal(New String() {"The file IA7.DLY is not found in the APEX project folder."}, msgs.ToArray())
             Assert.Equal(7, CInt(p.Rows("SELECT WID FROM tblUserDly")(0)(0)))
             Assert.False(File.Exists(Path.Combine(p.TxtInOut, "WDLSTCOM.DAT")))
