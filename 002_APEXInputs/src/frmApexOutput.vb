@@ -173,10 +173,9 @@ Public Class frmApexOutput
 
         Dim strSUB As String
 
-        ' This keeps the path up to and including its first dot, e.g.
-        ' "D:\P\Scenarios\Default\TxtInOut\s1.SAO" gives "D:\P\Scenarios\Default\TxtInOut\s1.", so
-        ' no folder in the path may contain a dot.
-        strSUB = Strings.Left(strSubFile, InStr(strSubFile, "."))
+        ' This keeps the path up to and including its last dot, e.g.
+        ' "D:\P\Scenarios\Default\TxtInOut\s1.SAO" gives "D:\P\Scenarios\Default\TxtInOut\s1.".
+        strSUB = Strings.Left(strSubFile, InStrRev(strSubFile, "."))
 
         strFile = ApexInputFunctions.FileName(strSUB, False)
 
@@ -316,7 +315,7 @@ Public Class frmApexOutput
         Dim strId As String
         Dim strRCH As String
 
-        strRCH = Strings.Left(strRchFile, InStr(strRchFile, "."))
+        strRCH = Strings.Left(strRchFile, InStrRev(strRchFile, "."))
 
         strFile = ApexInputFunctions.FileName(strRCH, False)
 

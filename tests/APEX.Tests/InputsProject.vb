@@ -8,7 +8,7 @@ Imports Mono.Data.Sqlite
 ''' it after delineation, the land use/soil overlay and the subarea definition (its folder tree, the project database
 ''' with MasterProgress, Watershed, Reach, MonitoringPoint, hrus, pp and the empty TSType and TimeSeries, a copy of the parameter database APEX.mdb) and opens
 ''' it (ApexProjDB in the user registry and the project key, as part 1's OpenProject writes them). The paths are
-''' stored as the folder picker gives them (with \ for /).
+''' stored as the folder picker gives them (with \ for /) and the project folder's name holds a dot.
 ''' Two outlets: subbasin 1 drains into 2 (outlet), subbasin 3 is an outlet of its own.
 ''' </summary>
 Public NotInheritable Class InputsProject
@@ -23,7 +23,7 @@ Public NotInheritable Class InputsProject
     Public Sub New(Optional ByVal doneWeather As Integer = 0, Optional ByVal doneModelSetup As Integer = 0)
         Host = New Host(AppDomain.CurrentDomain.BaseDirectory)
         Host.Start()
-        Folder = Path.Combine(Path.GetTempPath(), "apexinputs" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Folder = Path.Combine(Path.GetTempPath(), "apex.inputs" & Guid.NewGuid().ToString("N").Substring(0, 8))
         For Each d As String In New String() {"Watershed/Grid", "Watershed/Shapes", "Watershed/Tables", "Watershed/text", "Watershed/Temp", "Temp",
                                               "Scenarios/Default/Scen", "Scenarios/Default/TablesIn", "Scenarios/Default/TablesOut", "Scenarios/Default/TxtInOut"}
             Directory.CreateDirectory(Path.Combine(Folder, d))
