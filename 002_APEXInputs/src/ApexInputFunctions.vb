@@ -66,10 +66,10 @@ Public Module ApexInputFunctions
 #Region "Paths, tables and text"
     ''' <summary>
     ''' Folder part of a path, without the closing "\" (or "/", as Mono gives paths from file
-    ''' dialogs and file lists).
+    ''' dialogs and file lists); "" for a name without a folder.
     ''' </summary>
     Public Function FileDir(ByVal strPath As String) As String
-        Return Strings.Left(strPath, Math.Max(InStrRev(strPath, "\"), InStrRev(strPath, "/")) - 1)
+        Return Strings.Left(strPath, Math.Max(Math.Max(InStrRev(strPath, "\"), InStrRev(strPath, "/")) - 1, 0))
     End Function
 
     ''' <summary>
@@ -491,7 +491,8 @@ Public Module ApexInputFunctions
         sw.Close()
 
         Dim myProcess As New Process()
-        myProcess.StartInfo.FileName = m_wsnProject & "\Temp\APSUBLDM.EXE"
+        ' The project paths are kept with "\"; the program's name goes out in the system's own form.
+        myProcess.StartInfo.FileName = (m_wsnProject & "\Temp\APSUBLDM.EXE").Replace("\"c, Path.DirectorySeparatorChar)
         myProcess.StartInfo.WorkingDirectory = m_wsnProject & "\Temp"
         myProcess.StartInfo.UseShellExecute = False
         myProcess.Start()
