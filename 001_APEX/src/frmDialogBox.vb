@@ -74,11 +74,11 @@ Public Class frmDialogBox
                     If i = 0 Then gxe_redefineSelected = mxeRedefine.mxeRedefine_Inlet Else gxe_redefineSelected = mxeRedefine.mxeRedefine_Outlet
             End Select
         End If
-        Me.Hide()
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
 
     Private Sub cmdCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
-        Me.Hide()
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
     End Sub
 
 End Class

@@ -156,38 +156,38 @@ Partial Public Class DelineationTests
         End Using
     End Sub
 
-    ''' <summary>
-    ''' Mono's modal loop disables every form whose window exists, the hidden delineation form too (cmdOpenWs hides it while its
-    ''' dialogs are open), and leaves it disabled once shown again; Windows passes over hidden windows. Enabled again here.
-    ''' </summary>
-    Private Shared Sub Reenable(ByVal s As Session)
-        s.Main.Enabled = True
-    End Sub
-
-    ''' <summary>Answers the option dialog (frmDialogBox: "Load from disk") and then the file window with a path.</summary>
+    ''' <summary>Answers the option dialog (frmDialogBox: "Load from disk") and then the file window with a path (Nothing: Cancel).</summary>
     Private Shared Sub FromDisk(ByVal f As Form, ByVal filePath As String)
         If f.Controls.Find("lstItems", True).Length > 0 Then
             Session.Ctl(Of ListBox)(f, "lstItems").SelectedIndex = 0
             Session.Ctl(Of Button)(f, "cmdOK").PerformClick()
+        ElseIf filePath Is Nothing Then
+            f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick()
         Else
             Session.PickFile(f, filePath)
         End If
     End Sub
 
-    ''' <summary>Pre-defined streams and watersheds: user watershed polygons from disk, copied into the project database; the user streams next.</summary>
+    ''' <summary>
+    ''' Pre-defined streams and watersheds: the file window cancelled leaves the form and the host usable; user watershed
+    ''' polygons from disk, copied into the project database; the user streams next.
+    ''' </summary>
     <Fact>
     Public Sub UserWatershedsAreCopiedIntoTheProject()
-        Using s As New Session()
+        Using s As New Session(), hostWindow As New ArcMap.MainForm(s.Host)
+            hostWindow.Show()
             s.OpenDem(s.MakeDem("dem", Utm))
             s.Ctl(Of RadioButton)("_optStreamDef_1").Checked = True
             Assert.False(s.Ctl(Of Button)("cmdOpenSt").Enabled)
+            s.Press("cmdOpenWs", Sub(f) FromDisk(f, Nothing))
+            Assert.True(s.Main.Visible AndAlso s.Main.Enabled AndAlso hostWindow.Enabled, "the delineation form or the host is left disabled")
+            Assert.Equal("", s.Ctl(Of TextBox)("txtUserWs").Text)
             Dim ws As String = Path.Combine(s.Folder, "userws.shp")
             File.WriteAllLines(ws, New String() {"#STANDIN-TABLE", "#SHAPE 4", "#SR " & Utm, "#FIELDS FID:6:0" & vbTab & "Shape:7:0" & vbTab & "GRIDCODE:1:0",
                                                  "0" & vbTab & "POLYGON ((500000 4000000, 500000 4000210, 500210 4000210, 500210 4000000, 500000 4000000))" & vbTab & "1"})
             Dim wm As List(Of String) = s.Press("cmdOpenWs", Sub(f) FromDisk(f, ws))
             Assert.True(wm.Count = 0, String.Join(" / ", wm))
-            Reenable(s)
-            Assert.True(s.Main.Visible)
+            Assert.True(s.Main.Visible AndAlso s.Main.Enabled AndAlso hostWindow.Enabled, "the delineation form or the host is left disabled")
             Assert.EndsWith("userws.shp", s.Ctl(Of TextBox)("txtUserWs").Text)
             Dim w() As DataRow = s.Rows("SELECT GRIDCODE, Shape FROM Watershed")
             Assert.Single(w)
@@ -207,7 +207,6 @@ Partial Public Class DelineationTests
             File.WriteAllLines(ws, New String() {"#STANDIN-TABLE", "#SHAPE 4", "#SR " & Utm, "#FIELDS FID:6:0" & vbTab & "Shape:7:0" & vbTab & "GRIDCODE:1:0",
                                                  "0" & vbTab & "POLYGON ((500000 4000000, 500000 4000210, 500210 4000210, 500210 4000000, 500000 4000000))" & vbTab & "1"})
             s.Press("cmdOpenWs", Sub(f) FromDisk(f, ws))
-            Reenable(s)
             Dim st As String = Path.Combine(s.Folder, "userst.shp")
             File.WriteAllLines(st, New String() {"#STANDIN-TABLE", "#SHAPE 3", "#SR " & Utm,
                                                  "#FIELDS FID:6:0" & vbTab & "Shape:7:0" & vbTab & "ARCID:1:0" & vbTab & "GRID_CODE:1:0" & vbTab & "FROM_NODE:1:0" & vbTab & "TO_NODE:1:0" & vbTab & "Subbasin:1:0",
@@ -233,7 +232,6 @@ Partial Public Class DelineationTests
                                                  "0" & vbTab & "POLYGON ((500000 4000000, 500000 4000090, 500210 4000090, 500210 4000000, 500000 4000000))" & vbTab & "1",
                                                  "1" & vbTab & "POLYGON ((500000 4000090, 500000 4000210, 500210 4000210, 500210 4000090, 500000 4000090))" & vbTab & "2"})
             s.Press("cmdOpenWs", Sub(f) FromDisk(f, ws))
-            Reenable(s)
             Dim st As String = Path.Combine(s.Folder, "userst.shp")
             File.WriteAllLines(st, New String() {"#STANDIN-TABLE", "#SHAPE 3", "#SR " & Utm,
                                                  "#FIELDS FID:6:0" & vbTab & "Shape:7:0" & vbTab & "ARCID:1:0" & vbTab & "GRID_CODE:1:0" & vbTab & "FROM_NODE:1:0" & vbTab & "TO_NODE:1:0" & vbTab & "Subbasin:1:0" & vbTab & "SubbasinR:1:0",
@@ -241,8 +239,7 @@ Partial Public Class DelineationTests
                                                  "1" & vbTab & "MULTILINESTRING ((500105 4000195, 500105 4000105))" & vbTab & "2" & vbTab & "2" & vbTab & "1" & vbTab & "2" & vbTab & "2" & vbTab & "1"})
             Dim msgs As List(Of String) = s.Press("cmdOpenSt", Sub(f) FromDisk(f, st))
             Assert.True(msgs.Count = 0, String.Join(" / ", msgs))
-            Reenable(s)
-            Assert.True(s.Main.Visible)
+            Assert.True(s.Main.Visible AndAlso s.Main.Enabled)
             Assert.EndsWith("userst", s.Ctl(Of TextBox)("txtUserSt").Text)
             Assert.Equal(New String() {"1:1:2:3:1:0:MULTILINESTRING", "2:2:1:2:2:1:MULTILINESTRING"}, s.Rows("SELECT ARCID, GRID_CODE, FROM_NODE, TO_NODE, Subbasin, SubbasinR, Shape FROM WDREACH ORDER BY ARCID").Select(Function(x) String.Join(":", x.ItemArray.Take(6)) & ":" & Split(CStr(x("Shape")), " ")(0)).ToArray())
             Assert.Contains(LayerNames(s), Function(n) n = "Reach")
