@@ -26,7 +26,7 @@ L0:
             fname = fname & "TopoRep.txt"
         End If
 
-        Process.Start("notepad.exe", fname)
+        Process.Start("notepad.exe", Chr(34) & fname & Chr(34))
 
     End Sub
 

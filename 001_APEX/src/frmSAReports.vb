@@ -27,7 +27,7 @@ L0:
         ElseIf Me.lstReports.SelectedItem = "Final Subarea Distribution" Then
             fname = "SubareaLandUseSoilsReport.txt"
         End If
-        Process.Start("notepad.exe", mGlobals.m_wsnProject & "\Watershed\text\" & fname)
+        Process.Start("notepad.exe", Chr(34) & mGlobals.m_wsnProject & "\Watershed\text\" & fname & Chr(34))
 
     End Sub
 

@@ -496,22 +496,8 @@ Public Class DelineationTests
                                          End Sub)
                 CType(s.Host.FindCommand("APEX.comWdReports"), ESRI.ArcGIS.SystemUI.ICommand).OnClick()
             End Using
-            ' the viewer process showing the report (its command line names the viewer and the file)
-            Dim viewer As Integer = 0
-            Dim t As Date = Now
-            Do While viewer = 0 AndAlso (Now - t).TotalSeconds < 10
-                For Each d As String In Directory.GetDirectories("/proc")
-                    Dim cmdLine As String = ""
-                    Try
-                        cmdLine = File.ReadAllText(d & "/cmdline")
-                    Catch
-                    End Try
-                    If cmdLine.Contains("NotepadViewer.exe") AndAlso cmdLine.Contains(s.Folder) AndAlso cmdLine.Contains("TopoRep.txt") Then viewer = CInt(Path.GetFileName(d))
-                Next
-                If viewer = 0 Then Threading.Thread.Sleep(100)
-            Loop
-            Assert.True(viewer <> 0, "the text viewer was not started on TopoRep.txt")
-            Process.GetProcessById(viewer).Kill()
+            ' the viewer got the whole path of the report
+            Assert.Equal(report, ProjectSession.ViewerFile(s.Folder)?.Replace("\", "/"))
         End Using
     End Sub
 

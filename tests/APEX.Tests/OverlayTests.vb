@@ -291,11 +291,17 @@ Public Class OverlayTests
             Dim report As String = File.ReadAllText(p.Folder.Replace("\", "/") & "/Watershed/text/LandUseSoilsReport.txt")
             Assert.Contains("Subarea 2", report)
             Assert.Contains("USERCLAY", report)
-            ' Subarea reports are enabled by the land use classes and list the overlay report.
+            ' Subarea reports are enabled by the land use classes and list the overlay report; OK shows it in the text viewer.
             Assert.True(p.Command("APEX.cmdSaReports1").Enabled)
             Dim items As New List(Of String)
-            p.Click("APEX.cmdSaReports1", Sub(f) items.AddRange(OverlayProject.Ctl(Of ListBox)(f, "lstReports").Items.Cast(Of Object)().Select(Function(o) CStr(o))))
+            p.Click("APEX.cmdSaReports1", Sub(f)
+                                              Dim lst As ListBox = OverlayProject.Ctl(Of ListBox)(f, "lstReports")
+                                              items.AddRange(lst.Items.Cast(Of Object)().Select(Function(o) CStr(o)))
+                                              lst.SelectedIndex = 0
+                                              OverlayProject.Ctl(Of Button)(f, "cmdOK").PerformClick()
+                                          End Sub)
             Assert.Equal(New String() {"Land Use, Soils, Slope Distribution"}, items.ToArray())
+            Assert.Equal(p.Folder & "/Watershed/text/LandUseSoilsReport.txt", ProjectSession.ViewerFile(p.Folder)?.Replace("\", "/"))
         End Using
     End Sub
 

@@ -106,6 +106,31 @@ Public NotInheritable Class ProjectSession
         Return tb.Select()
     End Function
 
+    ''' <summary>
+    ''' What the text viewer (notepad.exe, stubs/Programs/Notepad) that a report button starts was given, read from its
+    ''' command line as the viewer joins its arguments; the viewer whose command line names <paramref name="folder"/> is
+    ''' closed again. Nothing when none starts within 10 s.
+    ''' </summary>
+    Public Shared Function ViewerFile(ByVal folder As String) As String
+        Dim t As Date = Now
+        Do While (Now - t).TotalSeconds < 10
+            For Each d As String In Directory.GetDirectories("/proc")
+                Dim args As New List(Of String)
+                Try
+                    args.AddRange(File.ReadAllText(d & "/cmdline").TrimEnd(ChrW(0)).Split(ChrW(0)))
+                Catch
+                End Try
+                Dim i As Integer = args.FindIndex(Function(a) a.EndsWith("NotepadViewer.exe"))
+                If i >= 0 AndAlso String.Join(" ", args).Contains(folder) Then
+                    Process.GetProcessById(CInt(Path.GetFileName(d))).Kill()
+                    Return String.Join(" ", args.Skip(i + 1))
+                End If
+            Next
+            Threading.Thread.Sleep(100)
+        Loop
+        Return Nothing
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Host.Shutdown()
         SqliteConnection.ClearAllPools()
