@@ -81,10 +81,10 @@ Imports System.Runtime.InteropServices
 
     Private Const COMMAND_CAPTION As String = "Define Subareas"
 
-    ''' <summary>Always enabled, like the other commands of the toolbar.</summary>
+    ''' <summary>Enabled once land-use classes are defined (the overlay), as the subarea reports command is.</summary>
     Public ReadOnly Property ICommand_Enabled() As Boolean Implements ESRI.ArcGIS.SystemUI.ICommand.Enabled
         Get
-            Return True
+            Return lNumberOfLUClasses > 0
         End Get
     End Property
 End Class

@@ -148,8 +148,8 @@ Public Class MenuWalkTests
     ' Issue 5: the three menus of part 1. The walk starts with New APEX Project (folder, raster database name and the
     ' installed parameter database typed in, OK). Before Open APEX Map Document opens the new project's .mxd, the
     ' project is given what the delineation and the overlay leave in it (the Slope raster; the land use class count in
-    ' MasterProgress, which enables Subarea Analysis Reports; the slope and hru_temp tables), so that Land Use and Soil
-    ' Definition, Define Subareas and the reports load. Save APEX Project opens no form: it writes the project's .mxd.
+    ' MasterProgress, which enables Define Subareas and Subarea Analysis Reports; the slope and hru_temp tables), so that
+    ' Land Use and Soil Definition, Define Subareas and the reports load. Save APEX Project opens no form: it writes the project's .mxd.
     <Fact>
     Public Sub EveryItemOfThe001MenusOpensItsForm()
         Dim host As New Host(AppDomain.CurrentDomain.BaseDirectory)
@@ -193,6 +193,7 @@ Public Class MenuWalkTests
                                  End Function
                     Case "APEX.comMxdOpen"
                         Assert.False(items.First(Function(i) i.ProgId = "APEX.cmdSaReports1").IsEnabled(), "Subarea Analysis Reports is enabled before the overlay")
+                        Assert.False(items.First(Function(i) i.ProgId = "APEX.comApexSA").IsEnabled(), "Define Subareas is enabled before the overlay")
                         ' What the delineation (Slope raster) and the overlay (class count, slope classes, subarea choices)
                         ' leave in the project, as frmLULS writes them, so that the forms that read them load.
                         Exec(db, "UPDATE MasterProgress SET NumLuClasses = 3, DoneWSDDel = 1",
