@@ -262,7 +262,10 @@ Module mAGUtil
     End Function
 
     '------------------------------------------------------------------------------ features
-    ''' <summary>Adds a point feature with its X, Y and Type values.</summary>
+    ''' <summary>
+    ''' Adds a point feature with its Type, the point's own (projected) coordinates in XPR/YPR and the geographic values
+    ''' the caller gives (dblX longitude, dblY latitude) in LONG_/LAT, as for the points added on the map.
+    ''' </summary>
     Public Sub feat_AddPoint(ByVal pFC As IFeatureClass, ByVal pPoint As IPoint, ByVal dblX As Double, ByVal dblY As Double, ByVal strType As Object)
         Dim pFeat As IFeature = pFC.CreateFeature
         pFeat.Shape = pPoint
@@ -270,8 +273,12 @@ Module mAGUtil
         i = pFC.FindField("Type")
         If i >= 0 Then pFeat.Value(i) = strType
         i = pFC.FindField("XPR")
-        If i >= 0 Then pFeat.Value(i) = dblX
+        If i >= 0 Then pFeat.Value(i) = pPoint.X
         i = pFC.FindField("YPR")
+        If i >= 0 Then pFeat.Value(i) = pPoint.Y
+        i = pFC.FindField("LONG_")
+        If i >= 0 Then pFeat.Value(i) = dblX
+        i = pFC.FindField("LAT")
         If i >= 0 Then pFeat.Value(i) = dblY
         pFeat.Store()
         ' the point's id, as the editor gives it to the points it adds

@@ -268,8 +268,10 @@ Public Class DelineationTests
             Dim msgs As List(Of String) = s.Press("cmdOpenTable", Sub(f) Session.PickFile(f, table))
             Assert.Contains("Outlets added to current set.", msgs)
             Assert.Equal("Number of Outlets: 2", s.Ctl(Of Label)("lblOutlets").Text)
-            Dim p As DataRow = s.Rows("SELECT XPR, YPR, Shape FROM MonitoringPoint WHERE Type = 'O'")(0)
+            ' snapped to the stream; XPR/YPR the point as the table placed it, LAT/LONG_ the table's geographic values
+            Dim p As DataRow = s.Rows("SELECT XPR, YPR, LAT, LONG_, Shape FROM MonitoringPoint WHERE Type = 'O'")(0)
             Assert.Equal("POINT (500105 4000070)", CStr(p("Shape")))
+            Assert.Equal("500110 4000070 36.1 -93", String.Join(" ", p.ItemArray.Take(4).Select(Function(v) Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))))
             s.Press("cmdSelect")
             Using a As New ModalAnswerer()
                 s.ClickMap(500105, 4000015)
