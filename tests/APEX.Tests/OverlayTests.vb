@@ -309,6 +309,7 @@ Public Class OverlayTests
     Public Sub DefineSubareasDominantAndUserOptions()
         Using p As New OverlayProject()
             p.Overlay()
+            Assert.True(p.Command("APEX.comApexSA").Enabled, "Define Subareas is not enabled after the overlay")
             Dim msgs As List(Of String) = p.Click("APEX.comApexSA", Sub(f)
                                                                         OverlayProject.Ctl(Of RadioButton)(f, "optDom2").Checked = True
                                                                         OverlayProject.Ctl(Of Button)(f, "cmdOk").PerformClick()
