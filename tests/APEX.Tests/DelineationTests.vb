@@ -282,8 +282,10 @@ Public Class DelineationTests
             Dim msgs As List(Of String) = s.Press("cmdOpenTable", Sub(f) Session.PickFile(f, table))
             Assert.Contains("Outlets added to current set.", msgs)
             Assert.Equal("Number of Outlets: 2", s.Ctl(Of Label)("lblOutlets").Text)
-            Dim p As DataRow = s.Rows("SELECT XPR, YPR, Shape FROM MonitoringPoint WHERE Type = 'O'")(0)
+            ' snapped to the stream; XPR/YPR the point as the table placed it, LAT/LONG_ the table's geographic values
+            Dim p As DataRow = s.Rows("SELECT XPR, YPR, LAT, LONG_, Shape FROM MonitoringPoint WHERE Type = 'O'")(0)
             Assert.Equal("POINT (500105 4000070)", CStr(p("Shape")))
+            Assert.Equal("500110 4000070 36.1 -93", String.Join(" ", p.ItemArray.Take(4).Select(Function(v) Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))))
             s.Press("cmdSelect")
             Using a As New ModalAnswerer()
                 s.ClickMap(500105, 4000015)
@@ -510,22 +512,8 @@ Public Class DelineationTests
                                          End Sub)
                 CType(s.Host.FindCommand("APEX.comWdReports"), ESRI.ArcGIS.SystemUI.ICommand).OnClick()
             End Using
-            ' the viewer process showing the report (its command line names the viewer and the file)
-            Dim viewer As Integer = 0
-            Dim t As Date = Now
-            Do While viewer = 0 AndAlso (Now - t).TotalSeconds < 10
-                For Each d As String In Directory.GetDirectories("/proc")
-                    Dim cmdLine As String = ""
-                    Try
-                        cmdLine = File.ReadAllText(d & "/cmdline")
-                    Catch
-                    End Try
-                    If cmdLine.Contains("NotepadViewer.exe") AndAlso cmdLine.Contains(s.Folder) AndAlso cmdLine.Contains("TopoRep.txt") Then viewer = CInt(Path.GetFileName(d))
-                Next
-                If viewer = 0 Then Threading.Thread.Sleep(100)
-            Loop
-            Assert.True(viewer <> 0, "the text viewer was not started on TopoRep.txt")
-            Process.GetProcessById(viewer).Kill()
+            ' the viewer got the whole path of the report
+            Assert.Equal(report, ProjectSession.ViewerFile(s.Folder)?.Replace("\", "/"))
         End Using
     End Sub
 
