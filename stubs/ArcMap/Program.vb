@@ -8,6 +8,8 @@ Module Program
         host.Start()
         form.BuildMenus()
         If args.Length > 0 Then host.Application.OpenDocument(args(0))
+        ' An error that leaves a window's event is shown, as the host does, and the session goes on.
+        AddHandler System.Windows.Forms.Application.ThreadException, Sub(s, e) MessageBox.Show(e.Exception.ToString(), "ArcMap", MessageBoxButtons.OK, MessageBoxIcon.Error)
         System.Windows.Forms.Application.Run(form)
     End Sub
 End Module
