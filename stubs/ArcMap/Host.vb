@@ -1,6 +1,6 @@
 ' Stand-in for the host program (the map application): its logic without the window, so that a test can drive it.
 ' It loads the add-in assemblies beside it, finds their classes by ProgId (case-insensitive), starts their extension
-' and reads their toolbar and menus (IToolBarDef / IMenuDef, nested) into a tree of items.
+' and reads their toolbar and menus (IToolBarDef / IMenuDef, nested) into a tree of items, and its own Editor menu.
 Imports System.Reflection
 Imports ESRI.ArcGIS.esriSystem
 Imports ESRI.ArcGIS.Framework
@@ -63,12 +63,15 @@ Public Class Host
     ''' <summary>The extension and the toolbar the host starts and shows.</summary>
     Public Const ExtensionProgId As String = "APEX.Extension"
     Public Const ToolbarProgId As String = "APEX.Toolbar"
+    ''' <summary>The editor's command on the host's own Editor menu.</summary>
+    Public Const StopEditingProgId As String = "esriEditor.StopEditingCommand"
 
     Private ReadOnly m_app As MxApplication
     Private ReadOnly m_folder As String
     Private ReadOnly m_loaded As New List(Of String)
     Private ReadOnly m_errors As New List(Of String)
     Private m_toolbar As HostMenu
+    Private m_editorMenu As HostMenu
 
     ''' <param name="folder">Folder of the add-ins; the host program's own folder when not given.</param>
     Public Sub New(Optional ByVal folder As String = Nothing)
@@ -105,6 +108,8 @@ Public Class Host
         LoadAddIns()
         StartExtension()
         m_toolbar = ReadToolbar(ToolbarProgId)
+        m_editorMenu = New HostMenu With {.Caption = "Editor", .Name = "Editor"}
+        m_editorMenu.Items.Add(ReadItem(New ItemDef With {.ID = StopEditingProgId}, 1))
     End Sub
 
     Public Sub LoadAddIns()
@@ -148,6 +153,13 @@ Public Class Host
     Public ReadOnly Property Toolbar() As HostMenu
         Get
             Return m_toolbar
+        End Get
+    End Property
+
+    ''' <summary>The host's Editor menu (Stop Editing), read at Start.</summary>
+    Public ReadOnly Property EditorMenu() As HostMenu
+        Get
+            Return m_editorMenu
         End Get
     End Property
 

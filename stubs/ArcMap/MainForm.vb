@@ -1,6 +1,7 @@
 ' Stand-in for the host program (the map application): its window. A File menu (new, open, save the map document),
-' the add-ins' toolbar as a menu bar, the layer list (table of contents), a map panel that draws nothing but passes
-' its mouse events to the current tool, a status bar, and the Customize list of every command by category.
+' an Editor menu (the editor's Stop Editing), the add-ins' toolbar as a menu bar, the layer list (table of contents),
+' a map panel that draws nothing but passes its mouse events to the current tool, a status bar, and the Customize list
+' of every command by category.
 Imports ESRI.ArcGIS.Framework
 Imports ESRI.ArcGIS.SystemUI
 Imports ESRI.ArcGIS.Carto
@@ -60,7 +61,7 @@ Public Class MainForm
         AddHandler KeyUp, Sub(s, e) WithTool(Sub(t) t.OnKeyUp(e.KeyValue, ShiftOf(e.Modifiers)))
     End Sub
 
-    ''' <summary>Builds the File menu, the Customize entry and the toolbar's menus.</summary>
+    ''' <summary>Builds the File menu, the Editor menu, the Customize entry and the toolbar's menus.</summary>
     Public Sub BuildMenus()
         m_menu.Items.Clear()
         Dim file As New ToolStripMenuItem("File")
@@ -71,6 +72,7 @@ Public Class MainForm
         file.DropDownItems.Add(New ToolStripSeparator())
         file.DropDownItems.Add("Exit", Nothing, Sub() Close())
         m_menu.Items.Add(file)
+        m_menu.Items.Add(MakeItem(New HostMenuItem With {.SubMenu = m_host.EditorMenu}))
         Dim tools As New ToolStripMenuItem("Tools")
         tools.DropDownItems.Add("Customize...", Nothing, Sub() ShowCustomize())
         m_menu.Items.Add(tools)

@@ -12,7 +12,7 @@ Namespace Global.ESRI.ArcGIS.Editor
     ''' <summary>
     ''' The editor: an edit session on one workspace, the layer new features go to (the sketch layer) and the edit
     ''' events. Its tools are registered with the application as esriEditor.SketchTool, esriEditor.PointFeatureTool,
-    ''' esriEditor.EditTool and the delete command {FBF8C3FB-0480-11D2-8D21-080009EE4E51}.
+    ''' esriEditor.EditTool, the delete command {FBF8C3FB-0480-11D2-8D21-080009EE4E51} and esriEditor.StopEditingCommand.
     ''' </summary>
     Public Class Editor
         Implements IEditor, IEditSketch, IEditLayers, IEditEvents_Event, IExtension, ISnapEnvironment
@@ -79,6 +79,7 @@ Namespace Global.ESRI.ArcGIS.Editor
             mx.Catalog.Register("esriEditor.PointFeatureTool", New SketchTool(Me, "Point"))
             mx.Catalog.Register("esriEditor.EditTool", New EditTool(Me))
             mx.Catalog.Register("{FBF8C3FB-0480-11D2-8D21-080009EE4E51}", New DeleteCommand(Me))
+            mx.Catalog.Register("esriEditor.StopEditingCommand", New StopEditingCommand(Me))
         End Sub
 
         Public Sub Shutdown() Implements IExtension.Shutdown
@@ -330,6 +331,19 @@ Namespace Global.ESRI.ArcGIS.Editor
         End Sub
         Public Overrides Sub OnClick()
             m_editor.DeleteSelected()
+        End Sub
+    End Class
+
+    ''' <summary>Stop Editing (the host's Editor menu): asks whether to save the edits when there are any; Cancel goes on editing.</summary>
+    Public Class StopEditingCommand
+        Inherits EditorCommand
+        Public Sub New(ByVal editor As Editor)
+            MyBase.New(editor, "Stop Editing")
+        End Sub
+        Public Overrides Sub OnClick()
+            Dim answer As DialogResult = DialogResult.No
+            If m_editor.HasEdits Then answer = MessageBox.Show("Do you want to save your edits?", "Save", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
+            If answer <> DialogResult.Cancel Then m_editor.StopEditing(answer = DialogResult.Yes)
         End Sub
     End Class
 End Namespace

@@ -131,12 +131,13 @@ Public Class DelineationTests
             tool.OnMouseUp(1, shift, px, py)
         End Sub
 
-        ''' <summary>Stops the host editor's session, saving the edits (SWEditor acts on it); message boxes are answered.</summary>
+        ''' <summary>Clicks the host's Editor > Stop Editing and saves the edits (SWEditor acts on it); message boxes are answered Yes.</summary>
         Public Sub StopEditing()
-            Dim uid As New ESRI.ArcGIS.esriSystem.UID
-            uid.Value = "esriEditor.Editor"
+            Dim item As HostMenuItem = Host.EditorMenu.Items.First(Function(i) i.Caption = "Stop Editing")
+            Assert.True(item.IsEnabled(), "Stop Editing is not enabled")
             Using a As New ModalAnswerer()
-                CType(Host.Application.FindExtensionByCLSID(uid), ESRI.ArcGIS.Editor.IEditor).StopEditing(True)
+                a.MessageAnswer = DialogResult.Yes
+                item.Item.Execute()
             End Using
         End Sub
 
