@@ -446,7 +446,8 @@ Public Class frmRunApex
                 PrintLine(1, PrintTxt)
 
                 NumRows = 0
-                ' If there are no time series rows in the period, sRowTs(0) throws.
+                ' A point source with no time series rows in the period keeps the header alone.
+                If sRowTs.Length = 0 Then FileClose(1) : Continue For
                 theDate = CType(sRowTs(0)("TSDateTime"), DateTime)
                 ' The day of year is right-aligned in 4 characters and the four-digit year in 5.
                 PrintTxt = StringRight(Format(theDate.DayOfYear, "##0"), 4) + _

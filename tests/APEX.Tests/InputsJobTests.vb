@@ -43,10 +43,12 @@ Public Class InputsJobTests
     End Sub
 
     ' Jobs 21-23: the files of the reference databases are written, the model runs on the written inputs (with the
-    ' point-source loadings imported before), and its output is imported and saved as a named scenario.
+    ' point-source loadings imported before, and a second point source that has none), and its output is imported and
+    ' saved as a named scenario.
     <Fact>
     Public Sub WriteFilesRunAndSaveOutput()
         Using p As New InputsProject()
+            p.Exec("INSERT INTO MonitoringPoint VALUES (3, NULL, 0, 0, 31.2, -97.2, 210.0, 'Plant 3', 'P', 3, 400003)", "INSERT INTO pp VALUES (2, 3, 0)")
             p.Weather()
             p.WriteDefaults()
             Assert.False(p.Command("APEX_Inputs.cmdApexOutput").Enabled)
@@ -62,8 +64,9 @@ Public Class InputsJobTests
             Assert.StartsWith("XXXXXXXXXX", run(2))
             Assert.True(File.Exists(Path.Combine(p.TxtInOut, "SITE2.SAO")))
             ' The point source of subarea 1 (IPTS 1): its loadings of the simulated years, one line of the 18 values
-            ' per day (day of year, year), with its pesticide.
-            Assert.Equal(New String() {"    1 1p.PSO"}, p.Lines("PSOCOM.DAT"))
+            ' per day (day of year, year), with its pesticide; that of subarea 3 has no loadings, so no day.
+            Assert.Equal(New String() {"    1 1p.PSO", "    3 3p.PSO"}, p.Lines("PSOCOM.DAT"))
+            Assert.Equal(6, p.Lines("3p.PSO").Length)
             Dim pso() As String = p.Lines("1p.PSO")
             Assert.Equal(8, pso.Length)
             Assert.StartsWith(" DAY YEAR        FLOCNST", pso(5))
