@@ -1,10 +1,11 @@
 ' Stand-in for the host's object library (ArcObjects), namespace Geodatabase: where the rows of a table live.
 ' It is not the host's library: a plain replacement written from the add-in's calls.
 ' - SqliteStore: a table of a personal geodatabase (.mdb = SQLite file, Mono.Data.Sqlite). Columns are plain SQLite
-'   types (INTEGER, REAL, TEXT); a feature class has OBJECTID INTEGER PRIMARY KEY and a TEXT column Shape holding the
+'   types (INTEGER, DOUBLE, TEXT); a feature class has OBJECTID INTEGER PRIMARY KEY and a TEXT column Shape holding the
 '   geometry as text (POINT (x y), MULTIPOINT (...), MULTILINESTRING ((...)), POLYGON ((ring), (ring))). The table
 '   GDB_GeomColumns (TableName, FieldName, ShapeType, SRText) names the feature classes and their shape type and
-'   spatial reference text. Tables without an INTEGER PRIMARY KEY use SQLite's rowid as object id.
+'   spatial reference text. Tables without an INTEGER PRIMARY KEY use SQLite's rowid as object id. Doubles are declared
+'   DOUBLE, not REAL, which Mono.Data.Sqlite reads back in single precision.
 ' - FileStore: a table or shapefile of a folder workspace, a text file of this stand-in's own form (see FileStore).
 ' - MemoryStore: rows in memory (attribute tables of rasters, joins, results).
 ' Every row handed out is an array of the field values plus one last slot: the row's key (rowid / position id).
@@ -109,7 +110,7 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
         Friend Function DeclOfType(ByVal t As esriFieldType) As String
             Select Case t
                 Case esriFieldType.esriFieldTypeSmallInteger, esriFieldType.esriFieldTypeInteger, esriFieldType.esriFieldTypeOID : Return "INTEGER"
-                Case esriFieldType.esriFieldTypeSingle, esriFieldType.esriFieldTypeDouble : Return "REAL"
+                Case esriFieldType.esriFieldTypeSingle, esriFieldType.esriFieldTypeDouble : Return "DOUBLE"
                 Case esriFieldType.esriFieldTypeBlob : Return "BLOB"
                 Case esriFieldType.esriFieldTypeDate : Return "DATETIME"
                 Case Else : Return "TEXT"
