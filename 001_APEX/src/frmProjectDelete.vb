@@ -287,7 +287,7 @@ ERRORHANDLER:
             End If
         End If
         MsgBox("Project Deleted!", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "ArcAPEX")
-        Me.Hide()
+        Me.Close()
         Exit Sub
 L0:
         MsgBox("You do not have proper permissions to delete this APEX project.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "ArcAPEX")
@@ -295,14 +295,12 @@ L0:
     End Sub
 
     ''' <summary>
-    ''' The close is cancelled and the form hidden, so the default instance survives for reuse.
+    ''' The form closes; the help window opened from it is closed with it.
     ''' </summary>
     Private Sub frmProjectDelete_Closing(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         Dim Cancel As Short = eventArgs.Cancel
 
         On Error GoTo ERRORHANDLER
-        Me.Hide()
-        Cancel = True
 
         ' noclose is cleared first so the help window accepts the Close call.
         If Not helpwin Is Nothing Then

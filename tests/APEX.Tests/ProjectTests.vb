@@ -127,19 +127,27 @@ Public Class ProjectTests
         End Using
     End Sub
 
-    ''' <summary>Delete APEX Project on the picked folder and project database; returns the texts of the message boxes.</summary>
+    ''' <summary>
+    ''' Delete APEX Project from the host's window on the picked folder and project database, OK, and Cancel when the form
+    ''' stays open; returns the texts of the message boxes. The host's window answers again afterwards.
+    ''' </summary>
     Private Shared Function DeleteProject(ByVal s As ProjectSession, ByVal dir As String, ByVal db As String) As List(Of String)
-        Return s.Click("APEX.comProjectDelete", Sub(f)
-                                                    Select Case f.Name
-                                                        Case "frmProjectDelete"
-                                                            ProjectSession.Ctl(Of Button)(f, "cmdBrowsePrjDir").PerformClick()
-                                                            ProjectSession.Ctl(Of Button)(f, "cmdBrowseOutGDB").PerformClick()
-                                                            ProjectSession.Ctl(Of Button)(f, "cmdOk").PerformClick()
-                                                            If f.Visible Then f.Close()
-                                                        Case Else
-                                                            If f.Text = "Browse For Folder" Then ProjectSession.PickFolder(f, dir) Else ProjectSession.PickFile(f, db)
-                                                    End Select
-                                                End Sub)
+        Using w As New MainForm(s.Host)
+            w.Show()
+            Dim messages As List(Of String) = s.Click("APEX.comProjectDelete", Sub(f)
+                                                                                   Select Case f.Name
+                                                                                       Case "frmProjectDelete"
+                                                                                           ProjectSession.Ctl(Of Button)(f, "cmdBrowsePrjDir").PerformClick()
+                                                                                           ProjectSession.Ctl(Of Button)(f, "cmdBrowseOutGDB").PerformClick()
+                                                                                           ProjectSession.Ctl(Of Button)(f, "cmdOk").PerformClick()
+                                                                                           If f.Visible Then ProjectSession.Ctl(Of Button)(f, "cmdCancel").PerformClick()
+                                                                                       Case Else
+                                                                                           If f.Text = "Browse For Folder" Then ProjectSession.PickFolder(f, dir) Else ProjectSession.PickFile(f, db)
+                                                                                   End Select
+                                                                               End Sub)
+            Assert.True(w.Enabled, "The host's window stays disabled.")
+            Return messages
+        End Using
     End Function
 
     ' Job 6: with no current project (no key: a user who never opened one), the project's databases, map document
