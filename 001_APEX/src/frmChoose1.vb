@@ -12,7 +12,7 @@ ErrHand:
     Private Sub cmdCancel2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCancel2.Click
         On Error GoTo ErrHand
         cmbLCDBF.Items.Clear()
-        Me.Hide()
+        Me.Close()
         Exit Sub
 ErrHand:
         MsgBox(Err.Description)

@@ -8,7 +8,7 @@ Public Class frmChoose1_a
 
     Private Sub cmdCancel3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCancel3.Click
         On Error GoTo ErrHand
-        Me.Hide()
+        Me.Close()
         Exit Sub
 ErrHand:
         MsgBox(Err.Description)

@@ -9,7 +9,7 @@ Imports System.Data.OleDb
 Public Class frmChoose3
 
     Private Sub cmdCancel3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCancel3.Click
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub cmdOK3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdOK3.Click
