@@ -114,7 +114,8 @@ Partial Public Class SWEditor
 
     ''' <summary>
     ''' Handlers are removed from m_editEvents before it is cleared, so this must run while
-    ''' m_editEvents is still set.
+    ''' m_editEvents is still set. EditTool_OnStopEditing calls it last: the session is over and
+    ''' the forms let go of this sink there, so it no longer handles the next sessions' edits.
     ''' </summary>
     Private Sub Class_Terminate_Renamed()
         m_pEditLayers = Nothing
@@ -589,6 +590,7 @@ JmpOutIdx:
             DeactivateTool()
             frmMask.DefInstance.Editor = Nothing
             Call frmMask.DefInstance.Show()
+            Class_Terminate_Renamed()
             Exit Sub
         End If
         ' On save, edits are committed first, so the reservoir pruning below sees the new rows.
@@ -672,6 +674,7 @@ JmpOutIdx:
         End If
 
         pPnts = Nothing
+        Class_Terminate_Renamed()
 
     End Sub
     Private Sub DeactivateTool()

@@ -235,7 +235,10 @@ Public Class DelineationTests
         End Using
     End Sub
 
-    ''' <summary>An outlet added with the editor in the middle of the valley: two subbasins, the upper one draining into the lower.</summary>
+    ''' <summary>
+    ''' An outlet added with the editor in the middle of the valley: two subbasins, the upper one draining into the lower; a
+    ''' reservoir added after it in the upper one is kept (the outlet's SWEditor no longer handles the later edits).
+    ''' </summary>
     <Fact>
     Public Sub AddedOutletSplitsTheWatershed()
         Using s As New Session()
@@ -259,13 +262,20 @@ Public Class DelineationTests
             End Using
             s.Press("cmdDelineateWatershed")
             Assert.Equal("Number of Sub-areas: 2", s.Ctl(Of Label)("lblSubs").Text)
+            s.Press("cmdResvAdd")
+            Using a As New ModalAnswerer()
+                s.ClickMap(500105, 4000105)
+                Assert.Empty(a.Messages)
+            End Using
+            s.StopEditing()
+            Assert.True(s.Main.Visible)
             Assert.Contains("Subbasin parameters calculated.", s.Press("cmdCalSubbainParam"))
             Dim r() As DataRow = s.Rows("SELECT Subbasin, SubbasinR FROM Reach ORDER BY SubbasinR")
             Assert.Equal(2, r.Length)
             Assert.Equal(0L, CLng(r(0)("SubbasinR")))
             Assert.Equal(CLng(r(0)("Subbasin")), CLng(r(1)("SubbasinR")))
             Assert.Equal(2, s.Rows("SELECT * FROM Watershed").Length)
-            Assert.Equal(New String() {"L", "T"}, s.Rows("SELECT Type FROM MonitoringPoint ORDER BY Type").Select(Function(x) CStr(x("Type"))).ToArray())
+            Assert.Equal(New String() {"L", "R", "T"}, s.Rows("SELECT Type FROM MonitoringPoint ORDER BY Type").Select(Function(x) CStr(x("Type"))).ToArray())
         End Using
     End Sub
 
