@@ -103,8 +103,8 @@ Partial Friend Class frmMain
         If (pTblX <> -1 And pTblY <> -1) Then
             bXY = True
         ElseIf (pTblLat <> -1 And pTblLong <> -1) Then
-            pTblX = pTblLat
-            pTblY = pTblLong
+            pTblX = pTblLong
+            pTblY = pTblLat
             bXY = False
         Else
             MsgBox("The import table does not have valid fields.", MsgBoxStyle.Exclamation, "ArcAPEX")
@@ -149,6 +149,7 @@ Partial Friend Class frmMain
                 dblPY = dblY
                 pPntGeom.X = dblPX
                 pPntGeom.Y = dblPY
+                pPntGeom.SpatialReference = m_pGCS
                 pPntGeom.Project(pProjCord)
                 dblX = pPntGeom.X
                 dblY = pPntGeom.Y

@@ -121,8 +121,8 @@ Partial Friend Class frmMainSwatApex
             contxpys = True
         ElseIf Not (n_Lat = -1) And Not (n_long = -1) Then 'try lat/long
             'lat / lon
-            n = n_Lat
-            n_Ypr = n_long
+            n = n_long
+            n_Ypr = n_Lat
             contxpys = False
         Else
             MsgBox("The import table does not have valid fields.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "ArcAPEX")
@@ -164,6 +164,7 @@ Partial Friend Class frmMainSwatApex
                 dblmy = dbly
                 pPt.X = dblmx
                 pPt.Y = dblmy
+                pPt.SpatialReference = m_pGCS
                 pPt.Project(pPCS)
                 dblx = pPt.X
                 dbly = pPt.Y

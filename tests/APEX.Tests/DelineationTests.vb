@@ -279,24 +279,33 @@ Public Class DelineationTests
         End Using
     End Sub
 
-    ''' <summary>An outlet from a table (Type O, projected Xpr/Ypr) in the middle of the valley, snapped to the stream: two subbasins.</summary>
-    <Fact>
-    Public Sub OutletFromTableSplitsTheWatershed()
+    ''' <summary>
+    ''' An outlet from a table (Type O) in the middle of the valley, snapped to the stream: two subbasins. The table places it
+    ''' projected (Xpr/Ypr) or by Lat/Long alone: 36.14535 N 92.99878 W is (500109.75, 4000070.09) in the zone (Transverse
+    ''' Mercator on GRS 1980, by hand); the snap keeps the northing.
+    ''' </summary>
+    <Theory>
+    <InlineData("Xpr:3:0" & vbTab & "Ypr:3:0" & vbTab, "500110" & vbTab & "4000070" & vbTab, "POINT (500105 4000070)")>
+    <InlineData("", "", "POINT (500105 4000070.089")>
+    Public Sub OutletFromTableSplitsTheWatershed(ByVal xyFields As String, ByVal xy As String, ByVal shape As String)
         Using s As New Session()
             s.OpenDem(s.MakeDem("dem", Utm))
             s.Press("cmdFlowDirAndAcc")
             s.Ctl(Of TextBox)("txtThresholdArea").Text = "0.45"
             s.Press("cmdStream")
             Dim table As String = Path.Combine(s.Folder, "outlets.dbf")
-            File.WriteAllLines(table, New String() {"#STANDIN-TABLE", "#SHAPE 0", "#FIELDS OID:6:0" & vbTab & "Type:4:1" & vbTab & "Xpr:3:0" & vbTab & "Ypr:3:0" & vbTab & "Lat:3:0" & vbTab & "Long:3:0",
-                                                    "0" & vbTab & "O" & vbTab & "500110" & vbTab & "4000070" & vbTab & "36.1" & vbTab & "-93.0"})
+            File.WriteAllLines(table, New String() {"#STANDIN-TABLE", "#SHAPE 0", "#FIELDS OID:6:0" & vbTab & "Type:4:1" & vbTab & xyFields & "Lat:3:0" & vbTab & "Long:3:0",
+                                                    "0" & vbTab & "O" & vbTab & xy & "36.14535" & vbTab & "-92.99878"})
             Dim msgs As List(Of String) = s.Press("cmdOpenTable", Sub(f) Session.PickFile(f, table))
             Assert.Contains("Outlets added to current set.", msgs)
             Assert.Equal("Number of Outlets: 2", s.Ctl(Of Label)("lblOutlets").Text)
             ' snapped to the stream; XPR/YPR the point as the table placed it, LAT/LONG_ the table's geographic values
             Dim p As DataRow = s.Rows("SELECT XPR, YPR, LAT, LONG_, Shape FROM MonitoringPoint WHERE Type = 'O'")(0)
-            Assert.Equal("POINT (500105 4000070)", CStr(p("Shape")))
-            Assert.Equal("500110 4000070 36.1 -93", String.Join(" ", p.ItemArray.Take(4).Select(Function(v) Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))))
+            Assert.StartsWith(shape, CStr(p("Shape")))
+            ' REAL columns come back as Single (Mono.Data.Sqlite): XPR/YPR to the metre
+            Assert.Equal(500110, CDbl(p("XPR")), 0)
+            Assert.Equal(4000070, CDbl(p("YPR")), 0)
+            Assert.Equal("36.14535 -92.99878", String.Join(" ", p.ItemArray.Skip(2).Take(2).Select(Function(v) Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))))
             s.Press("cmdSelect")
             Using a As New ModalAnswerer()
                 s.ClickMap(500105, 4000015)
