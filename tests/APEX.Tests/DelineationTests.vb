@@ -235,7 +235,10 @@ Public Class DelineationTests
         End Using
     End Sub
 
-    ''' <summary>An outlet added with the editor in the middle of the valley: two subbasins, the upper one draining into the lower.</summary>
+    ''' <summary>
+    ''' An outlet added with the editor in the middle of the valley: two subbasins, the upper one draining into the lower; a
+    ''' reservoir added after it in the upper one is kept (the outlet's SWEditor no longer handles the later edits).
+    ''' </summary>
     <Fact>
     Public Sub AddedOutletSplitsTheWatershed()
         Using s As New Session()
@@ -259,34 +262,50 @@ Public Class DelineationTests
             End Using
             s.Press("cmdDelineateWatershed")
             Assert.Equal("Number of Sub-areas: 2", s.Ctl(Of Label)("lblSubs").Text)
+            s.Press("cmdResvAdd")
+            Using a As New ModalAnswerer()
+                s.ClickMap(500105, 4000105)
+                Assert.Empty(a.Messages)
+            End Using
+            s.StopEditing()
+            Assert.True(s.Main.Visible)
             Assert.Contains("Subbasin parameters calculated.", s.Press("cmdCalSubbainParam"))
             Dim r() As DataRow = s.Rows("SELECT Subbasin, SubbasinR FROM Reach ORDER BY SubbasinR")
             Assert.Equal(2, r.Length)
             Assert.Equal(0L, CLng(r(0)("SubbasinR")))
             Assert.Equal(CLng(r(0)("Subbasin")), CLng(r(1)("SubbasinR")))
             Assert.Equal(2, s.Rows("SELECT * FROM Watershed").Length)
-            Assert.Equal(New String() {"L", "T"}, s.Rows("SELECT Type FROM MonitoringPoint ORDER BY Type").Select(Function(x) CStr(x("Type"))).ToArray())
+            Assert.Equal(New String() {"L", "R", "T"}, s.Rows("SELECT Type FROM MonitoringPoint ORDER BY Type").Select(Function(x) CStr(x("Type"))).ToArray())
         End Using
     End Sub
 
-    ''' <summary>An outlet from a table (Type O, projected Xpr/Ypr) in the middle of the valley, snapped to the stream: two subbasins.</summary>
-    <Fact>
-    Public Sub OutletFromTableSplitsTheWatershed()
+    ''' <summary>
+    ''' An outlet from a table (Type O) in the middle of the valley, snapped to the stream: two subbasins. The table places it
+    ''' projected (Xpr/Ypr) or by Lat/Long alone: 36.14535 N 92.99878 W is (500109.75, 4000070.09) in the zone (Transverse
+    ''' Mercator on GRS 1980, by hand); the snap keeps the northing.
+    ''' </summary>
+    <Theory>
+    <InlineData("Xpr:3:0" & vbTab & "Ypr:3:0" & vbTab, "500110" & vbTab & "4000070" & vbTab, "POINT (500105 4000070)")>
+    <InlineData("", "", "POINT (500105 4000070.089")>
+    Public Sub OutletFromTableSplitsTheWatershed(ByVal xyFields As String, ByVal xy As String, ByVal shape As String)
         Using s As New Session()
             s.OpenDem(s.MakeDem("dem", Utm))
             s.Press("cmdFlowDirAndAcc")
             s.Ctl(Of TextBox)("txtThresholdArea").Text = "0.45"
             s.Press("cmdStream")
             Dim table As String = Path.Combine(s.Folder, "outlets.dbf")
-            File.WriteAllLines(table, New String() {"#STANDIN-TABLE", "#SHAPE 0", "#FIELDS OID:6:0" & vbTab & "Type:4:1" & vbTab & "Xpr:3:0" & vbTab & "Ypr:3:0" & vbTab & "Lat:3:0" & vbTab & "Long:3:0",
-                                                    "0" & vbTab & "O" & vbTab & "500110" & vbTab & "4000070" & vbTab & "36.1" & vbTab & "-93.0"})
+            File.WriteAllLines(table, New String() {"#STANDIN-TABLE", "#SHAPE 0", "#FIELDS OID:6:0" & vbTab & "Type:4:1" & vbTab & xyFields & "Lat:3:0" & vbTab & "Long:3:0",
+                                                    "0" & vbTab & "O" & vbTab & xy & "36.14535" & vbTab & "-92.99878"})
             Dim msgs As List(Of String) = s.Press("cmdOpenTable", Sub(f) Session.PickFile(f, table))
             Assert.Contains("Outlets added to current set.", msgs)
             Assert.Equal("Number of Outlets: 2", s.Ctl(Of Label)("lblOutlets").Text)
             ' snapped to the stream; XPR/YPR the point as the table placed it, LAT/LONG_ the table's geographic values
             Dim p As DataRow = s.Rows("SELECT XPR, YPR, LAT, LONG_, Shape FROM MonitoringPoint WHERE Type = 'O'")(0)
-            Assert.Equal("POINT (500105 4000070)", CStr(p("Shape")))
-            Assert.Equal("500110 4000070 36.1 -93", String.Join(" ", p.ItemArray.Take(4).Select(Function(v) Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))))
+            Assert.StartsWith(shape, CStr(p("Shape")))
+            ' REAL columns come back as Single (Mono.Data.Sqlite): XPR/YPR to the metre
+            Assert.Equal(500110, CDbl(p("XPR")), 0)
+            Assert.Equal(4000070, CDbl(p("YPR")), 0)
+            Assert.Equal("36.14535 -92.99878", String.Join(" ", p.ItemArray.Skip(2).Take(2).Select(Function(v) Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))))
             s.Press("cmdSelect")
             Using a As New ModalAnswerer()
                 s.ClickMap(500105, 4000015)
