@@ -30,17 +30,13 @@ ErrHand:
                     ' name also holds ">", the last one wins.
                     If Mid(sTemp, k, 1) = ">" Then
                         sValue = Strings.Right(sTemp, j - k)
-                        ' The code goes to whichever of the two forms exists and is enabled, and
-                        ' both can receive it.
+                        ' The code goes to whichever of the two forms exists, and both can
+                        ' receive it.
                         If Not (frmLuSoils Is Nothing) Then
-                            If frmLuSoils.Enabled Then
-                                frmLuSoils.FlexGridLU.set_TextMatrix(iCellRow, iCellCol, sValue)
-                            End If
+                            frmLuSoils.FlexGridLU.set_TextMatrix(iCellRow, iCellCol, sValue)
                         End If
                         If Not (frmApexDefForm Is Nothing) Then
-                            If frmApexDefForm.Enabled Then
-                                frmApexDefForm.txtLu.Text = sValue
-                            End If
+                            frmApexDefForm.txtLu.Text = sValue
                         End If
                     End If
                 Next k

@@ -65,7 +65,7 @@ Partial Public Class DelineationTests
     End Sub
 
     ''' <summary>Raises a mouse event of a control (OnMouseDown, OnMouseDoubleClick) at a pixel, as a left press there does.</summary>
-    Private Shared Sub Mouse(ByVal c As Control, ByVal onEvent As String, ByVal p As Drawing.Point)
+    Friend Shared Sub Mouse(ByVal c As Control, ByVal onEvent As String, ByVal p As Drawing.Point)
         GetType(Control).GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0)})
     End Sub
 

@@ -18,6 +18,8 @@ Public NotInheritable Class OverlayProject
     Public ReadOnly Host As Host
     Public ReadOnly Folder As String
     Public ReadOnly Db As String
+    ''' <summary>What the pickers are answered with, in turn (see Pick).</summary>
+    Public ReadOnly Picks As New Queue(Of String)
 
     Public Sub New()
         Host = New Host(AppDomain.CurrentDomain.BaseDirectory)
@@ -165,16 +167,48 @@ Public NotInheritable Class OverlayProject
         Return CType(Host.FindCommand(progId), ESRI.ArcGIS.SystemUI.ICommand)
     End Function
 
-    ''' <summary>Clicks a command (see ModalAnswerer.Click).</summary>
+    ''' <summary>Clicks a command (see ModalAnswerer.Click); the pickers it opens are answered from Picks (see Pick).</summary>
     Public Function Click(ByVal progId As String, ByVal dialog As Action(Of Form), Optional ByVal answer As Func(Of String, DialogResult) = Nothing) As List(Of String)
-        Return ModalAnswerer.Click(Command(progId), dialog, answer)
+        Return ModalAnswerer.Click(Command(progId), Sub(f) If Not Pick(f) Then dialog(f), answer)
     End Function
 
     ''' <summary>
-    ''' The grids on the map as frmChoose0 leaves them (joined to their tables), then the land use step: by VALUE,
+    ''' Answers a picker as a person does, with the next of Picks: the land cover database crop (frmChoose1), then a land
+    ''' cover by its code (frmChoose1_a) or a soil name (frmChoose3) of the list (else Cancel). False for another form.
+    ''' </summary>
+    Private Function Pick(ByVal f As Form) As Boolean
+        Select Case f.Name
+            Case "frmChoose1"
+                Ctl(Of ComboBox)(f, "cmbLCDBF").SelectedItem = "crop"
+                Ctl(Of Button)(f, "cmdOK2").PerformClick()
+            Case "frmChoose1_a", "frmChoose3"
+                Dim lst As ListBox = Ctl(Of ListBox)(f, "lstItems")
+                Dim item As String = Picks.Dequeue()
+                lst.SelectedItem = lst.Items.Cast(Of Object)().FirstOrDefault(Function(o) CStr(o) = item OrElse CStr(o).EndsWith(">" & item))
+                ' Not in the list: nothing to pick, Cancel.
+                Ctl(Of Button)(f, If(lst.SelectedItem Is Nothing, "cmdCancel3", "cmdOK3")).PerformClick()
+            Case Else
+                Return False
+        End Select
+        Return True
+    End Function
+
+    ''' <summary>Double-clicks a cell of a grid of the program (a FlexGrid) as a person does: the pointer on it, a press, a double click.</summary>
+    Public Shared Sub DoubleClickCell(ByVal flexGrid As Control, ByVal row As Integer, ByVal col As Integer)
+        Dim grid As DataGridView = flexGrid.Controls.OfType(Of DataGridView)().First()
+        Dim r As Drawing.Rectangle = grid.GetCellDisplayRectangle(col, row, False)
+        Dim p As New Drawing.Point(r.X + r.Width \ 2, r.Y + r.Height \ 2)
+        Cursor.Position = grid.PointToScreen(p)
+        DelineationTests.Mouse(grid, "OnMouseDown", p)
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' The grids on the map as frmChoose0 leaves them (joined to their tables), then the land use step: by VALUE, the
+    ''' land cover of each value picked in the grid's own picker (21 CORN, 22 PAST), or with <paramref name="lookUp"/>
     ''' looked up in the USGS table (frmChoose2), reclassified. Returns the look-up form when it stays open.
     ''' </summary>
-    Public Function LandUse(ByVal f As Form) As Form
+    Public Function LandUse(ByVal f As Form, Optional ByVal lookUp As Boolean = False) As Form
         AddJoinedLayer("LandUse1", "LUArea1.dbf")
         AddJoinedLayer("LandSoils1", "SoilsArea1.dbf")
         SetGlobal("sTableLUJoinName", "LUArea1.dbf")
@@ -187,24 +221,32 @@ Public NotInheritable Class OverlayProject
         Ctl(Of ComboBox)(f, "cmbGFields").Items.Add("VALUE")
         Ctl(Of ComboBox)(f, "cmbGFields").SelectedItem = "VALUE"
         Ctl(Of Button)(f, "cmdOK5").PerformClick()
-        Ctl(Of Button)(f, "cmdLookUpLU").PerformClick()
-        Dim lookUp As Form = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "frmChoose2")
-        Ctl(Of RadioButton)(lookUp, "optUSGS").Checked = True
-        Ctl(Of Button)(lookUp, "cmdOK4").PerformClick()
+        If lookUp Then
+            Ctl(Of Button)(f, "cmdLookUpLU").PerformClick()
+            Dim table As Form = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "frmChoose2")
+            Ctl(Of RadioButton)(table, "optUSGS").Checked = True
+            Ctl(Of Button)(table, "cmdOK4").PerformClick()
+        Else
+            Picks.Enqueue("CORN")
+            DoubleClickCell(Ctl(Of Control)(f, "FlexGridLU"), 1, 2)
+            Picks.Enqueue("PAST")
+            DoubleClickCell(Ctl(Of Control)(f, "FlexGridLU"), 2, 2)
+        End If
         Ctl(Of Button)(f, "cmdReclassify").PerformClick()
         Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Name = "frmChoose2")
     End Function
 
-    ''' <summary>The soil step: by VALUE, option Name, the names USERLOAM and USERCLAY typed in, reclassified.</summary>
+    ''' <summary>The soil step: by VALUE, option Name, the names USERLOAM and USERCLAY picked in the grid's own picker, reclassified.</summary>
     Public Sub Soils(ByVal f As Form)
         Ctl(Of TabControl)(f, "SSTabl1").SelectedTab = Ctl(Of TabPage)(f, "TabSoilData")
         Ctl(Of ComboBox)(f, "cmbGFields2").Items.Add("VALUE")
         Ctl(Of ComboBox)(f, "cmbGFields2").SelectedItem = "VALUE"
         Ctl(Of Button)(f, "cmdOK6").PerformClick()
         Ctl(Of RadioButton)(f, "optName").PerformClick()
-        Dim grid As Object = Ctl(Of Control)(f, "FlexGridSoils")
-        grid.set_TextMatrix(1, 2, "USERLOAM")
-        grid.set_TextMatrix(2, 2, "USERCLAY")
+        Picks.Enqueue("USERLOAM")
+        DoubleClickCell(Ctl(Of Control)(f, "FlexGridSoils"), 1, 2)
+        Picks.Enqueue("USERCLAY")
+        DoubleClickCell(Ctl(Of Control)(f, "FlexGridSoils"), 2, 2)
         Ctl(Of Button)(f, "cmdReclassify2").PerformClick()
     End Sub
 
@@ -338,7 +380,7 @@ Public Class OverlayTests
             p.ClassGrid("LandUse1", "LUArea1.dbf", New String() {"ObjectID", "Areaper", "LUSwat"}, "21 21 21 21", "21 21 21 21", "99 99 99 99", "22 22 22 22")
             Dim stillOpen As Form = Nothing
             Dim msgs As List(Of String) = p.Click("APEX.comApexLuSoils", Sub(f)
-                                                                               stillOpen = p.LandUse(f)
+                                                                               stillOpen = p.LandUse(f, True)
                                                                                If stillOpen IsNot Nothing Then stillOpen.Close()
                                                                            End Sub)
             ' The look-up finds no crop for 99: it says so and stays open; Reclassify finds the class undefined.
