@@ -84,7 +84,10 @@ Module LULSfunctions
         pDispRC.DisplayRelationshipClass(pRelClass, esriJoinType.esriLeftOuterJoin)
     End Sub
 
-    ''' <summary>The fields (IField) of the first table that every table of the array holds.</summary>
+    ''' <summary>
+    ''' The fields (IField) of the first table that every table of the array holds; Counter is set to
+    ''' their number (the callers go on to the field picker frmChoose0_a_1 only when it is above 0).
+    ''' </summary>
     Public Function CheckAndAddFieldsToArray(ByVal pTables As IArray) As IArray
         Dim pResult As IArray = New ESRI.ArcGIS.esriSystem.Array
         If pTables Is Nothing Then Return pResult
@@ -101,6 +104,7 @@ Module LULSfunctions
                 If bAll Then pResult.Add(pField)
             End If
         Next
+        Counter = pResult.Count
         Return pResult
     End Function
 

@@ -174,7 +174,8 @@ Public NotInheritable Class OverlayProject
 
     ''' <summary>
     ''' Answers a picker as a person does, with the next of Picks: the land cover database crop (frmChoose1), then a land
-    ''' cover by its code (frmChoose1_a) or a soil name (frmChoose3) of the list (else Cancel). False for another form.
+    ''' cover by its code (frmChoose1_a) or a soil name (frmChoose3) of the list (else Cancel), a polygon layer of the map
+    ''' (frmChoose0_a) and its field (frmChoose0_a_1). False for another form.
     ''' </summary>
     Private Function Pick(ByVal f As Form) As Boolean
         Select Case f.Name
@@ -187,6 +188,14 @@ Public NotInheritable Class OverlayProject
                 lst.SelectedItem = lst.Items.Cast(Of Object)().FirstOrDefault(Function(o) CStr(o) = item OrElse CStr(o).EndsWith(">" & item))
                 ' Not in the list: nothing to pick, Cancel.
                 Ctl(Of Button)(f, If(lst.SelectedItem Is Nothing, "cmdCancel3", "cmdOK3")).PerformClick()
+            Case "frmChoose0_a"
+                Dim lst As ListBox = Ctl(Of ListBox)(f, "ListBox2")
+                Ctl(Of RadioButton)(f, "optShp0").PerformClick()
+                lst.SetSelected(lst.Items.IndexOf(Picks.Dequeue()), True)
+                Ctl(Of Button)(f, "cmdOpen3").PerformClick()
+            Case "frmChoose0_a_1"
+                Ctl(Of ComboBox)(f, "cmbFields").SelectedItem = Picks.Dequeue()
+                Ctl(Of Button)(f, "cmdOK").PerformClick()
             Case Else
                 Return False
         End Select
@@ -419,22 +428,41 @@ Public Class OverlayTests
     End Sub
 
     <Fact>
-    Public Sub LandUseGridFromDiskIsClippedToTheWatershedAndTabulated()
+    Public Sub LandUseGridFromDiskAndShapefileFromTheMapAreClippedToTheWatershedAndTabulated()
         Using p As New OverlayProject()
             p.AddWatershedPolygons()
+            ' A land use shapefile on the map (as Add Data puts it there): LU_CODE 22 below y = 100, 21 above.
+            Directory.CreateDirectory(p.Folder.Replace("\", "/") & "/shp")
+            File.WriteAllText(p.Folder.Replace("\", "/") & "/shp/landuse.shp", String.Join(vbLf, "#STANDIN-TABLE", "#SHAPE 4", "#SR ", "#FIELDS FID:6:0" & vbTab & "Shape:7:0" & vbTab & "LU_CODE:1:0",
+                                                                                "0" & vbTab & "POLYGON ((0 100, 0 400, 400 400, 400 100, 0 100))" & vbTab & "21", "1" & vbTab & "POLYGON ((0 0, 0 100, 400 100, 400 0, 0 0))" & vbTab & "22") & vbLf)
+            Dim shp As ESRI.ArcGIS.Carto.IFeatureLayer = New ESRI.ArcGIS.Carto.FeatureLayer()
+            shp.FeatureClass = CType(New ShapefileWorkspaceFactory().OpenFromFile(p.Folder & "\shp", 0), IFeatureWorkspace).OpenFeatureClass("landuse")
+            shp.Name = "landuse"
+            CType(p.Host.Application, ESRI.ArcGIS.Framework.IApplication).Document.AddLayer(shp)
             Dim rows As New List(Of String)
             Dim msgs As List(Of String) = p.LandUseFromDisk(Sub(f)
-                                                                OverlayProject.Ctl(Of ComboBox)(f, "cmbGFields").SelectedItem = "VALUE"
-                                                                OverlayProject.Ctl(Of Button)(f, "cmdOK5").PerformClick()
-                                                                Dim grid As Object = OverlayProject.Ctl(Of Control)(f, "FlexGridLU")
-                                                                rows.Add(OverlayProject.Ctl(Of Label)(f, "lblLUGrid").Text)
-                                                                For r As Integer = 1 To CInt(grid.Rows) - 1
-                                                                    rows.Add(CStr(grid.get_TextMatrix(r, 0)) & " " & CStr(grid.get_TextMatrix(r, 1)))
-                                                                Next
+                                                                Dim table As Action = Sub()
+                                                                                          OverlayProject.Ctl(Of ComboBox)(f, "cmbGFields").SelectedItem = "VALUE"
+                                                                                          OverlayProject.Ctl(Of Button)(f, "cmdOK5").PerformClick()
+                                                                                          Dim grid As Object = OverlayProject.Ctl(Of Control)(f, "FlexGridLU")
+                                                                                          rows.Add(OverlayProject.Ctl(Of Label)(f, "lblLUGrid").Text)
+                                                                                          For r As Integer = 1 To CInt(grid.Rows) - 1
+                                                                                              rows.Add(CStr(grid.get_TextMatrix(r, 0)) & " " & CStr(grid.get_TextMatrix(r, 1)))
+                                                                                          Next
+                                                                                      End Sub
+                                                                table()
+                                                                ' Then the shapefile from the map, made a grid by its field LU_CODE (frmChoose0_a, frmChoose0_a_1).
+                                                                p.Picks.Enqueue("landuse")
+                                                                p.Picks.Enqueue("LU_CODE")
+                                                                OverlayProject.Ctl(Of Button)(f, "cmdOpen1").PerformClick()
+                                                                Dim choose As Form = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "frmChoose0")
+                                                                OverlayProject.Ctl(Of RadioButton)(choose, "optView").Checked = True
+                                                                OverlayProject.Ctl(Of Button)(choose, "cmdOpen2").PerformClick()
+                                                                table()
                                                             End Sub)
-            Assert.Contains(msgs, Function(m) m.StartsWith("The landuse data have been succesfully loaded and clipped to"))
-            ' The land use grid of the project, its values with their share of the watershed (%).
-            Assert.Equal(New String() {p.GridFolder & "\LandUse", "21 75.00", "22 25.00"}, rows.ToArray())
+            Assert.Equal(2, msgs.Where(Function(m) m.StartsWith("The landuse data have been succesfully loaded and clipped to")).Count())
+            ' The land use grids of the project (LandUse1 is the fixture's), their values with their share of the watershed (%).
+            Assert.Equal(New String() {p.GridFolder & "\LandUse", "21 75.00", "22 25.00", p.GridFolder & "\LandUse2", "21 75.00", "22 25.00"}, rows.ToArray())
         End Using
     End Sub
 
