@@ -30,13 +30,18 @@ ErrHand:
                     ' name also holds ">", the last one wins.
                     If Mid(sTemp, k, 1) = ">" Then
                         sValue = Strings.Right(sTemp, j - k)
-                        ' The code goes to whichever of the two forms exists, and both can
-                        ' receive it.
+                        ' The code goes to whichever of the two forms is open (the one that opened
+                        ' this list; the other may be an earlier, closed one). Visible, not Enabled:
+                        ' Mono's modal dialog sets its owner's Enabled to False.
                         If Not (frmLuSoils Is Nothing) Then
-                            frmLuSoils.FlexGridLU.set_TextMatrix(iCellRow, iCellCol, sValue)
+                            If frmLuSoils.Visible Then
+                                frmLuSoils.FlexGridLU.set_TextMatrix(iCellRow, iCellCol, sValue)
+                            End If
                         End If
                         If Not (frmApexDefForm Is Nothing) Then
-                            frmApexDefForm.txtLu.Text = sValue
+                            If frmApexDefForm.Visible Then
+                                frmApexDefForm.txtLu.Text = sValue
+                            End If
                         End If
                     End If
                 Next k

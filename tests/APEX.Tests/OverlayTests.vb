@@ -367,11 +367,12 @@ Public Class OverlayTests
                                                                     End Sub)
             Assert.Contains("Subareas defined.", msgs)
             Assert.Equal(New String() {"1 CORN USERLOAM 0-5", "2 CORN USERCLAY 0-5"}, p.Lines("SELECT SUBBASIN, LANDUSE, SOIL, SLP FROM hrus ORDER BY SUBBASIN"))
-            ' User-defined: subarea 1 takes pasture on its slope class 5-9999.
+            ' User-defined: subarea 1 takes pasture, picked from the crop list (Choose Other), on its slope class 5-9999.
+            p.Picks.Enqueue("PAST")
             msgs = p.Click("APEX.comApexSA", Sub(f)
                                                  OverlayProject.Ctl(Of RadioButton)(f, "optUser").Checked = True
                                                  OverlayProject.Ctl(Of ComboBox)(f, "cboSub").SelectedItem = OverlayProject.Ctl(Of ComboBox)(f, "cboSub").Items.Cast(Of Object)().First(Function(o) CInt(o) = 1)
-                                                 OverlayProject.Ctl(Of ListBox)(f, "lstLandUse").SelectedItem = OverlayProject.Ctl(Of ListBox)(f, "lstLandUse").Items.Cast(Of Object)().First(Function(o) CStr(o).StartsWith("PAST:"))
+                                                 OverlayProject.Ctl(Of ListBox)(f, "lstLandUse").SelectedItem = "Choose Other"
                                                  OverlayProject.Ctl(Of ListBox)(f, "lstSlope").SelectedItem = OverlayProject.Ctl(Of ListBox)(f, "lstSlope").Items.Cast(Of Object)().First(Function(o) CStr(o).StartsWith("5-9999:"))
                                                  OverlayProject.Ctl(Of Button)(f, "cmdUpdate").PerformClick()
                                                  OverlayProject.Ctl(Of Button)(f, "cmdOk").PerformClick()
