@@ -616,6 +616,12 @@ Namespace Global.ESRI.ArcGIS.GeoAnalyst
             If s_stack.Count > 0 Then s_default = s_stack.Pop()
         End Sub
 
+        ''' <summary>The defaults last as long as the host's process: the host's shutdown drops them.</summary>
+        Friend Shared Sub ClearDefaults()
+            s_default = New EnvSettings()
+            s_stack.Clear()
+        End Sub
+
         ''' <summary>The cell size: a number, or the cell size of a raster.</summary>
         Public Sub SetCellSize(ByVal envType As esriRasterEnvSettingEnum, Optional ByRef cellSizeProvider As Object = Nothing) Implements IRasterAnalysisEnvironment.SetCellSize
             If cellSizeProvider Is Nothing Then Return

@@ -62,12 +62,13 @@ Namespace Global.ESRI.ArcGIS.ArcMapUI
             ext.Startup(CType(Me, Object))
         End Sub
 
-        ''' <summary>Shuts the extensions down, last started first.</summary>
+        ''' <summary>Shuts the extensions down, last started first; the raster analysis defaults end with them.</summary>
         Public Sub ShutdownExtensions()
             For i As Integer = m_extensions.Count - 1 To 0 Step -1
                 m_extensions(i).Shutdown()
             Next
             m_extensions.Clear()
+            Global.ESRI.ArcGIS.GeoAnalyst.RasterAnalysisBase.ClearDefaults()
         End Sub
 
         Public Property Caption() As String Implements IApplication.Caption
