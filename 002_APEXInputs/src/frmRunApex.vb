@@ -417,7 +417,7 @@ Public Class frmRunApex
                 ' File number 1 is reused for every subbasin, so each file must be closed before
                 ' the next one opens.
                 FileOpen(1, PSOFile, OpenMode.Output)
-                PrintTxt = DateTime.Today.ToString + " .PSO file Daily Record Subbasin " + Str(I) + "in ArcAPEX  interface"
+                PrintTxt = DateTime.Today.ToString + " .PSO file Daily Record Subbasin " + Str(ISUB) + "in ArcAPEX  interface"
                 PrintLine(1, PrintTxt)
                 PrintLine(1, "")
                 PrintLine(1, "")

@@ -23,7 +23,7 @@ Namespace Global.ESRI.ArcGIS.Catalog
     Public Class GxFilterPolygonFeatureClassesClass
         Inherits GxFilterBase
         Public Sub New()
-            MyBase.New("Polygon feature classes")
+            MyBase.New("Polygon Feature Classes")
         End Sub
     End Class
     Public Class GxFilterPolylineFeatureClasses

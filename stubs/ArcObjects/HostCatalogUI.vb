@@ -1,7 +1,8 @@
 ' Stand-in for the host's object library (ArcObjects), namespace CatalogUI: the catalog dialog as a WinForms picker.
 ' Its filters choose the picker: raster datasets and coverages are folders (FolderBrowserDialog); shapefiles,
 ' dBASE and text files are files; personal geodatabase tables and feature classes are a .mdb file and then a table
-' in it. The picked items come back as catalog objects whose names open their datasets.
+' in it. Where folder and file kinds stand among the filters, a list of the filters' names comes first. The picked
+' items come back as catalog objects whose names open their datasets.
 ' It is not the host's library: a plain replacement written from the add-in's calls.
 Imports ESRI.ArcGIS.Catalog
 Imports ESRI.ArcGIS.Geodatabase
@@ -83,6 +84,14 @@ Namespace Global.ESRI.ArcGIS.CatalogUI
             selection = New GxObjectEnum(picked)
             m_final = New GxObject(If(s_lastFolder <> "", s_lastFolder, Environment.CurrentDirectory), "Folder")
             Dim kind As String = KindOf(m_filter)
+            ' Rasters and coverages are folders, the other kinds files: where the filters hold both, the person first
+            ' picks the kind to show, as in the host dialog's list of types.
+            If filters.Exists(Function(f) KindOf(f) = "Raster" OrElse KindOf(f) = "Coverage") AndAlso filters.Exists(Function(f) KindOf(f) <> "Raster" AndAlso KindOf(f) <> "Coverage") Then
+                Dim n As Integer = PickFromList(If(Title, ""), filters.Select(Function(f) f.Name))
+                If n < 0 Then Return False
+                m_filter = filters(n)
+                kind = KindOf(m_filter)
+            End If
             If kind = "Raster" OrElse kind = "Coverage" Then
                 Using dlg As New FolderBrowserDialog()
                     dlg.Description = If(Title, "")
@@ -104,6 +113,7 @@ Namespace Global.ESRI.ArcGIS.CatalogUI
                     Next
                     If parts.Count = 0 Then parts.Add(FileFilterOf(kind)) : kinds.Add(kind)
                     dlg.Filter = String.Join("|", parts)
+                    dlg.FilterIndex = kinds.IndexOf(kind) + 1
                     If s_lastFolder <> "" Then dlg.InitialDirectory = s_lastFolder
                     If dlg.ShowDialog() <> DialogResult.OK Then Return False
                     kind = kinds(Math.Max(0, Math.Min(kinds.Count - 1, dlg.FilterIndex - 1)))
@@ -142,8 +152,14 @@ Namespace Global.ESRI.ArcGIS.CatalogUI
                 Loop
             Catch ex As Exception
             End Try
+            Dim n As Integer = PickFromList(IO.Path.GetFileName(mdb.Replace("\", "/")), names)
+            Return If(n < 0, "", names(n))
+        End Function
+
+        ''' <summary>Lets the person pick one of a list by name; its index, or -1.</summary>
+        Private Shared Function PickFromList(ByVal caption As String, ByVal names As IEnumerable(Of String)) As Integer
             Using f As New Form(), lb As New ListBox(), ok As New Button()
-                f.Text = IO.Path.GetFileName(mdb.Replace("\", "/"))
+                f.Text = caption
                 f.ClientSize = New Size(300, 320)
                 f.StartPosition = FormStartPosition.CenterScreen
                 lb.SetBounds(8, 8, 284, 270)
@@ -154,8 +170,8 @@ Namespace Global.ESRI.ArcGIS.CatalogUI
                 f.AcceptButton = ok
                 f.Controls.AddRange(New Control() {lb, ok})
                 AddHandler lb.DoubleClick, Sub() f.DialogResult = DialogResult.OK
-                If f.ShowDialog() <> DialogResult.OK OrElse lb.SelectedItem Is Nothing Then Return ""
-                Return CStr(lb.SelectedItem)
+                If f.ShowDialog() <> DialogResult.OK Then Return -1
+                Return lb.SelectedIndex
             End Using
         End Function
     End Class

@@ -50,7 +50,7 @@ Partial Public Class DelineationTests
             Next
             Directory.CreateDirectory(Path.Combine(s.Folder, "mask"))
             File.WriteAllLines(Path.Combine(s.Folder, "mask", "grid.asc"), lines)
-            s.Press("cmdOpenMask", Sub(f) Session.PickFolder(f, s.Folder & "\mask"), DialogResult.No)
+            s.Press("cmdOpenMask", Sub(f) If Not ProjectSession.PickType(f, "Raster Datasets") Then Session.PickFolder(f, s.Folder & "\mask"), DialogResult.No)
             Assert.EndsWith("mask", s.Ctl(Of TextBox)("txtMask").Text)
             s.Ctl(Of CheckBox)("chkMask").CheckState = CheckState.Checked
             Assert.Empty(s.Press("cmdFlowDirAndAcc"))

@@ -67,6 +67,7 @@ Public Class InputsJobTests
             ' per day (day of year, year), with its pesticide; that of subarea 3 has no loadings, so no day.
             Assert.Equal(New String() {"    1 1p.PSO", "    3 3p.PSO"}, p.Lines("PSOCOM.DAT"))
             Assert.Equal(6, p.Lines("3p.PSO").Length)
+            Assert.EndsWith(" .PSO file Daily Record Subbasin  3in ArcAPEX  interface", p.Lines("3p.PSO")(0))
             Dim pso() As String = p.Lines("1p.PSO")
             Assert.Equal(8, pso.Length)
             Assert.StartsWith(" DAY YEAR        FLOCNST", pso(5))

@@ -271,10 +271,11 @@ Public NotInheritable Class OverlayProject
     End Sub
 
     ''' <summary>
-    ''' Land use from disk: a GRID (the land use grid's values, src\lugrid) picked in the catalog dialog of frmChoose0
-    ''' (projected: Yes), clipped to the subarea polygons; then <paramref name="after"/> on the land use form.
+    ''' Land use from disk: a GRID (the land use grid's values, src\lugrid), or the polygon <paramref name="shapefile"/>
+    ''' made a grid by its field LU_CODE, picked in the catalog dialog of frmChoose0 (projected: Yes), clipped to the
+    ''' subarea polygons; then <paramref name="after"/> on the land use form.
     ''' </summary>
-    Public Function LandUseFromDisk(ByVal after As Action(Of Form)) As List(Of String)
+    Public Function LandUseFromDisk(ByVal after As Action(Of Form), Optional ByVal shapefile As String = Nothing) As List(Of String)
         Dim src As String = Folder.Replace("\", "/") & "/src/lugrid"
         Directory.CreateDirectory(src)
         File.WriteAllText(src & "/grid.asc", Grid("21 21 21 21", "21 21 21 21", "21 21 21 21", "22 22 22 22"))
@@ -283,6 +284,12 @@ Public NotInheritable Class OverlayProject
         Return Click("APEX.comApexLuSoils",
                      Sub(f)
                          If f.Name <> "frmLULS" Then
+                             If ProjectSession.PickType(f, If(shapefile Is Nothing, "Raster Datasets", "Polygon Feature Classes")) Then Return
+                             If shapefile IsNot Nothing Then
+                                 Picks.Enqueue("LU_CODE")
+                                 ProjectSession.PickFile(f, shapefile)
+                                 Return
+                             End If
                              ' The folder picker of the catalog dialog: OK on the grid.
                              f.Controls.Cast(Of Control)().SelectMany(Function(c) If(TypeOf c Is Button, New Control() {c}, c.Controls.Cast(Of Control)())).OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
                              Return
@@ -464,6 +471,39 @@ Public Class OverlayTests
             Assert.Equal(2, msgs.Where(Function(m) m.StartsWith("The landuse data have been succesfully loaded and clipped to")).Count())
             ' The land use grids of the project (LandUse1 is the fixture's), their values with their share of the watershed (%).
             Assert.Equal(New String() {p.GridFolder & "\LandUse", "21 75.00", "22 25.00", p.GridFolder & "\LandUse2", "21 75.00", "22 25.00"}, rows.ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LandUseShapefileFromDiskIsOverlaidWithSoilsAndSlope()
+        Using p As New OverlayProject()
+            p.AddWatershedPolygons()
+            ' A land use shapefile on disk: LU_CODE 22 (PAST) in column 0 (x 0-100), 21 (CORN) east of it.
+            Directory.CreateDirectory(p.Folder.Replace("\", "/") & "/shp")
+            File.WriteAllText(p.Folder.Replace("\", "/") & "/shp/landuse.shp", String.Join(vbLf, "#STANDIN-TABLE", "#SHAPE 4", "#SR ", "#FIELDS FID:6:0" & vbTab & "Shape:7:0" & vbTab & "LU_CODE:1:0",
+                                                                                "0" & vbTab & "POLYGON ((100 0, 100 400, 400 400, 400 0, 100 0))" & vbTab & "21", "1" & vbTab & "POLYGON ((0 0, 0 400, 100 400, 100 0, 0 0))" & vbTab & "22") & vbLf)
+            Dim msgs As List(Of String) = p.LandUseFromDisk(Sub(f)
+                                                                OverlayProject.Ctl(Of ComboBox)(f, "cmbGFields").SelectedItem = "VALUE"
+                                                                OverlayProject.Ctl(Of Button)(f, "cmdOK5").PerformClick()
+                                                                p.Picks.Enqueue("CORN")
+                                                                OverlayProject.DoubleClickCell(OverlayProject.Ctl(Of Control)(f, "FlexGridLU"), 1, 2)
+                                                                p.Picks.Enqueue("PAST")
+                                                                OverlayProject.DoubleClickCell(OverlayProject.Ctl(Of Control)(f, "FlexGridLU"), 2, 2)
+                                                                OverlayProject.Ctl(Of Button)(f, "cmdReclassify").PerformClick()
+                                                                ' The soil grid of the fixture, as the soil step leaves it.
+                                                                p.AddJoinedLayer("LandSoils1", "SoilsArea1.dbf")
+                                                                OverlayProject.SetGlobal("sTableLSJoinName", "SoilsArea1.dbf")
+                                                                OverlayProject.SetGlobal("sLandSoilLyrName", "ApexSoilClass(LandSoils1)")
+                                                                OverlayProject.Ctl(Of Label)(f, "lblSoilsGrid").Text = p.GridFolder & "\LandSoils1"
+                                                                p.Soils(f)
+                                                                p.Slope(f)
+                                                                OverlayProject.Ctl(Of Button)(f, "cmdOverlay").PerformClick()
+                                                            End Sub, p.Folder & "\shp\landuse.shp")
+            Assert.Contains("Land use reclassify completed!", msgs)
+            Assert.Contains("Overlay completed!", msgs)
+            Assert.Equal(New String() {"1 CORN_USERCLAY_0-5 2", "1 CORN_USERLOAM_0-5 1", "1 CORN_USERLOAM_5-9999 1", "1 PAST_USERLOAM_0-5 3", "1 PAST_USERLOAM_5-9999 1",
+                                       "2 CORN_USERCLAY_0-5 4", "2 CORN_USERCLAY_5-9999 1", "2 CORN_USERLOAM_0-5 2", "2 CORN_USERLOAM_5-9999 1"},
+                         p.Lines("SELECT SUBBASIN, uncomb, AREA FROM uncomb ORDER BY SUBBASIN, uncomb"))
         End Using
     End Sub
 

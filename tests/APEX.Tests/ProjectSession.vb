@@ -61,6 +61,18 @@ Public NotInheritable Class ProjectSession
         f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' Picks a type in the catalog dialog's list of types (shown where rasters stand beside file kinds) and presses OK;
+    ''' False for another window.
+    ''' </summary>
+    Public Shared Function PickType(ByVal f As Form, ByVal type As String) As Boolean
+        Dim types As ListBox = f.Controls.OfType(Of ListBox)().FirstOrDefault()
+        If types Is Nothing Then Return False
+        types.SelectedItem = type
+        f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+        Return True
+    End Function
+
     ''' <summary>Selects a folder in the folder window (Mono's folder dialog) and presses OK.</summary>
     Public Shared Sub PickFolder(ByVal f As Form, ByVal folder As String)
         Dim tree As TreeView = f.Controls.OfType(Of TreeView)().First()
