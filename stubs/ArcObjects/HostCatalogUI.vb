@@ -64,6 +64,11 @@ Namespace Global.ESRI.ArcGIS.CatalogUI
             Return "Table"
         End Function
 
+''' <summary>Rasters and coverages are picked as folders, the other kinds as files.</summary>
+        Private Shared Function IsFolderKind(ByVal kind As String) As Boolean
+            Return kind = "Raster" OrElse kind = "Coverage"
+        End Function
+
         Private Shared Function FileFilterOf(ByVal kind As String) As String
             Select Case kind
                 Case "Shapefile" : Return "Shapefiles (*.shp)|*.shp"
@@ -86,13 +91,13 @@ Namespace Global.ESRI.ArcGIS.CatalogUI
             Dim kind As String = KindOf(m_filter)
             ' Rasters and coverages are folders, the other kinds files: where the filters hold both, the person first
             ' picks the kind to show, as in the host dialog's list of types.
-            If filters.Exists(Function(f) KindOf(f) = "Raster" OrElse KindOf(f) = "Coverage") AndAlso filters.Exists(Function(f) KindOf(f) <> "Raster" AndAlso KindOf(f) <> "Coverage") Then
+            If filters.Exists(Function(f) IsFolderKind(KindOf(f))) AndAlso filters.Exists(Function(f) Not IsFolderKind(KindOf(f))) Then
                 Dim n As Integer = PickFromList(If(Title, ""), filters.Select(Function(f) f.Name))
                 If n < 0 Then Return False
                 m_filter = filters(n)
                 kind = KindOf(m_filter)
             End If
-            If kind = "Raster" OrElse kind = "Coverage" Then
+            If IsFolderKind(kind) Then
                 Using dlg As New FolderBrowserDialog()
                     dlg.Description = If(Title, "")
                     If s_lastFolder <> "" Then dlg.SelectedPath = s_lastFolder
@@ -107,7 +112,7 @@ Namespace Global.ESRI.ArcGIS.CatalogUI
                     Dim kinds As New List(Of String)
                     For Each f As IGxObjectFilter In filters
                         Dim k As String = KindOf(f)
-                        If k = "Raster" OrElse k = "Coverage" Then Continue For
+                        If IsFolderKind(k) Then Continue For
                         parts.Add(FileFilterOf(k))
                         kinds.Add(k)
                     Next
