@@ -244,6 +244,7 @@ Partial Public Class frmCropEdit
 
         'Add the new crop
         bsCrop.AddNew()
+        bsCrop.Position = bsCrop.Count - 1
 
         'Now set the current crop to be used to update its attributes
         Dim dvCurrent As DataRowView = bsCrop.Current
@@ -380,11 +381,13 @@ Partial Public Class frmCropEdit
     Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
         'Set the form to the edit mode
         SetEditMode(True)
+        CType(bsCrop.Current, DataRowView).BeginEdit()
     End Sub
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         'End the current edit mode
         SetEditMode(False)
+        Me.ValidateChildren()
         ' This commits the current row to the in-memory table only.
         bsCrop.EndEdit()
     End Sub

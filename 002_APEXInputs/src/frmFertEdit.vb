@@ -137,11 +137,12 @@ Public Class frmFertEdit
         ' InputBox returns an empty string on Cancel, so Cancel adds nothing.
         If Len(strNewType) = 0 Then Exit Sub
 
-        ' Taken before AddNew, because AddNew moves Current to the new row. With an empty list
+        ' Taken before AddNew, because Current is then moved to the new row. With an empty list
         ' this is Nothing and the copy below fails.
         drvCurr = bsFert.Current
 
         bsFert.AddNew()
+        bsFert.Position = bsFert.Count - 1
         drvWork = bsFert.Current
 
         ' Copies columns 1 to cntBindings - 1 (1 to 11) and skips column 0, so the new row keeps
@@ -220,11 +221,13 @@ Public Class frmFertEdit
     Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
 
         SetEditMode(1)
+        CType(bsFert.Current, DataRowView).BeginEdit()
 
     End Sub
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
 
         SetEditMode(0)
+        Me.ValidateChildren()
         bsFert.EndEdit()
 
     End Sub

@@ -135,6 +135,7 @@ Public Class frmPestEditAlt
         Dim drvOld As DataRowView
         drvOld = bsPest.Current
         bsPest.AddNew()
+        bsPest.Position = bsPest.Count - 1
         Dim drv As DataRowView
         drv = bsPest.Current
         Dim i As Integer
@@ -175,10 +176,12 @@ Public Class frmPestEditAlt
     End Sub
     Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
         Call SetEditMode(True)
+        CType(bsPest.Current, DataRowView).BeginEdit()
     End Sub
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         Call SetEditMode(False)
+        Me.ValidateChildren()
         ' Commits the current row to the dataset. The database is not touched until Exit.
         bsPest.EndEdit()
     End Sub

@@ -69,19 +69,35 @@ Public Class InputsEditorTests
         End Using
     End Sub
 
-    ' Job 16 (crop database): an edited value is written to the parameter database when the editor closes.
+    ' Job 16 (crop database), rows read from the parameter database after Exit: a saved value is replaced by the default
+    ' table's through Set Default + Save Edits, Cancel Edits undoes an edit, and Add adds a crop with the shown crop's
+    ' values, which keeps its name and code.
     <Fact>
-    Public Sub CropEditorWritesTheParameterDatabaseOnClose()
+    Public Sub CropEditorSetsDefaultsCancelsEditsAndAdds()
         Using p As New InputsProject()
             Dim crop As String = Nothing
+            Dim typed As New Queue(Of String)(New String() {"Winter Wheat", "WWHT"})
+            Dim count As Integer = p.Rows("SELECT * FROM tblCROPCOM", p.ParamDb).Length
             p.Edit("APEX_Inputs.cmdEditDatabases", "Crop", Sub(f)
+                                                               If f.Name <> "frmCropEdit" Then
+                                                                   ' An InputBox of Add: the name, then the code.
+                                                                   InputsProject.TypeInto(f.Controls.OfType(Of TextBox)().Single(), typed.Dequeue())
+                                                                   f.Controls.OfType(Of Button)().Single(Function(b) b.Text = "OK").PerformClick()
+                                                                   Return
+                                                               End If
                                                                crop = InputsProject.Ctl(Of TextBox)(f, "txtCPNM").Text
-                                                               InputsProject.Ctl(Of Button)(f, "cmdEdit").PerformClick()
-                                                               InputsProject.TypeInto(InputsProject.Ctl(Of TextBox)(f, "txtWA"), "41.5")
-                                                               InputsProject.Ctl(Of Button)(f, "cmdSave").PerformClick()
-                                                               InputsProject.Ctl(Of Button)(f, "cmdCancel").PerformClick()
+                                                               For Each act As String In New String() {"cmdEdit", "41.5", "cmdSave", "cmdEdit", "cmdDefault", "cmdSave", "cmdEdit", "99", "cmdCancelEdit", "cmdAdd", "cmdCancel"}
+                                                                   If act.StartsWith("cmd") Then InputsProject.Ctl(Of Button)(f, act).PerformClick() Else InputsProject.TypeInto(InputsProject.Ctl(Of TextBox)(f, "txtWA"), act)
+                                                               Next
                                                            End Sub)
-            Assert.Equal(41.5, CDbl(p.Rows("SELECT WA FROM tblCROPCOM WHERE CPNM = '" & crop & "'", p.ParamDb)(0)(0)))
+            Dim rows() As DataRow = p.Rows("SELECT * FROM tblCROPCOM ORDER BY CNUM", p.ParamDb)
+            Dim shown As DataRow = rows.Single(Function(r) CStr(r("CPNM")) = crop)
+            Dim added As DataRow = rows.Single(Function(r) CStr(r("CPNM")) = "WWHT")
+            Assert.Equal(count + 1, rows.Length)
+            Assert.Equal(CDbl(p.Rows("SELECT WA FROM tblCROPCOM_Default WHERE CPNM = '" & crop & "'", p.ParamDb)(0)(0)), CDbl(shown("WA")))
+            Assert.Equal(New String() {"Corn", "Winter Wheat"}, New String() {shown("CROPNAME"), added("CROPNAME")})
+            Dim copied = rows(0).Table.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).Except({"CNUM", "CPNM", "CROPNAME"})
+            Assert.Equal(copied.Select(Function(c) shown(c)), copied.Select(Function(c) added(c)))
         End Using
     End Sub
 
