@@ -70,6 +70,7 @@ Partial Friend Class frmMain
         frmMainForm.Hide()
         Call dialogBoxSetting(mxeDlg.mxeDlg_openDataset, "Open User Streams", "Select Option", mxeListBox.mxeListBox_selectSingle)
         VB6.ShowForm(frmDialogBox.DefInstance, 1, Me)
+        frmMainForm.Show()
 
         'User has selected to open a layer from disk.
         If gxe_loadDataSelected = mxeDataLoad.mxeDataLoad_disk Then

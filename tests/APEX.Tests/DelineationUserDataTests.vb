@@ -197,7 +197,7 @@ Partial Public Class DelineationTests
         End Using
     End Sub
 
-    ''' <summary>User streams with a field missing (no SubbasinR) are refused and nothing is copied.</summary>
+    ''' <summary>User streams with a field missing (no SubbasinR) are refused and nothing is copied; after the refusal, and after the option dialog cancelled, the form is shown again.</summary>
     <Fact>
     Public Sub UserStreamsWithoutSubbasinRAreRefused()
         Using s As New Session()
@@ -214,6 +214,9 @@ Partial Public Class DelineationTests
             Dim msgs As List(Of String) = s.Press("cmdOpenSt", Sub(f) FromDisk(f, st))
             Assert.Contains(msgs, Function(m) m.Contains("'SubbasinR' in field position 7"))
             Assert.Empty(s.Rows("SELECT name FROM sqlite_master WHERE name = 'WDREACH'"))
+            Assert.True(s.Main.Visible, "the delineation form is left hidden after the refusal")
+            s.Press("cmdOpenSt", Sub(f) Session.Ctl(Of Button)(f, "cmdCancel").PerformClick())
+            Assert.True(s.Main.Visible, "the delineation form is left hidden after the option dialog's Cancel")
         End Using
     End Sub
 
