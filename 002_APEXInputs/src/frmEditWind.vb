@@ -135,6 +135,7 @@ Public Class frmWindEdit
         ' The new row copies every column of the current one but the key, which counts on.
         drvCurr = bsData.Current
         bsData.AddNew()
+        bsData.Position = bsData.Count - 1
         drvWork = bsData.Current
         For Each col As DataColumn In dsApexDb.tblWINDMO.Columns
             If col.ColumnName <> "WID" Then drvWork.Item(col.ColumnName) = drvCurr.Item(col.ColumnName)
@@ -220,10 +221,12 @@ Public Class frmWindEdit
 
     Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
         SetEditMode(True)
+        CType(bsData.Current, DataRowView).BeginEdit()
     End Sub
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         SetEditMode(False)
+        Me.ValidateChildren()
         bsData.EndEdit()
     End Sub
 
