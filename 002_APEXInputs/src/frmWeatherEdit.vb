@@ -94,7 +94,7 @@ Public Class frmWeatherEdit
                 lbl = New Label
                 lbl.Text = strParms(i) & ":"
                 lbl.Location = New Point(8 + (i Mod 3) * 180, 11 + (i \ 3) * 26)
-                lbl.Size = New Size(70, 13)
+                lbl.AutoSize = True
                 txt = New TextBox
                 txt.Name = "txt" & strParms(i) & "_" & Format(m, "00")
                 txt.Location = New Point(80 + (i Mod 3) * 180, 8 + (i \ 3) * 26)
@@ -189,7 +189,11 @@ Public Class frmWeatherEdit
         drfind = dsApexDb.tblWPM1MO_Default.Select("STATION = '" & Replace(lstSTATION.Text, "'", "''") & "'")
         If drfind.Length >= 1 Then
             For Each txt As TextBox In colBoxes
-                If dsApexDb.tblWPM1MO_Default.Columns.Contains(txt.Name.Substring(3)) Then txt.Text = drfind(0)(txt.Name.Substring(3)).ToString
+                If dsApexDb.tblWPM1MO_Default.Columns.Contains(txt.Name.Substring(3)) Then
+                    txt.Text = drfind(0)(txt.Name.Substring(3)).ToString
+                    ' A month's boxes are bound only once its tab has been shown, so the row takes the value too.
+                    CType(bsData.Current, DataRowView)(txt.Name.Substring(3)) = drfind(0)(txt.Name.Substring(3))
+                End If
             Next
         Else
             MsgBox("The weather station " & lstSTATION.Text & " does not exist in the default database.", MsgBoxStyle.Information, "ArcAPEX")
