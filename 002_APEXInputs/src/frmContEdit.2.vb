@@ -336,6 +336,7 @@ Partial Public Class frmContEdit
     Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
         'This will allow editing within the fields
         SetEditMode(True)
+        CType(bsCont.Current, DataRowView).BeginEdit()
 
     End Sub
 

@@ -263,6 +263,7 @@ Public Class frmHerdEdit
 
     Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
         SetEditMode(True)
+        CType(bsHerd.Current, DataRowView).BeginEdit()
     End Sub
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click

@@ -211,6 +211,7 @@ Public Class frmSiteEdit
     Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
 
         SetEditMode(True)
+        CType(bsSite.Current, DataRowView).BeginEdit()
 
     End Sub
 

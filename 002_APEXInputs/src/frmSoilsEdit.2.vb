@@ -310,6 +310,7 @@ Partial Public Class frmSoilsEdit
         'Enable user to edit the controls
 
         SetEditMode(True)
+        CType(bsAPEXSOIL_Comp.Current, DataRowView).BeginEdit()
 
     End Sub
 

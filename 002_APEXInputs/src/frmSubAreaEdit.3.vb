@@ -35,6 +35,7 @@ Partial Public Class frmSubAreaEdit
 
     Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
         SetEditMode(True)
+        CType(bsSubArea.Current, DataRowView).BeginEdit()
     End Sub
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click    'when saving, check if change should be extended to other selected subareas
