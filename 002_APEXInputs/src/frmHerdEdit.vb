@@ -185,6 +185,7 @@ Public Class frmHerdEdit
 
         'add a new record
         bsHerd.AddNew()
+        bsHerd.Position = bsHerd.Count - 1
 
         'copy all information except the owner name and herd owner code number from the previous record to the new record
         Dim rvNew As DataRowView = bsHerd.Current
