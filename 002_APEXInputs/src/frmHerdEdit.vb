@@ -270,6 +270,7 @@ Public Class frmHerdEdit
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         ' Commits the row to the in-memory table only; the database is written on Exit.
         SetEditMode(False)
+        Me.ValidateChildren()
         bsHerd.EndEdit()
     End Sub
 

@@ -44,8 +44,9 @@ Partial Public Class frmSubAreaEdit
         Dim lstParams As New List(Of Object)
 
         SetEditMode(False)
-        ' EndEdit pushes the bound control values into the dataset row. The changed-column
-        ' comparison below relies on it.
+        ' ValidateChildren pushes the bound control values into the dataset row (also those a pick
+        ' list wrote) and EndEdit commits it. The changed-column comparison below relies on it.
+        Me.ValidateChildren()
         bsSubArea.EndEdit()
         cnApexProj.Open()
 
