@@ -64,7 +64,7 @@ Namespace Global.ESRI.ArcGIS.CatalogUI
             Return "Table"
         End Function
 
-''' <summary>Rasters and coverages are picked as folders, the other kinds as files.</summary>
+        ''' <summary>Rasters and coverages are picked as folders, the other kinds as files.</summary>
         Private Shared Function IsFolderKind(ByVal kind As String) As Boolean
             Return kind = "Raster" OrElse kind = "Coverage"
         End Function
