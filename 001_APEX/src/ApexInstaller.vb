@@ -87,6 +87,9 @@ Imports Scripting
             strESRIRegASM_Args = """" & strPathName & """" & strOptions1
             ' Waits at most 10000 ms (10 s) for the registration tool.
             retVal = ExecuteCommand(strESRIRegASM, strESRIRegASM_Args, 10000)
+            If retVal <> 0 Then
+                MsgBox("ESRIRegAsm.exe did not register 'APEX.dll' (exit code " & retVal & ").", vbOKOnly + vbInformation, "ArcAPEX")
+            End If
 
         Catch ex As Exception
             ' Errors are shown and swallowed, so setup does not roll back.
@@ -132,6 +135,9 @@ Imports Scripting
 
             strESRIRegASM_Args = """" & strPathName & """" & strOptions1
             retVal = ExecuteCommand(strESRIRegASM, strESRIRegASM_Args, 10000)
+            If retVal <> 0 Then
+                MsgBox("ESRIRegAsm.exe did not unregister 'APEX.dll' (exit code " & retVal & ").", vbOKOnly + vbInformation, "ArcAPEX")
+            End If
 
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation)
@@ -143,20 +149,23 @@ Imports Scripting
     ''' UseShellExecute must stay False for CreateNoWindow to apply.
     ''' </summary>
     Public Shared Function ExecuteCommand(ByVal Command1 As String, ByVal Command2 As String, ByVal Timeout As Integer) As Integer
+        Dim process__1 As Process = Nothing
         Try
             Dim processStartInfo As New ProcessStartInfo(Command1, Command2)
             processStartInfo.CreateNoWindow = True
             processStartInfo.UseShellExecute = False
-            Dim process__1 As Process = Process.Start(processStartInfo)
+            process__1 = Process.Start(processStartInfo)
             process__1.WaitForExit(Timeout)
 
             ' If the process is still running after Timeout, reading ExitCode throws; the message
-            ' is shown and 0 is returned.
+            ' is shown and -1 is returned.
             Dim exitCode As Integer = process__1.ExitCode
-            process__1.Close()
             Return exitCode
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation)
+            Return -1
+        Finally
+            If Not process__1 Is Nothing Then process__1.Close()
         End Try
     End Function
 
