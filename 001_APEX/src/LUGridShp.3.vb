@@ -497,7 +497,7 @@ ErrorHandler:
         Dim pRasterBandCol = CType(RasterLayer.Raster, IRasterBandCollection)
         Dim pRasterBand As IRasterBand
         pRasterBand = pRasterBandCol.Item(0)
-        ' The result starts as True and is set to False only when band 1 has no table.
+        ' The result starts as True and is set to False when band 1 has no table or an error occurs.
         CheckVAT = True
         'Determine if band 1 has a VAT
         Dim bHasTable As Boolean
@@ -519,6 +519,7 @@ ErrorHandler:
 
         Exit Function
 ErrorHandler:
+        CheckVAT = False
         MsgBox(Err.Description)
     End Function
     'load coverages as source for grid at later stage
@@ -596,6 +597,7 @@ ErrorHandler:
         Dim FtrClsToRasConverter As ESRI.ArcGIS.GeoAnalyst.IRasterConvertHelper
         FtrClsToRasConverter = New ESRI.ArcGIS.GeoAnalyst.RasterConvertHelper
         Dim eraBase As ESRI.ArcGIS.GeoAnalyst.IRasterAnalysisEnvironment
+        Dim bEnvSet As Boolean = False
         eraBase = New ESRI.ArcGIS.GeoAnalyst.RasterAnalysis
         CellSize = dDEMCellSize
 
@@ -609,6 +611,7 @@ ErrorHandler:
         ' The cell size and extent become the default analysis environment only for the conversion
         ' below.
         eraBase.SetAsNewDefaultEnvironment()
+        bEnvSet = True
 
 
         FeatureToGrid = FtrClsToRasConverter.ToRaster1(FtrClsDescGeoData, "GRID", eraBase)
@@ -617,6 +620,7 @@ ErrorHandler:
         ' The default is restored right after conversion so that later raster analysis keeps its
         ' earlier settings. An error in ToRaster1 jumps to the handler before this line.
         eraBase.RestoreToPreviousDefaultEnvironment()
+        bEnvSet = False
 
         Dim MyRasterLayer As IRasterLayer = New RasterLayer
         MyRasterLayer.CreateFromRaster(FeatureToGrid)
@@ -630,6 +634,7 @@ ErrorHandler:
         Exit Function
 
 ErrorHandler:
+        If bEnvSet Then eraBase.RestoreToPreviousDefaultEnvironment()
         MsgBox(Err.Description)
 
 
