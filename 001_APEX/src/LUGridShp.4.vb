@@ -44,6 +44,7 @@ Partial Module LUGridShp
         Dim iTotPix As Integer
         Dim pStatusBar As IStatusBar
         Dim pProgressBar As IStepProgressor
+        Dim swOut As StreamWriter = Nothing
 
         ' The row count sets both the loop bound and the progress range, one step per row.
         iTotPix = pVAT.RowCount(Nothing)
@@ -66,6 +67,7 @@ Partial Module LUGridShp
                 ' separator. CreateText replaces any existing file.
                 sOutLUJoinPath = sPathName & sTableLUJoinName
                 sw = File.CreateText(sOutLUJoinPath)
+                swOut = sw
                 sOLine = "ObjectID, Areaper, LandUseApex"
                 sw.WriteLine(sOLine)
 
@@ -167,6 +169,7 @@ Partial Module LUGridShp
                 End If
 
                 sw = File.CreateText(sOutLSJoinPath)
+                swOut = sw
                 sOLine = "ObjectID, Areaper, Stmuid, Muid, Seqn, S5id, Name, Soil"
                 sw.WriteLine(sOLine)
                 If TransFeatGrid Then
@@ -192,6 +195,7 @@ Partial Module LUGridShp
                         pQueryFilter.WhereClause = "VALUE = " & iRasValue
                         pRecordsSearch = pTableRef.Search(pQueryFilter, False)
                         pRecord = pRecordsSearch.NextRow
+                        Marshal.ReleaseComObject(pRecordsSearch)
                         'have a record join from the conversion table add in the field values
                         'in the print line.
                         For i = 0 To iFieldCount - 1
@@ -271,6 +275,7 @@ Partial Module LUGridShp
                             pQueryFilter.WhereClause = sFieldName & " = " & iRasValue
                             pRecordsSearch = pTableRef.Search(pQueryFilter, False)
                             pRecord = pRecordsSearch.NextRow
+                            Marshal.ReleaseComObject(pRecordsSearch)
                             ' Only a table holding a row for this grid value contributes, and the
                             ' first such table ends the search. A value found in no table writes
                             ' no line.
@@ -320,6 +325,7 @@ Partial Module LUGridShp
         Exit Sub
 
 ErrorHandler:
+        If Not swOut Is Nothing Then swOut.Close()
         ' Any failure in either case ends the sub here. Erl supplies the failing line for the
         ' message.
         HandleError(True, "CreateOutputFiles " & "LUGridShp.vb " & GetErrorLineNumberString(Erl()), Err.Number, Err.Source, Err.Description, 4, 0, 0, 0, 0)
