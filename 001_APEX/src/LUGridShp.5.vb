@@ -380,6 +380,7 @@ Partial Module LUGridShp
 							' rows written so far.
 							pCursor = pSetDispCount.Search(pSetDispFilt, False)
 							pCRow = pCursor.NextRow
+							System.Runtime.InteropServices.Marshal.ReleaseComObject(pCursor)
 							For iZ = 0 To iNumFields - 1
 								' InStr matches any alias that contains the token, and a later
 								' matching field overwrites an earlier one. STMUID must be tested
@@ -514,11 +515,12 @@ Partial Module LUGridShp
 								If iLenCRow > 0 Then
 									' Hashtable.Add raises on a repeated key, so each key value
 									' may appear only once in the attribute table.
-									htGridStmuid.Add(pCRow.Value(iIndex), pCRow.Value(iLenCRow))
+									htGridStmuid.Add(pCRow.Value(iIndex), pCRow.Value(iLenCRow) & "")
 								End If
 								If iMUID > 0 Then
-									sMUID = pCRow.Value(iMUID)
+									sMUID = CStr(pCRow.Value(iMUID) & "")
 									htGridMuid.Add(pCRow.Value(iIndex), sMUID)
+									sLUName = CStr(htGridStmuid.Item(pCRow.Value(iIndex)) & "")
 									If Len(sMUID) = 5 Then
 										sLUName = CStr(StateDictionary(Left(sMUID, 2), "1") & Right(sMUID, 3) & "")
 									ElseIf Len(sMUID) = 3 Then
@@ -526,16 +528,16 @@ Partial Module LUGridShp
 											sLUName = CStr(StateDictionary(Left(sMUID, 2), "1") & "000")
 										End If
 									End If
-									htGridStmuid.Add(pCRow.Value(iIndex), sLUName)
+									htGridStmuid.Item(pCRow.Value(iIndex)) = sLUName
 								End If
 								If iSEQN > 0 Then
-									htSEQN.Add(pCRow.Value(iIndex), pCRow.Value(iSEQN))
+									htSEQN.Add(pCRow.Value(iIndex), pCRow.Value(iSEQN) & "")
 								End If
 								If iS5ID > 0 Then
-									htSoilNAME.Add(pCRow.Value(iIndex), pCRow.Value(iS5ID))
+									htSoilNAME.Add(pCRow.Value(iIndex), pCRow.Value(iS5ID) & "")
 								End If
 								If iName > 0 Then
-									bHT.Add(pCRow.Value(iIndex), pCRow.Value(iName))
+									bHT.Add(pCRow.Value(iIndex), pCRow.Value(iName) & "")
 								End If
 								pCRow = pCursor.NextRow
 							Loop
@@ -623,6 +625,7 @@ Partial Module LUGridShp
 									pFilter13.WhereClause = sTemp & " = " & iVal
 									pCursor = pSetDispCount.Search(pFilter13, False)
 									pCRow = pCursor.NextRow
+									System.Runtime.InteropServices.Marshal.ReleaseComObject(pCursor)
 									If Not pCRow Is Nothing Then
 										For iZ = 0 To iNumFields - 1
 											sArea = CStr(UCase(CStr(pCRow.Fields.Field(iZ).AliasName)))
