@@ -437,6 +437,8 @@ Partial Module LUGridShp
             'Next row
             pRow = pCursor.NextRow
         End While
+        Marshal.ReleaseComObject(pCursor)
+        pCursor = Nothing
 
         'If no subbasin is selected, stay and get out
         If IDsubbasin = False Then Exit Sub
@@ -554,13 +556,13 @@ Partial Module LUGridShp
 
 ErrHandler:
         HandleError(True, "setPPdata" & "LUGridShp.vb " & GetErrorLineNumberString(Erl()), Err.Number, Err.Source, Err.Description, 4, m_ParentHWND, 0, 0, 0)
-        'error saving row
-        pRow.Store()
-        pWorkspaceEdit.StopEditOperation()
-        ' The handler also stops editing with save set to True, so rows stored before the error
-        ' are kept rather than discarded.
-        pWorkspaceEdit.StopEditing(True)
-        pProgressBar.Hide()
+        If Not pWorkspaceEdit Is Nothing AndAlso pWorkspaceEdit.IsBeingEdited() Then
+            pWorkspaceEdit.StopEditOperation()
+            ' The handler stops editing with save set to False, so rows stored before the error
+            ' are discarded rather than kept.
+            pWorkspaceEdit.StopEditing(False)
+        End If
+        If Not pProgressBar Is Nothing Then pProgressBar.Hide()
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
         pCursor = Nothing
         ' With the cursor reference dropped, a collection lets the runtime release the COM cursor

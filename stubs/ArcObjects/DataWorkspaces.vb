@@ -268,7 +268,13 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
 
         ' ---- editing: every Store writes at once, so an edit session has nothing to do
         Public Sub StartEditing(ByVal withUndoRedo As Boolean) Implements IWorkspaceEdit.StartEditing
+            m_Editing = True
         End Sub
+
+        Private m_Editing As Boolean
+        Public Function IsBeingEdited() As Boolean Implements IWorkspaceEdit.IsBeingEdited
+            Return m_Editing
+        End Function
 
         Public Sub StartEditOperation() Implements IWorkspaceEdit.StartEditOperation
         End Sub
@@ -277,6 +283,7 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
         End Sub
 
         Public Sub StopEditing(ByVal saveEdits As Boolean) Implements IWorkspaceEdit.StopEditing
+            m_Editing = False
         End Sub
 
         ' ---- the workspace as a dataset

@@ -192,6 +192,7 @@ Namespace Global.ESRI.ArcGIS.Geodatabase
         Sub StartEditing(ByVal withUndoRedo As Boolean)
         Sub StopEditOperation()
         Sub StopEditing(ByVal saveEdits As Boolean)
+        Function IsBeingEdited() As Boolean
     End Interface
     Public Interface IWorkspaceFactory
         Function Open(ByVal ConnectionProperties As Global.ESRI.ArcGIS.esriSystem.IPropertySet, ByVal hWnd As Integer) As IWorkspace
