@@ -151,6 +151,8 @@ Partial Module LUGridShp
 5171:       End If
 5173:       pRow = pCursor2.NextRow
 5174:   Loop
+        System.Runtime.InteropServices.Marshal.ReleaseComObject(pCursor2)
+        pCursor2 = Nothing
 
 5178:   If Not newTbl Then Exit Sub
 
@@ -198,10 +200,11 @@ Partial Module LUGridShp
 ErrorHandler:
         HandleError(True, "setPPdataAPEX" & "LUGridShp.vb " & GetErrorLineNumberString(Erl()), Err.Number, Err.Source, Err.Description, 4, m_ParentHWND)
 
-5316:   pRow.Store()
-5317:   pWorkspaceEdit.StopEditOperation()
-5318:   pWorkspaceEdit.StopEditing(True)
-5319:   pStepProg.Hide()
+5316:   If Not pWorkspaceEdit Is Nothing AndAlso pWorkspaceEdit.IsBeingEdited() Then
+5317:       pWorkspaceEdit.StopEditOperation()
+5318:       pWorkspaceEdit.StopEditing(False)
+        End If
+5319:   If Not pStepProg Is Nothing Then pStepProg.Hide()
 5320:   Cursor.Current = Cursors.Default
         ' The cursor is released and collected here so that its COM object is freed.
         pCursor2 = Nothing
