@@ -132,10 +132,15 @@ Partial Module LUGridShp
         pMergsPPropset = pRasteOutGDBWorkspaceFact.ReadConnectionPropertiesFromFile(sMergesWSpase)
         pMergsPWorkspace = pRasteOutGDBWorkspaceFact.Open(pMergsPPropset, 0) 'set workspace connection from the given output location
 
-        ' This cast requires the merge workspace to support IRasterWorkspace; if it does not, the
-        ' error handler runs.
-        pRasterWorkspace = pMergsPWorkspace
-        pWorkspace = pRasterWorkspace
+        ' The merge workspace is cast to IRasterWorkspaceEx for a .mdb location and to
+        ' IRasterWorkspace otherwise.
+        If (Right(strWorkspaceLocation, 4)) = ".mdb" Then
+            pRasterWorkspaceEx = pMergsPWorkspace
+            pWorkspace = pRasterWorkspaceEx
+        Else
+            pRasterWorkspace = pMergsPWorkspace
+            pWorkspace = pRasterWorkspace
+        End If
 
         ' The output takes the DEM cell size and the analysis environment's spatial reference, not
         ' the largest input cell size found above.
@@ -577,6 +582,7 @@ ErrHandler:
             End If
             pRow = pCursor1.NextRow
         Loop
+        System.Runtime.InteropServices.Marshal.ReleaseComObject(pCursor1)
 
         ' With no matching points the method returns here, leaving the ppi table created but
         ' empty.
@@ -674,10 +680,11 @@ ErrHandler:
 ErrHandler:
         HandleError(True, "setupinletinfo " & c_sModuleFileName & " " & GetErrorLineNumberString(Erl), _
                     Err.Number, Err.Source, Err.Description, LogSeverity.FatalError, m_ParentHWND, 0, 0, 0)
-        pRow.Store()
-        pWsedit.StopEditOperation()
-        pWsedit.StopEditing(True)
-        pStepProg.Hide()
+        If Not pWsedit Is Nothing AndAlso pWsedit.IsBeingEdited() Then
+            pWsedit.StopEditOperation()
+            pWsedit.StopEditing(False)
+        End If
+        If Not pStepProg Is Nothing Then pStepProg.Hide()
         System.Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
 
         'MemoryManagement
