@@ -206,6 +206,11 @@ Public Class Mask
         pFillSym.Color = pRGB
         ' TrackNew takes over mouse input until the user finishes the polygon with a double-click.
         pPolygon = pRubberPolygon.TrackNew(pScreenDisp, pFillSym)
+        If pPolygon Is Nothing Then
+            ' No polygon was drawn, so the empty mask shapefile is removed again.
+            CType(pFeatureClass, IDataset).Delete()
+            Exit Sub
+        End If
         With pScreenDisp
             ' Without a screen cache the polygon is drawn straight to the window and stays until
             ' the next refresh. StartDrawing must be paired with FinishDrawing.
