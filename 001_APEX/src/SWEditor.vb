@@ -629,6 +629,7 @@ JmpOutIdx:
                     result = eum.Current
                     uni_val = uni_val + 1
                 End While
+                Marshal.ReleaseComObject(pFtCrs)
                 Dim i, changer As Integer
                 For i = 0 To uni_val - 1
                     pQFilter.WhereClause = "Type = 'R' and Subbasin = " & arrRsr(i)
@@ -644,6 +645,7 @@ JmpOutIdx:
                             pFt = pFtCrs.NextRow
                             pFt.Delete()
                         Next
+                        Marshal.ReleaseComObject(pFtCrs)
                     End If
                 Next
             End If
