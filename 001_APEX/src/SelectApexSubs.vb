@@ -227,7 +227,7 @@ ErrorHandler:
         Dim pPubArray As ESRI.ArcGIS.esriSystem.IArray
         Dim index As Integer
 
-        ' Only the left button selects; other buttons return without resetting the press state.
+        ' Only the left button selects; other buttons reset the press state and return.
         If Button = 1 Then
             pPubArray = New ESRI.ArcGIS.esriSystem.Array
             pFeatSel = m_pEditLayer
@@ -267,7 +267,7 @@ ErrorHandler:
             Else
                 'Single mouse-click selection
                 'Shift click is 'Add' to selection
-                If Shift = 1 Then
+                If Shift <> 0 Then
                     mGlobals.m_pActView.PartialRefresh(ESRI.ArcGIS.Carto.esriViewDrawPhase.esriViewGeography, Nothing, Nothing)     'Redraw map, so selected features are highlighted
                 Else
                     'If Shift is not used, clear the current selections
@@ -309,6 +309,8 @@ ErrorHandler:
             m_pFeedbackEnv = Nothing    'Reset Envelope feedback to nothing
             m_bIsMouseDown = False
         Else
+            m_pFeedbackEnv = Nothing
+            m_bIsMouseDown = False
             Exit Sub
         End If
 
@@ -325,6 +327,7 @@ ErrorHandler:
             frmSelSubbasinsForm.lstSubs.SetSelected(index, True)
             pFeature = pFeatCursor.NextFeature
         Loop
+        Marshal.ReleaseComObject(pFeatCursor)
 
         If Shift = 0 Then
         End If
@@ -339,7 +342,7 @@ Label1:
         m_pFeedbackEnv = Nothing                                        'Reset Envelope feedback to nothing
         m_bIsMouseDown = False
         mGlobals.m_pActView.PartialRefresh(ESRI.ArcGIS.Carto.esriViewDrawPhase.esriViewGeoSelection, m_pEditLayer, Nothing)
-        pFeatSel.Clear()
+        If Not pFeatSel Is Nothing Then pFeatSel.Clear()
         mGlobals.m_pActView.Refresh()
         MsgBox("Select subbasins again", MsgBoxStyle.OKOnly + MsgBoxStyle.Exclamation, "ArcAPEX")
 
