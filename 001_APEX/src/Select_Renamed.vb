@@ -438,8 +438,11 @@ PROC_ERR:
             Dim idxType As Integer
             ' The field index is taken from the first row and reused for every row in the loop
             ' further down, which holds because all rows come from the one monitoring point layer.
-            idxType = row00.Fields.FindField("Type")
-            Type00 = row00.Value(idxType) 'e.g. "L"
+            If Not row00 Is Nothing Then
+                idxType = row00.Fields.FindField("Type")
+                Type00 = row00.Value(idxType) 'e.g. "L"
+            End If
+            Marshal.ReleaseComObject(cur)
 
 
             '-1- Check if unique selection
@@ -461,8 +464,6 @@ PROC_ERR:
                     ' newtype
                     newtype = "W"
 
-                    'make fearure not selected
-                    pFeatSel.Clear()
                     '
                 ElseIf Type00 = "P" Or Type00 = "D" Or Type00 = "S" Then
                     ' Point sources (P, D) and permit compliance locations (S) cannot be
@@ -563,6 +564,7 @@ PROC_ERR:
 
                 feat11 = featCur.NextFeature
             End While
+            Marshal.ReleaseComObject(cur)
 
             If alertWindow = True Then
                 MsgBox("At least one of the selected location was not redefined" & Chr(13) & "Permit Compliance System or Point source of discharge", MsgBoxStyle.Exclamation, "ArcAPEX")
@@ -599,10 +601,12 @@ PROC_ERR:
                        MsgBoxStyle.Information, "ArcAPEX")
                     pFeatSel.Clear()
                     pActView.Refresh()
+                    Marshal.ReleaseComObject(cur)
                     Exit Sub
                 End If
                 name11 = featCur.NextFeature
             End While
+            Marshal.ReleaseComObject(cur)
             If Not frmMainSwatApexForm Is Nothing Then
                 frmMainSwatApexForm.cmdDelineateWatershed.Enabled = True
                 frmMainSwatApexForm.cmdUndo.Enabled = True
