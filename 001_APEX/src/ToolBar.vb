@@ -22,7 +22,8 @@ Public Class ToolBar
         If subKey Is Nothing Then subKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(kToolbarsLoc)
         If Not subKey Is Nothing Then
             'Create subkey
-            subKey.CreateSubKey(id)
+            Using created As Microsoft.Win32.RegistryKey = subKey.CreateSubKey(id)
+            End Using
             'Close subkey
             subKey.Close()
         End If
@@ -33,10 +34,10 @@ Public Class ToolBar
         Dim id As String = regKey.Substring(regKey.LastIndexOf("\") + 1)
         Dim kToolbarsLoc As String = "Software\ESRI\ArcCatalog\Settings\PremierToolbars\"
         Dim subKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(kToolbarsLoc, True)
-        ' DeleteSubKey throws if the id subkey is missing, such as on a second unregister.
+        ' DeleteSubKey does not throw if the id subkey is missing, such as on a second unregister.
         If Not subKey Is Nothing Then
             'Delete the specific toolbar subkey
-            subKey.DeleteSubKey(id)
+            subKey.DeleteSubKey(id, False)
             'Close subkey
             subKey.Close()
         End If
