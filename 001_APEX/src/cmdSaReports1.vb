@@ -23,6 +23,7 @@ Imports ESRI.ArcGIS.SystemUI
 
 	Public ReadOnly Property Category() As String Implements ESRI.ArcGIS.SystemUI.ICommand.Category
 		Get
+			Category = "APEX"
             
         End Get
 	End Property
