@@ -245,6 +245,7 @@ Public Class frmApexDef
             'combinations as the selected subarea's new land use combination.
             frmChoose1Form = New frmChoose1
             frmChoose1Form.ShowDialog()
+            frmChoose1Form.Dispose()
         End If
     End Sub
 
@@ -286,6 +287,7 @@ Public Class frmApexDef
 
         'Update the selected user-defined subbasin with its new definition.
         cmd = New System.Data.OleDb.OleDbCommand(sql, cnSwatInput)
+        If cboSub.SelectedItem Is Nothing Then Exit Sub
         x = cboSub.SelectedItem
         sql = "UPDATE hru_temp SET LANDUSE = ?, SOIL = ?, SLP = ? " & _
         "WHERE SUBBASIN = " & x & ";"
