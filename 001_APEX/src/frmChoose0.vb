@@ -69,6 +69,7 @@ Public Class frmChoose0
             bFlag2 = False
             frmChoose0aForm = New frmChoose0_a
             frmChoose0aForm.ShowDialog()
+            frmChoose0aForm.Dispose()
         ElseIf optDisk.Checked = True Then 'from disk
             Dim pGxDialog As IGxDialog
 
@@ -269,7 +270,7 @@ Public Class frmChoose0
                         'eliminating non-selected csvs
                         arrayFields = CheckAndAddFieldsToArray(inputArray)
 
-                        If arrayFields Is Nothing Or arrayFields.Count = 0 Then Exit Sub
+                        If arrayFields Is Nothing OrElse arrayFields.Count = 0 Then Exit Sub
 
                         If sCaseType = "landsoil" Then
                             ' For land soil, AttTablesArray becomes the same array object as
@@ -311,7 +312,7 @@ Public Class frmChoose0
                     'eliminating non-selected csvs
                     arrayFields = CheckAndAddFieldsToArray(inputArray)
 
-                    If arrayFields Is Nothing Or arrayFields.Count = 0 Then Exit Sub
+                    If arrayFields Is Nothing OrElse arrayFields.Count = 0 Then Exit Sub
 
                     If sCaseType = "landsoil" Then
                         AttTablesArray = inputArray
@@ -334,6 +335,7 @@ Public Class frmChoose0
 
                         frmChoose0a1Form = New frmChoose0_a_1
                         frmChoose0a1Form.ShowDialog()
+                        frmChoose0a1Form.Dispose()
 
                     Else
 
@@ -350,7 +352,7 @@ Public Class frmChoose0
                     'eliminating non-selected csvs
                     arrayFields = CheckAndAddFieldsToArray(inputArray)
 
-                    If arrayFields Is Nothing Or arrayFields.Count = 0 Then Exit Sub
+                    If arrayFields Is Nothing OrElse arrayFields.Count = 0 Then Exit Sub
 
                     If sCaseType = "landsoil" Then
                         AttTablesArray = inputArray
@@ -371,6 +373,7 @@ Public Class frmChoose0
 
                         frmChoose0a1Form = New frmChoose0_a_1
                         frmChoose0a1Form.ShowDialog()
+                        frmChoose0a1Form.Dispose()
 
                     Else
 
@@ -497,6 +500,7 @@ Public Class frmChoose0
 
                         frmChoose0a1Form = New frmChoose0_a_1
                         frmChoose0a1Form.ShowDialog()
+                        frmChoose0a1Form.Dispose()
 
                     Else
 
