@@ -191,6 +191,7 @@ Public Class frmChoose0_a
                 ' save.
                 frmChoose0a1Form = New frmChoose0_a_1
                 frmChoose0a1Form.ShowDialog()
+                frmChoose0a1Form.Dispose()
 
                 ' An empty sSelected stops here and leaves this form open with the globals still
                 ' set.
