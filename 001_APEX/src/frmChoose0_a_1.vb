@@ -91,6 +91,7 @@ ErrHandler:
 
         If (k <> inputArray.Count) Then
             MsgBox("The selected field doesn't exist in all of the tables", vbCritical, "ERROR")
+            pStatusBar.Message(0) = ""
             Exit Sub
         End If
 
@@ -105,7 +106,7 @@ ErrHandler:
         pGeoDSClip = pOutRaster
 
         pOutRaster = ClipRaster(pOutRaster, pPolyGeoDs)
-        If pOutRaster Is Nothing Then Exit Sub
+        If pOutRaster Is Nothing Then pStatusBar.Message(0) = "" : Exit Sub
 
         'Determine output location
         strPath = sTablesLocation                                       'the parent folder/workspace
