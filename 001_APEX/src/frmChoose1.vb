@@ -42,6 +42,7 @@ ErrHand:
         ' ShowDialog blocks until the list dialog hides or closes, and only then is this form
         ' hidden and closed.
         frmChoose1aForm.ShowDialog()
+        frmChoose1aForm.Dispose()
         Me.Hide()
         Me.Close()
         Exit Sub
