@@ -76,6 +76,8 @@ ErrHand:
         Exit Sub
 ErrHand:
         MsgBox(Err.Description)
+        If Not (dRdr Is Nothing) Then dRdr.Close()
+        If Not (conn Is Nothing) Then conn.Close()
     End Sub
 
 End Class
