@@ -63,6 +63,7 @@ Partial Friend Class frmLULS
         Dim b As Boolean
         Dim sw_cursor As ICursor
         Dim pRowsel As IRow
+        Dim srOpen As System.IO.StreamReader
 
         'Objects for merging duplicate soil classes
         Dim pNumberRemap As INumberRemap
@@ -111,6 +112,7 @@ Partial Friend Class frmLULS
         pGXDialog.RememberLocation = True
 
         b = pGXDialog.DoModalOpen(0, pEnumGxObject)
+        If Not b Then Exit Sub
 
         'Get the full name of the selected object
         sBaseTable = pGXDialog.FinalLocation.FullName
@@ -377,6 +379,7 @@ Partial Friend Class frmLULS
                             ' The file is reopened for every grid row so each search starts again
                             ' at the header line. The work grows with grid rows times file lines.
                             Dim sr As New System.IO.StreamReader(filetable)
+                            srOpen = sr
                             codeFileRow = sr.ReadLine()
                             ' The header must contain a comma. With none, InStr returns 0 and
                             ' Left$ gets a length of -1, which raises an error that ends in
@@ -391,6 +394,7 @@ Partial Friend Class frmLULS
                                 'proceed; otherwise exit
                                 Do
                                     codeFileRow = sr.ReadLine()
+                                    If codeFileRow Is Nothing Then Exit Do
                                     s2x = Microsoft.VisualBasic.Left$(codeFileRow, InStr(codeFileRow, ",") - 1)
                                     s2x = Trim(s2x)
                                     s2row2 = Mid$(codeFileRow, InStr(codeFileRow, ",") + 1)
@@ -464,6 +468,7 @@ Partial Friend Class frmLULS
 
                             ' now load each Lusign in table and find the soil name 'stmuid' and Seqn value
                             Dim sr As New System.IO.StreamReader(filetable)
+                            srOpen = sr
                             codeFileRow = sr.ReadLine()
                             comp2rows = Microsoft.VisualBasic.Left$(codeFileRow, InStr(codeFileRow, ",") - 1)
                             comp2rows = Replace(Trim(comp2rows), """", "")
@@ -482,6 +487,7 @@ Partial Friend Class frmLULS
                                 'proceed; otherwise exit
                                 Do
                                     codeFileRow = sr.ReadLine()
+                                    If codeFileRow Is Nothing Then Exit Do
                                     s2x = Microsoft.VisualBasic.Left$(codeFileRow, InStr(codeFileRow, ",") - 1)
                                     s2x = Replace(Trim(s2x), """", "")
                                     s2row2 = Mid$(codeFileRow, InStr(codeFileRow, ",") + 1, InStrRev(codeFileRow, ",") - InStr(codeFileRow, ",") - 1)
@@ -618,6 +624,7 @@ Partial Friend Class frmLULS
                                     ' A fresh cursor for each grid row restarts the scan at the
                                     ' first table row. The first matching row wins, and Exit For
                                     ' stops the scan.
+                                    If sw_cursor IsNot Nothing Then System.Runtime.InteropServices.Marshal.ReleaseComObject(sw_cursor)
                                     sw_cursor = pSWTable.Search(Nothing, False)
                                     pRowsel = sw_cursor.NextRow
                                     i = frmLuSoils.FlexGridSoils.get_TextMatrix(f, 0)
@@ -646,6 +653,7 @@ Partial Friend Class frmLULS
 
                             If UCase(frmLuSoils.FlexGridSoils.get_TextMatrix(0, 2)) = "S5ID" Then
                                 For f = 1 To iRows
+                                    If sw_cursor IsNot Nothing Then System.Runtime.InteropServices.Marshal.ReleaseComObject(sw_cursor)
                                     sw_cursor = pSWTable.Search(Nothing, False)
                                     pRowsel = sw_cursor.NextRow
                                     i = frmLuSoils.FlexGridSoils.get_TextMatrix(f, 0)
@@ -675,6 +683,7 @@ Partial Friend Class frmLULS
 
                             If UCase(frmLuSoils.FlexGridSoils.get_TextMatrix(0, 2)) = "NAME" Then
                                 For f = 1 To iRows
+                                    If sw_cursor IsNot Nothing Then System.Runtime.InteropServices.Marshal.ReleaseComObject(sw_cursor)
                                     sw_cursor = pSWTable.Search(Nothing, False)
                                     pRowsel = sw_cursor.NextRow
                                     i = frmLuSoils.FlexGridSoils.get_TextMatrix(f, 0)
@@ -709,6 +718,7 @@ Partial Friend Class frmLULS
 
                             If UCase(frmLuSoils.FlexGridSoils.get_TextMatrix(0, 3)) = "SEQN" Then
                                 For f = 1 To iRows
+                                    If sw_cursor IsNot Nothing Then System.Runtime.InteropServices.Marshal.ReleaseComObject(sw_cursor)
                                     sw_cursor = pSWTable.Search(Nothing, False)
                                     pRowsel = sw_cursor.NextRow
                                     i = frmLuSoils.FlexGridSoils.get_TextMatrix(f, 0)
@@ -739,6 +749,7 @@ Partial Friend Class frmLULS
 
                             If UCase(frmLuSoils.FlexGridSoils.get_TextMatrix(0, 3)) = "NAME" Then
                                 For f = 1 To iRows
+                                    If sw_cursor IsNot Nothing Then System.Runtime.InteropServices.Marshal.ReleaseComObject(sw_cursor)
                                     sw_cursor = pSWTable.Search(Nothing, False)
                                     pRowsel = sw_cursor.NextRow
                                     i = frmLuSoils.FlexGridSoils.get_TextMatrix(f, 0)
@@ -822,10 +833,11 @@ Partial Friend Class frmLULS
                 'merge the classes that share the same soil code
                 pNumberRemap = New NumberRemap
                 pSortedList = New SortedList(100)
-                ' Groups are formed on column 2 alone, even when the duplicate check used column 2
-                ' joined with column 3.
+                ' Groups are formed on the same code the duplicate check used: column 2, joined
+                ' with column 3 for two-part codes.
                 For f = 1 To iRows
                     sCode = frmLuSoils.FlexGridSoils.get_TextMatrix(f, 2)
+                    If optStmuidName.Checked Or optStmuidSeqn.Checked Then sCode = sCode & frmLuSoils.FlexGridSoils.get_TextMatrix(f, 3)
                     ' Column 2 is overwritten with "X" to mark rows already placed in a group. A
                     ' real code of "X" is therefore skipped, and the grid no longer holds the
                     ' codes after this loop.
@@ -840,7 +852,7 @@ Partial Friend Class frmLULS
                         pSortedList.Add(iFromValue, iToValue)
                         frmLuSoils.FlexGridSoils.set_TextMatrix(f, 2, "X")
                         For h = 1 To iRows
-                            If sCode = frmLuSoils.FlexGridSoils.get_TextMatrix(h, 2) And Not frmLuSoils.FlexGridSoils.get_TextMatrix(h, 2) = "X" Then
+                            If sCode = frmLuSoils.FlexGridSoils.get_TextMatrix(h, 2) & If(optStmuidName.Checked Or optStmuidSeqn.Checked, frmLuSoils.FlexGridSoils.get_TextMatrix(h, 3), "") And Not frmLuSoils.FlexGridSoils.get_TextMatrix(h, 2) = "X" Then
                                 iFromValue = CInt(frmLuSoils.FlexGridSoils.get_TextMatrix(h, 0))
                                 iToValue = CInt(frmLuSoils.FlexGridSoils.get_TextMatrix(f, 0))
                                 pSortedList.Add(iFromValue, iToValue)
@@ -960,6 +972,7 @@ Partial Friend Class frmLULS
         Exit Sub
 
 ErrHand:
+        If srOpen IsNot Nothing Then srOpen.Close()
         MsgBox(Err.Description)
     End Sub
 
