@@ -259,6 +259,8 @@ Partial Friend Class frmLULS
 
         Catch ex As Exception
             MsgBox("Error: " & ex.Message & " : " & sSoil)
+            cnSwatInput.Close()
+            Return (False)
         End Try
         cnSwatInput.Close()
         Return (True)
