@@ -30,6 +30,7 @@ Partial Class frmLULS
         '***** Develop some unique strings ************
         'these strings are altered for final names if for some reason they come back as a duplicate of something
         'already on the disk.
+        Dim sPrevLandName As String = Mid(lblSoilsGrid.Text, InStrRev(lblSoilsGrid.Text, "\") + 1)
         sLandName = "LandSoils"
 
         sLandSoilLyrName = "ApexSoilClass"
@@ -113,7 +114,7 @@ Partial Class frmLULS
         ' Exit For stops the loop after the first match, because deleting a layer shifts the
         ' indexes of the rest. Only one earlier layer is removed per click.
         For intI = 0 To ap_pDocument.FocusMap.LayerCount - 1
-            If ap_pDocument.FocusMap.Layer(intI).Name = sLandName Then
+            If ap_pDocument.FocusMap.Layer(intI).Name = sPrevLandName Then
                 pDispRC = ap_pDocument.FocusMap.Layer(intI)
                 ' Passing Nothing removes the layer's display join before the layer is deleted.
                 pDispRC.DisplayRelationshipClass(Nothing, esriJoinType.esriLeftInnerJoin)
