@@ -249,6 +249,8 @@ Partial Friend Class frmLULS
 				rowObject = pCursor.NextRow()
 				If rowObject Is Nothing Then
 					MsgBox("The soil name: " & Trim(FlexGridSoils.TextMatrix(i, 2)) & " doesn't exist on the usersoil database." & vbCr & "Please enter the soil in the database", MsgBoxStyle.Critical, "ERROR")
+					System.Runtime.InteropServices.Marshal.ReleaseComObject(pCursor)
+					pCursor = Nothing
 					Exit Sub
 				End If
 				' Release the object
@@ -300,6 +302,8 @@ Partial Friend Class frmLULS
 				pRow = pCursor2.NextRow
 				i = i + 1
 			Loop
+			System.Runtime.InteropServices.Marshal.ReleaseComObject(pCursor2)
+			pCursor2 = Nothing
 			pStatusBar.Message(0) = ""
 		End If
 
@@ -599,6 +603,7 @@ ErrorHandler:
 		If iCellCol = 2 Then
 			frmChoose1Form = New frmChoose1
 			frmChoose1Form.ShowDialog()
+			frmChoose1Form.Dispose()
 		End If
 		Exit Sub
 
