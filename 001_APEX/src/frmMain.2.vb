@@ -429,11 +429,11 @@ Errorhandler:
 	''' window is closed for good by turning off noclose first.
 	''' </summary>
 	Private Sub CmdExit_ClickEvent(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdExit.Click
-		Me.Close()
 		If helpwin IsNot Nothing Then
 			mGlobals.helpwin.noclose = False
 			mGlobals.helpwin.Close()
 		End If
+		Me.Close()
 	End Sub
 	
 	Private Sub cmdMinimize_ClickEvent(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdMinimize.Click
