@@ -222,11 +222,13 @@ Err_Renamed:
 	
 	''' <summary>
 	''' m_pEditor must already be set by an add or remove handler. When there are no edits,
-	''' StopEditing is not called.
+	''' an open session is stopped without saving.
 	''' </summary>
 	Public Sub StopEditing(ByRef bSaveEdit As Boolean)
 		If m_pEditor.HasEdits Then
 			Call m_pEditor.StopEditing(bSaveEdit)
+		ElseIf m_pEditor.EditState <> esriEditState.esriStateNotEditing Then
+			Call m_pEditor.StopEditing(False)
 		End If
 	End Sub
 	
