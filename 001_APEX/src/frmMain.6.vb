@@ -28,8 +28,8 @@ Partial Friend Class frmMain
     ''' Runs the shutdown cleanup in two passes. For each of ten grid names it first collapses the
     ''' numbered copies into one grid under the plain name. It then copies every grid into the
     ''' raster geodatabase, deletes the grid-folder copy and rebuilds the cached rasters and layers
-    ''' that pointed at it. There is no error handler, so the first failing open, delete, rename or
-    ''' SaveAs ends the sub with the dialog still shown.
+    ''' that pointed at it. The first failing open, delete, rename or SaveAs ends the sub, but the
+    ''' dialog is still hidden and the cursor reset.
     ''' </summary>
     Private Sub OnClosingOLD()
         ' ** This subroutine cleans any grids created as part of this geoprocessing project
@@ -70,6 +70,7 @@ Partial Friend Class frmMain
         ' The dialog is owned by the ArcMap main window, so it stays above ArcMap while the grids
         ' are processed.
         pProgressDialog = pProgressDialogFactory.Create(pTrackCancel, m_pApp.hWnd)
+        Try
         ' Nothing below polls pTrackCancel, so cancel is disabled rather than offered as a button
         ' that would do nothing.
         pProgressDialog.CancelEnabled = False
@@ -90,7 +91,7 @@ Partial Friend Class frmMain
         ' ** Otherwise, get numerical portion of suffix: this would be a numer 2-10
         nIntDirectory = Val(Mid(tempws_newname, 10)) - 1
         ' ** Find out if there is more than one layer to be cleaned
-        If Val(Strings.Right(tempws_newname, 1)) > 1 Then
+        If nIntDirectory > 0 Then
             ' ** Delete the grid layer from the Map in ArcMap
             m_pMap.DeleteLayer(m_sdemrl)
             ' ** Get the interface for the class of the layer comprising the grid "SourceDEM"
@@ -153,7 +154,7 @@ Partial Friend Class frmMain
         nIntDirectory = Val(Mid(tempws_newname, 5)) - 1
 
         ' ** Find out if there is more than one layer to be cleaned
-        If Val(Strings.Right(tempws_newname, 1)) > 1 Then
+        If nIntDirectory > 0 Then
             ' ** Delete the grid layer from the Map in ArcMap
             m_pMap.DeleteLayer(m_maskrl)
             ' ** Get the interface for the class of the layer comprising the grid "Mask"
@@ -205,7 +206,7 @@ Partial Friend Class frmMain
         nIntDirectory = Val(Mid(tempws_newname, 8)) - 1
 
         ' ** Find out if there is more than one layer to be cleaned
-        If Val(Strings.Right(tempws_newname, 1)) > 1 Then
+        If nIntDirectory > 0 Then
             ' ** Release the dataset from memory
             Marshal.ReleaseComObject(m_pFGgds)
             ' Only the cached raster is released here. No map layer is removed or rebuilt for
@@ -246,7 +247,7 @@ Partial Friend Class frmMain
         nIntDirectory = Val(Mid(tempws_newname, 8)) - 1
 
         ' ** Find out if there is more than one layer to be cleaned
-        If Val(Strings.Right(tempws_newname, 1)) > 1 Then
+        If nIntDirectory > 0 Then
             ' ** Release the dataset from memory
             Marshal.ReleaseComObject(m_pFDgds)
             m_pFDgds = Nothing
@@ -286,7 +287,7 @@ Partial Friend Class frmMain
         nIntDirectory = Val(Mid(tempws_newname, 8)) - 1
 
         ' ** Find out if there is more than one layer to be cleaned
-        If Val(Strings.Right(tempws_newname, 1)) > 1 Then
+        If nIntDirectory > 0 Then
             ' ** Get the interface for the class of the layer comprising the grid "FlowAcc"
             pClipDemLayerMXD = m_farl
             ' The FlowAcc layer is disconnected and released, but no DeleteLayer call is made for
@@ -337,7 +338,7 @@ Partial Friend Class frmMain
         nIntDirectory = Val(Mid(tempws_newname, 10)) - 1
 
         ' ** Find out if there is more than one layer to be cleaned
-        If Val(Strings.Right(tempws_newname, 1)) > 1 Then
+        If nIntDirectory > 0 Then
             ' ** Get the interface for the class of the layer comprising the grid "TargetDem"
             pClipDemLayerMXD = m_tdemrl
             ' The layer is released before its raster, and both are released before the TargetDem
@@ -386,7 +387,7 @@ Partial Friend Class frmMain
         nIntDirectory = Val(Mid(tempws_newname, 11)) - 1
 
         ' ** Find out if there is more than one layer to be cleaned
-        If Val(Strings.Right(tempws_newname, 1)) > 1 Then
+        If nIntDirectory > 0 Then
             ' ** Release the dataset from memory
             Marshal.ReleaseComObject(m_pSLgds)
             m_pSLgds = Nothing
@@ -425,7 +426,7 @@ Partial Friend Class frmMain
         nIntDirectory = Val(Mid(tempws_newname, 10)) - 1
 
         ' ** Find out if there is more than one layer to be cleaned
-        If Val(Strings.Right(tempws_newname, 1)) > 1 Then
+        If nIntDirectory > 0 Then
             ' ** Release the dataset from memory
             Marshal.ReleaseComObject(m_pWSDGDS)
             m_pWSDGDS = Nothing
@@ -464,7 +465,7 @@ Partial Friend Class frmMain
         nIntDirectory = Val(Mid(tempws_newname, 8)) - 1
 
         ' ** Find out if there is more than one layer to be cleaned
-        If Val(Strings.Right(tempws_newname, 1)) > 1 Then
+        If nIntDirectory > 0 Then
             ' The cached raster is released before its grid is deleted and renamed.
             Marshal.ReleaseComObject(m_pClipDEMGDS)
             m_pClipDEMGDS = Nothing
@@ -504,7 +505,7 @@ Partial Friend Class frmMain
         nIntDirectory = Val(Mid(tempws_newname, 6)) - 1
 
         ' ** Find out if there is more than one layer to be cleaned
-        If Val(Strings.Right(tempws_newname, 1)) > 1 Then
+        If nIntDirectory > 0 Then
             ' ** Get the interface for the dataset class of the grid to be deleted
             pData = pRasterWorkspace.OpenRasterDataset(("Slope"))
             ' ** Delete the grid from disk
@@ -535,6 +536,7 @@ Partial Friend Class frmMain
             m_pWS.deleteRasterDatasets(("OpenDEM"))
             ' ** Export grids of source and target DEMs to workspace
 
+            If bTestOut(0) Then
             ' ** Delete the grid layer from the Map in ArcMap
             m_pMap.DeleteLayer(m_sdemrl)
             ' ** Get the interface for the class of the layer comprising the grid "sourcedem"
@@ -573,7 +575,9 @@ Partial Friend Class frmMain
             ' here.
             Marshal.ReleaseComObject(pModRD)
             pModRD = Nothing
+            End If
 
+            If bTestOut(1) Then
             ' The Mask layer is removed and disconnected before the grid it shows is exported and
             ' deleted.
             m_pMap.DeleteLayer(m_maskrl)
@@ -599,9 +603,12 @@ Partial Friend Class frmMain
 
             Marshal.ReleaseComObject(pModRD)
             pModRD = Nothing
+            End If
 
             ' FillDem, FlowDir, StreamLink, Watershed and ClipDem have no map layer here. Each
             ' export only refreshes its cached raster from the geodatabase copy.
+            If bTestOut(2) Then
+            If m_pFGgds IsNot Nothing Then Marshal.ReleaseComObject(m_pFGgds)
             pRasterDataset = pRasterWorkspace.OpenRasterDataset("FillDem")
             pSaveAs = pRasterDataset
             pModRD = pSaveAs.SaveAs("FillDem", m_pRGDBWS, "GDB")
@@ -616,7 +623,10 @@ Partial Friend Class frmMain
 
             Marshal.ReleaseComObject(pModRD)
             pModRD = Nothing
+            End If
 
+            If bTestOut(3) Then
+            If m_pFDgds IsNot Nothing Then Marshal.ReleaseComObject(m_pFDgds)
             pRasterDataset = pRasterWorkspace.OpenRasterDataset("FlowDir")
             pSaveAs = pRasterDataset
             pModRD = pSaveAs.SaveAs("FlowDir", m_pRGDBWS, "GDB")
@@ -631,7 +641,9 @@ Partial Friend Class frmMain
 
             Marshal.ReleaseComObject(pModRD)
             pModRD = Nothing
+            End If
 
+            If bTestOut(4) Then
             ' ** Get the interface for the class of the layer comprising the grid "FlowAcc"
             pClipDemLayerMXD = m_farl
             pClipDemLayerMXD.Disconnect()
@@ -661,7 +673,9 @@ Partial Friend Class frmMain
 
             Marshal.ReleaseComObject(pModRD)
             pModRD = Nothing
+            End If
 
+            If bTestOut(5) Then
             ' ** Get the interface for the class of the layer comprising the grid "tdem"
             pClipDemLayerMXD = m_tdemrl
             ' The TargetDEM layer and raster are released before its grid is exported and deleted.
@@ -689,7 +703,10 @@ Partial Friend Class frmMain
 
             Marshal.ReleaseComObject(pModRD)
             pModRD = Nothing
+            End If
 
+            If bTestOut(6) Then
+            If m_pSLgds IsNot Nothing Then Marshal.ReleaseComObject(m_pSLgds)
             pRasterDataset = pRasterWorkspace.OpenRasterDataset("StreamLink")
             pSaveAs = pRasterDataset
             pModRD = pSaveAs.SaveAs("StreamLink", m_pRGDBWS, "GDB")
@@ -704,7 +721,10 @@ Partial Friend Class frmMain
 
             Marshal.ReleaseComObject(pModRD)
             pModRD = Nothing
+            End If
 
+            If bTestOut(7) Then
+            If m_pWSDGDS IsNot Nothing Then Marshal.ReleaseComObject(m_pWSDGDS)
             pRasterDataset = pRasterWorkspace.OpenRasterDataset("Watershed")
             pSaveAs = pRasterDataset
             pModRD = pSaveAs.SaveAs("Watershed", m_pRGDBWS, "GDB")
@@ -719,7 +739,10 @@ Partial Friend Class frmMain
 
             Marshal.ReleaseComObject(pModRD)
             pModRD = Nothing
+            End If
 
+            If bTestOut(8) Then
+            If m_pClipDEMGDS IsNot Nothing Then Marshal.ReleaseComObject(m_pClipDEMGDS)
             pRasterDataset = pRasterWorkspace.OpenRasterDataset("ClipDem")
             pSaveAs = pRasterDataset
             pModRD = pSaveAs.SaveAs("ClipDem", m_pRGDBWS, "GDB")
@@ -734,16 +757,22 @@ Partial Friend Class frmMain
 
             Marshal.ReleaseComObject(pModRD)
             pModRD = Nothing
+            End If
 
             ' Slope is exported and deleted like the others, but no field keeps a raster for it.
+            If bTestOut(9) Then
             pRasterDataset = pRasterWorkspace.OpenRasterDataset("Slope")
             pSaveAs = pRasterDataset
-            pData = pSaveAs.SaveAs("Slope", m_pRGDBWS, "GDB")
+            pModRD = pSaveAs.SaveAs("Slope", m_pRGDBWS, "GDB")
             ' ** Delete the grid from disk
             pData = pRasterDataset
             pData.Delete()
             Marshal.ReleaseComObject(pData)
             pData = Nothing
+
+            Marshal.ReleaseComObject(pModRD)
+            pModRD = Nothing
+            End If
 
         End If
 
@@ -752,6 +781,7 @@ Partial Friend Class frmMain
         m_pMxDoc.ActiveView.Refresh()
         m_pMxDoc.UpdateContents()
 
+        Finally
         ' ** Hide the progress dialog
         pProgressDialog.HideDialog()
 
@@ -762,6 +792,7 @@ Partial Friend Class frmMain
 
         ' ** Reset cursor to Arrow
         Cursor.Current = Cursors.Default
+        End Try
 
     End Sub
 
