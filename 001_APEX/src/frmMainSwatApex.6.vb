@@ -65,6 +65,8 @@ Partial Friend Class frmMainSwatApex
             .Animation = esriProgressAnimationTypes.esriProgressSpiral
         End With
 
+        Try
+
         newgridPath = "SourceDEM"
         retStr = ""
         retStr = ws_uniqueFilename(mWorkGdbPath, newgridPath, retStr)
@@ -76,9 +78,9 @@ Partial Friend Class frmMainSwatApex
         ' numeric suffix is read. For example, "SourceDEM4" gives 4, so icnt is 3: copies 1 and 2
         ' are deleted and SourceDem3 is renamed to SourceDem. With no suffix, Val returns 0.
         icnt = Val(Mid(retStr, 10)) - 1
-        ' A returned name ending in a letter or in 0 or 1 gives 0 or 1 here, and the grid is left
-        ' as it is.
-        If Val(Microsoft.VisualBasic.Right(retStr, 1)) > 1 Then
+        ' A returned name with no suffix or with suffix 1 gives an icnt below 1 here, and the grid
+        ' is left as it is.
+        If icnt > 0 Then
             ' The layer is removed, disconnected and released, and the held raster is released, so
             ' no open reference remains on SourceDem when it is deleted.
             m_pMap.DeleteLayer(m_sdemrl)
@@ -124,7 +126,7 @@ Partial Friend Class frmMainSwatApex
         ' Offset 5 is one past "Mask". The same offset rule (base length plus one) applies to
         ' every grid below.
         icnt = Val(Mid(retStr, 5)) - 1
-        If Val(Microsoft.VisualBasic.Right(retStr, 1)) > 1 Then
+        If icnt > 0 Then
             m_pMap.DeleteLayer(m_maskrl)
             pDLyr = m_maskrl
             pDLyr.Disconnect()
@@ -160,7 +162,7 @@ Partial Friend Class frmMainSwatApex
         End If
 
         icnt = Val(Mid(retStr, 8)) - 1
-        If Val(Microsoft.VisualBasic.Right(retStr, 1)) > 1 Then
+        If icnt > 0 Then
             ' FillDem has no layer, so releasing the held raster is enough before the delete.
             Marshal.ReleaseComObject(m_pFGgds)
 
@@ -194,7 +196,7 @@ Partial Friend Class frmMainSwatApex
         End If
 
         icnt = Val(Mid(retStr, 8)) - 1
-        If Val(Microsoft.VisualBasic.Right(retStr, 1)) > 1 Then
+        If icnt > 0 Then
 
             Marshal.ReleaseComObject(m_pFDgds)
 
@@ -228,7 +230,7 @@ Partial Friend Class frmMainSwatApex
         End If
 
         icnt = Val(Mid(retStr, 8)) - 1
-        If Val(Microsoft.VisualBasic.Right(retStr, 1)) > 1 Then
+        If icnt > 0 Then
 
             ' The fac layer is disconnected but not removed from the map. It is recreated with
             ' lyr_create after the rename.
@@ -270,7 +272,7 @@ Partial Friend Class frmMainSwatApex
         End If
 
         icnt = Val(Mid(retStr, 10)) - 1
-        If Val(Microsoft.VisualBasic.Right(retStr, 1)) > 1 Then
+        If icnt > 0 Then
             pDLyr = m_tdemrl
             pDLyr.Disconnect()
             Marshal.ReleaseComObject(m_tdemrl)
@@ -310,7 +312,7 @@ Partial Friend Class frmMainSwatApex
 
 
         icnt = Val(Mid(retStr, 11)) - 1
-        If Val(Microsoft.VisualBasic.Right(retStr, 1)) > 1 Then
+        If icnt > 0 Then
 
             Marshal.ReleaseComObject(m_pSLgds)
 
@@ -344,10 +346,10 @@ Partial Friend Class frmMainSwatApex
         End If
 
         icnt = Val(Mid(retStr, 10)) - 1
-        If Val(Microsoft.VisualBasic.Right(retStr, 1)) > 1 Then
+        If icnt > 0 Then
             Marshal.ReleaseComObject(m_pWSDGDS)
 
-            m_pSLgds = Nothing
+            m_pWSDGDS = Nothing
 
             pDS = pRWs.OpenRasterDataset("Watershed")
             pDS.Delete()
@@ -378,7 +380,7 @@ Partial Friend Class frmMainSwatApex
         End If
 
         icnt = Val(Mid(retStr, 8)) - 1
-        If Val(Microsoft.VisualBasic.Right(retStr, 1)) > 1 Then
+        If icnt > 0 Then
             Marshal.ReleaseComObject(m_pClipDEMGDS)
 
             m_pClipDEMGDS = Nothing
@@ -414,7 +416,7 @@ Partial Friend Class frmMainSwatApex
 
         icnt = Val(Mid(retStr, 6)) - 1
 
-        If Val(Microsoft.VisualBasic.Right(retStr, 1)) > 1 Then
+        If icnt > 0 Then
             pDS = pRWs.OpenRasterDataset("Slope")
             pDS.Delete()
             Marshal.ReleaseComObject(pDS)
@@ -442,6 +444,7 @@ Partial Friend Class frmMainSwatApex
 
             m_pWS.deleteRasterDatasets("OpenDEM")
 
+            If bMasterDeleted(0) Then
             ' The SourceDEM layer still refers to the grid-workspace dataset, which is deleted
             ' below, so it is torn down again before the copy.
             m_pMap.DeleteLayer(m_sdemrl)
@@ -472,8 +475,9 @@ Partial Friend Class frmMainSwatApex
 
             Marshal.ReleaseComObject(pRDS)
             pRDS = Nothing
+            End If
 
-
+            If bMasterDeleted(1) Then
             m_pMap.DeleteLayer(m_maskrl)
             pDLyr = m_maskrl
             pDLyr.Disconnect()
@@ -494,7 +498,11 @@ Partial Friend Class frmMainSwatApex
 
             Marshal.ReleaseComObject(pRDS)
             pRDS = Nothing
+            End If
 
+            If bMasterDeleted(2) Then
+            If m_pFGgds IsNot Nothing Then Marshal.ReleaseComObject(m_pFGgds)
+            m_pFGgds = Nothing
             pDR = pRWs.OpenRasterDataset("FillDem")
             pSaveas = pDR
             pRDS = pSaveas.SaveAs("FillDem", m_pRGDBWS, "GDB")
@@ -507,6 +515,10 @@ Partial Friend Class frmMainSwatApex
 
             Marshal.ReleaseComObject(pRDS)
             pRDS = Nothing
+            End If
+            If bMasterDeleted(3) Then
+            If m_pFDgds IsNot Nothing Then Marshal.ReleaseComObject(m_pFDgds)
+            m_pFDgds = Nothing
             pDR = pRWs.OpenRasterDataset("FlowDir")
             pSaveas = pDR
 
@@ -519,7 +531,9 @@ Partial Friend Class frmMainSwatApex
             m_pFDgds = pRDS.CreateDefaultRaster
             Marshal.ReleaseComObject(pRDS)
             pRDS = Nothing
+            End If
 
+            If bMasterDeleted(4) Then
             ' The fac layer and its raster are released before the FlowAcc grid it reads from is
             ' deleted, then rebuilt on the geodatabase copy.
             pDLyr = m_farl
@@ -541,7 +555,9 @@ Partial Friend Class frmMainSwatApex
             m_farl = lyr_create(m_pApp, m_pFAgds, "fac", False, False)
             Marshal.ReleaseComObject(pRDS)
             pRDS = Nothing
+            End If
 
+            If bMasterDeleted(5) Then
             ' TargetDEM is handled like fac. Its layer is rebuilt but not moved.
             pDLyr = m_tdemrl
             pDLyr.Disconnect()
@@ -562,7 +578,11 @@ Partial Friend Class frmMainSwatApex
 
             Marshal.ReleaseComObject(pRDS)
             pRDS = Nothing
+            End If
 
+            If bMasterDeleted(6) Then
+            If m_pSLgds IsNot Nothing Then Marshal.ReleaseComObject(m_pSLgds)
+            m_pSLgds = Nothing
             pDR = pRWs.OpenRasterDataset("StreamLink")
             pSaveas = pDR
 
@@ -575,7 +595,11 @@ Partial Friend Class frmMainSwatApex
             m_pSLgds = pRDS.CreateDefaultRaster
             Marshal.ReleaseComObject(pRDS)
             pRDS = Nothing
+            End If
 
+            If bMasterDeleted(7) Then
+            If m_pWSDGDS IsNot Nothing Then Marshal.ReleaseComObject(m_pWSDGDS)
+            m_pWSDGDS = Nothing
             pDR = pRWs.OpenRasterDataset("Watershed")
             pSaveas = pDR
             pRDS = pSaveas.SaveAs("Watershed", m_pRGDBWS, "GDB")
@@ -588,7 +612,11 @@ Partial Friend Class frmMainSwatApex
 
             Marshal.ReleaseComObject(pRDS)
             pRDS = Nothing
+            End If
 
+            If bMasterDeleted(8) Then
+            If m_pClipDEMGDS IsNot Nothing Then Marshal.ReleaseComObject(m_pClipDEMGDS)
+            m_pClipDEMGDS = Nothing
             pDR = pRWs.OpenRasterDataset("ClipDem")
             pSaveas = pDR
 
@@ -601,7 +629,9 @@ Partial Friend Class frmMainSwatApex
             m_pClipDEMGDS = pRDS.CreateDefaultRaster
             Marshal.ReleaseComObject(pRDS)
             pRDS = Nothing
+            End If
 
+            If bMasterDeleted(9) Then
             pDR = pRWs.OpenRasterDataset("Slope")
             pSaveas = pDR
 
@@ -610,6 +640,7 @@ Partial Friend Class frmMainSwatApex
             pDS.Delete()
             Marshal.ReleaseComObject(pDS)
             pDS = Nothing
+            End If
 
         End If
 
@@ -617,12 +648,14 @@ Partial Friend Class frmMainSwatApex
         ' before the dialog is hidden.
         m_pMxDoc.ActiveView.Refresh()
         m_pMxDoc.UpdateContents()
+        Finally
         pStepProg.HideDialog()
         pTrackCancel = Nothing
         pStepProg = Nothing
         pProgressdlgFact = Nothing
 
         Cursor.Current = System.Windows.Forms.Cursors.Default
+        End Try
     End Sub
 
 End Class
