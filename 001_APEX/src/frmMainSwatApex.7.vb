@@ -92,6 +92,13 @@ Partial Friend Class frmMainSwatApex
                 pSelSet.Search(Nothing, False, pFCursor)
 
                 pFeat = pFCursor.NextFeature
+                If pFeat Is Nothing Then
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(pFCursor)
+                    pFCursor = Nothing
+                    MsgBox("Select at least one subbasin in the SWAT Subbasins layer.", MsgBoxStyle.Information, "ArcAPEX")
+                    optNew.Checked = False
+                    GoTo a
+                End If
                 eQfilter = New QueryFilter
 
                 Dim sss As String
@@ -114,6 +121,8 @@ Partial Friend Class frmMainSwatApex
                     pFeat = pFCursor.NextFeature
                     i = i + 1
                 Loop
+                System.Runtime.InteropServices.Marshal.ReleaseComObject(pFCursor)
+                pFCursor = Nothing
 
                 psBag = CType(psGeomColl, IGeometryBag)
                 pNewEnv = psBag.Envelope
