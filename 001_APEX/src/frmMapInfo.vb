@@ -92,8 +92,8 @@ Partial Friend Class frmMapInfo
         Dim blnNeedRefresh As Boolean
 
         On Error GoTo L0
-        ' Only blocks when both units are empty. Choosing either one lets OK proceed.
-        If cboXYUnit.Text = "" And cboZUnit.Text = "" Then
+        ' Blocks when either unit is empty. Both must be chosen for OK to proceed.
+        If cboXYUnit.Text = "" Or cboZUnit.Text = "" Then
             MsgBox("Select Units.", MsgBoxStyle.Exclamation, "ArcAPEX")
             Exit Sub
         End If
@@ -283,6 +283,8 @@ L0:
                 pUnitIndex = 3
             ElseIf Int(m_dblXYUnit) = 1609 Then 'miles
                 pUnitIndex = 4
+            ElseIf Int(m_dblXYUnit) = 111194 Then 'degrees
+                pUnitIndex = 5
             Else
                 MsgBox("unknown unit=" & m_dblXYUnit, MsgBoxStyle.Exclamation, "ArcAPEX")
             End If
@@ -310,7 +312,7 @@ L0:
                 pUnitIndex = 1
             ElseIf m_dblZUnit = 0.01 Then 'cm
                 pUnitIndex = 2
-            ElseIf Int(m_dblZUnit * 100) = 25 Then 'inches
+            ElseIf Int(m_dblZUnit * 1000) = 25 Then 'inches
                 pUnitIndex = 3
             ElseIf Int(m_dblZUnit * 100) = 91 Then 'yards
                 pUnitIndex = 4
