@@ -120,15 +120,24 @@ Errorhandler:
                 Exit Sub
             End If
 
+            Dim ChkFile As Scripting.File
+            For Each ChkFile In FC.GetFolder(FileDir(txtSourceGDB.Text)).Files
+                If LCase(VB.Right(ChkFile.Name, 4)) <> ".ldb" AndAlso (FC.FileExists(SDestFolder & "\" & ChkFile.Name) Or FC.FolderExists(SDestFolder & "\" & ChkFile.Name)) Then
+                    MsgBox("The destination directory entered already contains """ & ChkFile.Name & """." & vbCrLf & _
+                           "Please choose a new destination directory for the Project copy.", MsgBoxStyle.Critical, "Please Choose another Destination location")
+                    Exit Sub
+                End If
+            Next
+
             System.Windows.Forms.Cursor.Current = Windows.Forms.Cursors.WaitCursor
 
             Dim ASFolder As Scripting.Folder = FC.GetFolder(FileDir(txtSourceGDB.Text))
             Dim SFolders As Scripting.Folders = ASFolder.SubFolders
             Dim ASFolders As Scripting.Folder
             For Each ASFolders In SFolders
-                ' With the overwrite flag False, an existing target folder makes the copy fail
-                ' rather than be replaced. Only Watershed and Scenarios are checked before copying
-                ' starts.
+                ' With the overwrite flag False, an existing target file makes the copy fail rather
+                ' than be replaced; an existing folder is copied into. Watershed, Scenarios and the
+                ' project's own files are checked before copying starts.
                 FC.CopyFolder(FileDir(txtSourceGDB.Text) & "\" & ASFolders.Name, SDestFolder & "\" & ASFolders.Name, False)
             Next
 
