@@ -175,9 +175,9 @@ Error_Handler:
 
             Dim strOutProjectFile As String
             ' Left keeps text up to and including the dot of ".mdb", so "Basin1.mdb" becomes
-            ' "Basin1.mxd" in the project directory. If the name has no ".mdb", the prefix is
-            ' empty and the document is saved as "mxd".
-            strOutProjectFile = txtOpenPath.Text & "\" & VB.Left(txtOutGDB.Text, InStrRev(txtOutGDB.Text, ".mdb")) & "mxd"
+            ' "Basin1.mxd" in the project directory. If the name has no ".mdb", the whole name
+            ' is kept, so "Basin1" becomes "Basin1.mxd".
+            strOutProjectFile = txtOpenPath.Text & "\" & IIf(InStrRev(txtOutGDB.Text, ".mdb") > 0, VB.Left(txtOutGDB.Text, InStrRev(txtOutGDB.Text, ".mdb")), txtOutGDB.Text & ".") & "mxd"
             If SetupDirStruct(m_pApp, txtOpenPath.Text, txtOutGDB.Text, txtRasterGDB.Text, txtAPEXGDB.Text) = False Then
                 frmProjectNewForm.Show()
                 Exit Sub
