@@ -58,7 +58,7 @@ L0:
         End If
         ' A report still under the HRU name is renamed to the subarea name, because the OK handler
         ' opens only SubareaLandUseSoilsReport.txt.
-        If fso.FileExists(mGlobals.m_wsnProject & "\Watershed\text\" & "HRULandUseSoilsReport.txt") Then
+        If fso.FileExists(mGlobals.m_wsnProject & "\Watershed\text\" & "HRULandUseSoilsReport.txt") AndAlso Not fso.FileExists(mGlobals.m_wsnProject & "\Watershed\text\" & "SubareaLandUseSoilsReport.txt") Then
             My.Computer.FileSystem.RenameFile(mGlobals.m_wsnProject & "\Watershed\text\" & "HRULandUseSoilsReport.txt", "SubareaLandUseSoilsReport.txt")
             lstReports.Items.Add("Final Subarea Distribution")
         End If
