@@ -12,6 +12,7 @@ Public Class frmSelMissingLu
         mGlobals.cnSwatInput = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & mGlobals.m_wsnOutGDB)
         Dim cmdSwatInput As OleDb.OleDbCommand
         cnSwatInput.Open()
+        Try
         cmdSwatInput = New OleDb.OleDbCommand("SELECT crop.CPNM, crop.CROPNAME FROM crop;", cnSwatInput)
         cmdSwatInput.CommandTimeout = 30
         Dim daSwatInput As New OleDbDataAdapter
@@ -26,7 +27,9 @@ Public Class frmSelMissingLu
                 Me.lstCrops.Items.Add(.Rows(i).Item("CPNM") & " (" & .Rows(i).Item("CROPNAME") & " )")
             Next
         End With
-        cnSwatInput.Close()
+        Finally
+            cnSwatInput.Close()
+        End Try
 
     End Sub
 
