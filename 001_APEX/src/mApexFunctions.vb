@@ -167,6 +167,8 @@ HANDLE:
 
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Information, "ArcAPEX")
+        Finally
+            If pCur IsNot Nothing Then System.Runtime.InteropServices.Marshal.ReleaseComObject(pCur)
         End Try
         Return sRasterGdb
     End Function
