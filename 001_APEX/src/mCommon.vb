@@ -117,7 +117,7 @@ Module mCommon
         On Error GoTo L0
         Dim LeafE As IEnvelope
         LeafE = New Envelope
-        Dim lcn As Short
+        Dim lcn As Integer
         Dim pR As IRasterBand
         Dim pRBC As IRasterBandCollection
         Dim pRProp As IRasterProps
@@ -132,7 +132,7 @@ Module mCommon
         'calculate    
         lcn = 0
         ' Steps in whole cells from the raster edge until it is no farther out than the source
-        ' edge plus margin. lcn is a Short, so more than 32767 steps overflows into the handler.
+        ' edge plus margin. lcn is an Integer, so the step count may exceed 32767.
         Do While (pRProp.Extent.XMax - pRProp.MeanCellSize.X * lcn) > (pSrceExtent.XMax + dblMargin)
             lcn = lcn + 1
         Loop
