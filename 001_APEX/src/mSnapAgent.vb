@@ -72,15 +72,17 @@ Module mSnapAgent
 		'set the feature class for searching
 		pGeom = pPoint
 		pProxOp = pPoint
-		' minDistIdx starts at 0. The first cached feature is chosen unless a later one comes
-		' closer than this bound.
-		minDist = Tolerance * 10
+		' minDistIdx starts at 0 and is replaced by the index of the nearest cached feature.
+		minDist = Double.MaxValue
 		
 		'Check the feature class type
         If pTargetFL.FeatureClass Is Nothing Then
             Exit Function
         End If
 		If pTargetFL.FeatureClass.ShapeType <> esriGeometryType.esriGeometryPoint Then
+			Exit Function
+		End If
+		If pTargetFL.FeatureClass.FeatureCount(Nothing) = 0 Then
 			Exit Function
 		End If
 		
