@@ -70,6 +70,9 @@ Imports System.ComponentModel
             ' The arguments look like "C:\App\APEX_Inputs.dll" /p:Desktop /s. The DLL must sit in
             ' the same folder as this installer assembly. The wait is 10000 ms, or 10 seconds.
             exitCode = Apex_InputsInstaller.ExecuteCommand(installString, Chr(34) & dllname & Chr(34) & command, 10000)
+            If exitCode <> 0 Then
+                MsgBox("ESRIRegAsm.exe did not register 'APEX_Inputs.dll' (exit code " & exitCode & ").", MsgBoxStyle.Information, "ArcAPEX")
+            End If
         Catch ex As Exception
             ' Errors are only shown, not rethrown, so they never roll back the install.
             MsgBox(ex.Message, MsgBoxStyle.Information)
@@ -104,6 +107,9 @@ Imports System.ComponentModel
             'Execute the command
             Dim exitCode As Integer
             exitCode = Apex_InputsInstaller.ExecuteCommand(uninstallString, Chr(34) & dllname & Chr(34) & unCommand, 10000)
+            If exitCode <> 0 Then
+                MsgBox("ESRIRegAsm.exe did not unregister 'APEX_Inputs.dll' (exit code " & exitCode & ").", MsgBoxStyle.Information, "ArcAPEX")
+            End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information)
         End Try
@@ -121,12 +127,16 @@ Imports System.ComponentModel
             ProcessInfo.UseShellExecute = False
             Dim RegAsmProcess As Process
             RegAsmProcess = Process.Start(ProcessInfo)
-            RegAsmProcess.WaitForExit(Timeout)
-            ExitCode = RegAsmProcess.ExitCode
-            RegAsmProcess.Close()
+            Try
+                RegAsmProcess.WaitForExit(Timeout)
+                ExitCode = RegAsmProcess.ExitCode
+            Finally
+                RegAsmProcess.Close()
+            End Try
             Return ExitCode
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information)
+            Return -1
         End Try
     End Function
 
