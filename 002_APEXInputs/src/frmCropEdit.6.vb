@@ -174,6 +174,7 @@ Partial Public Class frmCropEdit
         frmPickListForm.init(Me.strOPSArray, "OPS_NAME", "Operation Schedule Name")
         ' ShowDialog is modal, so this handler does not return until the pick list is closed.
         frmPickListForm.ShowDialog()
+        frmPickListForm.Dispose()
     End Sub
 
 End Class
