@@ -50,12 +50,12 @@ Public Class frmFertEdit
 
         Dim i As Integer
         Dim drFind() As DataRow
-        ' Requires at least one row with FTID >= 0: with none, drFind(-1) is out of range. The
-        ' rows are sorted ascending, so the last one holds the highest FTID.
+        ' The rows are sorted ascending, so the last one holds the highest FTID. With none, the
+        ' seed stays as it is.
         drFind = dsApexDb.tblFERTCOM.Select("FTID >= " & 0, "FTID ASC")
         ' Column 0 is read as FTID, so FTID must stay the first column of tblFERTCOM. This seeds
         ' the autoincrement from the highest existing ID for rows created by Add.
-        dsApexDb.tblFERTCOM.FTIDColumn.AutoIncrementSeed = drFind(drFind.Length - 1)(0)
+        If drFind.Length > 0 Then dsApexDb.tblFERTCOM.FTIDColumn.AutoIncrementSeed = drFind(drFind.Length - 1)(0)
 
         lstFTNM.DataSource = bsFert
         lstFTNM.DisplayMember = "FTNM"
@@ -210,9 +210,9 @@ Public Class frmFertEdit
         If intReply = vbYes Then
             bsFert.RemoveCurrent()
             ' Reseeds from the highest FTID still present. Deleting the last row leaves drFind
-            ' empty, and the next line then fails.
+            ' empty, and the seed then stays as it was.
             drFind = dsApexDb.tblFERTCOM.Select(("FTID >= " & 0), "FTID ASC")
-            dsApexDb.tblFERTCOM.FTIDColumn.AutoIncrementSeed = drFind(drFind.Length - 1)(0)
+            If drFind.Length > 0 Then dsApexDb.tblFERTCOM.FTIDColumn.AutoIncrementSeed = drFind(drFind.Length - 1)(0)
             ' The delete is held only in the dataset until Exit calls Update.
             bsFert.EndEdit()
         End If
