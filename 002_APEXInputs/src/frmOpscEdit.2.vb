@@ -191,7 +191,7 @@ Partial Public Class frmOpscEdit
             If tbTillCom.Rows(iCount8).Item("IHC") = 8 Then
                 strTNUM = tbTillCom.Rows(iCount8).Item("TNUM")
                 ' An empty EQP falls back to the TIL name.
-                If tbTillCom.Rows(iCount8).Item("EQP") <> "" Then
+                If tbTillCom.Rows(iCount8).Item("EQP").ToString() <> "" Then
                     strEQP = tbTillCom.Rows(iCount8).Item("EQP")
                 Else
                     strEQP = tbTillCom.Rows(iCount8).Item("TIL")
@@ -206,7 +206,7 @@ Partial Public Class frmOpscEdit
         For iCount9 = 0 To tbTillCom.Rows.Count - 1
             If tbTillCom.Rows(iCount9).Item("IHC") = 4 Then
                 strTNUM = tbTillCom.Rows(iCount9).Item("TNUM")
-                If tbTillCom.Rows(iCount9).Item("EQP") <> "" Then
+                If tbTillCom.Rows(iCount9).Item("EQP").ToString() <> "" Then
                     strEQP = tbTillCom.Rows(iCount9).Item("EQP")
                 Else
                     strEQP = tbTillCom.Rows(iCount9).Item("TIL")
