@@ -119,7 +119,7 @@ Partial Public Class frmOpscEdit
                 'get tillage number and name
                 strTillNum = tbTillCom.Rows(intI).Item("TNUM")
                 ' EQP is the preferred display name. TIL is used only when EQP is empty.
-                If tbTillCom.Rows(intI).Item("EQP") <> "" Then
+                If tbTillCom.Rows(intI).Item("EQP").ToString() <> "" Then
                     strTillName = tbTillCom.Rows(intI).Item("EQP")
                 Else
                     strTillName = tbTillCom.Rows(intI).Item("TIL")
@@ -224,9 +224,11 @@ Partial Public Class frmOpscEdit
         bolRightLen = False
         While bolRightLen = False
 
-            ' InputBox gives an empty string when the user presses Cancel, and an empty name
-            ' passes this length check.
+            ' InputBox gives an empty string when the user presses Cancel, which ends the add.
             strOPsccom = InputBox("Enter the new Operation Schedule name (8 character max):", "Operation Schedule Name", "NewOp")
+            If strOPsccom = "" Then
+                Exit Sub
+            End If
 
             If Len(strOPsccom) <= 8 Then
                 bolRightLen = True
@@ -562,6 +564,7 @@ Partial Public Class frmOpscEdit
         frmPickMgtOpForm = New frmPickMgtOp
         frmPickMgtOpForm.init(opArray, "MgtOp", "New Operation")
         frmPickMgtOpForm.ShowDialog()
+        frmPickMgtOpForm.Dispose()
 
         If bolOpAdded Then 'If a user selects an operation
 
