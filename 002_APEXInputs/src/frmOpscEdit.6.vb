@@ -194,6 +194,7 @@ Partial Public Class frmOpscEdit
             Do While aflag = False
                 ' The prompt repeats until the entered name is 8 characters or fewer.
                 APEX_SeqName = InputBox("Enter the new Operation Schedule name (8 character max):", "Operation Schedule Name", "NewOp")
+                If APEX_SeqName = "" Then Exit Sub
                 If Len(APEX_SeqName) <= 8 Then
                     aflag = True
                 Else
@@ -206,6 +207,7 @@ Partial Public Class frmOpscEdit
             OpsID = tbOpsccom.Rows(tbOpsccom.Rows.Count - 1)("OPS_ID") + 1
 
             InFile = New StreamReader(FileName)
+            Try
             Operation = InFile.ReadLine()       'reads in Operation Description
             APEX_Desc = Trim(Operation)
             Sequence = InFile.ReadLine()
@@ -237,9 +239,9 @@ Partial Public Class frmOpscEdit
             i = rOpCode(0)(0) + 1
 
             Sequence = InFile.ReadLine()
-            ' The operation list ends only at a line whose first two characters are " 0"; every
-            ' line before it becomes one operation row.
-            Do While Strings.Left(Sequence, 2) <> " 0"      'the next line is not Zero so there are joint operations
+            ' The operation list ends at a line whose first two characters are " 0", or at the end
+            ' of the file; every line before it becomes one operation row.
+            Do While Sequence IsNot Nothing AndAlso Strings.Left(Sequence, 2) <> " 0"      'the next line is not Zero so there are joint operations
                 vueEditOp = New DataView
                 vueEditOp.Table = tbApexOpsc
                 vueEditOp.RowFilter = "OPID >= 0"
@@ -285,6 +287,17 @@ Partial Public Class frmOpscEdit
                 i += 1
                 Sequence = InFile.ReadLine
             Loop
+            Catch
+                For Each r As DataRow In tbApexOpsc.Select("OPS_ID = " & OpsID)
+                    If r.RowState = DataRowState.Added Then r.Delete()
+                Next
+                For Each r As DataRow In tbOpsccom.Select("OPS_ID = " & OpsID)
+                    If r.RowState = DataRowState.Added Then r.Delete()
+                Next
+                Throw
+            Finally
+                InFile.Close()
+            End Try
 
             lstOPS_ID.Items.Clear()
             For i = 0 To tbOpsccom.Rows.Count - 1
@@ -316,7 +329,7 @@ Partial Public Class frmOpscEdit
                     TillID = CStr(tbTillCom.Rows(i)("TNUM"))
                     ' The equipment name is preferred, and the tillage name is used when it is
                     ' empty.
-                    If tbTillCom.Rows(i)("EQP") <> "" Then
+                    If tbTillCom.Rows(i)("EQP").ToString() <> "" Then
                         MgtName = tbTillCom.Rows(i)("EQP")
                     Else
                         MgtName = tbTillCom.Rows(i)("TIL")
