@@ -65,7 +65,7 @@ Partial Public Class frmOpscEdit
 
                     ' The equipment name is preferred, and the TIL name is used only when EQP is
                     ' blank.
-                    If tbTillCom.Rows(ind).Item("EQP") <> "" Then
+                    If tbTillCom.Rows(ind).Item("EQP").ToString() <> "" Then
                         strImp = CType(tbTillCom.Rows(ind).Item("EQP"), String)
 
                     Else
@@ -95,7 +95,7 @@ Partial Public Class frmOpscEdit
 
                     strTNUM = tbTillCom.Rows(ind).Item("TNUM")
 
-                    If tbTillCom.Rows(ind).Item("EQP") <> "" Then
+                    If tbTillCom.Rows(ind).Item("EQP").ToString() <> "" Then
                         strImp = CType(tbTillCom.Rows(ind).Item("EQP"), String)
 
                     Else
@@ -123,7 +123,7 @@ Partial Public Class frmOpscEdit
 
                     strTNUM = tbTillCom.Rows(ind).Item("TNUM")
 
-                    If tbTillCom.Rows(ind).Item("EQP") <> "" Then
+                    If tbTillCom.Rows(ind).Item("EQP").ToString() <> "" Then
                         strImp = CType(tbTillCom.Rows(ind).Item("EQP"), String)
 
                     Else
@@ -150,7 +150,7 @@ Partial Public Class frmOpscEdit
 
                     strTNUM = tbTillCom.Rows(ind).Item("TNUM")
 
-                    If tbTillCom.Rows(ind).Item("EQP") <> "" Then
+                    If tbTillCom.Rows(ind).Item("EQP").ToString() <> "" Then
                         strImp = CType(tbTillCom.Rows(ind).Item("EQP"), String)
 
                     Else
@@ -178,7 +178,7 @@ Partial Public Class frmOpscEdit
 
                     strTNUM = tbTillCom.Rows(ind).Item("TNUM")
 
-                    If tbTillCom.Rows(ind).Item("EQP") <> "" Then
+                    If tbTillCom.Rows(ind).Item("EQP").ToString() <> "" Then
                         strImp = CType(tbTillCom.Rows(ind).Item("EQP"), String)
 
                     Else
@@ -205,6 +205,7 @@ Partial Public Class frmOpscEdit
         ' buttons share one operation list.
         frmPickListForm.init(strFertOpArray, "IAUF", "Commertial Fertilizer Operation")
         frmPickListForm.ShowDialog()
+        frmPickListForm.Dispose()
     End Sub
 
     Private Sub cmdIAMF_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdIAMF.Click
@@ -212,6 +213,7 @@ Partial Public Class frmOpscEdit
         frmPickListForm = New frmPickList
         frmPickListForm.init(strFertOpArray, "IAMF", "Animal Manure Operation")
         frmPickListForm.ShowDialog()
+        frmPickListForm.Dispose()
 
     End Sub
 
@@ -220,6 +222,7 @@ Partial Public Class frmOpscEdit
         frmPickListForm = New frmPickList
         frmPickListForm.init(strFertOpArray, "ISPF", "Solid Manure Operation")
         frmPickListForm.ShowDialog()
+        frmPickListForm.Dispose()
 
     End Sub
 
@@ -228,6 +231,7 @@ Partial Public Class frmOpscEdit
         frmPickListForm = New frmPickList
         frmPickListForm.init(strFertOpArray, "ILQF", "Liquid Manure Operation")
         frmPickListForm.ShowDialog()
+        frmPickListForm.Dispose()
 
     End Sub
 
@@ -236,6 +240,7 @@ Partial Public Class frmOpscEdit
         frmPickListForm = New frmPickList
         frmPickListForm.init(strFertOpArray, "IAUL", "Lime Operation")
         frmPickListForm.ShowDialog()
+        frmPickListForm.Dispose()
 
     End Sub
 
@@ -384,7 +389,7 @@ Partial Public Class frmOpscEdit
                 ' no IHC filter.
                 strTNUM = tbTillCom.Rows(ind).Item("TNUM")
 
-                If tbTillCom.Rows(ind).Item("EQP") <> "" Then
+                If tbTillCom.Rows(ind).Item("EQP").ToString() <> "" Then
                     strImp = CType(tbTillCom.Rows(ind).Item("EQP"), String)
                 Else
 
@@ -411,7 +416,7 @@ Partial Public Class frmOpscEdit
 
                 strTNUM = tbTillCom.Rows(ind).Item("TNUM")
 
-                If tbTillCom.Rows(ind).Item("EQP") <> "" Then
+                If tbTillCom.Rows(ind).Item("EQP").ToString() <> "" Then
                     strImp = CType(tbTillCom.Rows(ind).Item("EQP"), String)
                 Else
 
@@ -433,6 +438,7 @@ Partial Public Class frmOpscEdit
     Private Sub txtJX6_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtJX6.TextChanged
 
         If frmLoaded = True Then
+            lblJX6.Text = ""
             For ind = 0 To tbCropCom.Rows.Count - 1
 
                 Dim strCNUM As String
@@ -466,6 +472,7 @@ Partial Public Class frmOpscEdit
             ' Which code table JX7 is checked against depends on strCurrOp, which must already be
             ' set before the text changes. Changing strCurrOp alone does not refresh the label
             ' until the text changes again.
+            lblJX7.Text = ""
             If strCurrOp = "Fertilize" Then
 
                 For ind = 0 To tbFertCom.Rows.Count - 1
@@ -595,6 +602,7 @@ Partial Public Class frmOpscEdit
 
         Dim intOPID As Integer
 
+        If dgOps.CurrentRow Is Nothing Then Exit Sub
         intOPID = dgOps.CurrentRow.Cells("OPID").Value
 
         Dim dvCrops As DataView = New DataView()
