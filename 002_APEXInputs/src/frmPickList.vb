@@ -25,6 +25,7 @@ Public Class frmPickList
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         ' Items are expected as "code:description" and OK needs an item selected. A key not listed
         ' here writes nothing, but the dialog still closes.
+        If lstItems.SelectedItem Is Nothing Then Exit Sub
         Select Case strParam
             Case "IOPS"
                 Dim iIOPS As Integer
