@@ -23,6 +23,7 @@ Public Class frmPickMgtOp
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
 
+        If lstOp.SelectedItem Is Nothing Then Exit Sub
         frmOpscEditForm.strCurrOp = lstItems.SelectedItem
         ' Each lstOp item must contain a colon; the number before the first one becomes intNewOp,
         ' e.g. "23: Disk" gives 23.
