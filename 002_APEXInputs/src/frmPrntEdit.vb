@@ -232,6 +232,10 @@ Public Class frmPrntEdit
         Me.Close()
 
     End Sub
+    Private Sub frmPrntEdit_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        If cnApexParam IsNot Nothing Then cnApexParam.Close()
+        If cnApexProj IsNot Nothing Then cnApexProj.Close()
+    End Sub
     ''' <summary>
     ''' Lists and Save stay disabled until Edit is pressed, so changes can only happen in edit mode.
     ''' </summary>
@@ -239,6 +243,8 @@ Public Class frmPrntEdit
         'Turn on edits and Save
         lstOutfile.Enabled = True
         lstKFL.Enabled = True
+        cmdAddKFL.Enabled = lstOutfile.SelectedItems.Count > 0
+        cmdRmKFL.Enabled = lstKFL.SelectedItems.Count > 0
         cmdCancelEdit.Enabled = True
         cmdSave.Enabled = True
 
@@ -265,6 +271,8 @@ Public Class frmPrntEdit
         Next
 
         'Turn off edits and Save
+        cmdRmKFL.Enabled = False
+        cmdAddKFL.Enabled = False
         lstOutfile.Enabled = False
         lstKFL.Enabled = False
         cmdCancelEdit.Enabled = False
@@ -286,12 +294,14 @@ Public Class frmPrntEdit
 
         ' Save rewrites tblAPEXPRNT in full from tbApexPrnt, non-KFL rows included. The delete
         ' must run before the inserts.
-        cmdCommand = New OleDbCommand("DELETE * FROM tblAPEXPRNT;", cnApexProj)
+        Dim trans As OleDbTransaction = cnApexProj.BeginTransaction()
+        Try
+        cmdCommand = New OleDbCommand("DELETE * FROM tblAPEXPRNT;", cnApexProj, trans)
         cmdCommand.ExecuteNonQuery()
 
 
         'Loop through the rows of the print table to push changes
-        cmdCommand = New OleDbCommand(strCommand, cnApexProj)
+        cmdCommand = New OleDbCommand(strCommand, cnApexProj, trans)
         For a = 0 To tbApexPrnt.Rows.Count - 1
             'Setup the parameters for the insert
             intID = tbApexPrnt.Rows(a).Item("ID")
@@ -314,6 +324,11 @@ Public Class frmPrntEdit
             cmdCommand.ExecuteNonQuery()
 
         Next
+        trans.Commit()
+        Catch
+            trans.Rollback()
+            Throw
+        End Try
 
         'Refresh Data
         tbApexPrnt.Clear()
@@ -321,6 +336,8 @@ Public Class frmPrntEdit
         adpApexProj.Fill(tbApexPrnt)
 
         'Turn off edits and Save
+        cmdRmKFL.Enabled = False
+        cmdAddKFL.Enabled = False
         lstOutfile.Enabled = False
         lstKFL.Enabled = False
         cmdCancelEdit.Enabled = False

@@ -96,6 +96,11 @@ Namespace Global.System.Data.OleDb
             Close()
         End Sub
 
+        ' A transaction is SQLite's own, on the same connection: the commands run inside it.
+        Public Function BeginTransaction() As OleDbTransaction
+            Return New OleDbTransaction(Sqlite.BeginTransaction())
+        End Function
+
         ' Schema rowsets: only the table list (restrictions: catalog, schema, table name, table type).
         Public Function GetOleDbSchemaTable(ByVal schema As Guid, ByVal restrictions As Object()) As DataTable
             If schema <> OleDbSchemaGuid.Tables Then Throw New ArgumentException("Only OleDbSchemaGuid.Tables is supported.")
@@ -231,6 +236,22 @@ Namespace Global.System.Data.OleDb
         End Function
     End Class
 
+    Public Class OleDbTransaction
+        Private ReadOnly m_Sqlite As SqliteTransaction
+
+        Friend Sub New(ByVal sqlite As SqliteTransaction)
+            m_Sqlite = sqlite
+        End Sub
+
+        Public Sub Commit()
+            m_Sqlite.Commit()
+        End Sub
+
+        Public Sub Rollback()
+            m_Sqlite.Rollback()
+        End Sub
+    End Class
+
     Public Class OleDbCommand
         Implements IDisposable
 
@@ -246,6 +267,10 @@ Namespace Global.System.Data.OleDb
         Public Sub New(ByVal cmdText As String, ByVal connection As OleDbConnection)
             CommandText = cmdText
             Me.Connection = connection
+        End Sub
+
+        Public Sub New(ByVal cmdText As String, ByVal connection As OleDbConnection, ByVal transaction As OleDbTransaction)
+            Me.New(cmdText, connection)
         End Sub
 
         Public Function ExecuteNonQuery() As Integer
