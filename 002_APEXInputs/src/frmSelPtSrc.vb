@@ -17,8 +17,8 @@ Public Class frmSelPtSrc
     Private Sub frmSelPtSrc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim intIndex As Integer
 
-        ' This connection stays open while the dialog is open and is closed on Exit or by the
-        ' empty-table check.
+        ' This connection stays open while the dialog is open and is closed when the dialog
+        ' closes.
         cnAPexProj = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & m_wsnOutGDB)
         cnAPexProj.Open()
         cmdPtSrcInput = New System.Data.OleDb.OleDbCommand("SELECT * FROM " & mType & ";", cnAPexProj)
@@ -45,6 +45,7 @@ Public Class frmSelPtSrc
         adpApexGDB.SelectCommand = cmdApexGDB
         tbPestCom = New DataTable
         adpApexGDB.Fill(tbPestCom)
+        cnApexParam.Close()
         cboPest.Items.Clear()
         cboPest.Items.Add("None")
         For i = 0 To tbPestCom.Rows.Count - 1
@@ -83,6 +84,12 @@ Public Class frmSelPtSrc
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         cnAPexProj.Close()
         System.Windows.Forms.Form.ActiveForm.Close()
+    End Sub
+
+    Private Sub frmSelPtSrc_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If cnAPexProj IsNot Nothing Then
+            cnAPexProj.Close()
+        End If
     End Sub
 
     Private Sub cboSubbasin_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboSubbasin.SelectedValueChanged
