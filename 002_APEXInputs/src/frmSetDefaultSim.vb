@@ -19,13 +19,24 @@ Public Class frmSetDefaultSim
                            " it with the selecetd simulation?", MsgBoxStyle.YesNo)
         If intAnswer = MsgBoxResult.No Then Exit Sub
 
-        ' TxtInOut is deleted before the copy so that files present only in Default do not
+        ' TxtInOut is replaced by a fresh copy so that files present only in Default do not
         ' survive. CopyDirectory with overwrite would otherwise merge both folders.
-        My.Computer.FileSystem.DeleteDirectory(m_wsnProject & "\Scenarios\Default\TxtInOut", FileIO.DeleteDirectoryOption.DeleteAllContents)
+        Dim strDefault As String = m_wsnProject & "\Scenarios\Default\TxtInOut"
+        Dim strTemp As String = strDefault & "_tmp"
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
-        My.Computer.FileSystem.CopyDirectory(m_wsnProject & "\Scenarios\" & lstSims.SelectedItem & "\TxtInOut", m_wsnProject & "\Scenarios\Default\TxtInOut", True)
-        My.Computer.FileSystem.CopyFile(m_wsnProject & "\Scenarios\" & lstSims.SelectedItem & "\TablesIn\" & FileName(m_wsnOutGDB, False), m_wsnOutGDB, True)
-        System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+        Try
+            If My.Computer.FileSystem.DirectoryExists(strTemp) Then My.Computer.FileSystem.DeleteDirectory(strTemp, FileIO.DeleteDirectoryOption.DeleteAllContents)
+            My.Computer.FileSystem.CopyDirectory(m_wsnProject & "\Scenarios\" & lstSims.SelectedItem & "\TxtInOut", strTemp, True)
+            If My.Computer.FileSystem.DirectoryExists(strDefault) Then My.Computer.FileSystem.DeleteDirectory(strDefault, FileIO.DeleteDirectoryOption.DeleteAllContents)
+            My.Computer.FileSystem.MoveDirectory(strTemp, strDefault)
+            My.Computer.FileSystem.CopyFile(m_wsnProject & "\Scenarios\" & lstSims.SelectedItem & "\TablesIn\" & FileName(m_wsnOutGDB, False), m_wsnOutGDB, True)
+        Catch ex As Exception
+            System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "ArcAPEX")
+            Exit Sub
+        Finally
+            System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+        End Try
         MsgBox("Simulation '" & lstSims.SelectedItem & "' copied to default simulation.", MsgBoxStyle.Information, "ArcAPEX")
     End Sub
 
