@@ -242,10 +242,12 @@ Public Class frmSiteEdit
         End If
 
         SetEditMode(False)
-        ' EndEdit only commits bound field edits to the dataset. Those edits reach the database
-        ' when Exit calls daSite.Update; this method writes just the station slots.
+        ' EndEdit commits bound field edits to the dataset, and daSite.Update writes them before
+        ' the station slots are written below.
         bsSite.EndEdit()
+        daSite.Update(dsApexProjDb.APEXSITE)
         cnApexProj.Open()
+        Try
         strFld = "UPDATE APEXSITE SET "
         'add values to update for spatially distributed weather stations
         For i = 0 To 9
@@ -269,8 +271,13 @@ Public Class frmSiteEdit
             cmdApexGDB.Parameters.AddWithValue("FWSA_" & i + 1, CDbl(dgWeather.Rows(i).Cells(2).Value))
         Next
         cmdApexGDB.ExecuteNonQuery()
-
+        ' Reload so the dataset holds the station slots just written, staying on the shown site.
+        intCurrRow = bsSite.Position
+        daSite.Fill(dsApexProjDb.APEXSITE)
+        bsSite.Position = intCurrRow
+        Finally
         cnApexProj.Close()
+        End Try
 
     End Sub
 
@@ -282,7 +289,7 @@ Public Class frmSiteEdit
         ' Substring(3) strips the "txt" prefix, so each control must be named "txt" plus the exact
         ' APEXSITE column and Parameter name. The value passed on comes from the current bound
         ' row, not from the control's Text.
-        newValue = drSite.Item(sender.Name.Substring(3))
+        newValue = Convert.ToString(drSite.Item(sender.Name.Substring(3)))
         Call InputValidation_Database(sender, htMax, htMin, newValue)
 
     End Sub
@@ -292,7 +299,7 @@ Public Class frmSiteEdit
         Dim drSite As DataRowView
         Dim newValue As String
         drSite = bsSite.Current
-        newValue = drSite.Item(sender.Name.Substring(3))
+        newValue = Convert.ToString(drSite.Item(sender.Name.Substring(3)))
         Call InputValidation_Database(sender, htMax, htMin, newValue)
 
     End Sub
@@ -302,7 +309,7 @@ Public Class frmSiteEdit
         Dim drSite As DataRowView
         Dim newValue As String
         drSite = bsSite.Current
-        newValue = drSite.Item(sender.Name.Substring(3))
+        newValue = Convert.ToString(drSite.Item(sender.Name.Substring(3)))
         Call InputValidation_Database(sender, htMax, htMin, newValue)
 
     End Sub
@@ -312,7 +319,7 @@ Public Class frmSiteEdit
         Dim drSite As DataRowView
         Dim newValue As String
         drSite = bsSite.Current
-        newValue = drSite.Item(sender.Name.Substring(3))
+        newValue = Convert.ToString(drSite.Item(sender.Name.Substring(3)))
         Call InputValidation_Database(sender, htMax, htMin, newValue)
 
     End Sub
@@ -322,7 +329,7 @@ Public Class frmSiteEdit
         Dim drSite As DataRowView
         Dim newValue As String
         drSite = bsSite.Current
-        newValue = drSite.Item(sender.Name.Substring(3))
+        newValue = Convert.ToString(drSite.Item(sender.Name.Substring(3)))
         Call InputValidation_Database(sender, htMax, htMin, newValue)
 
     End Sub
@@ -333,7 +340,7 @@ Public Class frmSiteEdit
         Dim drSite As DataRowView
         Dim newValue As String
         drSite = bsSite.Current
-        newValue = drSite.Item(sender.Name.Substring(3))
+        newValue = Convert.ToString(drSite.Item(sender.Name.Substring(3)))
         Call InputValidation_Database(sender, htMax, htMin, newValue)
 
     End Sub
@@ -342,7 +349,7 @@ Public Class frmSiteEdit
         Dim drSite As DataRowView
         Dim newValue As String
         drSite = bsSite.Current
-        newValue = drSite.Item(sender.Name.Substring(3))
+        newValue = Convert.ToString(drSite.Item(sender.Name.Substring(3)))
         Call InputValidation_Database(sender, htMax, htMin, newValue)
 
     End Sub
@@ -352,7 +359,7 @@ Public Class frmSiteEdit
         Dim drSite As DataRowView
         Dim newValue As String
         drSite = bsSite.Current
-        newValue = drSite.Item(sender.Name.Substring(3))
+        newValue = Convert.ToString(drSite.Item(sender.Name.Substring(3)))
         Call InputValidation_Database(sender, htMax, htMin, newValue)
 
     End Sub
@@ -361,7 +368,7 @@ Public Class frmSiteEdit
         Dim drSite As DataRowView
         Dim newValue As String
         drSite = bsSite.Current
-        newValue = drSite.Item(sender.Name.Substring(3))
+        newValue = Convert.ToString(drSite.Item(sender.Name.Substring(3)))
         Call InputValidation_Database(sender, htMax, htMin, newValue)
 
     End Sub
@@ -371,7 +378,7 @@ Public Class frmSiteEdit
         Dim drSite As DataRowView
         Dim newValue As String
         drSite = bsSite.Current
-        newValue = drSite.Item(sender.Name.Substring(3))
+        newValue = Convert.ToString(drSite.Item(sender.Name.Substring(3)))
         Call InputValidation_Database(sender, htMax, htMin, newValue)
 
     End Sub
@@ -381,7 +388,7 @@ Public Class frmSiteEdit
         Dim drSite As DataRowView
         Dim newValue As String
         drSite = bsSite.Current
-        newValue = drSite.Item(sender.Name.Substring(3))
+        newValue = Convert.ToString(drSite.Item(sender.Name.Substring(3)))
         Call InputValidation_Database(sender, htMax, htMin, newValue)
 
     End Sub
@@ -390,7 +397,7 @@ Public Class frmSiteEdit
         Dim drSite As DataRowView
         Dim newValue As String
         drSite = bsSite.Current
-        newValue = drSite.Item(sender.Name.Substring(3))
+        newValue = Convert.ToString(drSite.Item(sender.Name.Substring(3)))
         Call InputValidation_Database(sender, htMax, htMin, newValue)
 
     End Sub
@@ -399,7 +406,7 @@ Public Class frmSiteEdit
         Dim drSite As DataRowView
         Dim newValue As String
         drSite = bsSite.Current
-        newValue = drSite.Item(sender.Name.Substring(3))
+        newValue = Convert.ToString(drSite.Item(sender.Name.Substring(3)))
         Call InputValidation_Database(sender, htMax, htMin, newValue)
 
     End Sub
@@ -433,9 +440,10 @@ Public Class frmSiteEdit
     End Sub
 
     Private Sub cmdDelSta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelSta.Click
-        ' CurrentRow must be a committed station row; removing the trailing new-row placeholder
-        ' throws.
-        dgWeather.Rows.RemoveAt(dgWeather.CurrentRow.Index)
+        ' Only a committed station row is removed; the trailing new-row placeholder cannot be.
+        If dgWeather.CurrentRow IsNot Nothing AndAlso Not dgWeather.CurrentRow.IsNewRow Then
+            dgWeather.Rows.RemoveAt(dgWeather.CurrentRow.Index)
+        End If
     End Sub
 
     Private Sub txtAPM_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAPM.MouseEnter
