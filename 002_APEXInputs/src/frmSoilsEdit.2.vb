@@ -324,11 +324,12 @@ Partial Public Class frmSoilsEdit
     Private Sub txtBD_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBD.Leave
         ' The handler reads the row the text box is bound to.
         Dim drvParameter As DataRowView = bsAPEXSOIL_Layer.Current
+        If drvParameter Is Nothing Then Exit Sub
         ' 3 is the length of the "txt" prefix. "txtBD" becomes "BD", which serves as both the
         ' column name and the hashtable key.
         Const intSubstringStartIndex As Integer = 3
         ' strCol receives the stored value of that field in the current row, not the column name.
-        Dim strCol As String = (drvParameter.Item(sender.Name.Substring(intSubstringStartIndex)))
+        Dim strCol As String = Convert.ToString(drvParameter.Item(sender.Name.Substring(intSubstringStartIndex)))
 
         ApexInputFunctions.InputValidation_Database(sender, htMax, htMin, strCol)
 
@@ -336,16 +337,18 @@ Partial Public Class frmSoilsEdit
 
     Private Sub txtBDD_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBDD.Leave
         Dim drvParameter As DataRowView = bsAPEXSOIL_Layer.Current
+        If drvParameter Is Nothing Then Exit Sub
         Const intSubstringStartIndex As Integer = 3
-        Dim strCol As String = (drvParameter.Item(sender.Name.Substring(intSubstringStartIndex)))
+        Dim strCol As String = Convert.ToString(drvParameter.Item(sender.Name.Substring(intSubstringStartIndex)))
 
         ApexInputFunctions.InputValidation_Database(sender, htMax, htMin, strCol)
     End Sub
 
     Private Sub txtCAC_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCAC.Leave
         Dim drvParameter As DataRowView = bsAPEXSOIL_Layer.Current
+        If drvParameter Is Nothing Then Exit Sub
         Const intSubstringStartIndex As Integer = 3
-        Dim strCol As String = (drvParameter.Item(sender.Name.Substring(intSubstringStartIndex)))
+        Dim strCol As String = Convert.ToString(drvParameter.Item(sender.Name.Substring(intSubstringStartIndex)))
 
         ApexInputFunctions.InputValidation_Database(sender, htMax, htMin, strCol)
 
@@ -353,8 +356,9 @@ Partial Public Class frmSoilsEdit
 
     Private Sub txtCEC_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCEC.Leave
         Dim drvParameter As DataRowView = bsAPEXSOIL_Layer.Current
+        If drvParameter Is Nothing Then Exit Sub
         Const intSubstringStartIndex As Integer = 3
-        Dim strCol As String = (drvParameter.Item(sender.Name.Substring(intSubstringStartIndex)))
+        Dim strCol As String = Convert.ToString(drvParameter.Item(sender.Name.Substring(intSubstringStartIndex)))
 
         ApexInputFunctions.InputValidation_Database(sender, htMax, htMin, strCol)
 
@@ -362,8 +366,9 @@ Partial Public Class frmSoilsEdit
 
     Private Sub txtCNDS_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCNDS.Leave
         Dim drvParameter As DataRowView = bsAPEXSOIL_Layer.Current
+        If drvParameter Is Nothing Then Exit Sub
         Const intSubstringStartIndex As Integer = 3
-        Dim strCol As String = (drvParameter.Item(sender.Name.Substring(intSubstringStartIndex)))
+        Dim strCol As String = Convert.ToString(drvParameter.Item(sender.Name.Substring(intSubstringStartIndex)))
 
         ApexInputFunctions.InputValidation_Database(sender, htMax, htMin, strCol)
 
@@ -371,8 +376,9 @@ Partial Public Class frmSoilsEdit
 
     Private Sub txtCPRH_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCPRH.Leave
         Dim drvParameter As DataRowView = bsAPEXSOIL_Layer.Current
+        If drvParameter Is Nothing Then Exit Sub
         Const intSubstringStartIndex As Integer = 3
-        Dim strCol As String = (drvParameter.Item(sender.Name.Substring(intSubstringStartIndex)))
+        Dim strCol As String = Convert.ToString(drvParameter.Item(sender.Name.Substring(intSubstringStartIndex)))
 
         ApexInputFunctions.InputValidation_Database(sender, htMax, htMin, strCol)
 
@@ -380,8 +386,9 @@ Partial Public Class frmSoilsEdit
 
     Private Sub txtCPRV_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCPRV.Leave
         Dim drvParameter As DataRowView = bsAPEXSOIL_Layer.Current
+        If drvParameter Is Nothing Then Exit Sub
         Const intSubstringStartIndex As Integer = 3
-        Dim strCol As String = (drvParameter.Item(sender.Name.Substring(intSubstringStartIndex)))
+        Dim strCol As String = Convert.ToString(drvParameter.Item(sender.Name.Substring(intSubstringStartIndex)))
 
         ApexInputFunctions.InputValidation_Database(sender, htMax, htMin, strCol)
 
@@ -389,8 +396,9 @@ Partial Public Class frmSoilsEdit
 
     Private Sub txtECND_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtECND.Leave
         Dim drvParameter As DataRowView = bsAPEXSOIL_Layer.Current
+        If drvParameter Is Nothing Then Exit Sub
         Const intSubstringStartIndex As Integer = 3
-        Dim strCol As String = (drvParameter.Item(sender.Name.Substring(intSubstringStartIndex)))
+        Dim strCol As String = Convert.ToString(drvParameter.Item(sender.Name.Substring(intSubstringStartIndex)))
 
         ApexInputFunctions.InputValidation_Database(sender, htMax, htMin, strCol)
 
@@ -398,8 +406,9 @@ Partial Public Class frmSoilsEdit
 
     Private Sub txtEXCK_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEXCK.Leave
         Dim drvParameter As DataRowView = bsAPEXSOIL_Layer.Current
+        If drvParameter Is Nothing Then Exit Sub
         Const intSubstringStartIndex As Integer = 3
-        Dim strCol As String = (drvParameter.Item(sender.Name.Substring(intSubstringStartIndex)))
+        Dim strCol As String = Convert.ToString(drvParameter.Item(sender.Name.Substring(intSubstringStartIndex)))
 
         ApexInputFunctions.InputValidation_Database(sender, htMax, htMin, strCol)
 
@@ -409,8 +418,9 @@ Partial Public Class frmSoilsEdit
         ' FBM is a component column, so this handler reads the component source rather than the
         ' layer source.
         Dim drvParameter As DataRowView = bsAPEXSOIL_Comp.Current
+        If drvParameter Is Nothing Then Exit Sub
         Const intSubstringStartIndex As Integer = 3
-        Dim strCol As String = (drvParameter.Item(sender.Name.Substring(intSubstringStartIndex)))
+        Dim strCol As String = Convert.ToString(drvParameter.Item(sender.Name.Substring(intSubstringStartIndex)))
 
         ApexInputFunctions.InputValidation_Database(sender, htMax, htMin, strCol)
 
@@ -418,8 +428,9 @@ Partial Public Class frmSoilsEdit
 
     Private Sub txtFC_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFC.Leave
         Dim drvParameter As DataRowView = bsAPEXSOIL_Layer.Current
+        If drvParameter Is Nothing Then Exit Sub
         Const intSubstringStartIndex As Integer = 3
-        Dim strCol As String = (drvParameter.Item(sender.Name.Substring(intSubstringStartIndex)))
+        Dim strCol As String = Convert.ToString(drvParameter.Item(sender.Name.Substring(intSubstringStartIndex)))
 
         ApexInputFunctions.InputValidation_Database(sender, htMax, htMin, strCol)
 
