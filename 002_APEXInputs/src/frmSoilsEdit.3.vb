@@ -13,7 +13,7 @@ Partial Public Class frmSoilsEdit
         ' reads column "FFC". Renaming a text box, or giving it a prefix of another length, makes
         ' this look up a different or missing column. Calling Name on an Object sender depends on
         ' late binding.
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         ' Passes the stored value, not the text box contents. The text itself stays reachable
         ' through sender.
         InputValidation_Database(sender, htMax, htMin, item)
@@ -22,7 +22,7 @@ Partial Public Class frmSoilsEdit
 
     Private Sub txtFHP_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFHP.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Comp.Current, DataRowView)
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, item)
 
     End Sub
@@ -33,7 +33,8 @@ Partial Public Class frmSoilsEdit
     ''' </summary>
     Private Sub txtHCL_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHCL.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Layer.Current, DataRowView)
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        If drv Is Nothing Then Exit Sub
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, item)
 
     End Sub
@@ -41,7 +42,7 @@ Partial Public Class frmSoilsEdit
 
     Private Sub txtHSG_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboHSG.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Comp.Current, DataRowView)
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, item)
 
     End Sub
@@ -53,144 +54,161 @@ Partial Public Class frmSoilsEdit
     ''' </summary>
     Private Sub txtNLAYER_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNLAYER.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Comp.Current, DataRowView)
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, item)
 
     End Sub
 
     Private Sub txtPH_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPH.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Layer.Current, DataRowView)
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        If drv Is Nothing Then Exit Sub
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, item)
 
     End Sub
 
     Private Sub txtPSP_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPSP.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Layer.Current, DataRowView)
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        If drv Is Nothing Then Exit Sub
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, item)
 
     End Sub
 
     Private Sub txtROK_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtROK.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Layer.Current, DataRowView)
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        If drv Is Nothing Then Exit Sub
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, item)
 
     End Sub
 
     Private Sub txtRSD_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRSD.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Layer.Current, DataRowView)
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        If drv Is Nothing Then Exit Sub
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, item)
 
     End Sub
 
     Private Sub txtRTN1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRTN1.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Comp.Current, DataRowView)
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, item)
 
     End Sub
 
     Private Sub txtSALB_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSALB.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Comp.Current, DataRowView)
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, item)
 
     End Sub
 
     Private Sub txtSAN_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSAN.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Layer.Current, DataRowView)
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        If drv Is Nothing Then Exit Sub
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, item)
 
     End Sub
 
     Private Sub txtSATC_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSATC.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Layer.Current, DataRowView)
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        If drv Is Nothing Then Exit Sub
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, item)
 
     End Sub
 
     Private Sub txtSIL_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSIL.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Layer.Current, DataRowView)
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        If drv Is Nothing Then Exit Sub
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, item)
 
     End Sub
 
     Private Sub txtSMB_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSMB.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Layer.Current, DataRowView)
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        If drv Is Nothing Then Exit Sub
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, item)
     End Sub
 
     Private Sub txtSSF_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSSF.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Layer.Current, DataRowView)
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        If drv Is Nothing Then Exit Sub
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, item)
 
     End Sub
 
     Private Sub txtST_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtST.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Layer.Current, DataRowView)
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        If drv Is Nothing Then Exit Sub
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, item)
 
     End Sub
 
     Private Sub txtSTFR_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSTFR.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Layer.Current, DataRowView)
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        If drv Is Nothing Then Exit Sub
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, item)
 
     End Sub
 
     Private Sub txtTSLA_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTSLA.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Comp.Current, DataRowView)
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, item)
 
     End Sub
 
     Private Sub txtUW_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtUW.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Layer.Current, DataRowView)
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        If drv Is Nothing Then Exit Sub
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, item)
 
     End Sub
     Private Sub txtWBMC_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtWBMC.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Layer.Current, DataRowView)
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        If drv Is Nothing Then Exit Sub
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, item)
     End Sub
 
     Private Sub txtWBMN_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtWBMN.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Layer.Current, DataRowView)
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        If drv Is Nothing Then Exit Sub
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, item)
 
     End Sub
 
     Private Sub txtWHPC_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtWHPC.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Layer.Current, DataRowView)
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        If drv Is Nothing Then Exit Sub
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, item)
 
     End Sub
 
     Private Sub txtWHPN_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtWHPN.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Layer.Current, DataRowView)
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        If drv Is Nothing Then Exit Sub
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, item)
 
     End Sub
 
     Private Sub txtWHSC_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtWHSC.Leave
         Dim drv As DataRowView = CType(bsAPEXSOIL_Layer.Current, DataRowView)
-        Dim item As String = drv.Item(sender.Name.Substring(3))
+        If drv Is Nothing Then Exit Sub
+        Dim item As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, item)
 
     End Sub
