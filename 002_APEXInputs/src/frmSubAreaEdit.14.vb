@@ -156,7 +156,7 @@ Partial Public Class frmSubAreaEdit
             Dim aRows() As DataRow
             ' The combo lists the Cmt3 text of each site. At least one APEXSITE row must match, or
             ' aRows(0) throws.
-            aRows = dsApexProjDb.APEXSITE.Select("Cmt3 = '" & cboSite.SelectedItem & "'")
+            aRows = dsApexProjDb.APEXSITE.Select("Cmt3 = '" & CStr(cboSite.SelectedItem).Replace("'", "''") & "'")
             SITE_ID = aRows(0)("SITE_ID")
             ' The file name is built from the site number as Write Default Inputs names it, so
             ' SITE_ID 3 gives "SUB0003.SUB". Only subareas stored under that file remain visible in
@@ -253,6 +253,7 @@ Partial Public Class frmSubAreaEdit
         ' closes.
         frmPickListForm.init(strFertArray, "IDF3", "Commercial Fertilizer")
         frmPickListForm.ShowDialog()
+        frmPickListForm.Dispose()
 
     End Sub
     Private Sub cmdIDF6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIDF6.Click
@@ -260,6 +261,7 @@ Partial Public Class frmSubAreaEdit
         ' Same as cmdIDF3, but for the "IDF6" field.
         frmPickListForm.init(strFertArray, "IDF6", "Commercial Fertilizer")
         frmPickListForm.ShowDialog()
+        frmPickListForm.Dispose()
     End Sub
 
 End Class
