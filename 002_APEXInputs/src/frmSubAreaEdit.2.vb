@@ -268,7 +268,7 @@ Partial Public Class frmSubAreaEdit
                 End If
             Next
             'If there are no stations then prevent the user from adding any subareas
-            If txtIWTH.Text = 0 Then
+            If tbStations.Rows.Count = 0 Then
                 lblIWTH.Text = ""
                 txtIWTH.Enabled = False
                 cmdIWTH.Enabled = False
