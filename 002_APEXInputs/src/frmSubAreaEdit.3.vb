@@ -16,12 +16,13 @@ Partial Public Class frmSubAreaEdit
         Do While dgHerds.Rows.Count > 1
             dgHerds.Rows.Clear()
         Loop
-        ' Rebuild from the ten stored herd slots of the first SUBAREA row. A slot with NY 0 is
+        ' Rebuild from the ten stored herd slots of the current unit's SUBAREA row. A slot with NY 0 is
         ' empty and skipped.
+        Dim pUnitRow As DataRow = dsApexProjDb.SUBAREA.Select("SNUM = " & intCurrSubArea)(0)
         For i = 1 To 10
-            If dsApexProjDb.SUBAREA.Rows(0)("NY_" & i) <> 0 Then
-                Dim NY As Integer = dsApexProjDb.SUBAREA.Rows(0)("NY_" & i)
-                Dim xtp As Double = dsApexProjDb.SUBAREA.Rows(0)("XTP_" & i)
+            If pUnitRow("NY_" & i) <> 0 Then
+                Dim NY As Integer = pUnitRow("NY_" & i)
+                Dim xtp As Double = pUnitRow("XTP_" & i)
                 dgHerds.Rows.Add(NY, xtp)
             End If
         Next
@@ -49,6 +50,7 @@ Partial Public Class frmSubAreaEdit
         Me.ValidateChildren()
         bsSubArea.EndEdit()
         cnApexProj.Open()
+        Try
 
         'set common connection string
         cmdApexGDB = New OleDbCommand("SELECT * FROM SUBAREA WHERE SNUM = " & intCurrSubArea & ";", cnApexProj)
@@ -84,7 +86,7 @@ Partial Public Class frmSubAreaEdit
             ' never copied to other units.
             For i = 0 To dsApexProjDb.SUBAREA.Columns.Count - 1
                 If pSelRow(0).Item(i) IsNot DBNull.Value Then
-                    If pSelRow(0).Item(i) <> pCurrRow.Item(i) Then
+                    If pCurrRow.Item(i) Is DBNull.Value OrElse pSelRow(0).Item(i) <> pCurrRow.Item(i) Then
                         'column changed
                         htChangedCol.Add(dsApexProjDb.SUBAREA.Columns.Item(i).ColumnName, pSelRow(0).Item(i))
                     End If
@@ -140,6 +142,8 @@ Partial Public Class frmSubAreaEdit
             cmdApexGDB.Parameters.AddWithValue("?", If(objParam, DBNull.Value))
         Next
         cmdApexGDB.ExecuteNonQuery()
+        ' Reload the unit's row so the dataset holds the herd slots just written.
+        daSelSub.Fill(dsApexProjDb.SUBAREA)
 
         ' After a save the copy target list is emptied and the form goes back to changing only the
         ' current unit.
@@ -150,7 +154,9 @@ Partial Public Class frmSubAreaEdit
         optLu.Checked = False
         optCurrSub.Checked = True
 
+        Finally
         cnApexProj.Close()
+        End Try
         dgHerds.ClearSelection()
         dgHerds.Refresh()
 
@@ -165,24 +171,28 @@ Partial Public Class frmSubAreaEdit
         frmPickListForm = New frmPickList
         frmPickListForm.init(strWeatherArray, "IWTH", "Weather Stations")
         frmPickListForm.ShowDialog()
+        frmPickListForm.Dispose()
     End Sub
 
     Private Sub cmdLUNS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLUNS.Click
         frmPickListForm = New frmPickList
         frmPickListForm.init(strLunsArray, "LUNS", "Land Use for Hydro Group")
         frmPickListForm.ShowDialog()
+        frmPickListForm.Dispose()
     End Sub
 
     Private Sub cmdIOPS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIOPS.Click
         frmPickListForm = New frmPickList
         frmPickListForm.init(strIOPSArray, "IOPS", "Operation Schedule")
         frmPickListForm.ShowDialog()
+        frmPickListForm.Dispose()
     End Sub
 
     Private Sub cmdIOW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIOW.Click
         frmPickListForm = New frmPickList
         frmPickListForm.init(strIOWArray, "IOW", "Herd Owner")
         frmPickListForm.ShowDialog()
+        frmPickListForm.Dispose()
     End Sub
 
     Private Sub txtIOW_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtIOW.TextChanged
@@ -220,30 +230,35 @@ Partial Public Class frmSubAreaEdit
         frmPickListForm = New frmPickList
         frmPickListForm.init(strIIArray, "II", "Herd Number")
         frmPickListForm.ShowDialog()
+        frmPickListForm.Dispose()
     End Sub
 
     Private Sub cmdIDF1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIDF1.Click
         frmPickListForm = New frmPickList
         frmPickListForm.init(strFertArray, "IDF1", "Fertigation Fertilizer")
         frmPickListForm.ShowDialog()
+        frmPickListForm.Dispose()
     End Sub
 
     Private Sub cmdIDF2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIDF2.Click
         frmPickListForm = New frmPickList
         frmPickListForm.init(strFertArray, "IDF2", "Solid Manure")
         frmPickListForm.ShowDialog()
+        frmPickListForm.Dispose()
     End Sub
 
     Private Sub cmdIDF4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIDF4.Click
         frmPickListForm = New frmPickList
         frmPickListForm.init(strFertArray, "IDF4", "Commercial Fertilizer")
         frmPickListForm.ShowDialog()
+        frmPickListForm.Dispose()
     End Sub
 
     Private Sub cmdIDF5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIDF5.Click
         frmPickListForm = New frmPickList
         frmPickListForm.init(strFertArray, "IDF5", "Solid Manure")
         frmPickListForm.ShowDialog()
+        frmPickListForm.Dispose()
     End Sub
 
 #End Region
@@ -259,7 +274,7 @@ Partial Public Class frmSubAreaEdit
 
         ' The column name is the control name without its "txt" prefix, so txtARMN reads ARMN.
         ' Controls must keep that naming.
-        strValue = pRowView.Item(sender.Name.Substring(3))
+        strValue = pRowView.Item(sender.Name.Substring(3)).ToString()
         InputValidation_Database(sender, htMax, htMin, strValue)
     End Sub
 
@@ -267,7 +282,7 @@ Partial Public Class frmSubAreaEdit
         Dim strValue As String
         Dim pRowView As DataRowView = bsSubArea.Current
 
-        strValue = pRowView.Item(sender.Name.Substring(3))
+        strValue = pRowView.Item(sender.Name.Substring(3)).ToString()
         InputValidation_Database(sender, htMax, htMin, strValue)
     End Sub
 
@@ -275,7 +290,7 @@ Partial Public Class frmSubAreaEdit
         Dim strValue As String
         Dim pRowView As DataRowView = bsSubArea.Current
 
-        strValue = pRowView.Item(sender.Name.Substring(3))
+        strValue = pRowView.Item(sender.Name.Substring(3)).ToString()
         InputValidation_Database(sender, htMax, htMin, strValue)
     End Sub
 
@@ -283,7 +298,7 @@ Partial Public Class frmSubAreaEdit
         Dim strValue As String
         Dim pRowView As DataRowView = bsSubArea.Current
 
-        strValue = pRowView.Item(sender.Name.Substring(3))
+        strValue = pRowView.Item(sender.Name.Substring(3)).ToString()
         InputValidation_Database(sender, htMax, htMin, strValue)
     End Sub
 
@@ -291,7 +306,7 @@ Partial Public Class frmSubAreaEdit
         Dim strValue As String
         Dim pRowView As DataRowView = bsSubArea.Current
 
-        strValue = pRowView.Item(sender.Name.Substring(3))
+        strValue = pRowView.Item(sender.Name.Substring(3)).ToString()
         InputValidation_Database(sender, htMax, htMin, strValue)
     End Sub
 
@@ -299,7 +314,7 @@ Partial Public Class frmSubAreaEdit
         Dim strValue As String
         Dim pRowView As DataRowView = bsSubArea.Current
 
-        strValue = pRowView.Item(sender.Name.Substring(3))
+        strValue = pRowView.Item(sender.Name.Substring(3)).ToString()
         InputValidation_Database(sender, htMax, htMin, strValue)
     End Sub
 
@@ -307,7 +322,7 @@ Partial Public Class frmSubAreaEdit
         Dim strValue As String
         Dim pRowView As DataRowView = bsSubArea.Current
 
-        strValue = pRowView.Item(sender.Name.Substring(3))
+        strValue = pRowView.Item(sender.Name.Substring(3)).ToString()
         InputValidation_Database(sender, htMax, htMin, strValue)
     End Sub
 
@@ -315,7 +330,7 @@ Partial Public Class frmSubAreaEdit
         Dim strValue As String
         Dim pRowView As DataRowView = bsSubArea.Current
 
-        strValue = pRowView.Item(sender.Name.Substring(3))
+        strValue = pRowView.Item(sender.Name.Substring(3)).ToString()
         InputValidation_Database(sender, htMax, htMin, strValue)
     End Sub
 
@@ -323,7 +338,7 @@ Partial Public Class frmSubAreaEdit
         Dim strValue As String
         Dim pRowView As DataRowView = bsSubArea.Current
 
-        strValue = pRowView.Item(sender.Name.Substring(3))
+        strValue = pRowView.Item(sender.Name.Substring(3)).ToString()
         InputValidation_Database(sender, htMax, htMin, strValue)
     End Sub
 
@@ -331,7 +346,7 @@ Partial Public Class frmSubAreaEdit
         Dim strValue As String
         Dim pRowView As DataRowView = bsSubArea.Current
 
-        strValue = pRowView.Item(sender.Name.Substring(3))
+        strValue = pRowView.Item(sender.Name.Substring(3)).ToString()
         InputValidation_Database(sender, htMax, htMin, strValue)
     End Sub
 
@@ -339,7 +354,7 @@ Partial Public Class frmSubAreaEdit
         Dim strValue As String
         Dim pRowView As DataRowView = bsSubArea.Current
 
-        strValue = pRowView.Item(sender.Name.Substring(3))
+        strValue = pRowView.Item(sender.Name.Substring(3)).ToString()
         InputValidation_Database(sender, htMax, htMin, strValue)
     End Sub
 
@@ -347,7 +362,7 @@ Partial Public Class frmSubAreaEdit
         Dim strValue As String
         Dim pRowView As DataRowView = bsSubArea.Current
 
-        strValue = pRowView.Item(sender.Name.Substring(3))
+        strValue = pRowView.Item(sender.Name.Substring(3)).ToString()
         InputValidation_Database(sender, htMax, htMin, strValue)
     End Sub
 
@@ -355,7 +370,7 @@ Partial Public Class frmSubAreaEdit
         Dim strValue As String
         Dim pRowView As DataRowView = bsSubArea.Current
 
-        strValue = pRowView.Item(sender.Name.Substring(3))
+        strValue = pRowView.Item(sender.Name.Substring(3)).ToString()
         InputValidation_Database(sender, htMax, htMin, strValue)
     End Sub
 
@@ -363,7 +378,7 @@ Partial Public Class frmSubAreaEdit
         Dim strValue As String
         Dim pRowView As DataRowView = bsSubArea.Current
 
-        strValue = pRowView.Item(sender.Name.Substring(3))
+        strValue = pRowView.Item(sender.Name.Substring(3)).ToString()
         InputValidation_Database(sender, htMax, htMin, strValue)
     End Sub
 
@@ -371,7 +386,7 @@ Partial Public Class frmSubAreaEdit
         Dim strValue As String
         Dim pRowView As DataRowView = bsSubArea.Current
 
-        strValue = pRowView.Item(sender.Name.Substring(3))
+        strValue = pRowView.Item(sender.Name.Substring(3)).ToString()
         InputValidation_Database(sender, htMax, htMin, strValue)
     End Sub
 
@@ -379,7 +394,7 @@ Partial Public Class frmSubAreaEdit
         Dim strValue As String
         Dim pRowView As DataRowView = bsSubArea.Current
 
-        strValue = pRowView.Item(sender.Name.Substring(3))
+        strValue = pRowView.Item(sender.Name.Substring(3)).ToString()
         InputValidation_Database(sender, htMax, htMin, strValue)
     End Sub
 
@@ -387,7 +402,7 @@ Partial Public Class frmSubAreaEdit
         Dim strValue As String
         Dim pRowView As DataRowView = bsSubArea.Current
 
-        strValue = pRowView.Item(sender.Name.Substring(3))
+        strValue = pRowView.Item(sender.Name.Substring(3)).ToString()
         InputValidation_Database(sender, htMax, htMin, strValue)
     End Sub
 
