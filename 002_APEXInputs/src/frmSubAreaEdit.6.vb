@@ -170,6 +170,7 @@ Partial Public Class frmSubAreaEdit
 
     Private Sub cmdDelHerd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelHerd.Click
         ' This needs a current row in the grid.
+        If dgHerds.CurrentRow Is Nothing OrElse dgHerds.CurrentRow.IsNewRow Then Exit Sub
         dgHerds.Rows.RemoveAt(dgHerds.CurrentRow.Index) 'Deletes selected row from GUI
     End Sub
 
