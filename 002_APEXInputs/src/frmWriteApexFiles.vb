@@ -10,10 +10,11 @@ Public Class frmWriteApexFiles
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         Dim i As Integer
-        ' Any exception ends the whole loop, so the selected files after the failing one are not
-        ' written; the completion message below still shows.
-        Try
-            For i = 0 To lstFiles.SelectedItems.Count - 1
+        Dim blnFailed As Boolean = False
+        ' An exception is reported for the failing file and the loop moves on to the next selected
+        ' file; the completion message below says whether any file failed.
+        For i = 0 To lstFiles.SelectedItems.Count - 1
+            Try
                 ' Items are matched by their exact display text, so renaming an entry in the
                 ' designer list silently stops its branch from running.
                 If lstFiles.SelectedItems(i) = "Crop" Then
@@ -80,14 +81,19 @@ Public Class frmWriteApexFiles
                     Application.DoEvents()
                     PrintPrntFile(cnApexProj, "tblAPEXPRNT", "PRNT1501.DAT")
                 End If
-            Next
-        Catch ex As Exception
-            MsgBox(ex.Message, vbInformation, "ArcAPEX")
-        End Try
+            Catch ex As Exception
+                MsgBox(ex.Message, vbInformation, "ArcAPEX")
+                blnFailed = True
+            End Try
+        Next
         lstFiles.ClearSelected()
         ToolStripStatusLabel1.Text = "Status:"
         Application.DoEvents()
-        MsgBox("APEX file writing completed.", vbInformation, "ArcAPEX")
+        If blnFailed Then
+            MsgBox("APEX file writing completed with errors.", vbExclamation, "ArcAPEX")
+        Else
+            MsgBox("APEX file writing completed.", vbInformation, "ArcAPEX")
+        End If
     End Sub
 
     Private Sub cmdSelAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSelAll.Click
