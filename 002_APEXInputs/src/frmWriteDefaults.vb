@@ -204,6 +204,7 @@ Public Class frmWriteDefaults
                 End If
             End If
         Loop
+        rdrTableDef.Close()
 
         ' Cuts the trailing ", " from each list. A definition table with no usable rows makes the
         ' length negative, and Strings.Left throws on that.
@@ -964,7 +965,9 @@ Public Class frmWriteDefaults
         cnApexParam.Open()
 
         cnSoils = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & m_wsnSoilsGDB)
-        cnSoils.Open()
+        If My.Computer.FileSystem.FileExists(m_wsnSoilsGDB) Then
+            cnSoils.Open()
+        End If
 
         cmdPar = New OleDbCommand("SELECT * FROM MasterProgress;", cnAPexProj)
         cmdPar.CommandTimeout = 30
