@@ -539,6 +539,47 @@ Public Class OverlayTests
     End Sub
 
     <Fact>
+    Public Sub SoilGridFromDiskWithStmuidAndMuidTakesTheMuidsName()
+        Using p As New OverlayProject()
+            p.AddWatershedPolygons()
+            ' A soil grid on disk whose attribute table holds both an Stmuid and a Muid per value.
+            Dim src As String = p.Folder.Replace("\", "/") & "/src/soilgrid"
+            Directory.CreateDirectory(src)
+            File.WriteAllText(src & "/grid.asc", OverlayProject.Grid("1 1 2 2", "1 1 2 2", "1 1 2 2", "1 1 2 2") &
+                              String.Join(vbLf, "#STANDIN-TABLE", "#SHAPE 0", "#SR ", "#FIELDS Rowid:6:0" & vbTab & "VALUE:1:0" & vbTab & "COUNT:1:0" & vbTab & "STMUID:4:0" & vbTab & "MUID:4:0",
+                                          "1" & vbTab & "1" & vbTab & "8" & vbTab & "IA001" & vbTab & "IA001", "2" & vbTab & "2" & vbTab & "8" & vbTab & "IA001" & vbTab & "IA002") & vbLf)
+            GetType(ESRI.ArcGIS.CatalogUI.GxDialog).GetField("s_lastFolder", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, src)
+            Dim msgs As List(Of String) = p.Click("APEX.comApexLuSoils",
+                                                  Sub(f)
+                                                      If f.Name <> "frmLULS" Then
+                                                          If ProjectSession.PickType(f, "Raster Datasets") Then Return
+                                                          f.Controls.Cast(Of Control)().SelectMany(Function(c) If(TypeOf c Is Button, New Control() {c}, c.Controls.Cast(Of Control)())).OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                                                          Return
+                                                      End If
+                                                      OverlayProject.Ctl(Of TabControl)(f, "SSTabl1").SelectedTab = OverlayProject.Ctl(Of TabPage)(f, "TabSoilData")
+                                                      OverlayProject.Ctl(Of Button)(f, "cmdOpen4").PerformClick()
+                                                      Dim choose As Form = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "frmChoose0")
+                                                      OverlayProject.Ctl(Of RadioButton)(choose, "optDisk").Checked = True
+                                                      OverlayProject.Ctl(Of Button)(choose, "cmdOpen2").PerformClick()
+                                                      If Not choose.IsDisposed Then choose.Close()
+                                                  End Sub,
+                                                  Function(m) If(m.StartsWith("Is the grid or the shapefile projected?"), DialogResult.Yes, DialogResult.OK))
+            Assert.Contains(msgs, Function(m) m.StartsWith("The soils data have been succesfully loaded and clipped to"))
+            ' The Muid's state code and map unit (IA = 19) make the name of each value.
+            Dim apex As Assembly = AppDomain.CurrentDomain.GetAssemblies().First(Function(a) a.GetName().Name = "APEX")
+            Dim t As ITable = CType(New ShapefileWorkspaceFactory().OpenFromFile(p.GridFolder, 0), IFeatureWorkspace).OpenTable(CStr(apex.GetType("APEX.mGlobals").GetField("sTableLSJoinName").GetValue(Nothing)))
+            Dim rows As New List(Of String)
+            Dim cur As ICursor = t.Search(Nothing, False)
+            Dim row As IRow = cur.NextRow()
+            Do Until row Is Nothing
+                rows.Add(row.Value(t.FindField("Stmuid")) & " " & row.Value(t.FindField("Muid")))
+                row = cur.NextRow()
+            Loop
+            Assert.Equal(New String() {"19001 IA001", "19002 IA002"}, rows.ToArray())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LandUseGridOutsideTheWatershedIsNotLoaded()
         Using p As New OverlayProject()
             p.AddWatershedPolygons(100000)
