@@ -347,6 +347,9 @@ Public Class DelineationTests
             s.Press("cmdStream")
             s.Press("cmdRedefine")
             Using a As New ModalAnswerer()
+                ' A drag over no outlet first: nothing to redefine, and the tool stays on.
+                s.ClickMap(500010, 4000150, 0, 500050, 4000190)
+                Assert.Equal({"None is selected"}, a.Messages)
                 s.ClickMap(500105, 4000015)
                 Assert.Contains("Switch to Inlet of discharging Watershed", a.Messages)
             End Using
