@@ -135,6 +135,27 @@ Partial Public Class DelineationTests
         End Using
     End Sub
 
+    ''' <summary>A mask drawing given up (a double click at its first corner) leaves no shapefile: the mask drawn next is "mask".</summary>
+    <Fact>
+    Public Sub MaskGivenUpLeavesNoShapefile()
+        Using s As New Session(), w As New ArcMap.MainForm(s.Host)
+            w.Show()
+            s.OpenDem(s.MakeDem("dem", Utm))
+            Assert.Single(s.Press("cmdOpenMask", answer:=DialogResult.Yes))
+            Dim disp As ESRI.ArcGIS.Display.ScreenDisplay = s.Host.Application.MxDocument.Map.HostDisplay
+            Dim p As New Drawing.Point(50, 50)
+            Cursor.Position = disp.Control.PointToScreen(p)
+            disp.Control.BeginInvoke(New MethodInvoker(Sub() Mouse(disp.Control, "OnMouseDoubleClick", p)))
+            Using m As New ModalAnswerer()
+                Mouse(disp.Control, "OnMouseDown", p)
+                Assert.Empty(m.Messages)
+            End Using
+            Assert.DoesNotContain(LayerNames(s), Function(n) n.StartsWith("mask"))
+            DrawMask(s)
+            Assert.Equal({"mask"}, LayerNames(s).Where(Function(n) n.StartsWith("mask")).ToArray())
+        End Using
+    End Sub
+
     ''' <summary>Burn-in streams from disk (a line down column 1): the target DEM lowered by 1000 along it (BurnDem).</summary>
     <Fact>
     Public Sub BurnInStreamsLowerTheTargetDem()
