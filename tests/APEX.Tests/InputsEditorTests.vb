@@ -101,6 +101,27 @@ Public Class InputsEditorTests
         End Using
     End Sub
 
+    ' Job 16 (crop database): a value typed into a field the crop has blank is saved (leaving the box reads the blank
+    ' old value for the range check).
+    <Fact>
+    Public Sub CropEditorSavesAValueTypedIntoABlankField()
+        Using p As New InputsProject()
+            Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & p.ParamDb.Replace("\", "/"))
+                cn.Open()
+                Call New Mono.Data.Sqlite.SqliteCommand("UPDATE tblCROPCOM SET FTO = NULL", cn).ExecuteNonQuery()
+            End Using
+            Dim crop As String = Nothing
+            p.Edit("APEX_Inputs.cmdEditDatabases", "Crop", Sub(f)
+                                                               crop = InputsProject.Ctl(Of TextBox)(f, "txtCPNM").Text
+                                                               InputsProject.Ctl(Of Button)(f, "cmdEdit").PerformClick()
+                                                               InputsProject.TypeInto(InputsProject.Ctl(Of TextBox)(f, "txtFTO"), "0.5")
+                                                               InputsProject.Ctl(Of Button)(f, "cmdSave").PerformClick()
+                                                               InputsProject.Ctl(Of Button)(f, "cmdCancel").PerformClick()
+                                                           End Sub)
+            Assert.Equal(0.5, CDbl(p.Rows("SELECT FTO FROM tblCROPCOM WHERE CPNM = '" & crop & "'", p.ParamDb)(0)(0)))
+        End Using
+    End Sub
+
     ' Job 20 (subarea editor, from the customize list): choosing a site shows the subareas of the file Write Default
     ' Inputs wrote for it.
     <Fact>

@@ -44,4 +44,22 @@ Public Class InputsProjectEditorTests
             Assert.Equal(CInt(p.Rows("SELECT MAX(ID) FROM tblAPEXPRNT")(0)(0)), CInt(kfl("ID")))
         End Using
     End Sub
+
+    ' Job 20 (print editor): Cancel Edits ends editing, so Remove, pressed then for the entry picked while editing,
+    ' leaves the print table as it is.
+    <Fact>
+    Public Sub PrintEditorRemovesNothingAfterCancelEdits()
+        Using p As New InputsProject()
+            p.Weather()
+            p.WriteDefaults()
+            p.Edit("APEX_Inputs.cmdEditApexInputs", "APEX Print", Sub(f)
+                                                                      InputsProject.Ctl(Of Button)(f, "cmdEdit").PerformClick()
+                                                                      InputsProject.Ctl(Of ListBox)(f, "lstKFL").SelectedItem = "RCH"
+                                                                      InputsProject.Ctl(Of Button)(f, "cmdCancelEdit").PerformClick()
+                                                                      InputsProject.Ctl(Of Button)(f, "cmdRmKFL").PerformClick()
+                                                                      InputsProject.Ctl(Of Button)(f, "cmdCancel").PerformClick()
+                                                                  End Sub)
+            Assert.Single(p.Rows("SELECT ID FROM tblAPEXPRNT WHERE PARM = 'KFL' AND VarName = 'RCH'"))
+        End Using
+    End Sub
 End Class
