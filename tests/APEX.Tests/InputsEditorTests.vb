@@ -225,6 +225,26 @@ Public Class InputsEditorTests
             Next
         End Using
     End Sub
+    ' Job 20 (site editor): a site value and a station saved together are both in APEXSITE after Exit, which writes the
+    ' site rows again.
+    <Fact>
+    Public Sub SiteEditorKeepsSavedStationsOnExit()
+        Using p As New InputsProject()
+            p.Weather()
+            p.WriteDefaults()
+            Dim msgs As List(Of String) = p.Click("APEX_Inputs.cmdSiteEdit", Sub(f)
+                                                                                InputsProject.Ctl(Of Button)(f, "cmdEdit").PerformClick()
+                                                                                InputsProject.Ctl(Of ListBox)(f, "lstStations").SelectedItem = "IA: CENTRAL IA"
+                                                                                InputsProject.Ctl(Of Button)(f, "cmdAddSta").PerformClick()
+                                                                                InputsProject.TypeInto(InputsProject.Ctl(Of TextBox)(f, "txtELEV"), "300")
+                                                                                InputsProject.Ctl(Of Button)(f, "cmdSave").PerformClick()
+                                                                                InputsProject.Ctl(Of Button)(f, "cmdCancel").PerformClick()
+                                                                            End Sub)
+            Assert.Empty(msgs)
+            Dim site As DataRow = p.Rows("SELECT ELEV, IWPM_1, FWSA_1 FROM APEXSITE ORDER BY SITE_ID")(0)
+            Assert.Equal(New Double() {300, 1, 1}, site.ItemArray.Select(Function(v) CDbl(v)).ToArray())
+        End Using
+    End Sub
     ' Job 20 (herd editor): an edited herd is written to the project database when the editor closes.
     <Fact>
     Public Sub HerdEditorWritesTheProjectDatabaseOnClose()
