@@ -42,6 +42,23 @@ Public Class InputsJobTests
         End Using
     End Sub
 
+    ' Job 19 without the US soils database, which only the soil options by map unit read: with soils named from the
+    ' usersoil table, Write Default Inputs runs every step.
+    <Fact>
+    Public Sub WriteDefaultsRunsWithoutTheUsSoilsDatabase()
+        Dim soils As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Databases", "SWAT_US_Soils.mdb")
+        File.Move(soils, soils & ".away")
+        Try
+            Using p As New InputsProject()
+                p.Weather()
+                Assert.Equal(New String() {"Done"}, p.WriteDefaults().ToArray())
+                Assert.True(File.Exists(Path.Combine(p.TxtInOut, "SOL0001.SOL")))
+            End Using
+        Finally
+            File.Move(soils & ".away", soils)
+        End Try
+    End Sub
+
     ' Jobs 21-23: the files of the reference databases are written, the model runs on the written inputs (with the
     ' point-source loadings imported before, and a second point source that has none), and its output is imported and
     ' saved as a named scenario.
