@@ -142,6 +142,28 @@ Public Class InputsEditorTests
         End Using
     End Sub
 
+    ' Job 20 (subarea editor): Cancel Edit puts back the herds of the shown subarea, not those of another one.
+    <Fact>
+    Public Sub SubareaEditorCancelEditShowsTheSubareasOwnHerds()
+        Using p As New InputsProject()
+            p.Weather()
+            p.WriteDefaults()
+            p.Exec("UPDATE SUBAREA SET NY_1 = SNUM, XTP_1 = 0.5, NY_2 = SNUM + 10, XTP_2 = 0.5")
+            Dim shown As New List(Of Integer)
+            p.Click("APEX_Inputs.cmdSubAreaEdit", Sub(f)
+                                                      InputsProject.Ctl(Of ComboBox)(f, "cboSite").SelectedItem = "Outlet 2"
+                                                      InputsProject.Ctl(Of ListBox)(f, "lstSNUM").SelectedIndex = 1
+                                                      InputsProject.Ctl(Of Button)(f, "cmdEdit").PerformClick()
+                                                      InputsProject.Ctl(Of Button)(f, "cmdCancelEdit").PerformClick()
+                                                      For Each r As DataGridViewRow In InputsProject.Ctl(Of DataGridView)(f, "dgHerds").Rows
+                                                          shown.Add(CInt(r.Cells(0).Value))
+                                                      Next
+                                                      InputsProject.Ctl(Of Button)(f, "cmdCancel").PerformClick()
+                                                  End Sub)
+            Assert.Equal(New Integer() {2, 12}, shown.ToArray())
+        End Using
+    End Sub
+
     ' Job 24: a saved scenario becomes the default one: its TxtInOut replaces Default's and its project database the
     ' project's.
     <Fact>
