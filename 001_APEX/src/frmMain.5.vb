@@ -39,7 +39,7 @@ Partial Friend Class frmMain
         If txtUserSt.Text <> "" Then
             ' When the box is empty, pLyr stays Nothing, which VB compares as an empty string, so
             ' the loop below then matches only layers with an empty name.
-            pLyr = "WDREACH"
+            pLyr = "Reach"
         End If
         ' Layers and progress are reset before the user picks a dataset, so cancelling the dialog
         ' later still leaves earlier results cleared.
@@ -194,7 +194,7 @@ Partial Friend Class frmMain
             Call Rend_ApplyLyrFile(m_pApp, m_pHEFL, "Type", strAppPath & "LayerFiles\Reach.lyr")
 
             ' The box records the source path, not the copy. It is persisted at the end, and a
-            ' non-empty value triggers the WDREACH layer removal on the next load.
+            ' non-empty value triggers the Reach layer removal on the next load.
             txtUserSt.Text = pGxDs.DatasetName.WorkspaceName.PathName & "\" & pGxDs.DatasetName.Name
             pGxDialog = Nothing
             pEnumGx = Nothing
@@ -298,6 +298,8 @@ Partial Friend Class frmMain
                 ' DeleteLayer only removes gx_pSelLayer from the map; its data on disk is left as
                 ' it was, and the Reach copy remains.
                 m_pMap.DeleteLayer(gx_pSelLayer)
+            Else
+                Exit Sub
             End If
             frmMainForm.Show()
         End If
