@@ -267,6 +267,8 @@ Partial Public Class DelineationTests
             Assert.EndsWith("userst", s.Ctl(Of TextBox)("txtUserSt").Text)
             Assert.Equal(New String() {"1:1:2:3:1:0:MULTILINESTRING", "2:2:1:2:2:1:MULTILINESTRING"}, s.Rows("SELECT ARCID, GRID_CODE, FROM_NODE, TO_NODE, Subbasin, SubbasinR, Shape FROM WDREACH ORDER BY ARCID").Select(Function(x) String.Join(":", x.ItemArray.Take(6)) & ":" & Split(CStr(x("Shape")), " ")(0)).ToArray())
             Assert.Contains(LayerNames(s), Function(n) n = "Reach")
+            s.Press("cmdOpenSt", Sub(f) FromDisk(f, st))
+            Assert.Single(LayerNames(s).Where(Function(n) n = "Reach"))
             msgs = s.Press("cmdStream")
             Assert.True(msgs.Count = 0, String.Join(" / ", msgs))
             Assert.Equal("Number of Outlets: 2", s.Ctl(Of Label)("lblOutlets").Text)
