@@ -101,22 +101,29 @@ Public Class ProjectTests
     End Sub
 
     ' Job 5: the current project (the form's default source) is copied to the picked folder, and the copy's
-    ' MasterProgress names its own folder.
+    ' MasterProgress names its own folder. A destination already holding a file of the project (its raster database) is
+    ' first refused before anything is copied.
     <Fact>
     Public Sub CopyProjectCopiesFoldersAndFiles()
         Using s As New ProjectSession()
             Dim dir As String = s.Root & "/Basin1", dest As String = s.Root & "/Copy1"
             Directory.CreateDirectory(dir)
             Directory.CreateDirectory(dest)
+            File.WriteAllText(dest & "/RasterStore.mdb", "")
             s.NewProject(dir)
-            Dim messages As List(Of String) = s.Click("APEX.comProjectCopy", Sub(f)
-                                                                                 If f.Name = "frmProjectCopy" Then
-                                                                                     ProjectSession.Ctl(Of Button)(f, "cmdBrowseDestinationGDB").PerformClick()
-                                                                                     ProjectSession.Ctl(Of Button)(f, "cmdCopy").PerformClick()
-                                                                                 Else
-                                                                                     ProjectSession.PickFolder(f, dest)
-                                                                                 End If
-                                                                             End Sub)
+            Dim copyToDest As Action(Of Form) = Sub(f)
+                                                    If f.Name = "frmProjectCopy" Then
+                                                        ProjectSession.Ctl(Of Button)(f, "cmdBrowseDestinationGDB").PerformClick()
+                                                        ProjectSession.Ctl(Of Button)(f, "cmdCopy").PerformClick()
+                                                    Else
+                                                        ProjectSession.PickFolder(f, dest)
+                                                    End If
+                                                End Sub
+            Dim messages As List(Of String) = s.Click("APEX.comProjectCopy", copyToDest)
+            Assert.Contains("already contains ""RasterStore.mdb""", messages(0))
+            Assert.Equal(New String() {dest & "/RasterStore.mdb"}, Directory.GetFileSystemEntries(dest))
+            File.Delete(dest & "/RasterStore.mdb")
+            messages = s.Click("APEX.comProjectCopy", copyToDest)
             Assert.Equal(New String() {"Project Copy Completed!"}, messages.ToArray())
             Assert.True(Directory.Exists(dest & "/Watershed/Grid"))
             Assert.True(Directory.Exists(dest & "/Scenarios/Default/TxtInOut"))
