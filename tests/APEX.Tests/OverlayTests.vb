@@ -374,6 +374,15 @@ Public Class OverlayTests
                                                                     End Sub)
             Assert.Contains("Subareas defined.", msgs)
             Assert.Equal(New String() {"1 CORN USERLOAM 0-5", "2 CORN USERCLAY 0-5"}, p.Lines("SELECT SUBBASIN, LANDUSE, SOIL, SLP FROM hrus ORDER BY SUBBASIN"))
+            ' User-defined, Update with no subarea chosen: nothing is updated, and OK waits for an update.
+            Dim okEnabled As Boolean = True
+            msgs = p.Click("APEX.comApexSA", Sub(f)
+                                                 OverlayProject.Ctl(Of RadioButton)(f, "optUser").Checked = True
+                                                 OverlayProject.Ctl(Of Button)(f, "cmdUpdate").PerformClick()
+                                                 okEnabled = OverlayProject.Ctl(Of Button)(f, "cmdOk").Enabled
+                                             End Sub)
+            Assert.DoesNotContain("Subarea successfully updated.", msgs)
+            Assert.False(okEnabled)
             ' User-defined: subarea 1 takes pasture, picked from the crop list (Choose Other), on its slope class 5-9999.
             p.Picks.Enqueue("PAST")
             msgs = p.Click("APEX.comApexSA", Sub(f)
