@@ -432,6 +432,36 @@ Public Class OverlayTests
     End Sub
 
     <Fact>
+    Public Sub SoilLookUpFileWithoutAGridValueFillsTheOthers()
+        Using p As New OverlayProject()
+            ' The look-up file gives the STMUID of soil class 2 only.
+            File.WriteAllText(p.Folder.Replace("\", "/") & "/soilcodes.txt", "VALUE,STMUID" & vbLf & "2,19002" & vbLf)
+            Dim rows As New List(Of String)
+            p.Click("APEX.comApexLuSoils", Sub(f)
+                                               If f.Name <> "frmLULS" Then
+                                                   ProjectSession.PickFile(f, p.Folder & "\soilcodes.txt")
+                                                   Return
+                                               End If
+                                               p.AddJoinedLayer("LandSoils1", "SoilsArea1.dbf")
+                                               OverlayProject.SetGlobal("sTableLSJoinName", "SoilsArea1.dbf")
+                                               OverlayProject.Ctl(Of Label)(f, "lblSoilsGrid").Text = p.GridFolder & "\LandSoils1"
+                                               OverlayProject.Ctl(Of TabControl)(f, "SSTabl1").SelectedTab = OverlayProject.Ctl(Of TabPage)(f, "TabSoilData")
+                                               OverlayProject.Ctl(Of ComboBox)(f, "cmbGFields2").Items.Add("VALUE")
+                                               OverlayProject.Ctl(Of ComboBox)(f, "cmbGFields2").SelectedItem = "VALUE"
+                                               OverlayProject.Ctl(Of Button)(f, "cmdOK6").PerformClick()
+                                               OverlayProject.Ctl(Of RadioButton)(f, "optStmuid").PerformClick()
+                                               OverlayProject.Ctl(Of Button)(f, "cmdLookUpLS").PerformClick()
+                                               Dim grid As Object = OverlayProject.Ctl(Of Control)(f, "FlexGridSoils")
+                                               For r As Integer = 1 To CInt(grid.Rows) - 1
+                                                   rows.Add(CStr(grid.get_TextMatrix(r, 0)) & " " & CStr(grid.get_TextMatrix(r, 2)))
+                                               Next
+                                           End Sub)
+            ' Class 1 stays open and class 2 takes its STMUID.
+            Assert.Equal(New String() {"1 ", "2 19002"}, rows.ToArray())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub OverlayOfAGridOutsideTheSubareasIsRefused()
         Using p As New OverlayProject()
             ' The soil grid moved away from the subareas after its classification.
