@@ -372,13 +372,13 @@ errhandler:
     End Property
 
     Private Sub CmdExit_ClickEvent(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdExit.Click
-        Me.Close()
-        ' This form is closed first, then the help window. noclose is set to False before that
-        ' window's Close call.
+        ' The help window is closed first, then this form, whose Closing handler drops helpwin.
+        ' noclose is set to False before that window's Close call.
         If Not helpwin Is Nothing Then
             helpwin.noclose = False
             helpwin.Close()
         End If
+        Me.Close()
     End Sub
 
     Private Sub cmdMinimize_ClickEvent(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdMinimize.Click
