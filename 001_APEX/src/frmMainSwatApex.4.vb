@@ -151,12 +151,14 @@ Errorhandler:
     End Sub
 
     ''' <summary>
-    ''' The editor is stopped only when it holds edits. With no edits the session stays open.
-    ''' m_pEditor must already be set by a reservoir add or remove.
+    ''' The editor is stopped with bSaveEdit when it holds edits. With no edits an open session is
+    ''' stopped without saving. m_pEditor must already be set by a reservoir add or remove.
     ''' </summary>
     Sub StopEditing(ByRef bSaveEdit As Boolean)
         If m_pEditor.HasEdits = True Then
             m_pEditor.StopEditing(bSaveEdit)
+        ElseIf m_pEditor.EditState <> esriEditState.esriStateNotEditing Then
+            m_pEditor.StopEditing(False)
         End If
     End Sub
 
