@@ -25,6 +25,7 @@ Partial Friend Class frmLULS
         pRelClass = Nothing
         pDispRC = Nothing
         bFinishedOverlay = False
+        Dim sPrevLandName As String = Mid(lblLUGrid.Text, InStrRev(lblLUGrid.Text, "\") + 1)
         sLandName = "LandUse"
         sLandUseLyrName = "ApexLandUseClass"
         sTableLUJoinName = "LUArea"
@@ -81,7 +82,7 @@ Partial Friend Class frmLULS
         ' Exit For follows each deletion because removing a layer shifts the indexes of the layers
         ' after it.
         For w = 0 To pDoc.FocusMap.LayerCount - 1
-            If pDoc.FocusMap.Layer(w).Name = sLandName Then
+            If pDoc.FocusMap.Layer(w).Name = sPrevLandName Then
                 pDispRC = pDoc.FocusMap.Layer(w)
                 ' Passing Nothing clears the displayed join before the layer is removed.
                 pDispRC.DisplayRelationshipClass(Nothing, Geodatabase.esriJoinType.esriLeftOuterJoin)
