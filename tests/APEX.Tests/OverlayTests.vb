@@ -510,6 +510,9 @@ Public Class OverlayTests
             Assert.Equal(2, msgs.Where(Function(m) m.StartsWith("The landuse data have been succesfully loaded and clipped to")).Count())
             ' The land use grids of the project (LandUse1 is the fixture's), their values with their share of the watershed (%).
             Assert.Equal(New String() {p.GridFolder & "\LandUse", "21 75.00", "22 25.00", p.GridFolder & "\LandUse2", "21 75.00", "22 25.00"}, rows.ToArray())
+            ' The land use grid loaded first is taken off the map when the next one is loaded.
+            Dim map As ESRI.ArcGIS.Carto.IMap = p.Host.Application.MxDocument.FocusMap
+            Assert.Equal(New String() {"LandUse2"}, Enumerable.Range(0, map.LayerCount).Select(Function(i) map.Layer(i).Name).Where(Function(n) n.StartsWith("LandUse")).ToArray())
         End Using
     End Sub
 
