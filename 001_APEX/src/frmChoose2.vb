@@ -259,6 +259,7 @@ Public Class frmChoose2
                             ' The cursor restarts for every grid row so the scan begins at the
                             ' first record. The second-to-last field is the code, the last field
                             ' is the name, and the first match wins.
+                            If pCursor IsNot Nothing Then System.Runtime.InteropServices.Marshal.ReleaseComObject(pCursor)
                             pCursor = pSWTable.Search(Nothing, False)
                             pRow = pCursor.NextRow
                             nfil = frmLuSoils.FlexGridLU.TextMatrix(i, 0)
@@ -530,6 +531,7 @@ Public Class frmChoose2
                     Case "Personal Geodatabase Table"
                         rowsCrop = frmLuSoils.FlexGridLU.Rows - 1
                         For i = 1 To rowsCrop
+                            If pCursor IsNot Nothing Then System.Runtime.InteropServices.Marshal.ReleaseComObject(pCursor)
                             pCursor = pSWTable.Search(Nothing, False)
                             pRow = pCursor.NextRow
                             nfil = frmLuSoils.FlexGridLU.TextMatrix(i, 0)
@@ -562,6 +564,7 @@ Public Class frmChoose2
 
         Exit Sub
 CancelErrHandler:
+        If SWtFile IsNot Nothing Then SWtFile.Close()
         LuErrorHandling.HandleError(True, "frmChoose2" & "LUSoilsfunctions.vb " & GetErrorLineNumberString(Erl), Err.Number, Err.Source, Err.Description, 4, m_ParentHWND, 0, 0, 0)
     End Sub
     ''' <summary>
