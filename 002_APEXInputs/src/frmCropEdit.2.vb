@@ -22,8 +22,8 @@ Partial Public Class frmCropEdit
         drCrop = dsApexDb.tblCROPCOM.Select("CNUM >= 0", "CNUM ASC")
         ' Rows are sorted by CNUM, so the last one has the highest CNUM, and that row's first
         ' column becomes the auto-increment seed for rows added later. For example, CNUMs 1, 4 and
-        ' 9 seed from the 9 row. If no row has CNUM >= 0, the index is -1 and this throws.
-        dsApexDb.tblCROPCOM.CNUMColumn.AutoIncrementSeed = drCrop(drCrop.Length - 1).Item(0)
+        ' 9 seed from the 9 row. If no row has CNUM >= 0, the seed stays as it is.
+        If drCrop.Length > 0 Then dsApexDb.tblCROPCOM.CNUMColumn.AutoIncrementSeed = drCrop(drCrop.Length - 1).Item(0)
 
         lstCROPNAME.DataSource = bsCrop
         lstCROPNAME.DisplayMember = "CROPNAME"
@@ -371,8 +371,8 @@ Partial Public Class frmCropEdit
             Dim drCrop() As DataRow
             drCrop = dsApexDb.tblCROPCOM.Select("CNUM >= 0", "CNUM ASC")
             ' Select skips rows marked deleted, so the seed is recomputed from the rows that
-            ' remain. Deleting the last crop leaves an empty result, and this line throws.
-            dsApexDb.tblCROPCOM.CNUMColumn.AutoIncrementSeed = drCrop(drCrop.Length - 1).Item(0)
+            ' remain. Deleting the last crop leaves an empty result, and the seed stays as it was.
+            If drCrop.Length > 0 Then dsApexDb.tblCROPCOM.CNUMColumn.AutoIncrementSeed = drCrop(drCrop.Length - 1).Item(0)
 
             bsCrop.EndEdit()
         End If
@@ -401,7 +401,7 @@ Partial Public Class frmCropEdit
         Dim dvCurrent As DataRowView = bsCrop.Current
 
         'Get the current value of the parameter named by the text box
-        Dim APEXParameter As String = dvCurrent.Item(sender.Name().Substring(3))
+        Dim APEXParameter As String = Convert.ToString(dvCurrent.Item(sender.Name().Substring(3)))
 
         'Check the entered value against its allowed range
         InputValidation_Database(sender, htMax, htMin, APEXParameter)
@@ -412,7 +412,7 @@ Partial Public Class frmCropEdit
         Dim dvCurrent As DataRowView = bsCrop.Current
 
         'Get the current value of the parameter named by the text box
-        Dim APEXParameter As String = dvCurrent.Item(sender.Name().Substring(3))
+        Dim APEXParameter As String = Convert.ToString(dvCurrent.Item(sender.Name().Substring(3)))
 
         'Check the entered value against its allowed range
         InputValidation_Database(sender, htMax, htMin, APEXParameter)
@@ -423,7 +423,7 @@ Partial Public Class frmCropEdit
         Dim dvCurrent As DataRowView = bsCrop.Current
 
         'Get the current value of the parameter named by the text box
-        Dim APEXParameter As String = dvCurrent.Item(sender.Name().Substring(3))
+        Dim APEXParameter As String = Convert.ToString(dvCurrent.Item(sender.Name().Substring(3)))
 
         'Check the entered value against its allowed range
         InputValidation_Database(sender, htMax, htMin, APEXParameter)
@@ -434,7 +434,7 @@ Partial Public Class frmCropEdit
         Dim dvCurrent As DataRowView = bsCrop.Current
 
         'Get the current value of the parameter named by the text box
-        Dim APEXParameter As String = dvCurrent.Item(sender.Name().Substring(3))
+        Dim APEXParameter As String = Convert.ToString(dvCurrent.Item(sender.Name().Substring(3)))
 
         'Check the entered value against its allowed range
         InputValidation_Database(sender, htMax, htMin, APEXParameter)
@@ -445,7 +445,7 @@ Partial Public Class frmCropEdit
         Dim dvCurrent As DataRowView = bsCrop.Current
 
         'Get the current value of the parameter named by the text box
-        Dim APEXParameter As String = dvCurrent.Item(sender.Name().Substring(3))
+        Dim APEXParameter As String = Convert.ToString(dvCurrent.Item(sender.Name().Substring(3)))
 
         'Check the entered value against its allowed range
         InputValidation_Database(sender, htMax, htMin, APEXParameter)
@@ -456,7 +456,7 @@ Partial Public Class frmCropEdit
         Dim dvCurrent As DataRowView = bsCrop.Current
 
         'Get the current value of the parameter named by the text box
-        Dim APEXParameter As String = dvCurrent.Item(sender.Name().Substring(3))
+        Dim APEXParameter As String = Convert.ToString(dvCurrent.Item(sender.Name().Substring(3)))
 
         'Check the entered value against its allowed range
         InputValidation_Database(sender, htMax, htMin, APEXParameter)
@@ -467,7 +467,7 @@ Partial Public Class frmCropEdit
         Dim dvCurrent As DataRowView = bsCrop.Current
 
         'Get the current value of the parameter named by the text box
-        Dim APEXParameter As String = dvCurrent.Item(sender.Name().Substring(3))
+        Dim APEXParameter As String = Convert.ToString(dvCurrent.Item(sender.Name().Substring(3)))
 
         'Check the entered value against its allowed range
         InputValidation_Database(sender, htMax, htMin, APEXParameter)
