@@ -32,7 +32,7 @@ Public Class frmWindEdit
 
         Dim drFind() As DataRow
         drFind = dsApexDb.tblWINDMO.Select("WID >= 0", "WID ASC")
-        dsApexDb.tblWINDMO.Columns("WID").AutoIncrementSeed = drFind(drFind.Length - 1)("WID")
+        If drFind.Length > 0 Then dsApexDb.tblWINDMO.Columns("WID").AutoIncrementSeed = drFind(drFind.Length - 1)("WID")
 
         lstSTATION.DataSource = bsData
         lstSTATION.DisplayMember = "STATION"
@@ -218,7 +218,7 @@ Public Class frmWindEdit
         If MsgBox("Are you sure you want to delete the current Wind Station?", MsgBoxStyle.YesNo, "ArcAPEX") = vbYes Then
             bsData.RemoveCurrent()
             drFind = dsApexDb.tblWINDMO.Select("WID >= 0", "WID ASC")
-            dsApexDb.tblWINDMO.Columns("WID").AutoIncrementSeed = drFind(drFind.Length - 1)("WID")
+            If drFind.Length > 0 Then dsApexDb.tblWINDMO.Columns("WID").AutoIncrementSeed = drFind(drFind.Length - 1)("WID")
             bsData.EndEdit()
         End If
     End Sub
