@@ -31,7 +31,7 @@ Public Class frmTillEdit
 
         Dim drFind() As DataRow
         drFind = dsApexDb.tblTILLCOM.Select("TNUM >= 0", "TNUM ASC")
-        dsApexDb.tblTILLCOM.Columns("TNUM").AutoIncrementSeed = drFind(drFind.Length - 1)("TNUM")
+        If drFind.Length > 0 Then dsApexDb.tblTILLCOM.Columns("TNUM").AutoIncrementSeed = drFind(drFind.Length - 1)("TNUM")
 
         lstTIL.DataSource = bsData
         lstTIL.DisplayMember = "TIL"
@@ -169,7 +169,7 @@ Public Class frmTillEdit
         If MsgBox("Are you sure you want to delete the current Tillage?", MsgBoxStyle.YesNo, "ArcAPEX") = vbYes Then
             bsData.RemoveCurrent()
             drFind = dsApexDb.tblTILLCOM.Select("TNUM >= 0", "TNUM ASC")
-            dsApexDb.tblTILLCOM.Columns("TNUM").AutoIncrementSeed = drFind(drFind.Length - 1)("TNUM")
+            If drFind.Length > 0 Then dsApexDb.tblTILLCOM.Columns("TNUM").AutoIncrementSeed = drFind(drFind.Length - 1)("TNUM")
             bsData.EndEdit()
         End If
     End Sub
