@@ -32,7 +32,7 @@ Public Class frmWeatherEdit
 
         Dim drFind() As DataRow
         drFind = dsApexDb.tblWPM1MO.Select("WID >= 0", "WID ASC")
-        dsApexDb.tblWPM1MO.Columns("WID").AutoIncrementSeed = drFind(drFind.Length - 1)("WID")
+        If drFind.Length > 0 Then dsApexDb.tblWPM1MO.Columns("WID").AutoIncrementSeed = drFind(drFind.Length - 1)("WID")
 
         lstSTATION.DataSource = bsData
         lstSTATION.DisplayMember = "STATION"
@@ -205,7 +205,7 @@ Public Class frmWeatherEdit
         If MsgBox("Are you sure you want to delete the current Weather Station?", MsgBoxStyle.YesNo, "ArcAPEX") = vbYes Then
             bsData.RemoveCurrent()
             drFind = dsApexDb.tblWPM1MO.Select("WID >= 0", "WID ASC")
-            dsApexDb.tblWPM1MO.Columns("WID").AutoIncrementSeed = drFind(drFind.Length - 1)("WID")
+            If drFind.Length > 0 Then dsApexDb.tblWPM1MO.Columns("WID").AutoIncrementSeed = drFind(drFind.Length - 1)("WID")
             bsData.EndEdit()
         End If
     End Sub
