@@ -41,9 +41,9 @@ Public Class frmPestEditAlt
         Dim sRows() As DataRow
         sRows = dsApexDb.tblPESTCOM.Select("PESTID >= 0", "PESTID ASC")
         ' The row read here is the highest PESTID, so new rows are numbered after the loaded ones.
-        ' Item(0) is taken as PESTID, so PESTID must stay the first column. At least one row with
-        ' PESTID >= 0 must exist, or the index is out of range.
-        dsApexDb.tblPESTCOM.PESTIDColumn.AutoIncrementSeed = CLng(sRows(sRows.Length - 1).Item(0))
+        ' Item(0) is taken as PESTID, so PESTID must stay the first column. With no row with
+        ' PESTID >= 0, the seed stays as it is.
+        If sRows.Length > 0 Then dsApexDb.tblPESTCOM.PESTIDColumn.AutoIncrementSeed = CLng(sRows(sRows.Length - 1).Item(0))
 
         'Set pest list value and databinding, since DisplayMember is PSTN, databinding on PSTN selects the proper values
         lstPSTN.DataSource = bsPest
@@ -118,9 +118,9 @@ Public Class frmPestEditAlt
             ' Reset auto increment seed to max value
             Dim sRows() As DataRow
             sRows = dsApexDb.tblPESTCOM.Select("PESTID >= 0", "PESTID ASC")
-            ' After a delete, the seed follows the highest remaining PESTID. The same precondition
-            ' applies: at least one row must remain.
-            dsApexDb.tblPESTCOM.PESTIDColumn.AutoIncrementSeed = CLng(sRows(sRows.Length - 1).Item(0))
+            ' After a delete, the seed follows the highest remaining PESTID. With no row left, it
+            ' stays as it was.
+            If sRows.Length > 0 Then dsApexDb.tblPESTCOM.PESTIDColumn.AutoIncrementSeed = CLng(sRows(sRows.Length - 1).Item(0))
 
             bsPest.EndEdit()
         End If
