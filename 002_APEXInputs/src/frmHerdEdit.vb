@@ -53,8 +53,8 @@ Public Class frmHerdEdit
         'set ID_HD to autoincrement
         Dim sortedRows() As DataRow = dsApexProjDb.APEXHERD.Select("ID_HD >= 0", "ID_HD ASC")
         ' Reads column 0 of the row with the highest ID_HD, so ID_HD must stay the first column.
-        ' An empty table gives index -1 and throws.
-        dsApexProjDb.APEXHERD.ID_HDColumn.AutoIncrementSeed = CType(sortedRows((sortedRows.Length) - 1)(0), Long)
+        ' With an empty table the seed stays as it is.
+        If sortedRows.Length > 0 Then dsApexProjDb.APEXHERD.ID_HDColumn.AutoIncrementSeed = CType(sortedRows((sortedRows.Length) - 1)(0), Long)
         'ASSuming not already in database, adding increment of 1
 
         ' populate the datalists
@@ -252,7 +252,7 @@ Public Class frmHerdEdit
             Dim sortedRows() As DataRow = dsApexProjDb.APEXHERD.Select("ID_HD >= 0", "ID_HD ASC")
             ' The seed is recomputed from the rows left after removal. The same first-column and
             ' empty-table rules apply as at load.
-            dsApexProjDb.APEXHERD.ID_HDColumn.AutoIncrementSeed = CType(sortedRows((sortedRows.Length) - 1)(0), Long)
+            If sortedRows.Length > 0 Then dsApexProjDb.APEXHERD.ID_HDColumn.AutoIncrementSeed = CType(sortedRows((sortedRows.Length) - 1)(0), Long)
             'ASSuming not already in database, adding increment of 1
 
             'update the binding source
@@ -466,6 +466,7 @@ Public Class frmHerdEdit
         ' data source and data member names
         frmPickListForm.init(strFertArray, "IDMU", "Herd Manure")
         frmPickListForm.ShowDialog()
+        frmPickListForm.Dispose()
     End Sub
 
     Private Sub txtIDMU_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtIDMU.TextChanged
