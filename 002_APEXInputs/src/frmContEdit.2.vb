@@ -355,7 +355,7 @@ Partial Public Class frmContEdit
         ' Strips the three-letter "txt" prefix to get the column name, so each text box must be
         ' named "txt" plus its exact column name. sName is that column's value in the current row,
         ' converted to String.
-        Dim sName As String = drvCurrent.Item(sender.Name.Substring(3))
+        Dim sName As String = Convert.ToString(drvCurrent.Item(sender.Name.Substring(3)))
 
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, sName)
 
@@ -365,7 +365,7 @@ Partial Public Class frmContEdit
     Private Sub txtANG_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtANG.Leave
         Dim drvCurrent As DataRowView
         drvCurrent = bsCont.Current
-        Dim sName As String = drvCurrent.Item(sender.Name.Substring(3))
+        Dim sName As String = Convert.ToString(drvCurrent.Item(sender.Name.Substring(3)))
 
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, sName)
 
@@ -374,7 +374,7 @@ Partial Public Class frmContEdit
     Private Sub txtBTA_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBTA.Leave
         Dim drvCurrent As DataRowView
         drvCurrent = bsCont.Current
-        Dim sName As String = drvCurrent.Item(sender.Name.Substring(3))
+        Dim sName As String = Convert.ToString(drvCurrent.Item(sender.Name.Substring(3)))
 
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, sName)
 
@@ -384,7 +384,7 @@ Partial Public Class frmContEdit
     Private Sub txtCSLT_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCSLT.Leave
         Dim drvCurrent As DataRowView
         drvCurrent = bsCont.Current
-        Dim sName As String = drvCurrent.Item(sender.Name.Substring(3))
+        Dim sName As String = Convert.ToString(drvCurrent.Item(sender.Name.Substring(3)))
 
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, sName)
 
@@ -394,7 +394,7 @@ Partial Public Class frmContEdit
     Private Sub txtCPV0_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCPV0.Leave
         Dim drvCurrent As DataRowView
         drvCurrent = bsCont.Current
-        Dim sName As String = drvCurrent.Item(sender.Name.Substring(3))
+        Dim sName As String = Convert.ToString(drvCurrent.Item(sender.Name.Substring(3)))
 
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, sName)
 
@@ -407,7 +407,7 @@ Partial Public Class frmContEdit
     Private Sub txtCPG0_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCPH0.Leave
         Dim drvCurrent As DataRowView
         drvCurrent = bsCont.Current
-        Dim sName As String = drvCurrent.Item(sender.Name.Substring(3))
+        Dim sName As String = Convert.ToString(drvCurrent.Item(sender.Name.Substring(3)))
 
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, sName)
 
@@ -417,7 +417,7 @@ Partial Public Class frmContEdit
     Private Sub txtDZDN_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDZDN.Leave
         Dim drvCurrent As DataRowView
         drvCurrent = bsCont.Current
-        Dim sName As String = drvCurrent.Item(sender.Name.Substring(3))
+        Dim sName As String = Convert.ToString(drvCurrent.Item(sender.Name.Substring(3)))
 
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, sName)
 
@@ -427,7 +427,7 @@ Partial Public Class frmContEdit
     Private Sub txtDTG_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDTG.Leave
         Dim drvCurrent As DataRowView
         drvCurrent = bsCont.Current
-        Dim sName As String = drvCurrent.Item(sender.Name.Substring(3))
+        Dim sName As String = Convert.ToString(drvCurrent.Item(sender.Name.Substring(3)))
 
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, sName)
 
