@@ -176,8 +176,8 @@ Partial Public Class frmContEdit
         Dim aDRV As System.Data.DataRowView = CType(bsCont.Current, DataRowView)
         ' The parameter name is also used as the column name in the row, so the table column, the
         ' control name and the hashtable keys must all match. The stored value is read into a
-        ' String, so a database null in this column fails here.
-        Dim column As String = aDRV.Item(sender.Name.Substring(3))
+        ' String, so a database null in this column becomes an empty string.
+        Dim column As String = Convert.ToString(aDRV.Item(sender.Name.Substring(3)))
         ' Passes the stored row value along with the min and max tables. The check runs on each
         ' Leave, including when focus moves away without an edit.
         InputValidation_Database(sender, htMax, htMin, column)
@@ -190,7 +190,7 @@ Partial Public Class frmContEdit
     Private Sub txtIWTB_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtIWTB.Leave
         ' Same steps as the IMW Leave handler, applied to the IWTB column.
         Dim aDRV As System.Data.DataRowView = CType(bsCont.Current, DataRowView)
-        Dim column As String = aDRV.Item(sender.Name.Substring(3))
+        Dim column As String = Convert.ToString(aDRV.Item(sender.Name.Substring(3)))
         InputValidation_Database(sender, htMax, htMin, column)
     End Sub
 
