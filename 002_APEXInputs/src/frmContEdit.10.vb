@@ -13,7 +13,7 @@ Partial Public Class frmContEdit
         ' The control name minus its three-letter prefix must equal a column of the bound table,
         ' or Item throws. What is passed on as sParamName is that column's value in the current
         ' row, not the column name.
-        Dim sParamName As String = rowview.Item(sender.Name.Substring(3)) 'Removes "txt" from beginning of text box name to obtain a parameter name
+        Dim sParamName As String = Convert.ToString(rowview.Item(sender.Name.Substring(3))) 'Removes "txt" from beginning of text box name to obtain a parameter name
 
         ' Validation runs on Leave, after the user has finished typing, so partial values are
         ' never checked.
@@ -42,7 +42,7 @@ Partial Public Class frmContEdit
     End Sub
     Private Sub txtIDNT_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtIDNT.Leave
         Dim rowview As DataRowView = bsCont.Current
-        Dim sParamName As String = rowview.Item(sender.Name.Substring(3)) 'Removes "txt" from beginning of text box name to obtain a parameter name
+        Dim sParamName As String = Convert.ToString(rowview.Item(sender.Name.Substring(3))) 'Removes "txt" from beginning of text box name to obtain a parameter name
 
         InputValidation_Database(sender, htMax, htMin, sParamName)
 
@@ -62,7 +62,7 @@ Partial Public Class frmContEdit
     End Sub
     Private Sub txtIAZM_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtIAZM.Leave
         Dim rowview As DataRowView = bsCont.Current
-        Dim sParamName As String = rowview.Item(sender.Name.Substring(3)) 'Removes "txt" from beginning of text box name to obtain a parameter name
+        Dim sParamName As String = Convert.ToString(rowview.Item(sender.Name.Substring(3))) 'Removes "txt" from beginning of text box name to obtain a parameter name
 
         InputValidation_Database(sender, htMax, htMin, sParamName)
 
@@ -94,7 +94,7 @@ Partial Public Class frmContEdit
     End Sub
     Private Sub txtIPRK_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtIPRK.Leave
         Dim rowview As DataRowView = bsCont.Current
-        Dim sParamName As String = rowview.Item(sender.Name.Substring(3)) 'Removes "txt" from beginning of text box name to obtain a parameter name
+        Dim sParamName As String = Convert.ToString(rowview.Item(sender.Name.Substring(3))) 'Removes "txt" from beginning of text box name to obtain a parameter name
 
         InputValidation_Database(sender, htMax, htMin, sParamName)
 
@@ -114,7 +114,7 @@ Partial Public Class frmContEdit
     End Sub
     Private Sub txtNTV_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNTV.Leave
         Dim rowview As DataRowView = bsCont.Current
-        Dim sParamName As String = rowview.Item(sender.Name.Substring(3)) 'Removes "txt" from beginning of text box name to obtain a parameter name
+        Dim sParamName As String = Convert.ToString(rowview.Item(sender.Name.Substring(3))) 'Removes "txt" from beginning of text box name to obtain a parameter name
 
         InputValidation_Database(sender, htMax, htMin, sParamName)
 
@@ -134,7 +134,7 @@ Partial Public Class frmContEdit
     End Sub
     Private Sub txtICP_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtICP.Leave
         Dim rowview As DataRowView = bsCont.Current
-        Dim sParamName As String = rowview.Item(sender.Name.Substring(3)) 'Removes "txt" from beginning of text box name to obtain a parameter name
+        Dim sParamName As String = Convert.ToString(rowview.Item(sender.Name.Substring(3))) 'Removes "txt" from beginning of text box name to obtain a parameter name
 
         InputValidation_Database(sender, htMax, htMin, sParamName)
 
