@@ -5,9 +5,9 @@ Partial Public Class frmOpscEdit
         ' Removing the three-letter "txt" prefix turns "txtOPV3" into "OPV3". That ID must match a
         ' column of the current row and a key of the limit tables, so renaming the control changes
         ' what gets checked. Name is resolved at run time because sender is typed Object, which
-        ' needs Option Strict Off. The column value is converted to String implicitly, so a DBNull
-        ' there throws InvalidCastException before validation runs.
-        Dim strVar As String = drvCurrRow.Row.Item(sender.Name.Substring(3))
+        ' needs Option Strict Off. The column value is converted to String, so a DBNull there
+        ' becomes an empty string.
+        Dim strVar As String = Convert.ToString(drvCurrRow.Row.Item(sender.Name.Substring(3)))
         Call InputValidation_Database(sender, htMax, htMin, strVar)
     End Sub
 
@@ -15,30 +15,30 @@ Partial Public Class frmOpscEdit
     Private Sub txtOPV4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOPV4.Leave
         ' Uses the same lookup as txtOPV3_Leave, with the column named by the control name minus
         ' "txt".
-        Dim strVar As String = drvCurrRow.Row.Item(sender.Name.Substring(3))
+        Dim strVar As String = Convert.ToString(drvCurrRow.Row.Item(sender.Name.Substring(3)))
         Call InputValidation_Database(sender, htMax, htMin, strVar)
     End Sub
 
     Private Sub txtOPV5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOPV5.Leave
-        Dim strVar As String = drvCurrRow.Row.Item(sender.Name.Substring(3))
+        Dim strVar As String = Convert.ToString(drvCurrRow.Row.Item(sender.Name.Substring(3)))
         Call InputValidation_Database(sender, htMax, htMin, strVar)
     End Sub
 
 
     Private Sub txtOPV6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOPV6.Leave
-        Dim strVar As String = drvCurrRow.Row.Item(sender.Name.Substring(3))
+        Dim strVar As String = Convert.ToString(drvCurrRow.Row.Item(sender.Name.Substring(3)))
         Call InputValidation_Database(sender, htMax, htMin, strVar)
     End Sub
 
 
     Private Sub txtOPV7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOPV7.Leave
-        Dim strVar As String = drvCurrRow.Row.Item(sender.Name.Substring(3))
+        Dim strVar As String = Convert.ToString(drvCurrRow.Row.Item(sender.Name.Substring(3)))
         Call InputValidation_Database(sender, htMax, htMin, strVar)
     End Sub
 
 
     Private Sub txtOPV8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOPV8.Leave
-        Dim strVar As String = drvCurrRow.Row.Item(sender.Name.Substring(3))
+        Dim strVar As String = Convert.ToString(drvCurrRow.Row.Item(sender.Name.Substring(3)))
         Call InputValidation_Database(sender, htMax, htMin, strVar)
     End Sub
 
