@@ -12,109 +12,109 @@ Partial Public Class frmParmEdit
         ' Substring(3) drops "txt" to get the column name, so the bound table needs a column named
         ' exactly like the control suffix. The value read is the stored record value, not the text
         ' box text.
-        Dim strVariable As String = drv.Item(sender.Name.Substring(3))
+        Dim strVariable As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         ' The same suffix is the key into htMax and htMin, so a column missing from those tables
         ' has no bounds to check against.
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, strVariable)
     End Sub
     Private Sub txtP64_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP64.Leave
         Dim drv As DataRowView = CType(bsParm.Current, DataRowView)
-        Dim strVariable As String = drv.Item(sender.Name.Substring(3))
+        Dim strVariable As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, strVariable)
     End Sub
     Private Sub txtP65_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP65.Leave
         Dim drv As DataRowView = CType(bsParm.Current, DataRowView)
-        Dim strVariable As String = drv.Item(sender.Name.Substring(3))
+        Dim strVariable As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, strVariable)
     End Sub
     Private Sub txtP66_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP66.Leave
         Dim drv As DataRowView = CType(bsParm.Current, DataRowView)
-        Dim strVariable As String = drv.Item(sender.Name.Substring(3))
+        Dim strVariable As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, strVariable)
     End Sub
     Private Sub txtP67_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP67.Leave
         Dim drv As DataRowView = CType(bsParm.Current, DataRowView)
-        Dim strVariable As String = drv.Item(sender.Name.Substring(3))
+        Dim strVariable As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, strVariable)
     End Sub
     Private Sub txtP68_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP68.Leave
         Dim drv As DataRowView = CType(bsParm.Current, DataRowView)
-        Dim strVariable As String = drv.Item(sender.Name.Substring(3))
+        Dim strVariable As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, strVariable)
     End Sub
     Private Sub txtP69_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP69.Leave
         Dim drv As DataRowView = CType(bsParm.Current, DataRowView)
-        Dim strVariable As String = drv.Item(sender.Name.Substring(3))
+        Dim strVariable As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, strVariable)
     End Sub
     Private Sub txtP7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP7.Leave
         Dim drv As DataRowView = CType(bsParm.Current, DataRowView)
-        Dim strVariable As String = drv.Item(sender.Name.Substring(3))
+        Dim strVariable As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, strVariable)
     End Sub
     Private Sub txtP70_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP70.Leave
         Dim drv As DataRowView = CType(bsParm.Current, DataRowView)
-        Dim strVariable As String = drv.Item(sender.Name.Substring(3))
+        Dim strVariable As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, strVariable)
     End Sub
     Private Sub txtP71_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP71.Leave
         Dim drv As DataRowView = CType(bsParm.Current, DataRowView)
-        Dim strVariable As String = drv.Item(sender.Name.Substring(3))
+        Dim strVariable As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, strVariable)
     End Sub
     Private Sub txtP72_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP72.Leave
         Dim drv As DataRowView = CType(bsParm.Current, DataRowView)
-        Dim strVariable As String = drv.Item(sender.Name.Substring(3))
+        Dim strVariable As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, strVariable)
     End Sub
     Private Sub txtP73_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP73.Leave
         Dim drv As DataRowView = CType(bsParm.Current, DataRowView)
-        Dim strVariable As String = drv.Item(sender.Name.Substring(3))
+        Dim strVariable As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, strVariable)
     End Sub
     Private Sub txtP74_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP74.Leave
         Dim drv As DataRowView = CType(bsParm.Current, DataRowView)
-        Dim strVariable As String = drv.Item(sender.Name.Substring(3))
+        Dim strVariable As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, strVariable)
     End Sub
     Private Sub txtP75_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP75.Leave
         Dim drv As DataRowView = CType(bsParm.Current, DataRowView)
-        Dim strVariable As String = drv.Item(sender.Name.Substring(3))
+        Dim strVariable As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, strVariable)
     End Sub
     Private Sub txtP76_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP76.Leave
         Dim drv As DataRowView = CType(bsParm.Current, DataRowView)
-        Dim strVariable As String = drv.Item(sender.Name.Substring(3))
+        Dim strVariable As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, strVariable)
     End Sub
     Private Sub txtP77_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP77.Leave
         Dim drv As DataRowView = CType(bsParm.Current, DataRowView)
-        Dim strVariable As String = drv.Item(sender.Name.Substring(3))
+        Dim strVariable As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, strVariable)
     End Sub
     Private Sub txtP78_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP78.Leave
         Dim drv As DataRowView = CType(bsParm.Current, DataRowView)
-        Dim strVariable As String = drv.Item(sender.Name.Substring(3))
+        Dim strVariable As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, strVariable)
     End Sub
     Private Sub txtP79_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP79.Leave
         Dim drv As DataRowView = CType(bsParm.Current, DataRowView)
-        Dim strVariable As String = drv.Item(sender.Name.Substring(3))
+        Dim strVariable As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, strVariable)
     End Sub
     Private Sub txtP8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP8.Leave
         Dim drv As DataRowView = CType(bsParm.Current, DataRowView)
-        Dim strVariable As String = drv.Item(sender.Name.Substring(3))
+        Dim strVariable As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, strVariable)
     End Sub
     Private Sub txtP9_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP9.Leave
         Dim drv As DataRowView = CType(bsParm.Current, DataRowView)
-        Dim strVariable As String = drv.Item(sender.Name.Substring(3))
+        Dim strVariable As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, strVariable)
     End Sub
     Private Sub txtWAGE_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtWAGE.Leave
         Dim drv As DataRowView = CType(bsParm.Current, DataRowView)
-        Dim strVariable As String = drv.Item(sender.Name.Substring(3))
+        Dim strVariable As String = Convert.ToString(drv.Item(sender.Name.Substring(3)))
         InputValidation_Database(CType(sender, TextBox), htMax, htMin, strVariable)
     End Sub
     ''' <summary>
