@@ -49,12 +49,14 @@ Partial Public Class frmOpscEdit
         frmPickListForm = New frmPickList
         frmPickListForm.init(strLunsArray, "LUN", "Land Use for Hydro Group")
         frmPickListForm.ShowDialog()
+        frmPickListForm.Dispose()
     End Sub
 
     Private Sub cmdIAUI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIAUI.Click
         frmPickListForm = New frmPickList
         frmPickListForm.init(strIrrArray, "IAUI", "Irrigation Method")
         frmPickListForm.ShowDialog()
+        frmPickListForm.Dispose()
 
     End Sub
 
@@ -63,6 +65,7 @@ Partial Public Class frmOpscEdit
         ' This uses strTillArray as PopTillArray last built it, titled with the current operation.
         frmPickListForm.init(strTillArray, "JX4", strCurrOp)
         frmPickListForm.ShowDialog()
+        frmPickListForm.Dispose()
 
     End Sub
 
@@ -70,6 +73,7 @@ Partial Public Class frmOpscEdit
         frmPickListForm = New frmPickList
         frmPickListForm.init(strTractorArray, "JX5", "Tractor")
         frmPickListForm.ShowDialog()
+        frmPickListForm.Dispose()
 
     End Sub
 
@@ -77,6 +81,7 @@ Partial Public Class frmOpscEdit
         frmPickListForm = New frmPickList
         frmPickListForm.init(strCropArray, "JX6", "Crop")
         frmPickListForm.ShowDialog()
+        frmPickListForm.Dispose()
     End Sub
 
     Private Sub cmdJX7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdJX7.Click
@@ -97,6 +102,7 @@ Partial Public Class frmOpscEdit
 
         frmPickListForm.ShowDialog()
 CancelProcess:
+        frmPickListForm.Dispose()
     End Sub
     Private Sub cmdAddYear_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdAddYear.Click
         ' Sorting by year descending puts the last year in item 0. The view is re-sorted by year,
