@@ -3,7 +3,7 @@ Imports ArcMap
 Imports Mono.Data.Sqlite
 
 ''' <summary>
-''' Job 9: watershed delineation from a DEM (APEX.comAutoDelin -> frmMain) on a project made by the new-project job.
+''' Watershed delineation from a DEM (APEX.comAutoDelin -> frmMain) on a project made by the new-project job.
 ''' The DEM is a 7 x 7 grid of 30 m cells (UTM) with a valley along its middle column draining south.
 ''' </summary>
 Public Class DelineationTests
@@ -453,7 +453,7 @@ Public Class DelineationTests
     End Function
 
     ''' <summary>
-    ''' Job 10: delineation integrated with a SWAT project (APEX.comIntSwatAutoDelin -> frmMainSwatApex): the SWAT project is
+    ''' Delineation integrated with a SWAT project (APEX.comIntSwatAutoDelin -> frmMainSwatApex): the SWAT project is
     ''' a delineated project of this program (its project and raster databases), its subbasin 1 the mask of a new DEM.
     ''' </summary>
     <Fact>
@@ -484,7 +484,7 @@ Public Class DelineationTests
     End Sub
 
     ''' <summary>
-    ''' Job 10, picking on the map: a click beside the SWAT subbasins selects none and says so; a drag whose ends are both
+    ''' Picking on the map: a click beside the SWAT subbasins selects none and says so; a drag whose ends are both
     ''' beside the DEM selects subbasin 1 by the envelope from press to release.
     ''' </summary>
     <Fact>
@@ -503,7 +503,7 @@ Public Class DelineationTests
         End Using
     End Sub
 
-    ''' <summary>Job 10 with the SWAT DEM: the DEM, flow direction and accumulation of the SWAT project within its subbasin 1.</summary>
+    ''' <summary>The SWAT DEM: the DEM, flow direction and accumulation of the SWAT project within its subbasin 1.</summary>
     <Fact>
     Public Sub IntegrateWithSwatDemUsesTheSwatRasters()
         Using s As New Session()
@@ -522,7 +522,7 @@ Public Class DelineationTests
         End Using
     End Sub
 
-    ''' <summary>Job 11: Watershed Reports shows TopoRep.txt of the project in the text viewer (closed again by the test).</summary>
+    ''' <summary>Watershed Reports shows TopoRep.txt of the project in the text viewer (closed again by the test).</summary>
     <Fact>
     Public Sub WatershedReportOpensTopoRepInTheViewer()
         Using s As New Session(False)

@@ -1,4 +1,4 @@
-' Job 9, the user-data steps of the delineation form (frmMain): a mask grid and burn-in streams picked from disk, user
+' The user-data steps of the delineation form (frmMain): a mask grid and burn-in streams picked from disk, user
 ' watersheds and user streams ("Pre-defined streams and watersheds"), on the session and DEM of DelineationTests (this is
 ' part of that class, so its session and steps serve here too).
 Partial Public Class DelineationTests

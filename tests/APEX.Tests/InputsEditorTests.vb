@@ -2,7 +2,7 @@
 ' and the rules they rest on, through the commands the host finds by ProgId and the forms they open.
 Public Class InputsEditorTests
 
-    ' Job 17 and the nearest-station rule: each subbasin gets the monthly weather and wind station nearest to it, the
+    ' Weather inputs and the nearest-station rule: each subbasin gets the monthly weather and wind station nearest to it, the
     ' files hold just those stations, and MasterProgress records the step.
     <Fact>
     Public Sub WeatherInputsPickTheNearestStations()
@@ -43,7 +43,7 @@ Public Class InputsEditorTests
         End Using
     End Sub
 
-    ' Job 20 (control editor) and the Min/Max rule: a value out of its Def range is refused with a message and the old
+    ' Control editor and the Min/Max rule: a value out of its Def range is refused with a message and the old
     ' value put back; a value in range stays and is written when the editor closes.
     <Fact>
     Public Sub ControlEditorRefusesAValueOutOfItsRange()
@@ -69,7 +69,7 @@ Public Class InputsEditorTests
         End Using
     End Sub
 
-    ' Job 16 (crop database), rows read from the parameter database after Exit: a saved value is replaced by the default
+    ' Crop database, rows read from the parameter database after Exit: a saved value is replaced by the default
     ' table's through Set Default + Save Edits, Cancel Edits undoes an edit, and Add adds a crop with the shown crop's
     ' values, which keeps its name and code.
     <Fact>
@@ -101,7 +101,7 @@ Public Class InputsEditorTests
         End Using
     End Sub
 
-    ' Job 16 (crop database): a value typed into a field the crop has blank is saved (leaving the box reads the blank
+    ' Crop database: a value typed into a field the crop has blank is saved (leaving the box reads the blank
     ' old value for the range check).
     <Fact>
     Public Sub CropEditorSavesAValueTypedIntoABlankField()
@@ -122,7 +122,7 @@ Public Class InputsEditorTests
         End Using
     End Sub
 
-    ' Job 20 (subarea editor, from the customize list): choosing a site shows the subareas of the file Write Default
+    ' Subarea editor (from the customize list): choosing a site shows the subareas of the file Write Default
     ' Inputs wrote for it.
     <Fact>
     Public Sub SubareaEditorShowsTheSubareasOfTheChosenSite()
@@ -142,7 +142,7 @@ Public Class InputsEditorTests
         End Using
     End Sub
 
-    ' Job 20 (subarea editor): Cancel Edit puts back the herds of the shown subarea, not those of another one.
+    ' Subarea editor: Cancel Edit puts back the herds of the shown subarea, not those of another one.
     <Fact>
     Public Sub SubareaEditorCancelEditShowsTheSubareasOwnHerds()
         Using p As New InputsProject()
@@ -164,7 +164,7 @@ Public Class InputsEditorTests
         End Using
     End Sub
 
-    ' Job 24: a saved scenario becomes the default one: its TxtInOut replaces Default's and its project database the
+    ' A saved scenario becomes the default one: its TxtInOut replaces Default's and its project database the
     ' project's.
     <Fact>
     Public Sub SetDefaultSimulationCopiesTheScenarioBack()
@@ -190,7 +190,7 @@ Public Class InputsEditorTests
         End Using
     End Sub
 
-    ' Job 18 and the empty-table rule: with no point sources in the project's pp table the dialog says so and lists none.
+    ' Point-source loadings and the empty-table rule: with no point sources in the project's pp table the dialog says so and lists none.
     <Fact>
     Public Sub PointSourcesWithAnEmptyTableSaySo()
         Using p As New InputsProject()
@@ -203,7 +203,7 @@ Public Class InputsEditorTests
         End Using
     End Sub
 
-    ' Job 18: a delimited text file of daily loadings with two dates, for the point source of subbasin 1, goes into
+    ' A delimited text file of daily loadings with two dates, for the point source of subbasin 1, goes into
     ' TimeSeries under the point's HydroID, 18 rows per date (types 1, 3, ..., 35 from the 18 columns after DATE).
     <Fact>
     Public Sub PointSourceLoadingsImportADelimitedTextFile()
@@ -220,7 +220,7 @@ Public Class InputsEditorTests
             Assert.Equal(1, CInt(p.Rows("SELECT PESTID FROM pp WHERE SUBAREA = 1")(0)(0)))
         End Using
     End Sub
-    ' Job 20 (site editor, from the customize list) and its rule that the station fractions sum to 1: a grid summing to
+    ' Site editor (from the customize list) and its rule that the station fractions sum to 1: a grid summing to
     ' 2 is refused; halved, the stations are written into every site.
     <Fact>
     Public Sub SiteEditorWritesTheWeatherStationsWhenTheFractionsSumToOne()
@@ -247,7 +247,7 @@ Public Class InputsEditorTests
             Next
         End Using
     End Sub
-    ' Job 20 (site editor): a site value and a station saved together are both in APEXSITE after Exit, which writes the
+    ' Site editor: a site value and a station saved together are both in APEXSITE after Exit, which writes the
     ' site rows again.
     <Fact>
     Public Sub SiteEditorKeepsSavedStationsOnExit()
@@ -267,7 +267,7 @@ Public Class InputsEditorTests
             Assert.Equal(New Double() {300, 1, 1}, site.ItemArray.Select(Function(v) CDbl(v)).ToArray())
         End Using
     End Sub
-    ' Job 20 (herd editor): an edited herd is written to the project database when the editor closes.
+    ' Herd editor: an edited herd is written to the project database when the editor closes.
     <Fact>
     Public Sub HerdEditorWritesTheProjectDatabaseOnClose()
         Using p As New InputsProject()
@@ -282,7 +282,7 @@ Public Class InputsEditorTests
             Assert.Equal(25, CInt(p.Rows("SELECT NCOW FROM APEXHERD")(0)(0)))
         End Using
     End Sub
-    ' Job 16 (monthly wind database): a station value and a monthly value past the first update command's columns
+    ' Monthly wind database: a station value and a monthly value past the first update command's columns
     ' (DIR10 of January) are written to the parameter database when the editor closes.
     <Fact>
     Public Sub WindEditorWritesTheParameterDatabaseOnClose()
@@ -300,7 +300,7 @@ Public Class InputsEditorTests
             Assert.Equal(New Double() {333, 7.5}, New Double() {CDbl(row("ELEV")), CDbl(row("DIR10_01"))})
         End Using
     End Sub
-    ' Job 17 with daily stations: the stations of a text list go into tblUserDly, their files into TxtInOut, each
+    ' Weather inputs with daily stations: the stations of a text list go into tblUserDly, their files into TxtInOut, each
     ' subbasin gets the nearest daily station, and the daily list file and the weather code follow.
     <Fact>
     Public Sub WeatherInputsTakeDailyStationsFromATextList()

@@ -2,7 +2,7 @@
 ' commands the host finds by ProgId and the forms they open.
 Public Class InputsJobTests
 
-    ' Job 19: the command follows MasterProgress (weather done); the tables come from the Def tables and the GIS tables,
+    ' The command follows MasterProgress (weather done); the tables come from the Def tables and the GIS tables,
     ' one site and one subarea file per outlet, and the files have each field where its Def row puts it.
     <Fact>
     Public Sub WriteDefaultsBuildsTheInputTablesAndFiles()
@@ -42,7 +42,7 @@ Public Class InputsJobTests
         End Using
     End Sub
 
-    ' Job 19 without the US soils database, which only the soil options by map unit read: with soils named from the
+    ' Write default inputs without the US soils database, which only the soil options by map unit read: with soils named from the
     ' usersoil table, Write Default Inputs runs every step.
     <Fact>
     Public Sub WriteDefaultsRunsWithoutTheUsSoilsDatabase()

@@ -1,8 +1,8 @@
-' Job 20 for the project-input editors the other editor tests leave out (soils, print, parm), each opened as a user
+' Edit APEX inputs for the project-input editors the other editor tests leave out (soils, print, parm), each opened as a user
 ' opens it: Edit APEX Inputs and the table picked in the selection window, after Write Default Inputs.
 Public Class InputsProjectEditorTests
 
-    ' Job 20 (soils editor): a component value and a layer value of the first soil, edited and saved, are in
+    ' Soils editor: a component value and a layer value of the first soil, edited and saved, are in
     ' APEXSOIL_COMP and APEXSOIL_LAYER when the editor closes.
     <Fact>
     Public Sub SoilsEditorWritesTheComponentAndLayerTables()
@@ -24,7 +24,7 @@ Public Class InputsProjectEditorTests
         End Using
     End Sub
 
-    ' Job 20 (print editor): an output file added to the KFL list is a KFL row of tblAPEXPRNT after Save, with its
+    ' Print editor: an output file added to the KFL list is a KFL row of tblAPEXPRNT after Save, with its
     ' file number and the next ID.
     <Fact>
     Public Sub PrintEditorAddsAnOutputFileToThePrintTable()
@@ -45,7 +45,7 @@ Public Class InputsProjectEditorTests
         End Using
     End Sub
 
-    ' Job 20 (print editor): Cancel Edits ends editing, so Remove, pressed then for the entry picked while editing,
+    ' Print editor: Cancel Edits ends editing, so Remove, pressed then for the entry picked while editing,
     ' leaves the print table as it is.
     <Fact>
     Public Sub PrintEditorRemovesNothingAfterCancelEdits()

@@ -1,9 +1,9 @@
-' Job 16 for the reference-database editors the other editor tests leave out (operation schedules, tillage,
+' Edit reference databases for the reference-database editors the other editor tests leave out (operation schedules, tillage,
 ' fertilizer, user soils), each opened as a user opens it: Edit Databases and the database picked in the selection
 ' window, or the editor's own command from the customize list.
 Public Class InputsReferenceEditorTests
 
-    ' Job 16 (operation schedules): a schedule added with the first schedule selected takes the name and description
+    ' Operation schedules: a schedule added with the first schedule selected takes the name and description
     ' typed into the two input boxes and a copy of that schedule's operations; Close leaves both in the parameter
     ' database.
     <Fact>
@@ -31,7 +31,7 @@ Public Class InputsReferenceEditorTests
         End Using
     End Sub
 
-    ' Job 16 (tillage database, from the customize list): an edited value is written to the parameter database when
+    ' Tillage database (from the customize list): an edited value is written to the parameter database when
     ' the editor closes.
     <Fact>
     Public Sub TillageEditorWritesTheParameterDatabaseOnClose()
@@ -48,7 +48,7 @@ Public Class InputsReferenceEditorTests
         End Using
     End Sub
 
-    ' Job 16 (fertilizer database): an edited value is written to the parameter database when the editor closes.
+    ' Fertilizer database: an edited value is written to the parameter database when the editor closes.
     <Fact>
     Public Sub FertilizerEditorWritesTheParameterDatabaseOnClose()
         Using p As New InputsProject()
@@ -64,7 +64,7 @@ Public Class InputsReferenceEditorTests
         End Using
     End Sub
 
-    ' Job 16 (user soils): a value edited for the soil picked is written to the usersoil table of the parameter
+    ' User soils: a value edited for the soil picked is written to the usersoil table of the parameter
     ' database by Save, which says so; the other soil keeps its value.
     <Fact>
     Public Sub UserSoilEditorSavesTheEditedSoil()

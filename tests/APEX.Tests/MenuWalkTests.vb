@@ -145,7 +145,7 @@ Public Class MenuWalkTests
         End Using
     End Sub
 
-    ' Issue 5: the three menus of part 1. The walk starts with New APEX Project (folder, raster database name and the
+    ' The three menus of part 1. The walk starts with New APEX Project (folder, raster database name and the
     ' installed parameter database typed in, OK). Before Open APEX Map Document opens the new project's .mxd, the
     ' project is given what the delineation and the overlay leave in it (the Slope raster; the land use class count in
     ' MasterProgress, which enables Define Subareas and Subarea Analysis Reports; the slope and hru_temp tables), so that
@@ -234,7 +234,7 @@ Public Class MenuWalkTests
         End Try
     End Sub
 
-    ' Issue 6: the two menus of part 2 and the single edit commands that only the host's customize list shows, on a
+    ' The two menus of part 2 and the single edit commands that only the host's customize list shows, on a
     ' project as part 1 leaves it (InputsProject) with the point-source table its subarea definition writes. Weather
     ' Inputs, Write Default Inputs, Write APEX Input Files and Run APEX Model are answered with OK (every item selected),
     ' which enables the items that wait for them.

@@ -5,7 +5,7 @@ Imports ArcMap
 ' folder through the commands the host finds by ProgId and the windows they open; help, about and the installers.
 Public Class ProjectTests
 
-    ' Job 1: start-up writes the install folder (ApexAppPath); shut-down clears the current-project key.
+    ' Start-up writes the install folder (ApexAppPath); shut-down clears the current-project key.
     <Fact>
     Public Sub StartUpWritesTheAppPathAndShutDownClearsTheProjectKey()
         ProjectSession.ProjectKey = "/somewhere/Old.mdb"
@@ -16,7 +16,7 @@ Public Class ProjectTests
         Assert.Equal("", ProjectSession.ProjectKey)
     End Sub
 
-    ' Job 2: the folder tree, the project database with its MasterProgress row, the raster database, the map document,
+    ' The folder tree, the project database with its MasterProgress row, the raster database, the map document,
     ' and the project made current (project key, ApexProjDB).
     <Fact>
     Public Sub NewProjectMakesFoldersDatabasesAndMapDocument()
@@ -40,7 +40,7 @@ Public Class ProjectTests
         End Using
     End Sub
 
-    ' Job 2, error path: OK with no folder or database names is refused and nothing is made.
+    ' Error path: OK with no folder or database names is refused and nothing is made.
     <Fact>
     Public Sub NewProjectWithoutAFolderIsRefused()
         Using s As New ProjectSession()
@@ -53,7 +53,7 @@ Public Class ProjectTests
         End Using
     End Sub
 
-    ' Job 2, error path: a second project in a folder that holds one is refused; the first stays as it was.
+    ' Error path: a second project in a folder that holds one is refused; the first stays as it was.
     <Fact>
     Public Sub NewProjectWhereOneExistsIsRefused()
         Using s As New ProjectSession()
@@ -67,7 +67,7 @@ Public Class ProjectTests
         End Using
     End Sub
 
-    ' Job 3: the picked map document is opened in the host and its project becomes the current one.
+    ' The picked map document is opened in the host and its project becomes the current one.
     <Fact>
     Public Sub OpenProjectMakesItCurrent()
         Using s As New ProjectSession()
@@ -87,7 +87,7 @@ Public Class ProjectTests
         End Using
     End Sub
 
-    ' Job 4: the project's map document is written again.
+    ' The project's map document is written again.
     <Fact>
     Public Sub SaveProjectWritesTheMapDocument()
         Using s As New ProjectSession()
@@ -100,7 +100,7 @@ Public Class ProjectTests
         End Using
     End Sub
 
-    ' Job 5: the current project (the form's default source) is copied to the picked folder, and the copy's
+    ' The current project (the form's default source) is copied to the picked folder, and the copy's
     ' MasterProgress names its own folder. A destination already holding a file of the project (its raster database) is
     ' first refused before anything is copied.
     <Fact>
@@ -157,7 +157,7 @@ Public Class ProjectTests
         End Using
     End Function
 
-    ' Job 6: with no current project (no key: a user who never opened one), the project's databases, map document
+    ' With no current project (no key: a user who never opened one), the project's databases, map document
     ' and folders are deleted.
     <Fact>
     Public Sub DeleteProjectRemovesItsDatabasesDocumentAndFolders()
@@ -171,7 +171,7 @@ Public Class ProjectTests
         End Using
     End Sub
 
-    ' Job 6, error path: the open project is not deleted.
+    ' Error path: the open project is not deleted.
     <Fact>
     Public Sub DeleteTheOpenProjectIsRefused()
         Using s As New ProjectSession()
@@ -186,7 +186,7 @@ Public Class ProjectTests
         End Using
     End Sub
 
-    ' Job 7: the help window opens (the manual is not installed) at the start of the document.
+    ' The help window opens (the manual is not installed) at the start of the document.
     <Fact>
     Public Sub HelpOpensTheHelpWindow()
         Using s As New ProjectSession()
@@ -202,7 +202,7 @@ Public Class ProjectTests
         End Using
     End Sub
 
-    ' Job 8: the about box opens as a dialog.
+    ' The about box opens as a dialog.
     <Fact>
     Public Sub AboutShowsTheAboutBox()
         Using s As New ProjectSession()
@@ -217,7 +217,7 @@ Public Class ProjectTests
         End Using
     End Sub
 
-    ' Job 15: both installers run to their look-up of the host's registration tool and report that it is missing.
+    ' Both installers run to their look-up of the host's registration tool and report that it is missing.
     <Theory>
     <InlineData("APEX", "APEX.ApexInstaller")>
     <InlineData("APEX_Inputs", "APEX_Inputs.Apex_InputsInstaller")>

@@ -1,6 +1,6 @@
 Imports ArcMap
 
-' Job 1: the host starts the extension and builds the toolbar with the five root menus of both parts.
+' The host starts the extension and builds the toolbar with the five root menus of both parts.
 Public Class StartTests
     <Fact>
     Public Sub HostStartLoadsExtensionAndTheFiveMenusWithTheirItems()
