@@ -149,23 +149,23 @@ Imports Scripting
     ''' UseShellExecute must stay False for CreateNoWindow to apply.
     ''' </summary>
     Public Shared Function ExecuteCommand(ByVal Command1 As String, ByVal Command2 As String, ByVal Timeout As Integer) As Integer
-        Dim process__1 As Process = Nothing
+        Dim RegAsmProcess As Process = Nothing
         Try
             Dim processStartInfo As New ProcessStartInfo(Command1, Command2)
             processStartInfo.CreateNoWindow = True
             processStartInfo.UseShellExecute = False
-            process__1 = Process.Start(processStartInfo)
-            process__1.WaitForExit(Timeout)
+            RegAsmProcess = Process.Start(processStartInfo)
+            RegAsmProcess.WaitForExit(Timeout)
 
             ' If the process is still running after Timeout, reading ExitCode throws; the message
             ' is shown and -1 is returned.
-            Dim exitCode As Integer = process__1.ExitCode
+            Dim exitCode As Integer = RegAsmProcess.ExitCode
             Return exitCode
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation)
             Return -1
         Finally
-            If Not process__1 Is Nothing Then process__1.Close()
+            If Not RegAsmProcess Is Nothing Then RegAsmProcess.Close()
         End Try
     End Function
 
