@@ -83,13 +83,13 @@ Partial Friend Class frmMainSwatApex
             pLayer = lpLayers.Next
         Loop
 
-        ' The main form stays hidden while the source is chosen. The disk cancel path and both
-        ' success paths show it again.
+        ' The main form stays hidden while the option dialog is modal.
         frmMainSwatApexForm.Hide()
         Call dialogBoxSetting(mxeDlg.mxeDlg_openDataset, "Open User Streams", "Select Option", mxeListBox.mxeListBox_selectSingle)
         ' The modal dialog sets gxe_loadDataSelected to disk or TOC. Any other value skips both
         ' branches below.
         VB6.ShowForm(frmDialogBox.DefInstance, VB6.FormShowConstants.Modal, Me)
+        frmMainSwatApexForm.Show()
 
         If gxe_loadDataSelected = mxeDataLoad.mxeDataLoad_disk Then
             pGxDlg = New GxDialog
@@ -113,7 +113,6 @@ Partial Friend Class frmMainSwatApex
             ' data, so it is refused before any copy.
             If TypeOf pGeo.SpatialReference Is ESRI.ArcGIS.Geometry.IUnknownCoordinateSystem Then
                 MsgBox("Dataset projection not defined ... must define projection.", MsgBoxStyle.Information, "ArcAPEX")
-                frmMainSwatApexForm.Show()
                 Exit Sub
             Else
                 ' Fields must sit at zero-based positions 0..7, so at most 8 are allowed. For
@@ -121,76 +120,63 @@ Partial Friend Class frmMainSwatApex
                 ' Subbasin(6), SubbasinR(7).
                 If pFC.Fields.FieldCount > 8 Then
                     MsgBox("Your watershed dataset has extra fields. Please correct the dataset to contain only the fields specified in the user manual (a 'Shape' field and unique identifier field are allowed as well).", MsgBoxStyle.Information, "ArcAPEX")
-                    frmMainSwatApexForm.Show()
                     Exit Sub
                 End If
                 ' FindField returns -1 for a missing field, so a missing ARCID fails this test the
                 ' same way a misplaced one does.
                 If pFC.FindField("ARCID") <> 2 Then
                     MsgBox("Invalid dataset. User stream dataset must have a field 'ARCID' in field position 2. See ArcAPEX Example Inputs for proper format.", MsgBoxStyle.Information, "ArcAPEX")
-                    frmMainSwatApexForm.Show()
                     Exit Sub
                 Else
                     ' Only esriFieldTypeInteger passes. A short integer
                     ' (esriFieldTypeSmallInteger) or a double field is rejected.
                     If pFC.Fields.Field(pFC.Fields.FindField("ARCID")).Type <> esriFieldType.esriFieldTypeInteger Then
                         MsgBox("Invalid dataset. User watershed dataset field 'ARCID' must be of type 'integer'.", MsgBoxStyle.Information, "ArcAPEX")
-                        frmMainSwatApexForm.Show()
                         Exit Sub
                     End If
                 End If
                 If pFC.FindField("GRID_CODE") <> 3 Then
                     MsgBox("Invalid dataset. User stream dataset must have a field 'GRID_CODE' in field position 3. See ArcAPEX Example Inputs for proper format.", MsgBoxStyle.Information, "ArcAPEX")
-                    frmMainSwatApexForm.Show()
                     Exit Sub
                 Else
                     If pFC.Fields.Field(pFC.Fields.FindField("GRID_CODE")).Type <> esriFieldType.esriFieldTypeInteger Then
                         MsgBox("Invalid dataset. User watershed dataset field 'GRID_CODE' must be of type 'integer'.", MsgBoxStyle.Information, "ArcAPEX")
-                        frmMainSwatApexForm.Show()
                         Exit Sub
                     End If
                 End If
                 If pFC.FindField("FROM_NODE") <> 4 Then
                     MsgBox("Invalid dataset. User stream dataset must have a field 'FROM_NODE' in field position 4. See ArcAPEX Example Inputs for proper format.", MsgBoxStyle.Information, "ArcAPEX")
-                    frmMainSwatApexForm.Show()
                     Exit Sub
                 Else
                     If pFC.Fields.Field(pFC.Fields.FindField("FROM_NODE")).Type <> esriFieldType.esriFieldTypeInteger Then
                         MsgBox("Invalid dataset. User watershed dataset field 'FROM_NODE' must be of type 'integer'.", MsgBoxStyle.Information, "ArcAPEX")
-                        frmMainSwatApexForm.Show()
                         Exit Sub
                     End If
                 End If
                 If pFC.FindField("TO_NODE") <> 5 Then
                     MsgBox("Invalid dataset. User stream dataset must have a field 'TO_NODE' in field position 5. See ArcAPEX Example Inputs for proper format.", MsgBoxStyle.Information, "ArcAPEX")
-                    frmMainSwatApexForm.Show()
                     Exit Sub
                 Else
                     If pFC.Fields.Field(pFC.Fields.FindField("TO_NODE")).Type <> esriFieldType.esriFieldTypeInteger Then
                         MsgBox("Invalid dataset. User watershed dataset field 'TO_NODE' must be of type 'integer'.", MsgBoxStyle.Information, "ArcAPEX")
-                        frmMainSwatApexForm.Show()
                         Exit Sub
                     End If
                 End If
                 If pFC.FindField("Subbasin") <> 6 Then
                     MsgBox("Invalid dataset. User stream dataset must have a field 'Subbasin' in field position 6. See ArcAPEX Example Inputs for proper format.", MsgBoxStyle.Information, "ArcAPEX")
-                    frmMainSwatApexForm.Show()
                     Exit Sub
                 Else
                     If pFC.Fields.Field(pFC.Fields.FindField("Subbasin")).Type <> esriFieldType.esriFieldTypeInteger Then
                         MsgBox("Invalid dataset. User watershed dataset field 'Subbasin' must be of type 'integer'.", MsgBoxStyle.Information, "ArcAPEX")
-                        frmMainSwatApexForm.Show()
                         Exit Sub
                     End If
                 End If
                 If pFC.FindField("SubbasinR") <> 7 Then
                     MsgBox("Invalid dataset. User stream dataset must have a field 'SubbasinR' in field position 7. See ArcAPEX Example Inputs for proper format.", MsgBoxStyle.Information, "ArcAPEX")
-                    frmMainSwatApexForm.Show()
                     Exit Sub
                 Else
                     If pFC.Fields.Field(pFC.Fields.FindField("SubbasinR")).Type <> esriFieldType.esriFieldTypeInteger Then
                         MsgBox("Invalid dataset. User watershed dataset field 'SubbasinR' must be of type 'integer'.", MsgBoxStyle.Information, "ArcAPEX")
-                        frmMainSwatApexForm.Show()
                         Exit Sub
                     End If
                 End If
@@ -217,10 +203,8 @@ Partial Friend Class frmMainSwatApex
         ElseIf gxe_loadDataSelected = mxeDataLoad.mxeDataLoad_TOC Then
             Call dialogBoxSetting(mxeDlg.mxeDlg_showFeatLyrs, "Select User Streams Layer", "Select User Streams Layer", mxeListBox.mxeListBox_selectSingle)
             frmDialogBox.DefInstance.ShowDialog()
-            ' With no layer chosen, nothing is exported, so the form is shown again and the
-            ' handler ends.
+            ' With no layer chosen, nothing is exported, so the handler ends.
             If gx_pArryFLs Is Nothing Then
-                frmMainSwatApexForm.Show()
                 Exit Sub
             Else
                 ' Selection is single, so only the first element is used.
@@ -229,78 +213,64 @@ Partial Friend Class frmMainSwatApex
                 pGeo = pFC
                 If TypeOf pGeo.SpatialReference Is ESRI.ArcGIS.Geometry.IUnknownCoordinateSystem Then
                     MsgBox("Dataset projection not defined ... must define projection.", MsgBoxStyle.Information, "ArcAPEX")
-                    frmMainSwatApexForm.Show()
                     Exit Sub
                 Else
                     ' Same rules as the disk branch, applied to the layer's feature class.
                     If pFC.Fields.FieldCount > 8 Then
                         MsgBox("Your watershed dataset has extra fields. Please correct the dataset to contain only the fields specified in the user manual (a 'Shape' field and unique identifier field are allowed as well).", MsgBoxStyle.Information, "ArcAPEX")
-                        frmMainSwatApexForm.Show()
                         Exit Sub
                     End If
                     If pFC.FindField("ARCID") <> 2 Then
                         MsgBox("Invalid dataset. User stream dataset must have a field 'ARCID' in field position 2. See ArcAPEX Example Inputs for proper format.", MsgBoxStyle.Information, "ArcAPEX")
-                        frmMainSwatApexForm.Show()
                         Exit Sub
                     Else
                         If pFC.Fields.Field(pFC.Fields.FindField("ARCID")).Type <> esriFieldType.esriFieldTypeInteger Then
                             MsgBox("Invalid dataset. User watershed dataset field 'ARCID' must be of type 'integer'.", MsgBoxStyle.Information, "ArcAPEX")
-                            frmMainSwatApexForm.Show()
                             Exit Sub
                         End If
                     End If
                     If pFC.FindField("GRID_CODE") <> 3 Then
                         MsgBox("Invalid dataset. User stream dataset must have a field 'GRID_CODE' in field position 3. See ArcAPEX Example Inputs for proper format.", MsgBoxStyle.Information, "ArcAPEX")
-                        frmMainSwatApexForm.Show()
                         Exit Sub
                     Else
                         If pFC.Fields.Field(pFC.Fields.FindField("GRID_CODE")).Type <> esriFieldType.esriFieldTypeInteger Then
                             MsgBox("Invalid dataset. User watershed dataset field 'GRID_CODE' must be of type 'integer'.", MsgBoxStyle.Information, "ArcAPEX")
-                            frmMainSwatApexForm.Show()
                             Exit Sub
                         End If
                     End If
                     If pFC.FindField("FROM_NODE") <> 4 Then
                         MsgBox("Invalid dataset. User stream dataset must have a field 'FROM_NODE' in field position 4. See ArcAPEX Example Inputs for proper format.", MsgBoxStyle.Information, "ArcAPEX")
-                        frmMainSwatApexForm.Show()
                         Exit Sub
                     Else
                         If pFC.Fields.Field(pFC.Fields.FindField("FROM_NODE")).Type <> esriFieldType.esriFieldTypeInteger Then
                             MsgBox("Invalid dataset. User watershed dataset field 'FROM_NODE' must be of type 'integer'.", MsgBoxStyle.Information, "ArcAPEX")
-                            frmMainSwatApexForm.Show()
                             Exit Sub
                         End If
                     End If
                     If pFC.FindField("TO_NODE") <> 5 Then
                         MsgBox("Invalid dataset. User stream dataset must have a field 'TO_NODE' in field position 5. See ArcAPEX Example Inputs for proper format.", MsgBoxStyle.Information, "ArcAPEX")
-                        frmMainSwatApexForm.Show()
                         Exit Sub
                     Else
                         If pFC.Fields.Field(pFC.Fields.FindField("TO_NODE")).Type <> esriFieldType.esriFieldTypeInteger Then
                             MsgBox("Invalid dataset. User watershed dataset field 'TO_NODE' must be of type 'integer'.", MsgBoxStyle.Information, "ArcAPEX")
-                            frmMainSwatApexForm.Show()
                             Exit Sub
                         End If
                     End If
                     If pFC.FindField("Subbasin") <> 6 Then
                         MsgBox("Invalid dataset. User stream dataset must have a field 'Subbasin' in field position 6. See ArcAPEX Example Inputs for proper format.", MsgBoxStyle.Information, "ArcAPEX")
-                        frmMainSwatApexForm.Show()
                         Exit Sub
                     Else
                         If pFC.Fields.Field(pFC.Fields.FindField("Subbasin")).Type <> esriFieldType.esriFieldTypeInteger Then
                             MsgBox("Invalid dataset. User watershed dataset field 'Subbasin' must be of type 'integer'.", MsgBoxStyle.Information, "ArcAPEX")
-                            frmMainSwatApexForm.Show()
                             Exit Sub
                         End If
                     End If
                     If pFC.FindField("SubbasinR") <> 7 Then
                         MsgBox("Invalid dataset. User stream dataset must have a field 'SubbasinR' in field position 7. See ArcAPEX Example Inputs for proper format.", MsgBoxStyle.Information, "ArcAPEX")
-                        frmMainSwatApexForm.Show()
                         Exit Sub
                     Else
                         If pFC.Fields.Field(pFC.Fields.FindField("SubbasinR")).Type <> esriFieldType.esriFieldTypeInteger Then
                             MsgBox("Invalid dataset. User watershed dataset field 'SubbasinR' must be of type 'integer'.", MsgBoxStyle.Information, "ArcAPEX")
-                            frmMainSwatApexForm.Show()
                             Exit Sub
                         End If
                     End If
