@@ -155,9 +155,18 @@ Partial Friend Class frmMain
                 dblY = pPntGeom.Y
             Else
                 ' Projected rows still store geographic values, read from the Long and Lat
-                ' columns.
-                dblPX = pRow.Value(pTblLong)
-                dblPY = pRow.Value(pTblLat)
+                ' columns, or without them the point projected to the DEM's geographic system.
+                If pTblLat <> -1 And pTblLong <> -1 Then
+                    dblPX = pRow.Value(pTblLong)
+                    dblPY = pRow.Value(pTblLat)
+                Else
+                    pCopyPnt = New PointClass
+                    pCopyPnt.PutCoords(dblX, dblY)
+                    pCopyPnt.SpatialReference = pProjCord
+                    pCopyPnt.Project(m_pGCS)
+                    dblPX = pCopyPnt.X
+                    dblPY = pCopyPnt.Y
+                End If
                 pPntGeom = New PointClass
                 pPntGeom.X = dblX
                 pPntGeom.Y = dblY

@@ -282,11 +282,12 @@ Public Class DelineationTests
     ''' <summary>
     ''' An outlet from a table (Type O) in the middle of the valley, snapped to the stream: two subbasins. The table places it
     ''' projected (Xpr/Ypr) or by Lat/Long alone: 36.14535 N 92.99878 W is (500109.75, 4000070.09) in the zone (Transverse
-    ''' Mercator on GRS 1980, by hand); the snap keeps the northing.
+    ''' Mercator on GRS 1980, by hand); the snap keeps the northing. A table of Xpr/Ypr alone stores that point's Lat/Long.
     ''' </summary>
     <Theory>
-    <InlineData("Xpr:3:0" & vbTab & "Ypr:3:0" & vbTab, "500110" & vbTab & "4000070" & vbTab, "POINT (500105 4000070)")>
-    <InlineData("", "", "POINT (500105 4000070.089")>
+    <InlineData("Xpr:3:0" & vbTab & "Ypr:3:0" & vbTab & "Lat:3:0" & vbTab & "Long:3:0", "500110" & vbTab & "4000070" & vbTab & "36.14535" & vbTab & "-92.99878", "POINT (500105 4000070)")>
+    <InlineData("Lat:3:0" & vbTab & "Long:3:0", "36.14535" & vbTab & "-92.99878", "POINT (500105 4000070.089")>
+    <InlineData("Xpr:3:0" & vbTab & "Ypr:3:0", "500110" & vbTab & "4000070", "POINT (500105 4000070)")>
     Public Sub OutletFromTableSplitsTheWatershed(ByVal xyFields As String, ByVal xy As String, ByVal shape As String)
         Using s As New Session()
             s.OpenDem(s.MakeDem("dem", Utm))
@@ -294,8 +295,8 @@ Public Class DelineationTests
             s.Ctl(Of TextBox)("txtThresholdArea").Text = "0.45"
             s.Press("cmdStream")
             Dim table As String = Path.Combine(s.Folder, "outlets.dbf")
-            File.WriteAllLines(table, New String() {"#STANDIN-TABLE", "#SHAPE 0", "#FIELDS OID:6:0" & vbTab & "Type:4:1" & vbTab & xyFields & "Lat:3:0" & vbTab & "Long:3:0",
-                                                    "0" & vbTab & "O" & vbTab & xy & "36.14535" & vbTab & "-92.99878"})
+            File.WriteAllLines(table, New String() {"#STANDIN-TABLE", "#SHAPE 0", "#FIELDS OID:6:0" & vbTab & "Type:4:1" & vbTab & xyFields,
+                                                    "0" & vbTab & "O" & vbTab & xy})
             Dim msgs As List(Of String) = s.Press("cmdOpenTable", Sub(f) Session.PickFile(f, table))
             Assert.Contains("Outlets added to current set.", msgs)
             Assert.Equal("Number of Outlets: 2", s.Ctl(Of Label)("lblOutlets").Text)
@@ -305,7 +306,8 @@ Public Class DelineationTests
             ' REAL columns come back as Single (Mono.Data.Sqlite): XPR/YPR to the metre
             Assert.Equal(500110, CDbl(p("XPR")), 0)
             Assert.Equal(4000070, CDbl(p("YPR")), 0)
-            Assert.Equal("36.14535 -92.99878", String.Join(" ", p.ItemArray.Skip(2).Take(2).Select(Function(v) Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))))
+            ' LAT/LONG_ to the five decimals of the table (a Single's seven digits)
+            Assert.Equal("36.14535 -92.99878", String.Join(" ", p.ItemArray.Skip(2).Take(2).Select(Function(v) Convert.ToString(Math.Round(CDbl(v), 5), Globalization.CultureInfo.InvariantCulture))))
             s.Press("cmdSelect")
             Using a As New ModalAnswerer()
                 s.ClickMap(500105, 4000015)
