@@ -169,8 +169,19 @@ Partial Friend Class frmMainSwatApex
                 dblx = pPt.X
                 dbly = pPt.Y
             Else
-                dblmx = CDbl(pRow.Value(n_long))
-                dblmy = CDbl(pRow.Value(n_Lat))
+                ' Without Lat/Long columns the geographic values come from the point projected to
+                ' the DEM's geographic system.
+                If Not (n_Lat = -1) And Not (n_long = -1) Then
+                    dblmx = CDbl(pRow.Value(n_long))
+                    dblmy = CDbl(pRow.Value(n_Lat))
+                Else
+                    pPtin = New ESRI.ArcGIS.Geometry.Point
+                    pPtin.PutCoords(dblx, dbly)
+                    pPtin.SpatialReference = pPCS
+                    pPtin.Project(m_pGCS)
+                    dblmx = pPtin.X
+                    dblmy = pPtin.Y
+                End If
                 pPt = New ESRI.ArcGIS.Geometry.Point
                 pPt.X = dblx
                 pPt.Y = dbly

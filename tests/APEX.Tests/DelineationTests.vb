@@ -524,6 +524,28 @@ Public Class DelineationTests
         End Using
     End Sub
 
+    ''' <summary>An outlet from a table of Xpr/Ypr alone in the SWAT-integrated delineation: added and snapped, with its Lat/Long.</summary>
+    <Fact>
+    Public Sub IntegrateWithSwatOutletFromTableStoresItsLatLong()
+        Using s As New Session()
+            Dim sel As Form = OpenSwatProject(s)
+            Session.Ctl(Of ListBox)(sel, "lstSubs").SelectedIndex = 0
+            Session.Ctl(Of Button)(sel, "cmdOK").PerformClick()
+            Using a As New ModalAnswerer()
+                a.MessageAnswer = DialogResult.Yes
+                s.Ctl(Of RadioButton)("optCurr").Checked = True
+            End Using
+            s.Ctl(Of TextBox)("txtThresholdArea").Text = "0.45"
+            s.Press("cmdStream")
+            Dim table As String = Path.Combine(s.Folder, "outlets.dbf")
+            File.WriteAllLines(table, New String() {"#STANDIN-TABLE", "#SHAPE 0", "#FIELDS OID:6:0" & vbTab & "Type:4:1" & vbTab & "Xpr:3:0" & vbTab & "Ypr:3:0", "0" & vbTab & "O" & vbTab & "500110" & vbTab & "4000070"})
+            Assert.Contains("Outlets added to current set.", s.Press("cmdOpenTable", Sub(f) Session.PickFile(f, table)))
+            Dim p As DataRow = s.Rows("SELECT LAT, LONG_ FROM MonitoringPoint WHERE Type = 'O' AND YPR > 4000060")(0)
+            Assert.Equal(36.14535, CDbl(p("LAT")), 5)
+            Assert.Equal(-92.99878, CDbl(p("LONG_")), 5)
+        End Using
+    End Sub
+
     ''' <summary>Watershed Reports shows TopoRep.txt of the project in the text viewer (closed again by the test).</summary>
     <Fact>
     Public Sub WatershedReportOpensTopoRepInTheViewer()
