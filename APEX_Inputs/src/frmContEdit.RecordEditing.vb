@@ -36,9 +36,9 @@ Partial Public Class frmContEdit
         'Increment the CONT_ID auto increment to keep the ID unique
         iRowB = Me.dsApexProjDb.APEXCONT.Select("CONT_ID >= 0", "CONT_ID ASC")
         ' Selected rows are sorted by CONT_ID ascending, so the last one holds the largest id,
-        ' read from column 0. For ids 1, 3 and 7 the seed becomes 7. At least one row with CONT_ID
-        ' >= 0 must exist, or the index is -1.
-        Me.dsApexProjDb.APEXCONT.CONT_IDColumn.AutoIncrementSeed = iRowB(iRowB.Length - 1)(0)
+        ' read from column 0. For ids 1, 3 and 7 the seed becomes 7. With no row with CONT_ID >= 0
+        ' the seed stays as it is.
+        If iRowB.Length > 0 Then Me.dsApexProjDb.APEXCONT.CONT_IDColumn.AutoIncrementSeed = iRowB(iRowB.Length - 1)(0)
 
         'Bind controls to data table
         txtNBYR.DataBindings.Add("Text", bsCont, "NBYR")
@@ -322,9 +322,9 @@ Partial Public Class frmContEdit
             'Increment the CONT_ID auto increment to keep the ID unique
             Dim iRowB As DataRow()
             ' Select skips rows marked deleted, so the seed is recomputed from the remaining rows.
-            ' Deleting the last row leaves no row to read.
+            ' Deleting the last row leaves no row to read, and the seed stays as it was.
             iRowB = Me.dsApexProjDb.APEXCONT.Select("CONT_ID >= 0", "CONT_ID ASC")
-            Me.dsApexProjDb.APEXCONT.CONT_IDColumn.AutoIncrementSeed = iRowB(iRowB.Length - 1)(0)
+            If iRowB.Length > 0 Then Me.dsApexProjDb.APEXCONT.CONT_IDColumn.AutoIncrementSeed = iRowB(iRowB.Length - 1)(0)
 
             'Post the record
             bsCont.EndEdit()

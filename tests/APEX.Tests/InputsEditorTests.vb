@@ -66,6 +66,9 @@ Public Class InputsEditorTests
             Assert.Equal("15", ida)
             Dim cont As DataRow = p.Rows("SELECT IMO, IDA FROM APEXCONT")(0)
             Assert.Equal(New Integer() {1, 15}, New Integer() {CInt(cont("IMO")), CInt(cont("IDA"))})
+            ' A project whose control table has no record yet: the editor opens and closes.
+            p.Exec("DELETE FROM APEXCONT")
+            Assert.Empty(p.Edit("APEX_Inputs.cmdEditApexInputs", "APEX Control", Sub(f) InputsProject.Ctl(Of Button)(f, "cmdCancel").PerformClick()))
         End Using
     End Sub
 
