@@ -61,12 +61,15 @@ Public Class frmHerdEdit
         lstID_HD.DataSource = bsHerd
         lstID_HD.DisplayMember = "Owner"
         ' Both lists use bsHerd, so selecting in either moves the same current row for every bound
-        ' control. Each list's text is bound to the column it shows.
-        lstID_HD.DataBindings.Add("Text", bsHerd, "Owner")
+        ' control. Each list's value is bound to the key ID_HD: the texts they show repeat (an owner
+        ' with several herds, herd 1 of each owner), and a text would select the first row showing it.
+        lstID_HD.ValueMember = "ID_HD"
+        lstID_HD.DataBindings.Add("SelectedValue", bsHerd, "ID_HD")
 
         lstID_HD2.DataSource = bsHerd
         lstID_HD2.DisplayMember = "ID_OWHD"
-        lstID_HD2.DataBindings.Add("Text", bsHerd, "ID_OWHD")
+        lstID_HD2.ValueMember = "ID_HD"
+        lstID_HD2.DataBindings.Add("SelectedValue", bsHerd, "ID_HD")
 
         'bind each textbox
         txtOWNER.DataBindings.Add("Text", bsHerd, "Owner")
