@@ -94,9 +94,8 @@ Public Class frmHerdEdit
         daHerdDef.Connection = cnApexParam
         daHerdDef.Fill(dsApexDb.tblAPEXHERD_Def)
 
-        ' The loop stops at Count - 2, so the last definition row is never loaded into the tables.
         ' Hashtable.Add throws if two rows share a Parameter value.
-        For i = 0 To dsApexDb.tblAPEXHERD_Def.Rows.Count - 2
+        For i = 0 To dsApexDb.tblAPEXHERD_Def.Rows.Count - 1
             htMax.Add(dsApexDb.tblAPEXHERD_Def.Rows(i)("Parameter"), dsApexDb.tblAPEXHERD_Def.Rows(i)("MAX"))
             htMin.Add(dsApexDb.tblAPEXHERD_Def.Rows(i)("Parameter"), dsApexDb.tblAPEXHERD_Def.Rows(i)("MIN"))
             htDescription.Add(dsApexDb.tblAPEXHERD_Def.Rows(i)("Parameter"), dsApexDb.tblAPEXHERD_Def.Rows(i)("Description"))
