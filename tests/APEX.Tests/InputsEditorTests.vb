@@ -270,19 +270,39 @@ Public Class InputsEditorTests
             Assert.Equal(New Double() {300, 1, 1}, site.ItemArray.Select(Function(v) CDbl(v)).ToArray())
         End Using
     End Sub
-    ' Herd editor: an edited herd is written to the project database when the editor closes.
+    ' Herd editor: an edited herd is written to the project database when the editor closes; the last parameter of the
+    ' definition table (I4) is range-checked; a herd picked by its number (herd 1 of a second owner) is the one edited.
     <Fact>
     Public Sub HerdEditorWritesTheProjectDatabaseOnClose()
         Using p As New InputsProject()
             p.Weather()
             p.WriteDefaults()
-            p.Edit("APEX_Inputs.cmdEditApexInputs", "APEX Herd", Sub(f)
-                                                                     InputsProject.Ctl(Of Button)(f, "cmdEdit").PerformClick()
-                                                                     InputsProject.TypeInto(InputsProject.Ctl(Of TextBox)(f, "txtNCOW"), "25")
-                                                                     InputsProject.Ctl(Of Button)(f, "cmdSave").PerformClick()
-                                                                     InputsProject.Ctl(Of Button)(f, "cmdCancel").PerformClick()
-                                                                 End Sub)
-            Assert.Equal(25, CInt(p.Rows("SELECT NCOW FROM APEXHERD")(0)(0)))
+            Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & p.ParamDb.Replace("\", "/"))
+                cn.Open()
+                Call New Mono.Data.Sqlite.SqliteCommand("UPDATE tblAPEXHERD_Def SET Min = 0, Max = 10 WHERE Parameter = 'I4'", cn).ExecuteNonQuery()
+            End Using
+            Dim msgs As List(Of String) = p.Edit("APEX_Inputs.cmdEditApexInputs", "APEX Herd", Sub(f)
+                                                                                                If f.Name <> "frmHerdEdit" Then
+                                                                                                    ' The InputBox of Add: the new owner.
+                                                                                                    InputsProject.TypeInto(f.Controls.OfType(Of TextBox)().Single(), "Smith")
+                                                                                                    f.Controls.OfType(Of Button)().Single(Function(b) b.Text = "OK").PerformClick()
+                                                                                                    Return
+                                                                                                End If
+                                                                                                InputsProject.Ctl(Of Button)(f, "cmdEdit").PerformClick()
+                                                                                                InputsProject.TypeInto(InputsProject.Ctl(Of TextBox)(f, "txtNCOW"), "25")
+                                                                                                InputsProject.TypeInto(InputsProject.Ctl(Of TextBox)(f, "txtI4"), "11")
+                                                                                                InputsProject.Ctl(Of Button)(f, "cmdSave").PerformClick()
+                                                                                                InputsProject.Ctl(Of Button)(f, "cmdAdd").PerformClick()
+                                                                                                InputsProject.Ctl(Of ListBox)(f, "lstID_HD2").SelectedIndex = 1
+                                                                                                InputsProject.Ctl(Of Button)(f, "cmdEdit").PerformClick()
+                                                                                                InputsProject.TypeInto(InputsProject.Ctl(Of TextBox)(f, "txtNCOW"), "30")
+                                                                                                InputsProject.Ctl(Of Button)(f, "cmdSave").PerformClick()
+                                                                                                InputsProject.Ctl(Of Button)(f, "cmdCancel").PerformClick()
+                                                                                            End Sub)
+            Assert.Equal(New String() {"I4 must be between 0 and 10."}, msgs.ToArray())
+            Dim herds() As DataRow = p.Rows("SELECT OWNER, ID_OWHD, NCOW, I4 FROM APEXHERD ORDER BY ID_HD")
+            Assert.Equal(New Object() {"Owner 1", 1L, 25L, 0L}, herds(0).ItemArray)
+            Assert.Equal(New Object() {"Smith", 1L, 30L, 0L}, herds(1).ItemArray)
         End Using
     End Sub
     ' Monthly wind database: a station value and a monthly value past the first update command's columns
