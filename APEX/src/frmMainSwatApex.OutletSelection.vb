@@ -227,7 +227,7 @@ Partial Friend Class frmMainSwatApex
         'create point source layer shape file
         On Error Resume Next
         pDs = pWS.OpenFeatureClass("streamPoint")
-        On Error GoTo 0
+        On Error GoTo Err_Return
         ' The raster-to-point conversion writes a new feature class named streamPoint, so any
         ' existing one is removed first. If it cannot be deleted, the import stops after the
         ' points have already been added.
