@@ -531,10 +531,12 @@ ValueError:
 
     Private Sub lstSoils_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstSoils.SelectedValueChanged
         Dim iSel As Integer
+        Dim strSel As String
         Dim ColCount As Integer
 
         'Write current data to array if changed is true
         iSel = lstSoils.SelectedIndex
+        strSel = lstSoils.SelectedItem
         ' This is set before the selection check, so the layer box reads 1 even when the list has
         ' been cleared.
         cboLayer.Text = 1
@@ -546,6 +548,8 @@ ValueError:
             If DataChanged() Then
                 If MsgBox("Values have been modified, do you want to save new values?", MsgBoxStyle.YesNo, "ArcAPEX") = MsgBoxResult.Yes Then
                     cmdSave_Click(Nothing, Nothing)
+                    ' Save reloads the list sorted by name, so the soil clicked is found again by name.
+                    iSel = lstSoils.Items.IndexOf(strSel)
                 End If
             End If
             lSoil = iSel
