@@ -692,6 +692,10 @@ ValueError:
             lSoil = lstSoils.SelectedIndex
         End If
 
+        ' The layer box goes back to 1 before the boxes are filled: its change handler loads layer 1
+        ' of the soil shown into the layer boxes.
+        cboLayer.Text = 1
+
         'Populate textboxes
         txtSNAM.Text = "New Soil"
         txtNLAYERS.Text = tbSol.Rows(lSoil).Item(6)
@@ -712,7 +716,6 @@ ValueError:
         txtSOL_ALB1.Text = tbSol.Rows(lSoil).Item(21)
         txtUSLE_K1.Text = tbSol.Rows(lSoil).Item(22)
         txtSOL_EC1.Text = tbSol.Rows(lSoil).Item(23)
-        cboLayer.Text = 1
         currSoilLayer = 1
 
         'Load controls into control array
