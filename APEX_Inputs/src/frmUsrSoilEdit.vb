@@ -169,9 +169,9 @@ Public Class frmUsrSoilEdit
 
         'Check to see if the user is adding a new soil with the same soil name as an existing soil, if so, warn user.
         For ColCount = 0 To tbSol.Rows.Count - 1
-            ' The soil's own row is skipped, so saving an unchanged name is not flagged. For a new
-            ' soil, lSoil is the template row.
-            If ColCount <> lSoil And tbSol.Rows(ColCount).Item("SNAM") = txtSNAM.Text Then
+            ' The soil's own row is skipped, so saving an unchanged name is not flagged. A new soil
+            ' has no row yet, so its template row (lSoil) is checked too.
+            If (ColCount <> lSoil Or bolNewSoil) And tbSol.Rows(ColCount).Item("SNAM") = txtSNAM.Text Then
                 MsgBox("The soil name: " & txtSNAM.Text & " already exists in the database.", MsgBoxStyle.Information, "ArcAPEX")
                 txtSNAM.Text = "NewSoil"
                 Exit Sub
