@@ -633,6 +633,8 @@ ValueError:
 
             'Disable name textbox since user can't changes name of a soil here
             txtSNAM.ReadOnly = True
+            ' A stored soil is shown now, so a new soil not saved is dropped and Save updates this one.
+            bolNewSoil = False
         End If
     End Sub
 
