@@ -65,7 +65,11 @@ Public Class InputsReferenceEditorTests
     End Sub
 
     ' User soils: a value edited for the soil picked is written to the usersoil table of the parameter
-    ' database by Save, which says so; the other soil keeps its value.
+    ' database by Save, which says so; the other soil keeps its value. A new soil saved under its template's
+    ' name (Cancel restores it) is refused. A new soil saved from the prompt when another soil is clicked
+    ' goes in, and the soil clicked is the one shown and edited next (answers Yes).
+    ' Then (answers No): a new soil added while layer 2 of an edited soil is shown copies the template's
+    ' stored layer 1, and a soil clicked after a new one is dropped is updated by Save, not added again.
     <Fact>
     Public Sub UserSoilEditorSavesTheEditedSoil()
         Using p As New InputsProject()
@@ -73,11 +77,35 @@ Public Class InputsReferenceEditorTests
                                                                                              InputsProject.Ctl(Of ListBox)(f, "lstSoils").SelectedItem = "USERCLAY"
                                                                                              InputsProject.TypeInto(InputsProject.Ctl(Of TextBox)(f, "txtSOL_ZMX"), "1800")
                                                                                              InputsProject.Ctl(Of Button)(f, "cmdSave").PerformClick()
+                                                                                             InputsProject.Ctl(Of ListBox)(f, "lstSoils").SelectedItem = "USERCLAY"
+                                                                                             InputsProject.Ctl(Of Button)(f, "cmdAdd").PerformClick()
+                                                                                             InputsProject.Ctl(Of Button)(f, "cmdCancel").PerformClick()
+                                                                                             InputsProject.Ctl(Of Button)(f, "cmdSave").PerformClick()
+                                                                                             InputsProject.TypeInto(InputsProject.Ctl(Of TextBox)(f, "txtSNAM"), "AAA")
+                                                                                             InputsProject.Ctl(Of ListBox)(f, "lstSoils").SelectedItem = "USERLOAM"
+                                                                                             InputsProject.TypeInto(InputsProject.Ctl(Of TextBox)(f, "txtSOL_ZMX"), "1700")
+                                                                                             InputsProject.Ctl(Of Button)(f, "cmdSave").PerformClick()
                                                                                              InputsProject.Ctl(Of Button)(f, "cmdExit").PerformClick()
-                                                                                         End Sub)
-            Assert.Equal(New String() {"Edits Saved!"}, msgs.ToArray())
-            Dim soils() As DataRow = p.Rows("SELECT SOL_ZMX FROM usersoil ORDER BY SNAM", p.ParamDb)
-            Assert.Equal(New Double() {1800, 1500}, soils.Select(Function(r) CDbl(r(0))).ToArray())
+                                                                                         End Sub, DialogResult.Yes)
+            Assert.Equal(New String() {"Edits Saved!", "The soil name: USERCLAY already exists in the database.", "Values have been modified, do you want to save new values?", "Edits Saved!", "Edits Saved!"}, msgs.ToArray())
+            Dim soils() As DataRow = p.Rows("SELECT SNAM, SOL_ZMX FROM usersoil ORDER BY SNAM", p.ParamDb)
+            Assert.Equal(New String() {"AAA 1800", "USERCLAY 1800", "USERLOAM 1700"}, soils.Select(Function(r) CStr(r(0)) & " " & CDbl(r(1))).ToArray())
+
+            p.Edit("APEX_Inputs.cmdEditDatabases", "User Soil", Sub(f)
+                                                                    InputsProject.Ctl(Of ListBox)(f, "lstSoils").SelectedItem = "USERLOAM"
+                                                                    InputsProject.TypeInto(InputsProject.Ctl(Of TextBox)(f, "txtSOL_Z1"), "210")
+                                                                    InputsProject.Ctl(Of ComboBox)(f, "cboLayer").SelectedIndex = 1
+                                                                    InputsProject.Ctl(Of Button)(f, "cmdAdd").PerformClick()
+                                                                    InputsProject.TypeInto(InputsProject.Ctl(Of TextBox)(f, "txtSNAM"), "MYLOAM")
+                                                                    InputsProject.Ctl(Of Button)(f, "cmdSave").PerformClick()
+                                                                    InputsProject.Ctl(Of Button)(f, "cmdAdd").PerformClick()
+                                                                    InputsProject.Ctl(Of ListBox)(f, "lstSoils").SelectedItem = "USERCLAY"
+                                                                    InputsProject.TypeInto(InputsProject.Ctl(Of TextBox)(f, "txtSOL_ZMX"), "1300")
+                                                                    InputsProject.Ctl(Of Button)(f, "cmdSave").PerformClick()
+                                                                    InputsProject.Ctl(Of Button)(f, "cmdExit").PerformClick()
+                                                                End Sub, DialogResult.No)
+            soils = p.Rows("SELECT SNAM, SOL_Z1, SOL_ZMX FROM usersoil ORDER BY SNAM", p.ParamDb)
+            Assert.Equal(New String() {"AAA 250 1800", "MYLOAM 200 1700", "USERCLAY 250 1300", "USERLOAM 200 1700"}, soils.Select(Function(r) CStr(r(0)) & " " & CDbl(r(1)) & " " & CDbl(r(2))).ToArray())
         End Using
     End Sub
 
