@@ -14,9 +14,10 @@ Public Class frmApexOutput
             Exit Sub
         End If
 
-        ' Choosing Yes deletes the whole existing scenario folder before the copy.
+        ' Choosing Yes deletes the whole existing scenario folder before the copy. The Default
+        ' scenario is the copy's source, so its own name is refused.
         If My.Computer.FileSystem.DirectoryExists(m_wsnProject & "\Scenarios\" & strName) = True Then
-            If MsgBox("The APEX Run, " & strName & " already exists. Do want to overwrite it?", MsgBoxStyle.YesNo, "ArcAPEX") _
+            If LCase(strName) = "default" OrElse MsgBox("The APEX Run, " & strName & " already exists. Do want to overwrite it?", MsgBoxStyle.YesNo, "ArcAPEX") _
                = MsgBoxResult.No Then
                 MsgBox("Please select a different name.", MsgBoxStyle.Information, "ArcAPEX")
                 Exit Sub

@@ -107,6 +107,15 @@ Public Class InputsJobTests
             Assert.Equal("APEX0604", p.Lines("output.sub")(1))
             Assert.True(File.Exists(Path.Combine(p.Folder, "Scenarios", "Run1", "TablesIn", "Demo.mdb")))
             Assert.True(File.Exists(Path.Combine(p.Folder, "Scenarios", "Run1", "TxtInOut", "SITE2.SAO")))
+            ' Saving under the Default scenario's own name, answering Yes to overwrite: the name is refused and the
+            ' Default scenario, the copy's source, stays.
+            msgs = p.Click("APEX_Inputs.cmdApexOutput", Sub(f)
+                                                            InputsProject.Ctl(Of TextBox)(f, "txtName").Text = "Default"
+                                                            InputsProject.Ctl(Of Button)(f, "cmdSave").PerformClick()
+                                                            f.Close()
+                                                        End Sub, DialogResult.Yes)
+            Assert.Equal(New String() {"Please select a different name."}, msgs.ToArray())
+            Assert.True(File.Exists(Path.Combine(p.TxtInOut, "SITE2.SAO")))
         End Using
     End Sub
 End Class
