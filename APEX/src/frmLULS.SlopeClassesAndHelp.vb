@@ -669,8 +669,6 @@ ErrHandler:
         FlexGridLU.Dispose()
         FlexGridSoils.Dispose()
         FlexGridSlope.Dispose()
-
-        ESRI.ArcGIS.ADF.COMSupport.AOUninitialize.Shutdown()
     End Sub
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
         SSTabl1.SelectTab("TabSlope")
