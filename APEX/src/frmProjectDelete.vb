@@ -126,7 +126,8 @@ ERRORHANDLER:
         ' This local instance hides the field of the same name for the whole method.
         Dim FSO As New Scripting.FileSystemObject
 
-        If ReadProjectKey() <> "" And ReadProjectKey() <> "ERR" Then
+        ' A geodatabase box shorter than ".mdb" names no project database and is not compared.
+        If ReadProjectKey() <> "" And ReadProjectKey() <> "ERR" And Len(txtOutGDB.Text) >= 4 Then
             ' The last four characters of both strings are ignored, so "C:\Prj\Out.mdb" matches
             ' any project key of "C:\Prj\Out" plus four characters.
             If Microsoft.VisualBasic.Left(txtOutGDB.Text, Len(txtOutGDB.Text) - 4) = Microsoft.VisualBasic.Left(ReadProjectKey(), Len(ReadProjectKey()) - 4) Then

@@ -136,7 +136,8 @@ Public Class ProjectTests
 
     ''' <summary>
     ''' Delete APEX Project from the host's window on the picked folder and project database, OK, and Cancel when the form
-    ''' stays open; returns the texts of the message boxes. The host's window answers again afterwards.
+    ''' stays open (no project database picked when <paramref name="db"/> is Nothing); returns the texts of the message
+    ''' boxes. The host's window answers again afterwards.
     ''' </summary>
     Private Shared Function DeleteProject(ByVal s As ProjectSession, ByVal dir As String, ByVal db As String) As List(Of String)
         Using w As New MainForm(s.Host)
@@ -145,7 +146,7 @@ Public Class ProjectTests
                                                                                    Select Case f.Name
                                                                                        Case "frmProjectDelete"
                                                                                            ProjectSession.Ctl(Of Button)(f, "cmdBrowsePrjDir").PerformClick()
-                                                                                           ProjectSession.Ctl(Of Button)(f, "cmdBrowseOutGDB").PerformClick()
+                                                                                           If db IsNot Nothing Then ProjectSession.Ctl(Of Button)(f, "cmdBrowseOutGDB").PerformClick()
                                                                                            ProjectSession.Ctl(Of Button)(f, "cmdOk").PerformClick()
                                                                                            If f.Visible Then ProjectSession.Ctl(Of Button)(f, "cmdCancel").PerformClick()
                                                                                        Case Else
@@ -178,6 +179,8 @@ Public Class ProjectTests
             Dim dir As String = s.Root & "/Basin1"
             Directory.CreateDirectory(dir)
             s.NewProject(dir)
+            ' The project database box left empty: OK says the project can't be deleted.
+            Assert.Equal(New String() {"You do not have proper permissions to delete this APEX project."}, DeleteProject(s, dir, Nothing).ToArray())
             Dim messages As List(Of String) = DeleteProject(s, dir, dir & "/Basin1.mdb")
             Assert.Equal(1, messages.Count)
             Assert.StartsWith("The project you have selcted is already open.", messages(0))
