@@ -284,12 +284,12 @@ ErrHandler:
                 MsgBox("The upper slope limit entered is less than the upper limit for the previous class ... please correct.", vbInformation + vbOKOnly, "ArcAPEX")
                 Exit Sub
             End If
-            ' The next-class check is skipped for class N-1, because the last class always has
-            ' 9999 as its upper limit.
-            If Val(cboClass.Text) < Val(cboClasses.Text) - 1 And Val(txtUpLimit.Text) > Val(FlexGridSlope.get_TextMatrix(Val(cboClass.Text) + 1, 2)) Then
-                MsgBox("The upper slope limit entered is higher than the upper limit for the next class ... please correct.", vbInformation + vbOKOnly, "ArcAPEX")
-                Exit Sub
-            End If
+        End If
+        ' The next-class check is skipped for class N-1, because the last class always has
+        ' 9999 as its upper limit.
+        If Val(cboClass.Text) < Val(cboClasses.Text) - 1 And Val(txtUpLimit.Text) > Val(FlexGridSlope.get_TextMatrix(Val(cboClass.Text) + 1, 2)) Then
+            MsgBox("The upper slope limit entered is higher than the upper limit for the next class ... please correct.", vbInformation + vbOKOnly, "ArcAPEX")
+            Exit Sub
         End If
 
         If Val(cboClass.Text) < Val(cboClasses.Text) Then

@@ -417,6 +417,30 @@ Public Class OverlayTests
         End Using
     End Sub
 
+    ' Slope classes: 3 classes, class 1 up to 5 and class 2 up to 10; class 1 then up to 15, above class 2, is refused.
+    <Fact>
+    Public Sub SlopeClassLimitAboveTheNextClassIsRefused()
+        Using p As New OverlayProject()
+            Dim rows As New List(Of String)
+            Dim msgs As List(Of String) = p.Click("APEX.comApexLuSoils", Sub(f)
+                                                                               OverlayProject.Ctl(Of TabControl)(f, "SSTabl1").SelectedTab = OverlayProject.Ctl(Of TabPage)(f, "TabSlope")
+                                                                               OverlayProject.Ctl(Of RadioButton)(f, "optMulti").PerformClick()
+                                                                               OverlayProject.Ctl(Of ComboBox)(f, "cboClasses").SelectedItem = "3"
+                                                                               For Each c As Integer() In New Integer()() {New Integer() {0, 5}, New Integer() {1, 10}, New Integer() {0, 15}}
+                                                                                   OverlayProject.Ctl(Of ComboBox)(f, "cboClass").SelectedIndex = c(0)
+                                                                                   OverlayProject.Ctl(Of TextBox)(f, "txtUpLimit").Text = CStr(c(1))
+                                                                                   OverlayProject.Ctl(Of Button)(f, "cmdAdd").PerformClick()
+                                                                               Next
+                                                                               Dim grid As Object = OverlayProject.Ctl(Of Control)(f, "FlexGridSlope")
+                                                                               For r As Integer = 1 To CInt(grid.Rows) - 1
+                                                                                   rows.Add(CStr(grid.get_TextMatrix(r, 1)) & "-" & CStr(grid.get_TextMatrix(r, 2)))
+                                                                               Next
+                                                                           End Sub)
+            Assert.Contains("The upper slope limit entered is higher than the upper limit for the next class ... please correct.", msgs)
+            Assert.Equal(New String() {"0-5", "5-10", "10-9999"}, rows.ToArray())
+        End Using
+    End Sub
+
     <Fact>
     Public Sub SoilsWithoutTheSoilTableAreNotClassified()
         Using p As New OverlayProject()
