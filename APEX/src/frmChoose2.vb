@@ -318,9 +318,8 @@ Public Class frmChoose2
                 FsLU.Close()
                 Exit Sub
             Else
-                ' If a name appears on more than one row, the grid needs merging. The scan stops
-                ' at the first such name, so rows after it are not checked against the crop
-                ' database.
+                ' If a name appears on more than one row, the grid needs merging. The scan goes
+                ' on, so rows after it are still checked against the crop database.
                 For k = 1 To frmLuSoils.FlexGridLU.Rows - 1
                     If strSearchCrit = frmLuSoils.FlexGridLU.TextMatrix(k, 2) Then
                         numdup = numdup + 1
@@ -328,7 +327,6 @@ Public Class frmChoose2
                 Next
                 If numdup > 1 Then
                     dupLU = True
-                    Exit For
                 End If
             End If
 

@@ -405,13 +405,21 @@ Public Class OverlayTests
         Using p As New OverlayProject()
             p.ClassGrid("LandUse1", "LUArea1.dbf", New String() {"ObjectID", "Areaper", "LUSwat"}, "21 21 21 21", "21 21 21 21", "99 99 99 99", "22 22 22 22")
             Dim stillOpen As Form = Nothing
+            Dim openAgain As Boolean
             Dim msgs As List(Of String) = p.Click("APEX.comApexLuSoils", Sub(f)
                                                                                stillOpen = p.LandUse(f, True)
-                                                                               If stillOpen IsNot Nothing Then stillOpen.Close()
+                                                                               If stillOpen Is Nothing Then Return
+                                                                               ' The table gives 22 the crop of 21 too: OK again, the name of 21 is doubled, 99 still has none.
+                                                                               OverlayProject.Exec(p.Folder & "\APEX.mdb", "INSERT INTO usgs VALUES (4, 22, 'CORN')")
+                                                                               OverlayProject.Ctl(Of Button)(stillOpen, "cmdOK4").PerformClick()
+                                                                               openAgain = stillOpen.Visible
+                                                                               stillOpen.Close()
                                                                            End Sub)
-            ' The look-up finds no crop for 99: it says so and stays open; Reclassify finds the class undefined.
-            Assert.Contains("The land cover:  is not found in the crop database. Please fix and try again.", msgs)
+            ' The look-up finds no crop for 99: it says so and stays open, also when another name is doubled;
+            ' Reclassify finds the class undefined.
+            Assert.Equal(2, msgs.Where(Function(m) m = "The land cover:  is not found in the crop database. Please fix and try again.").Count())
             Assert.NotNull(stillOpen)
+            Assert.True(openAgain)
             Assert.Contains(msgs, Function(m) m.StartsWith("The grid value 99 has not been defined."))
             Assert.DoesNotContain("Land use reclassify completed!", msgs)
         End Using
