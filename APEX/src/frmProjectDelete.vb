@@ -140,7 +140,7 @@ ERRORHANDLER:
         ' permission message.
         On Error GoTo L0
 
-        ' With an empty project folder, nothing on disk is removed.
+        ' With an empty project folder, nothing on disk is removed and no deletion is reported.
         If txtPrjDir.Text <> "" Then
 
             Dim prjPath, watPath, scePath, tempPath, gridPath, shpPath, tabPath, txtPath, outPath, inPath, defPath, txtInOutPath As String
@@ -286,8 +286,8 @@ ERRORHANDLER:
             If FSO.FolderExists(tempPath) = True Then
                 DeleteFolder((tempPath))
             End If
+            MsgBox("Project Deleted!", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "ArcAPEX")
         End If
-        MsgBox("Project Deleted!", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "ArcAPEX")
         Me.Close()
         Exit Sub
 L0:

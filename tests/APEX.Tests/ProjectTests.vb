@@ -136,8 +136,8 @@ Public Class ProjectTests
 
     ''' <summary>
     ''' Delete APEX Project from the host's window on the picked folder and project database, OK, and Cancel when the form
-    ''' stays open (no project database picked when <paramref name="db"/> is Nothing); returns the texts of the message
-    ''' boxes. The host's window answers again afterwards.
+    ''' stays open (no folder or project database picked when <paramref name="dir"/> or <paramref name="db"/> is Nothing);
+    ''' returns the texts of the message boxes. The host's window answers again afterwards.
     ''' </summary>
     Private Shared Function DeleteProject(ByVal s As ProjectSession, ByVal dir As String, ByVal db As String) As List(Of String)
         Using w As New MainForm(s.Host)
@@ -145,7 +145,7 @@ Public Class ProjectTests
             Dim messages As List(Of String) = s.Click("APEX.comProjectDelete", Sub(f)
                                                                                    Select Case f.Name
                                                                                        Case "frmProjectDelete"
-                                                                                           ProjectSession.Ctl(Of Button)(f, "cmdBrowsePrjDir").PerformClick()
+                                                                                           If dir IsNot Nothing Then ProjectSession.Ctl(Of Button)(f, "cmdBrowsePrjDir").PerformClick()
                                                                                            If db IsNot Nothing Then ProjectSession.Ctl(Of Button)(f, "cmdBrowseOutGDB").PerformClick()
                                                                                            ProjectSession.Ctl(Of Button)(f, "cmdOk").PerformClick()
                                                                                            If f.Visible Then ProjectSession.Ctl(Of Button)(f, "cmdCancel").PerformClick()
@@ -167,6 +167,8 @@ Public Class ProjectTests
             Directory.CreateDirectory(dir)
             s.NewProject(dir)
             ProjectSession.ProjectKey = Nothing
+            ' No project folder picked: nothing is deleted, and no deletion is reported.
+            Assert.Empty(DeleteProject(s, Nothing, dir & "/Basin1.mdb"))
             Assert.Equal(New String() {"Project Deleted!"}, DeleteProject(s, dir, dir & "/Basin1.mdb").ToArray())
             Assert.Empty(Directory.GetFileSystemEntries(dir))
         End Using
