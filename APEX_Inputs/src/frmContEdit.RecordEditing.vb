@@ -263,10 +263,10 @@ Partial Public Class frmContEdit
 
         'Copy the previous row to the new row - leave the id alone
         Dim i As Integer
-        ' Column 0 is the id and is left to the auto increment. Only columns 1 to 29 are copied
-        ' from the previous row; later columns keep the new row's defaults. drvPrevious was taken
-        ' before AddNew because AddNew moves Current to the new row.
-        For i = 1 To 29
+        ' Column 0 is the id and is left to the auto increment; every later column is copied from
+        ' the previous row. drvPrevious was taken before AddNew because AddNew moves Current to the
+        ' new row.
+        For i = 1 To Me.dsApexProjDb.APEXCONT.Columns.Count - 1
             drvCurrent.Item(i) = drvPrevious.Item(i)
         Next i
 
