@@ -199,6 +199,11 @@ Public Class frmHerdEdit
 
         'set the new row owner (and prepare for a change in the herd owner code number)
         Dim nextOwner As String = InputBox("Enter the new Herd owener name:", "Herd Owner Name")
+        ' InputBox returns an empty string on Cancel; the uncommitted new row is then dropped.
+        If Len(nextOwner) = 0 Then
+            bsHerd.CancelEdit()
+            Exit Sub
+        End If
         rvNew("Owner") = nextOwner
 
         'check to see if there exists a record with the same owner name

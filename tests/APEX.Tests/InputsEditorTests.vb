@@ -271,7 +271,8 @@ Public Class InputsEditorTests
         End Using
     End Sub
     ' Herd editor: an edited herd is written to the project database when the editor closes; the last parameter of the
-    ' definition table (I4) is range-checked; a herd picked by its number (herd 1 of a second owner) is the one edited.
+    ' definition table (I4) is range-checked; a herd picked by its number (herd 1 of a second owner) is the one edited;
+    ' an Add whose owner prompt is cancelled adds no herd.
     <Fact>
     Public Sub HerdEditorWritesTheProjectDatabaseOnClose()
         Using p As New InputsProject()
@@ -281,9 +282,15 @@ Public Class InputsEditorTests
                 cn.Open()
                 Call New Mono.Data.Sqlite.SqliteCommand("UPDATE tblAPEXHERD_Def SET Min = 0, Max = 10 WHERE Parameter = 'I4'", cn).ExecuteNonQuery()
             End Using
+            Dim prompts As Integer = 0
             Dim msgs As List(Of String) = p.Edit("APEX_Inputs.cmdEditApexInputs", "APEX Herd", Sub(f)
                                                                                                 If f.Name <> "frmHerdEdit" Then
-                                                                                                    ' The InputBox of Add: the new owner.
+                                                                                                    ' The InputBox of Add: the new owner; the second Add's is cancelled.
+                                                                                                    prompts += 1
+                                                                                                    If prompts = 2 Then
+                                                                                                        f.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Cancel").PerformClick()
+                                                                                                        Return
+                                                                                                    End If
                                                                                                     InputsProject.TypeInto(f.Controls.OfType(Of TextBox)().Single(), "Smith")
                                                                                                     f.Controls.OfType(Of Button)().Single(Function(b) b.Text = "OK").PerformClick()
                                                                                                     Return
@@ -297,10 +304,12 @@ Public Class InputsEditorTests
                                                                                                 InputsProject.Ctl(Of Button)(f, "cmdEdit").PerformClick()
                                                                                                 InputsProject.TypeInto(InputsProject.Ctl(Of TextBox)(f, "txtNCOW"), "30")
                                                                                                 InputsProject.Ctl(Of Button)(f, "cmdSave").PerformClick()
+                                                                                                InputsProject.Ctl(Of Button)(f, "cmdAdd").PerformClick()
                                                                                                 InputsProject.Ctl(Of Button)(f, "cmdCancel").PerformClick()
                                                                                             End Sub)
             Assert.Equal(New String() {"I4 must be between 0 and 10."}, msgs.ToArray())
             Dim herds() As DataRow = p.Rows("SELECT OWNER, ID_OWHD, NCOW, I4 FROM APEXHERD ORDER BY ID_HD")
+            Assert.Equal(2, herds.Length)
             Assert.Equal(New Object() {"Owner 1", 1L, 25L, 0L}, herds(0).ItemArray)
             Assert.Equal(New Object() {"Smith", 1L, 30L, 0L}, herds(1).ItemArray)
         End Using
