@@ -184,6 +184,8 @@ Public Class frmHerdEdit
 
         'get the current record
         Dim rv As DataRowView = bsHerd.Current
+        ' With no herd in the list there is no record to copy, so Add adds nothing.
+        If rv Is Nothing Then Exit Sub
 
         'add a new record
         bsHerd.AddNew()
@@ -247,6 +249,8 @@ Public Class frmHerdEdit
     End Sub
 
     Private Sub cmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
+        ' With no herd in the list there is nothing to delete.
+        If bsHerd.Current Is Nothing Then Exit Sub
         'define variables
 
         Dim Result As Object
@@ -270,6 +274,8 @@ Public Class frmHerdEdit
     End Sub
 
     Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
+        ' With no herd in the list there is nothing to edit.
+        If bsHerd.Current Is Nothing Then Exit Sub
         SetEditMode(True)
         CType(bsHerd.Current, DataRowView).BeginEdit()
     End Sub
@@ -284,6 +290,8 @@ Public Class frmHerdEdit
     Private Sub txtDUMP_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDUMP.Leave
         Dim rView As DataRowView
         rView = bsHerd.Current
+        ' With no herd in the list there is no row to check.
+        If rView Is Nothing Then Exit Sub
 
         ' Substring(3) strips "txt", so "txtNCOW" becomes "NCOW". Each textbox name must be "txt"
         ' plus its column name, and that name must match a Parameter in the definition table.
@@ -293,12 +301,14 @@ Public Class frmHerdEdit
     Private Sub txtFFED_Leave(ByVal sender As [Object], ByVal e As System.EventArgs) Handles txtFFED.Leave
         Dim rView As DataRowView
         rView = bsHerd.Current
+        If rView Is Nothing Then Exit Sub
         InputValidation_Database(sender, htMax, htMin, rView.Item(sender.Name.Substring(3)))
     End Sub
 
     Private Sub txtGZRT_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtGZRT.Leave
         Dim rView As DataRowView
         rView = bsHerd.Current
+        If rView Is Nothing Then Exit Sub
         InputValidation_Database(sender, htMax, htMin, rView.Item(sender.Name.Substring(3)))
     End Sub
 
@@ -306,6 +316,7 @@ Public Class frmHerdEdit
     Private Sub txtI1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtI1.Leave
         Dim rView As DataRowView
         rView = bsHerd.Current
+        If rView Is Nothing Then Exit Sub
 
         InputValidation_Database(sender, htMax, htMin, rView.Item(sender.Name.Substring(3)))
     End Sub
@@ -313,6 +324,7 @@ Public Class frmHerdEdit
     Private Sub txtI2_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtI2.Leave
         Dim rView As DataRowView
         rView = bsHerd.Current
+        If rView Is Nothing Then Exit Sub
 
         InputValidation_Database(sender, htMax, htMin, rView.Item(sender.Name.Substring(3)))
     End Sub
@@ -320,42 +332,49 @@ Public Class frmHerdEdit
     Private Sub txtI3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtI3.Leave
         Dim rView As DataRowView
         rView = bsHerd.Current
+        If rView Is Nothing Then Exit Sub
         InputValidation_Database(sender, htMax, htMin, rView.Item(sender.Name.Substring(3)))
     End Sub
 
     Private Sub txtI4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtI4.Leave
         Dim rView As DataRowView
         rView = bsHerd.Current
+        If rView Is Nothing Then Exit Sub
         InputValidation_Database(sender, htMax, htMin, rView.Item(sender.Name.Substring(3)))
     End Sub
 
     Private Sub txtID_OWHD_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtID_OWHD.Leave
         Dim rView As DataRowView
         rView = bsHerd.Current
+        If rView Is Nothing Then Exit Sub
         InputValidation_Database(sender, htMax, htMin, rView.Item(sender.Name.Substring(3)))
     End Sub
 
     Private Sub txtIDMU_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtIDMU.Leave
         Dim rView As DataRowView
         rView = bsHerd.Current
+        If rView Is Nothing Then Exit Sub
         InputValidation_Database(sender, htMax, htMin, rView.Item(sender.Name.Substring(3)))
     End Sub
 
     Private Sub txtIDON_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtIDON.Leave
         Dim rView As DataRowView
         rView = bsHerd.Current
+        If rView Is Nothing Then Exit Sub
         InputValidation_Database(sender, htMax, htMin, rView.Item(sender.Name.Substring(3)))
     End Sub
 
     Private Sub txtNCOW_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNCOW.Leave
         Dim rView As DataRowView
         rView = bsHerd.Current
+        If rView Is Nothing Then Exit Sub
         InputValidation_Database(sender, htMax, htMin, rView.Item(sender.Name.Substring(3)))
     End Sub
 
     Private Sub txtVURN_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtVURN.Leave
         Dim rView As DataRowView
         rView = bsHerd.Current
+        If rView Is Nothing Then Exit Sub
         InputValidation_Database(sender, htMax, htMin, rView.Item(sender.Name.Substring(3)))
     End Sub
 

@@ -272,7 +272,8 @@ Public Class InputsEditorTests
     End Sub
     ' Herd editor: an edited herd is written to the project database when the editor closes; the last parameter of the
     ' definition table (I4) is range-checked; a herd picked by its number (herd 1 of a second owner) is the one edited;
-    ' an Add whose owner prompt is cancelled adds no herd.
+    ' an Add whose owner prompt is cancelled adds no herd; with no herd left, leaving a box, Delete, Edit Herd and Add
+    ' throw nothing and add nothing.
     <Fact>
     Public Sub HerdEditorWritesTheProjectDatabaseOnClose()
         Using p As New InputsProject()
@@ -312,6 +313,15 @@ Public Class InputsEditorTests
             Assert.Equal(2, herds.Length)
             Assert.Equal(New Object() {"Owner 1", 1L, 25L, 0L}, herds(0).ItemArray)
             Assert.Equal(New Object() {"Smith", 1L, 30L, 0L}, herds(1).ItemArray)
+            p.Exec("DELETE FROM APEXHERD")
+            p.Edit("APEX_Inputs.cmdEditApexInputs", "APEX Herd", Sub(f)
+                                                                     InputsProject.Ctl(Of Button)(f, "cmdAdd").Select()
+                                                                     InputsProject.Ctl(Of Button)(f, "cmdDelete").PerformClick()
+                                                                     InputsProject.Ctl(Of Button)(f, "cmdEdit").PerformClick()
+                                                                     InputsProject.Ctl(Of Button)(f, "cmdAdd").PerformClick()
+                                                                     InputsProject.Ctl(Of Button)(f, "cmdCancel").PerformClick()
+                                                                 End Sub, DialogResult.Yes)
+            Assert.Empty(p.Rows("SELECT ID_HD FROM APEXHERD"))
         End Using
     End Sub
     ' Monthly wind database: a station value and a monthly value past the first update command's columns
