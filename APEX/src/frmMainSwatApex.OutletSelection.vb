@@ -188,16 +188,19 @@ Partial Friend Class frmMainSwatApex
             End If
 
             ' Inlet mode accepts types "D" and "I"; outlet mode accepts only "O". The check runs
-            ' per row, and the first mismatch ends the whole import.
+            ' per row, and the first mismatch ends the whole import, deleting again the points the
+            ' rows before it added (the layer held pCount before).
             If optInlet.Checked Then
                 If (pRow.Value(n_Type) <> "D" And pRow.Value(n_Type) <> "I") Then
                     getitem = False
+                    feat_DeleteAfter(pFtCls, pCount)
                     MsgBox("The recorded number does not contain a valid type." & vbCr & "None of the imported points will be added.", vbOKOnly + MsgBoxStyle.Exclamation, "ArcAPEX")
                     Exit Sub
                 End If
             ElseIf optOutlet.Checked Then
                 If pRow.Value(n_Type) <> "O" Then
                     getitem = False
+                    feat_DeleteAfter(pFtCls, pCount)
                     MsgBox("The record number does not contain a valid type." & vbCr & "None of the imported points will be added.", vbOKOnly + MsgBoxStyle.Exclamation, "ArcAPEX")
                     Exit Sub
                 End If

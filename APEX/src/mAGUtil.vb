@@ -289,6 +289,19 @@ Module mAGUtil
         End If
     End Sub
 
+    ''' <summary>
+    ''' Deletes the features of a feature class after its first lngKeep, in the class's own order, where new features come
+    ''' last: the points an import added since the class held lngKeep go again.
+    ''' </summary>
+    Public Sub feat_DeleteAfter(ByVal pFC As IFeatureClass, ByVal lngKeep As Integer)
+        Dim pCursor As IFeatureCursor = pFC.Update(Nothing, False)
+        Dim i As Integer
+        Do Until pCursor.NextFeature Is Nothing
+            If i >= lngKeep Then pCursor.DeleteFeature()
+            i = i + 1
+        Loop
+    End Sub
+
     ''' <summary>The feature of a layer that lies at the point, within a tolerance of the cell size.</summary>
     Public Function feat_findSamePoint(ByVal pFL As IFeatureLayer, ByVal pPoint As IPoint) As IFeature
         Return ExtractFeatureFromOnePointBuff(pFL, pPoint, 0.001)
