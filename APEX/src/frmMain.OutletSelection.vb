@@ -172,16 +172,19 @@ Partial Friend Class frmMain
                 pPntGeom.Y = dblY
             End If
             ' Inlet mode accepts only D or I, and outlet mode only O. The first bad row ends the
-            ' sub, but rows before it have already been added.
+            ' sub, and the points the rows before it added are deleted again (the layer held
+            ' lngRecCnt before).
             If optInlet.Checked = True Then
                 If pRow.Value(pTblType) <> "D" And pRow.Value(pTblType) <> "I" Then
                     pExit = False
+                    feat_DeleteAfter(pFC, lngRecCnt)
                     MsgBox("The recorded number does not contain a valid type." + Chr(13) + "None of the imported points will be added.", MsgBoxStyle.Exclamation, "ArcAPEX")
                     Exit Sub
                 End If
             ElseIf optOutlet.Checked = True Then
                 If pRow.Value(pTblType) <> "O" Then
                     pExit = False
+                    feat_DeleteAfter(pFC, lngRecCnt)
                     MsgBox("The record number does not contain a valid type." + Chr(13) + "None of the imported points will be added.", MsgBoxStyle.Exclamation, "ArcAPEX")
                     Exit Sub
                 End If
