@@ -295,6 +295,11 @@ Public Class DelineationTests
             s.Ctl(Of TextBox)("txtThresholdArea").Text = "0.45"
             s.Press("cmdStream")
             Dim table As String = Path.Combine(s.Folder, "outlets.dbf")
+            ' a valid row, then a row of a type outlet mode refuses: none of the table's points stays in the layer
+            File.WriteAllLines(table, New String() {"#STANDIN-TABLE", "#SHAPE 0", "#FIELDS OID:6:0" & vbTab & "Type:4:1" & vbTab & xyFields,
+                                                    "0" & vbTab & "O" & vbTab & xy, "1" & vbTab & "D" & vbTab & xy})
+            Assert.Contains(s.Press("cmdOpenTable", Sub(f) Session.PickFile(f, table)), Function(m) m.EndsWith("None of the imported points will be added."))
+            Assert.Single(s.Rows("SELECT * FROM MonitoringPoint"))
             File.WriteAllLines(table, New String() {"#STANDIN-TABLE", "#SHAPE 0", "#FIELDS OID:6:0" & vbTab & "Type:4:1" & vbTab & xyFields,
                                                     "0" & vbTab & "O" & vbTab & xy})
             Dim msgs As List(Of String) = s.Press("cmdOpenTable", Sub(f) Session.PickFile(f, table))
@@ -538,6 +543,11 @@ Public Class DelineationTests
             s.Ctl(Of TextBox)("txtThresholdArea").Text = "0.45"
             s.Press("cmdStream")
             Dim table As String = Path.Combine(s.Folder, "outlets.dbf")
+            ' a valid row, then a row of a type outlet mode refuses: the layer keeps the points it had
+            Dim before As Integer = s.Rows("SELECT * FROM MonitoringPoint").Length
+            File.WriteAllLines(table, New String() {"#STANDIN-TABLE", "#SHAPE 0", "#FIELDS OID:6:0" & vbTab & "Type:4:1" & vbTab & "Xpr:3:0" & vbTab & "Ypr:3:0", "0" & vbTab & "O" & vbTab & "500110" & vbTab & "4000070", "1" & vbTab & "D" & vbTab & "500110" & vbTab & "4000070"})
+            Assert.Contains(s.Press("cmdOpenTable", Sub(f) Session.PickFile(f, table)), Function(m) m.EndsWith("None of the imported points will be added."))
+            Assert.Equal(before, s.Rows("SELECT * FROM MonitoringPoint").Length)
             File.WriteAllLines(table, New String() {"#STANDIN-TABLE", "#SHAPE 0", "#FIELDS OID:6:0" & vbTab & "Type:4:1" & vbTab & "Xpr:3:0" & vbTab & "Ypr:3:0", "0" & vbTab & "O" & vbTab & "500110" & vbTab & "4000070"})
             Assert.Contains("Outlets added to current set.", s.Press("cmdOpenTable", Sub(f) Session.PickFile(f, table)))
             Dim p As DataRow = s.Rows("SELECT LAT, LONG_ FROM MonitoringPoint WHERE Type = 'O' AND YPR > 4000060")(0)
